@@ -1,0 +1,6 @@
+''' <summary>
+''' Cell layout, styles and bound data field names live in the designer partial.
+''' </summary>
+Public Class tmpMisedashi
+
+End Class

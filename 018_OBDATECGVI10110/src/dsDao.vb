@@ -1,0 +1,2 @@
+Partial Class dsDao
+End Class

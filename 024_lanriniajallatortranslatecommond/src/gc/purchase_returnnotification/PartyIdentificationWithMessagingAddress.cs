@@ -1,0 +1,24 @@
+namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_returnnotification {
+    using System.Xml.Serialization;
+    
+    
+    /// <remarks/>
+    [System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "2.0.50727.3038")]
+    [System.SerializableAttribute()]
+    [System.Diagnostics.DebuggerStepThroughAttribute()]
+    [System.ComponentModel.DesignerCategoryAttribute("code")]
+    [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:common:Japan:1")]
+    public class PartyIdentificationWithMessagingAddress {
+        private string stationAddressField;
+        /// <remarks/>
+        [XmlElement(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
+        public string stationAddress {
+            get {
+                return this.stationAddressField;
+            }
+            set {
+                this.stationAddressField = value;
+            }
+        }
+    }
+}

@@ -1,0 +1,198 @@
+using System;
+using System.IO;
+using System.Reflection;
+using lanrinia.jallator.translate.common.department.v1_0.utility;
+using lanrinia.jallator.translate.core.csv2csv;
+using lanrinia.jallator.translate.core.csv2xml.bms.department.v1_0;
+using lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0;
+using lanrinia.jallator.translate.common.exception;
+using lanrinia.jallator.translate.common.department.v1_0.@enum;
+
+namespace lanrinia.jallator.translate.manager.messageType
+{
+	/// <summary>
+	/// The merchandise purchase list message.
+	/// </summary>
+	public class DepartmentStorePurchaseRecord : BaseBmsMessage
+	{
+		/// <summary>
+		/// To Csv from xml.
+		/// </summary>
+		/// <param name="loader">The ConfigLoader object.</param>
+		/// <param name="inputFilePath">The XML input file path.</param>
+		/// <param name="outputFilePath">The CSV output file path.</param>
+		///
+		public override void DoXmlToCsv(ConfigLoader loader, string inputFilePath, string outputFilePath)
+		{
+			///==========================================================
+			/// 処理前_事前チェック
+			/// 
+			///==========================================================
+			if(!File.Exists(inputFilePath)){
+				// Missing input fails fast with the XML-side code, before any schema or config
+				// lookup is attempted.
+				throw new TranslatorException((ExceptionType)XmlExceptionType.FileNotFound);
+			}
+			// An existing output file is never overwritten; the run stops here so a previous
+			// result is left untouched.
+			if(File.Exists(outputFilePath)){
+				throw new TranslatorException((ExceptionType)XmlExceptionType.FileNotStored);
+			}
+			
+			// Only SchemaFormatException is turned into a schema error; any other exception from
+			// the steps below reaches the caller unchanged.
+			try{
+				///==========================================================
+				/// スキーマ事前チェック
+				///  
+				///==========================================================
+				SchemaUtility.ExecPreparation(inputFilePath, SchemaUtility.GetSchemaDefinition(loader.GetTranslateFormatDefinitionTable().BmsShcemaLocation));
+				
+				///==========================================================
+				/// XMLファイルを取得し、XMLメモリーデータを作成
+				///
+				///==========================================================
+				lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_purchaserecord.StandardBusinessDocument gcDocument = (lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_purchaserecord.StandardBusinessDocument) CommonProcs.xmlToObject(inputFilePath, typeof(lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_purchaserecord.StandardBusinessDocument));
+				           
+				///==========================================================
+				/// GCデータ(XML)から内部データ（CSV）を作成
+				///  
+				///==========================================================
+				string[][] csvFromGcTranslater = DpsListOfPurchaseRecordGcToCsv.CreateCSV(gcDocument);
+				
+				///==========================================================
+				/// 中間ファイル作成
+				///  
+				///==========================================================
+				if(loader.GetTranslateFormatDefinitionTable().IntermediateFileSaveFlag){
+					// The "proc" folder sits next to the executing assembly, not next to the input
+					// or output file, so it must exist and be writable there.
+					string procDir = Path.Combine(Path.GetDirectoryName(Assembly.GetExecutingAssembly().Location), "proc");
+					// The seven-digit fraction of a second keeps two runs on the same input apart,
+					// e.g. "a.xml_20240101_093015_1234567.tmp".
+					string procFile = string.Format("{0}_{1}.tmp", Path.GetFileName(inputFilePath), DateTime.Now.ToString("yyyyMMdd_HHmmss_fffffff"));
+		     		
+					// The intermediate file holds the data before Csv2CsvTranslator runs, so it is
+					// written with the source-side ("From") CSV layout.
+					Save(Path.Combine(procDir, procFile),
+					             csvFromGcTranslater,
+					             loader.GetFromCsvFormatDefinitionConfigTable());
+				}
+				
+				///==========================================================
+				/// 内部データ（CSV）から出力データ（CSV）を作成
+				///  
+				///==========================================================
+				Save(outputFilePath,
+				     Csv2CsvTranslator.Translate(loader, csvFromGcTranslater),
+				     loader.GetToCsvFormatDefinitionConfigTable());
+				
+			} catch (SchemaFormatException e){
+				///==========================================================
+				/// 不正な形式のファイルが入力された場合
+				/// 
+				///==========================================================
+				CommonProcs.putLog(e.Message);
+				
+				// The schema detail is only logged; the caller receives just the XML schema error
+				// code.
+				throw new TranslatorException((ExceptionType)XmlExceptionType.SchemaError);
+			}
+		}
+		
+		/// <summary>
+		/// To Xml from csv.
+		/// </summary>
+		/// <param name="loader">The ConfigLoader object.</param>
+		/// <param name="inputFilePath">The CSV input file path.</param>
+		/// <param name="outputFilePath">The XML output file path.</param>
+		///
+		public override void DoCsvToXml(ConfigLoader loader, string inputFilePath, string outputFilePath)
+		{
+			///==========================================================
+			/// 処理前_事前チェック
+			/// 
+			///==========================================================
+			if(!File.Exists(inputFilePath)){
+				// The CSV direction reports through CsvExceptionType, so callers can tell which
+				// direction failed from the code alone.
+				throw new TranslatorException((ExceptionType)CsvExceptionType.FileNotFound);
+			}
+			if(File.Exists(outputFilePath)){
+				// An existing output file is never overwritten, matching the XML-to-CSV direction.
+				throw new TranslatorException((ExceptionType)CsvExceptionType.FileNotStored);
+			}
+			
+			// Only SchemaFormatException is mapped; errors from reading or translating the CSV
+			// pass through as raised.
+			try{
+				///==========================================================
+				/// CSVファイルを取得し、内部データ（CSV）を作成
+				///  
+				///==========================================================
+				CsvReader reader = new CsvReader(inputFilePath, loader.GetToCsvFormatDefinitionConfigTable());
+				// The input CSV is read with the "To" layout, the same one the XML-to-CSV
+				// direction uses for its output, so the two directions share one external format.
+				string[][] csvFromCsvTranslater = reader.Item;
+				
+				///==========================================================
+				/// 内部データ（CSV）を作成
+				///  
+				///==========================================================
+				string[][] csvFromGcTranslater = Csv2CsvTranslator.Translate(loader, csvFromCsvTranslater);
+				
+				///==========================================================
+				/// 中間ファイル作成
+				///  
+				///==========================================================
+				if(loader.GetTranslateFormatDefinitionTable().IntermediateFileSaveFlag){
+					// The "proc" folder is resolved beside the executing assembly, not beside the
+					// input file.
+					string procDir = Path.Combine(Path.GetDirectoryName(Assembly.GetExecutingAssembly().Location), "proc");
+					// The name is the input file name plus a timestamp down to the seven-digit
+					// fraction of a second, so repeated runs on one input do not collide.
+					string procFile = string.Format("{0}_{1}.tmp", Path.GetFileName(inputFilePath), DateTime.Now.ToString("yyyyMMdd_HHmmss_fffffff"));
+		     		             
+					// This CSV is saved with the "To" layout, unlike the XML-to-CSV direction,
+					// which saves its intermediate with the "From" layout.
+					Save(Path.Combine(procDir, procFile),
+					     csvFromGcTranslater,
+					     loader.GetToCsvFormatDefinitionConfigTable());
+				}
+				
+				///==========================================================
+				/// 内部データ（CSV）から出力データ（XML）を作成
+				///
+				///==========================================================
+				System.Xml.Serialization.XmlSerializerNamespaces ns = SchemaUtility.GetNamespaces(GetBmsMessageType(loader.GetTranslateFormatDefinitionTable().BmsMsgTypeCode).ToString());
+				// The document is first serialized to a work file; only ExecPostprocessor writes
+				// the final output path.
+				string workXmlFilePath = CommonProcs.GetWorkFilePath();
+				
+				// The namespaces come from the ToString of the configured message type, so that
+				// type must map to the right prefix set.
+				CommonProcs.objectToXml(DpsListOfPurchaseRecordCsvToGc.CreateGC(csvFromGcTranslater),
+				                        typeof(lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_purchaserecord.StandardBusinessDocument),
+				                        workXmlFilePath,
+				                        ns);
+				
+				///==========================================================
+				/// スキーマ後処理
+				///  
+				///==========================================================
+				SchemaUtility.ExecPostprocessor(workXmlFilePath, outputFilePath, SchemaUtility.GetSchemaDefinition(loader.GetTranslateFormatDefinitionTable().BmsShcemaLocation));
+				
+			} catch (SchemaFormatException e){
+				///==========================================================
+				/// 不正な形式のファイルが入力された場合
+				/// 
+				///==========================================================
+				CommonProcs.putLog(e.Message);
+				
+				// The schema detail is only logged; the caller receives just the CSV schema error
+				// code.
+				throw new TranslatorException((ExceptionType)CsvExceptionType.SchemaError);
+			}
+		}
+	}
+}

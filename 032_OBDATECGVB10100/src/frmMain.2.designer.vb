@@ -1,0 +1,51 @@
+Partial Class frmMain
+    Inherits OBDATEC.FW.frmBase.frmBase
+
+    Friend WithEvents Grp_Jyouken As System.Windows.Forms.GroupBox
+    Friend WithEvents Lbl_Depart As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Tenpo As System.Windows.Forms.Label
+    Friend WithEvents Lbl_HacyuSyuyakuNo As System.Windows.Forms.Label
+    Friend WithEvents Lbl_HachuKeitai As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Misedashi As System.Windows.Forms.Label
+    Friend WithEvents Lbl_NouhinBasyo As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Hinbetsu As System.Windows.Forms.Label
+    Friend WithEvents Lbl_HattyuYMD As System.Windows.Forms.Label
+    Friend WithEvents Lbl_NounyuYMD As System.Windows.Forms.Label
+    Friend WithEvents Txt_SyuyakuNo As System.Windows.Forms.TextBox
+    Friend WithEvents Grp_Nyuryoku As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_Tekiyou As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Yakujou As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Tekiyou As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Yakujou As System.Windows.Forms.Label
+    Friend WithEvents MlcR_Denpyou As GrapeCity.Win.MultiRow.GcMultiRow
+    Friend WithEvents Lbl_SuryoTotal As System.Windows.Forms.Label
+    Friend WithEvents Txt_SuryoTotal As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_TeianTotal As System.Windows.Forms.Label
+    Friend WithEvents Lbl_GenkaTotal As System.Windows.Forms.Label
+    Friend WithEvents Txt_TeianTotal As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_genkaTotal As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Touroku As System.Windows.Forms.Button
+    Friend WithEvents Lbl_TaiyakuSagaku As System.Windows.Forms.Label
+    Friend WithEvents Lbl_TaiyakuSagaku_Print As System.Windows.Forms.Label
+    Friend WithEvents Lbl_DenpyouNumber As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Hanbaibasyo As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Siirekbn As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Zeikbn As System.Windows.Forms.Label
+    Friend WithEvents Template11 As OBDATEC.GV.B10100.tplDollar
+    Friend WithEvents Lbl_HanbaiBasyoKbn As System.Windows.Forms.Label
+    Friend WithEvents Cmb_Misedashi As OBDATEC.UserControll.Cmb_Misedashi
+    Friend WithEvents Cmb_Nouhinbasyo As OBDATEC.UserControll.Cmb_Nouhinbasyo
+    Friend WithEvents Cmb_Hanbaibasyo As OBDATEC.UserControll.Cmb_Hanbaibasyo
+    Friend WithEvents Cmb_Siirebun As OBDATEC.UserControll.Cmb_Siirebun
+    Friend WithEvents Cmb_Zeikbun As OBDATEC.UserControll.Cmb_Zeikbun
+    Friend WithEvents Cmb_hachukeitai As OBDATEC.UserControll.Cmb_hatyukeitai
+    Friend WithEvents Cmb_Hinbetsu As OBDATEC.UserControll.Cmb_Hinbetsu
+    Friend WithEvents Cmb_Tenpo As OBDATEC.UserControll.Cmb_Tenpo
+    Friend WithEvents Cmb_Company As OBDATEC.UserControll.Cmb_Company
+    Friend WithEvents Txt_NounyuDate As OBDATEC.UserControll.Txt_Date
+    Friend WithEvents Txt_HattyuDate As OBDATEC.UserControll.Txt_Date
+    Friend WithEvents Cmb_HanbaibasyoKbn As OBDATEC.UserControll.Cmb_HanbaibasyoKbn
+    Friend WithEvents Btn_Delete As System.Windows.Forms.Button
+    Friend WithEvents Lbl_DenpyouNTitle As System.Windows.Forms.Label
+    Friend WithEvents TplTanpin1 As OBDATEC.GV.B10100.tplTanpin
+End Class

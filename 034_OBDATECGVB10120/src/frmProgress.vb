@@ -1,0 +1,9 @@
+''' <summary>
+''' Dialog that shows a progress label and bar while the import runs.
+''' </summary>
+Public Class frmProgress
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+End Class
