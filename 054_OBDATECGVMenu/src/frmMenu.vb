@@ -1,0 +1,31 @@
+Imports OBDATEC.FW.SystemInfo
+
+''' <summary>
+''' メニュー画面: one button per screen or tool, in groups by the ID prefix
+''' (B 伝票, C 選択, I 照会, M マスタ, S システム・送受信).
+''' </summary>
+Public Class frmMenu
+
+    Private Sub frmMenu_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        Dim oChecker As New clsMustFileChecker
+        oChecker.CheckFiles()
+        If Not oChecker.IsAllFileExists Then
+            MessageBox.Show(clsErrorMessage.rE2038 & oChecker.NotFoundFileNm, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
+    End Sub
+
+    ''' <summary>Adds one menu button that opens a screen or runs a tool.</summary>
+    Private Sub AddMenuButton(ByVal poGroup As FlowLayoutPanel, ByVal psCaption As String, ByVal poOpen As Action)
+        Dim oBtn As New Button With {.Text = psCaption, .Size = New Size(230, 36), .BackgroundImage = My.Resources.btn_Blue, .BackgroundImageLayout = ImageLayout.Stretch}
+        AddHandler oBtn.Click, Sub() poOpen()
+        poGroup.Controls.Add(oBtn)
+    End Sub
+
+    ''' <summary>Opens a screen modally and disposes it when it closes.</summary>
+    Private Sub OpenScreen(ByVal poForm As Form)
+        Using poForm
+            poForm.ShowDialog(Me)
+        End Using
+    End Sub
+
+End Class
