@@ -1,0 +1,209 @@
+Imports OBDATEC.FW.Logger
+Imports OBDATEC.FW.MVCCommon
+Imports OBDATEC.FW.SystemInfo
+
+''' <summary>
+''' 画面基底フォーム
+''' 説明      ：全画面の基底。閉じるボタン、メッセージ表示、ボタン押下ログ、タイトル設定、子画面の表示を持つ
+''' </summary>
+''' <remarks>メッセージは画面のタイトルを見出しにして表示する</remarks>
+Public Class frmBase
+
+#Region "Field"
+
+    ''' <summary>ボタン押下ログのログ種別</summary>
+    Private Const LOG_KIND_BTN As String = "画面操作"
+
+    ''' <summary>ロード時に企業情報マスタの登録を確認するか（登録前に使う画面は False にする）</summary>
+    Protected mIsCheckKigyoMst As Boolean = True
+
+#End Region
+
+    ''' <summary>
+    ''' コンストラクタ
+    ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+#Region "閉じる"
+
+    ''' <summary>
+    ''' 閉じるボタン押下処理
+    ''' 概要：CsCheckCloseBtn が OK を返したときだけ画面を閉じる
+    ''' </summary>
+    Private Sub Btn_Close_Click_Base(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_Close.Click
+        Try
+            If CsCheckCloseBtn() = DialogResult.OK Then
+                Me.Close()
+            End If
+        Catch ex As Exception
+            CsShowExceptionMessage(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 閉じてよいかを確認する
+    ''' </summary>
+    ''' <returns>OK:閉じる それ以外:閉じない</returns>
+    ''' <remarks>確定していない入力がある画面は派生クラスで確認メッセージを出す</remarks>
+    Protected Overridable Function CsCheckCloseBtn() As DialogResult
+        Return DialogResult.OK
+    End Function
+
+#End Region
+
+#Region "タイトル・画面遷移"
+
+    ''' <summary>
+    ''' 画面タイトルを設定する
+    ''' </summary>
+    ''' <param name="psTitle">タイトル</param>
+    Public Sub setTitle(ByVal psTitle As String)
+        Me.Text = psTitle
+    End Sub
+
+    ''' <summary>
+    ''' 別の画面を開き、閉じられるまで待つ
+    ''' </summary>
+    ''' <param name="poForm">開く画面</param>
+    Public Sub CsOpenWindow(ByVal poForm As Form)
+        Using poForm
+            poForm.ShowDialog(Me)
+        End Using
+    End Sub
+
+#End Region
+
+#Region "メッセージ"
+
+    ''' <summary>
+    ''' 例外のメッセージを表示する
+    ''' </summary>
+    ''' <param name="ex">例外</param>
+    Public Sub CsShowExceptionMessage(ByVal ex As Exception)
+        MessageBox.Show(Me, clsWarningMessage.rC1003 & vbCrLf & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+    End Sub
+
+    ''' <summary>
+    ''' エラーメッセージを表示する
+    ''' </summary>
+    ''' <param name="psMsg">メッセージ</param>
+    ''' <param name="psTarget">表示後にフォーカスを移すコントロール名（なければ空）</param>
+    Public Sub CsShowErrMessage(ByVal psMsg As String, ByVal psTarget As String)
+        MessageBox.Show(Me, psMsg, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        PsFocusTarget(psTarget)
+    End Sub
+
+    ''' <summary>
+    ''' 警告メッセージを表示する
+    ''' </summary>
+    ''' <param name="psMsg">メッセージ</param>
+    ''' <param name="psTarget">表示後にフォーカスを移すコントロール名（なければ空）</param>
+    Public Sub CsShowWarningMessage(ByVal psMsg As String, ByVal psTarget As String)
+        MessageBox.Show(Me, psMsg, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        PsFocusTarget(psTarget)
+    End Sub
+
+    ''' <summary>
+    ''' 情報メッセージを表示する
+    ''' </summary>
+    ''' <param name="psMsg">メッセージ</param>
+    ''' <param name="psTarget">表示後にフォーカスを移すコントロール名（なければ空）</param>
+    Public Sub CsShowInfomationMessage(ByVal psMsg As String, ByVal psTarget As String)
+        MessageBox.Show(Me, psMsg, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        PsFocusTarget(psTarget)
+    End Sub
+
+    ''' <summary>
+    ''' 確認メッセージを表示する
+    ''' </summary>
+    ''' <param name="psMsg">メッセージ</param>
+    ''' <param name="psTarget">表示後にフォーカスを移すコントロール名（なければ空）</param>
+    ''' <returns>OK または Cancel</returns>
+    Public Function CsShowQuestionMessage(ByVal psMsg As String, ByVal psTarget As String) As DialogResult
+        Dim oResult As DialogResult = MessageBox.Show(Me, psMsg, Me.Text, MessageBoxButtons.OKCancel, MessageBoxIcon.Question)
+        PsFocusTarget(psTarget)
+        Return oResult
+    End Function
+
+    ''' <summary>
+    ''' モデルのメッセージを表示し、対象コントロールにフォーカスを移す
+    ''' </summary>
+    ''' <param name="poModel">バス実行後のモデル</param>
+    ''' <returns>
+    ''' メッセージなし:OK、確認（rQ）:選んだボタン、情報（rI）:OK、警告（rC）・エラー:Cancel
+    ''' </returns>
+    Public Function CsShowModelMsg(ByVal poModel As clsBaseModel) As DialogResult
+        Dim strMsg As String = poModel.ModelMsg
+        If String.IsNullOrEmpty(strMsg) Then
+            Return DialogResult.OK
+        End If
+
+        If strMsg.StartsWith("rQ") Then
+            Return CsShowQuestionMessage(strMsg, poModel.ModelMsgTarget)
+        ElseIf strMsg.StartsWith("rI") Then
+            CsShowInfomationMessage(strMsg, poModel.ModelMsgTarget)
+            Return DialogResult.OK
+        ElseIf strMsg.StartsWith("rC") Then
+            CsShowWarningMessage(strMsg, poModel.ModelMsgTarget)
+            Return DialogResult.Cancel
+        Else
+            CsShowErrMessage(strMsg, poModel.ModelMsgTarget)
+            Return DialogResult.Cancel
+        End If
+    End Function
+
+    ''' <summary>
+    ''' 名前で指定したコントロールにフォーカスを移す
+    ''' </summary>
+    ''' <param name="psTarget">コントロール名</param>
+    Private Sub PsFocusTarget(ByVal psTarget As String)
+        If String.IsNullOrEmpty(psTarget) Then Exit Sub
+        Dim oFound() As Control = Me.Controls.Find(psTarget, True)
+        If oFound.Length > 0 Then
+            oFound(0).Focus()
+        End If
+    End Sub
+
+#End Region
+
+#Region "ログ"
+
+    ''' <summary>
+    ''' ボタン押下のログを書く
+    ''' </summary>
+    ''' <param name="sender">押されたボタン（Nothing も可）</param>
+    ''' <param name="pbFlg">エラーとして書くか</param>
+    Public Sub WriteBtnPushLog(ByVal sender As Object, ByVal pbFlg As Boolean)
+        Dim strBtn As String = String.Empty
+        If TypeOf sender Is Control Then
+            strBtn = DirectCast(sender, Control).Text
+        ElseIf sender IsNot Nothing Then
+            strBtn = sender.ToString()
+        End If
+        PsWriteLog(strBtn, pbFlg)
+    End Sub
+
+    ''' <summary>
+    ''' グリッドのボタンセル押下のログを書く
+    ''' </summary>
+    ''' <param name="psBtnNm">ボタンセルの表示</param>
+    ''' <param name="pintIndex">押された行（またはセル）の位置</param>
+    Public Sub WriteBtnPushLog(ByVal psBtnNm As String, ByVal pintIndex As Integer)
+        PsWriteLog(psBtnNm & "(" & pintIndex.ToString() & ")", False)
+    End Sub
+
+    ''' <summary>ボタン押下ログを1件書く</summary>
+    Private Sub PsWriteLog(ByVal psBtn As String, ByVal pbIsErr As Boolean)
+        Dim oLog As New clsLogWriter With {
+            .LogKind = LOG_KIND_BTN,
+            .ScreenNm = Me.Text,
+            .LogMsg = "【" & psBtn & "】ボタン押下",
+            .IsErr = pbIsErr}
+        oLog.ExecOnlineLog()
+    End Sub
+
+#End Region
+
+End Class
