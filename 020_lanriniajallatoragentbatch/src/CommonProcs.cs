@@ -75,6 +75,29 @@ namespace lanrinia.jallator.agent.batch
             this.CleaningFileJudge();
         }
 
+        private static readonly object logLock_ = new object();
+
+        /// <summary>
+        /// ログ出力 (エージェントのフォルダ\log\agent_yyyyMMdd.log に1行追記。書けなくても処理は続行)
+        /// </summary>
+        /// <param name="msg">メッセージ</param>
+        public static void putLog(string msg)
+        {
+            try
+            {
+                string dir = Path.GetDirectoryName(Assembly.GetExecutingAssembly().Location) + ConstantValue.TranslatorLog;
+                Directory.CreateDirectory(dir);
+                lock (logLock_)
+                {
+                    File.AppendAllText(Path.Combine(dir, "agent_" + DateTime.Now.ToString("yyyyMMdd") + ".log"),
+                        DateTime.Now.ToString("yyyy/MM/dd HH:mm:ss.fff") + "\t" + msg + Environment.NewLine, Encoding.UTF8);
+                }
+            }
+            catch (Exception)
+            {
+            }
+        }
+
         /// <summary>
         /// 送信オプションのセット
         /// </summary>
