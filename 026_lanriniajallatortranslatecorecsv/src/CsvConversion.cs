@@ -104,7 +104,7 @@ namespace lanrinia.jallator.translate.core.csv2csv
 			// For the Cash layout the width is fixed at 431 columns whatever the number of
 			// definitions. For any other layout the width equals the definition count, so Ids past
 			// that count never get a value.
-			if (loader.GetTranslateFormatDefinitionTable().TypeCode == TranslateFormatDefinitionTypeCode.Cash) {
+			if (loader.GetTranslateFormatDefinitionTable().TypeCode == TranslateFormatDefinitionTypeCode.Csv2Xml) {
 				// 431(325+52+54)
 				return 431;
 			}

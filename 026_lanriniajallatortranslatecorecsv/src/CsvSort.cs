@@ -51,7 +51,7 @@ namespace lanrinia.jallator.translate.core.csv2csv {
             foreach (string[] @record in values) {
                 key = CreateKey(@record);
                 if (formated.ContainsKey(key)) {
-                    if (sortKeyBehavCode == SortKeyOverlapBehaviorCode.Error) {
+                    if (sortKeyBehavCode == SortKeyOverlapBehaviorCode.エラーログを出力し異常終了) {
                         throw new Exception("ソートキーの重複は認められていません。");
                     }
                     // On the first duplicate, sorting is abandoned for the whole input; null marks
@@ -65,7 +65,7 @@ namespace lanrinia.jallator.translate.core.csv2csv {
             if (formated == null) {
                 // GetFrontFormat returns the input array itself, in its original order, not a
                 // copy.
-                if (sortKeyBehavCode == SortKeyOverlapBehaviorCode.GetFrontFormat) {
+                if (sortKeyBehavCode == SortKeyOverlapBehaviorCode.処理順にソートして処理を続行) {
                     return values;
                 }
                 // Any other non-error behaviour returns the input in reverse order, e.g. records

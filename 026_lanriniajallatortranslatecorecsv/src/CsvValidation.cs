@@ -184,12 +184,12 @@ namespace lanrinia.jallator.translate.core.csv2csv
                 if (value.Length > configRecord.MaxLength)
                 {
                     //エラー
-                    if (configRecord.LengthOverBehaviorCode == lanrinia.jallator.translate.core.config.@enum.LengthOverBehaviorCode.エラー)
+                    if (configRecord.LengthOverBehaviorCode == lanrinia.jallator.translate.core.config.@enum.LengthOverBehaviorCode.エラーログを出力し異常終了)
                     {
                         return false;
                     }
                     //切り捨て
-                    if (configRecord.LengthOverBehaviorCode == lanrinia.jallator.translate.core.config.@enum.LengthOverBehaviorCode.切り捨て)
+                    if (configRecord.LengthOverBehaviorCode == lanrinia.jallator.translate.core.config.@enum.LengthOverBehaviorCode.最大文字数以上の文字を切り捨てて処理を続行)
                     {
                         value = value.Substring(0, configRecord.MaxLength);
                     }
@@ -227,7 +227,7 @@ namespace lanrinia.jallator.translate.core.csv2csv
         {
             // Applies only to decimal number columns. A value without exactly one "." is not
             // checked here.
-            if ((configRecord.DecimalLength > -1) && (configRecord.WordTypeCode == lanrinia.jallator.translate.core.config.@enum.WordTypeCode.数値小数))
+            if ((configRecord.DecimalLength > -1) && (configRecord.WordTypeCode == lanrinia.jallator.translate.core.config.@enum.WordTypeCode.数値_小数点あり))
             {
                 string[] point = value.Split(new string[] { "." }, StringSplitOptions.None);
                 if (point.Length == 2)

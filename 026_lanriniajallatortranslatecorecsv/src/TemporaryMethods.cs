@@ -12,75 +12,75 @@ namespace lanrinia.jallator.translate.core.csv2csv
         /// Maps a configuration code to its WordType singleton. A code not listed here, including
         /// any new one, falls back to WordType.Default instead of throwing.
         /// </summary>
-        public static WordType GetWordType(WordTypeCode wordTypeCode)
+        public static WordType GetWordType(this WordTypeCode wordTypeCode)
         {
             WordType wordType;
             switch (wordTypeCode)
             {
-                case WordTypeCode.Full:
+                case WordTypeCode.全角:
                     wordType = WordType.Full;
                     break;
-                case WordTypeCode.Half:
+                case WordTypeCode.半角:
                     wordType = WordType.Half;
                     break;
-                case WordTypeCode.AlpabetNumeralSymbolKana:
+                case WordTypeCode.半角英数字記号カナ:
                     wordType = WordType.AlpabetNumeralSymbolKana;
                     break;
-                case WordTypeCode.AlpabetNumeralKana:
+                case WordTypeCode.半角英数字カナ:
                     wordType = WordType.AlpabetNumeralKana;
                     break;
-                case WordTypeCode.AlpabetSymbolKana:
+                case WordTypeCode.半角英字記号カナ:
                     wordType = WordType.AlpabetSymbolKana;
                     break;
-                case WordTypeCode.NumeralSymbolKana:
+                case WordTypeCode.半角数字記号カナ:
                     wordType = WordType.NumeralSymbolKana;
                     break;
-                case WordTypeCode.AlpabetKana:
+                case WordTypeCode.半角英字カナ:
                     wordType = WordType.AlpabetKana;
                     break;
-                case WordTypeCode.NumeralKana:
+                case WordTypeCode.半角数字カナ:
                     wordType = WordType.NumeralKana;
                     break;
-                case WordTypeCode.SymbolKana:
+                case WordTypeCode.半角記号カナ:
                     wordType = WordType.SymbolKana;
                     break;
-                case WordTypeCode.Kana:
+                case WordTypeCode.半角カナ:
                     wordType = WordType.Kana;
                     break;
-                case WordTypeCode.AlpabetNumeralSymbol:
+                case WordTypeCode.英数字記号:
                     wordType = WordType.AlpabetNumeralSymbol;
                     break;
-                case WordTypeCode.AlpabetNumeral:
+                case WordTypeCode.英数字:
                     wordType = WordType.AlpabetNumeral;
                     break;
-                case WordTypeCode.AlpabetSymbol:
+                case WordTypeCode.英字記号:
                     wordType = WordType.AlpabetSymbol;
                     break;
-                case WordTypeCode.NumeralSymbol:
+                case WordTypeCode.数字記号:
                     wordType = WordType.NumeralSymbol;
                     break;
-                case WordTypeCode.Alpabet:
+                case WordTypeCode.英字:
                     wordType = WordType.Alpabet;
                     break;
-                case WordTypeCode.Numeral:
+                case WordTypeCode.数字:
                     wordType = WordType.Numeral;
                     break;
-                case WordTypeCode.Symbol:
+                case WordTypeCode.記号:
                     wordType = WordType.Symbol;
                     break;
-                case WordTypeCode.NumeralNoDecimal:
+                case WordTypeCode.数値_小数点なし:
                     wordType = WordType.NumeralNoDecimal;
                     break;
-                case WordTypeCode.NumeralDecimal:
+                case WordTypeCode.数値_小数点あり:
                     wordType = WordType.NumeralDecimal;
                     break;
-                case WordTypeCode.DateTime:
+                case WordTypeCode.日時:
                     wordType = WordType.DateTime;
                     break;
-                case WordTypeCode.Date:
+                case WordTypeCode.日付:
                     wordType = WordType.Date;
                     break;
-                case WordTypeCode.Time:
+                case WordTypeCode.時刻:
                     wordType = WordType.Time;
                     break;
                 default:

@@ -209,16 +209,16 @@ namespace lanrinia.jallator.translate.core.csv2xml.bms.department.v1_0
                 switch (itemValue.PaddingTypeCode)
                 {
                     // パディング無し
-                    case PaddingTypeCode.TrimOff:
+                    case PaddingTypeCode.埋めない:
                         break;
                     // 先頭からパディング文字列削除
-                    case PaddingTypeCode.TrimStart:
+                    case PaddingTypeCode.左側を埋める:
                         // Only the first character of PaddingChar is trimmed, and every repeat of
                         // it is removed from the start.
                         value = value.TrimStart(itemValue.PaddingChar[0]);
                         break;
                     // 末尾からパディング文字列削除
-                    case PaddingTypeCode.TrimEnd:
+                    case PaddingTypeCode.右側を埋める:
                         // Same rule for the end. For "AB  " with a space as padding, this gives
                         // "AB".
                         value = value.TrimEnd(itemValue.PaddingChar[0]);

@@ -1,8 +1,6 @@
 using System;
 using System.Text;
-using lanrinia.jallator.translate.core.config.v1_0;
 using lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_inventoryandforecastreport;
-using lanrinia.jallator.translate.core.csv2csv.department.v1_0;
 
 namespace lanrinia.jallator.translate.core.csv2xml.bms.department.v1_0 
 {

@@ -82,15 +82,15 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
 				string column = record[fieldConfig.Id] ?? string.Empty;
 				switch (fieldConfig.PaddingTypeCode)
 				{
-					case PaddingTypeCode.NoPadding:
+					case PaddingTypeCode.埋めない:
 						statement.Append(CreateColumn(column));
 						break;
-					case PaddingTypeCode.RemoveFromHead:
+					case PaddingTypeCode.左側を埋める:
 						// Trim and pad use only the first character of PaddingChar, and an empty
 						// PaddingChar throws.
 						statement.Append(CreateColumn(column.TrimStart(fieldConfig.PaddingChar[0])));
 						break;
-					case PaddingTypeCode.RemoveFromTail:
+					case PaddingTypeCode.右側を埋める:
 						statement.Append(CreateColumn(column.TrimEnd(fieldConfig.PaddingChar[0])));
 						break;
 					// A PaddingTypeCode outside these three values drops the column entirely,

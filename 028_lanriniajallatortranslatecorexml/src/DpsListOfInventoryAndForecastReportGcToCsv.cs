@@ -2,7 +2,6 @@ using System;
 using System.Collections.Generic;
 
 using lanrinia.jallator.translate.common;
-using lanrinia.jallator.translate.common.Attribute;
 using lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_inventoryandforecastreport;
 
 namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0

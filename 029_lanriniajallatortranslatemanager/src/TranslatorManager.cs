@@ -109,8 +109,6 @@ namespace lanrinia.jallator.translate.manager
 						bmsMessage.DoCsvToXml(loader, inputFilePath, outputFilePath);
 						break;
 					// 未対応
-					case TranslateFormatDefinitionTypeCode.Fixed2Csv:
-					case TranslateFormatDefinitionTypeCode.Csv2Fixed:
 					default:
 						// This is a plain Exception, so unsupported format types reach the generic
 						// catch and are returned as OtherError.
@@ -169,7 +167,7 @@ namespace lanrinia.jallator.translate.manager
 			switch (typeCode)
 			{
 				// 取扱商品情報系
-				case BmsMessageTypeCode.DepartmentStoreCatalogeItem:
+				case BmsMessageTypeCode.DepartmentStoreCatalogueItem:
 					bms = new DepartmentStoreCatalogueItem();
 					break;
 				// 発注系

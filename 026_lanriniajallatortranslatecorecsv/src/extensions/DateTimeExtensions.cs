@@ -54,7 +54,7 @@ namespace lanrinia.jallator.translate.core.csv2csv.extensions
         /// </summary>
         /// <param name="s"></param>
         /// <returns></returns>
-        public static Boolean IsDateTime(String s)
+        public static Boolean IsDateTime(this String s)
         {
             return IsDateTime(s, DateTimeFormatPattern);
         }
@@ -65,7 +65,7 @@ namespace lanrinia.jallator.translate.core.csv2csv.extensions
         /// <param name="s"></param>
         /// <param name="format"></param>
         /// <returns></returns>
-        public static Boolean IsDateTime(String s, String format)
+        public static Boolean IsDateTime(this String s, String format)
         {
             return IsDateTime(s, new String[] { format });
         }
@@ -76,7 +76,7 @@ namespace lanrinia.jallator.translate.core.csv2csv.extensions
         /// <param name="s"></param>
         /// <param name="formats"></param>
         /// <returns></returns>
-        public static Boolean IsDateTime(String s, String[] formats)
+        public static Boolean IsDateTime(this String s, String[] formats)
         {
             DateTime d;
             // A null provider means the current culture, so separators and calendar follow the

@@ -14,7 +14,7 @@ namespace lanrinia.jallator.translate.core.csv2csv.extensions
         /// </summary>
         /// <param name="value">半角・全角が混じっている可能性がある文字列</param>
         /// <returns>全角(全て)なら true を返却します。それ以外は false を返却します。</returns>
-        public static bool IsFull(string value)
+        public static bool IsFull(this string value)
         {
             // Relies on Shift_JIS counting every full-width character as 2 bytes, e.g. "あい" gives
             // 4 bytes for 2 characters. An empty string throws through GetByteCount.
@@ -24,7 +24,7 @@ namespace lanrinia.jallator.translate.core.csv2csv.extensions
         /// <summary>
         /// 指定された文字列が　半角(全て)　かどうか判定して返します。
         /// </summary>
-        public static bool IsHalf(string value)
+        public static bool IsHalf(this string value)
         {
             // Half-width means one Shift_JIS byte per character, which covers ASCII and half-width
             // katakana alike.
@@ -34,7 +34,7 @@ namespace lanrinia.jallator.translate.core.csv2csv.extensions
         /// <summary>
         /// 指定された文字列が　半角英　かどうか判定して返します。
         /// </summary>
-        public static bool IsHalfAlphabet(string value)
+        public static bool IsHalfAlphabet(this string value)
         {
             return Regex.IsMatch(value, "^[A-Za-z]+$");
         }
@@ -42,7 +42,7 @@ namespace lanrinia.jallator.translate.core.csv2csv.extensions
         /// <summary>
         /// 指定された文字列が　半角数　かどうか判定して返します。
         /// </summary>
-        public static bool IsHalfNumber(string value)
+        public static bool IsHalfNumber(this string value)
         {
             return Regex.IsMatch(value, "^[0-9]+$");
         }
@@ -50,7 +50,7 @@ namespace lanrinia.jallator.translate.core.csv2csv.extensions
         /// <summary>
         /// 指定された文字列が　半角記号　かどうか判定して返します。
         /// </summary>
-        public static bool IsHalfSymbol(string value)
+        public static bool IsHalfSymbol(this string value)
         {
             if (!StringExtensions.IsHalf(value))
             {
@@ -73,7 +73,7 @@ namespace lanrinia.jallator.translate.core.csv2csv.extensions
         /// <summary>
         /// 指定された文字列が　半角カナ(全て)　かどうか判定して返します。
         /// </summary>
-        public static bool IsHalfKana(string value)
+        public static bool IsHalfKana(this string value)
         {
             return Regex.IsMatch(value, "^[ｦ-ﾟ]+$");
         }
@@ -81,7 +81,7 @@ namespace lanrinia.jallator.translate.core.csv2csv.extensions
         /// <summary>
         /// 指定された文字列が　半角英数字記号カナ　かどうか判定して返します。
         /// </summary>
-        public static bool IsHalfAlpabetNumeralSymbolKana(string value)
+        public static bool IsHalfAlpabetNumeralSymbolKana(this string value)
         {
             if (!StringExtensions.IsHalf(value))
             {
@@ -93,7 +93,7 @@ namespace lanrinia.jallator.translate.core.csv2csv.extensions
         /// <summary>
         /// 指定された文字列が　半角英数字カナ　かどうか判定して返します。
         /// </summary>
-        public static bool IsHalfAlpabetNumeralKana(string value)
+        public static bool IsHalfAlpabetNumeralKana(this string value)
         {
             return Regex.IsMatch(value, "^[0-9A-Za-zｦ-ﾟ]+$");
         }
@@ -101,7 +101,7 @@ namespace lanrinia.jallator.translate.core.csv2csv.extensions
         /// <summary>
         /// 指定された文字列が　半角英字記号カナ　かどうか判定して返します。
         /// </summary>
-        public static bool IsHalfAlpabetSymbolKana(string value)
+        public static bool IsHalfAlpabetSymbolKana(this string value)
         {
             if (!StringExtensions.IsHalf(value))
             {
@@ -118,7 +118,7 @@ namespace lanrinia.jallator.translate.core.csv2csv.extensions
         /// <summary>
         /// 指定された文字列が　半角数字記号カナ　かどうか判定して返します。
         /// </summary>
-        public static bool IsHalfNumeralSymbolKana(string value)
+        public static bool IsHalfNumeralSymbolKana(this string value)
         {
             if (!StringExtensions.IsHalf(value))
             {
@@ -135,7 +135,7 @@ namespace lanrinia.jallator.translate.core.csv2csv.extensions
         /// <summary>
         /// 指定された文字列が　半角英カナ　かどうか判定して返します。
         /// </summary>
-        public static bool IsHalfAlphabetKana(string value)
+        public static bool IsHalfAlphabetKana(this string value)
         {
             // This pattern uses * rather than +, so an empty string counts as valid, unlike the +
             // patterns.
@@ -145,7 +145,7 @@ namespace lanrinia.jallator.translate.core.csv2csv.extensions
         /// <summary>
         /// 指定された文字列が　半角数字カナ　かどうか判定して返します。
         /// </summary>
-        public static bool IsHalfNumeralKana(string value)
+        public static bool IsHalfNumeralKana(this string value)
         {
             return Regex.IsMatch(value, "^[0-9ｦ-ﾟ]*$");
         }
@@ -153,7 +153,7 @@ namespace lanrinia.jallator.translate.core.csv2csv.extensions
         /// <summary>
         /// 指定された文字列が　半角記号カナ　かどうか判定して返します。
         /// </summary>
-        public static bool IsHalfSymbolKana(string value)
+        public static bool IsHalfSymbolKana(this string value)
         {
             if (!StringExtensions.IsHalf(value))
             {
@@ -169,7 +169,7 @@ namespace lanrinia.jallator.translate.core.csv2csv.extensions
         /// <summary>
         /// 指定された文字列が　半角英数字記号　かどうか判定して返します。
         /// </summary>
-        public static bool IsHalfAlpabetNumeralSymbol(string value)
+        public static bool IsHalfAlpabetNumeralSymbol(this string value)
         {
             if (!StringExtensions.IsHalf(value))
             {
@@ -185,7 +185,7 @@ namespace lanrinia.jallator.translate.core.csv2csv.extensions
         /// <summary>
         /// 指定された文字列が　半角英数　かどうか判定して返します。
         /// </summary>
-        public static bool IsHalfAlpabetNumeral(string value)
+        public static bool IsHalfAlpabetNumeral(this string value)
         {
             return Regex.IsMatch(value, "^[0-9A-Za-z]*$");
         }
@@ -193,7 +193,7 @@ namespace lanrinia.jallator.translate.core.csv2csv.extensions
         /// <summary>
         /// 指定された文字列が　半角英字記号　かどうか判定して返します。
         /// </summary>
-        public static bool IsHalfAlpabetSymbol(string value)
+        public static bool IsHalfAlpabetSymbol(this string value)
         {
             if (!StringExtensions.IsHalf(value))
             {
@@ -209,7 +209,7 @@ namespace lanrinia.jallator.translate.core.csv2csv.extensions
         /// <summary>
         /// 指定された文字列が　半角数字記号　かどうか判定して返します。
         /// </summary>
-        public static bool IsHalfNumeralSymbol(string value)
+        public static bool IsHalfNumeralSymbol(this string value)
         {
             if (!StringExtensions.IsHalf(value))
             {
@@ -225,7 +225,7 @@ namespace lanrinia.jallator.translate.core.csv2csv.extensions
         /// <summary>
         /// 指定された文字列が　半角数(整数)　かどうか判定して返します。
         /// </summary>
-        public static bool IsHalfAmount(string value)
+        public static bool IsHalfAmount(this string value)
         {
             // Every part of this pattern is optional, so "", "+" and "-" also match, and so do
             // leading zeros such as "007".
@@ -235,7 +235,7 @@ namespace lanrinia.jallator.translate.core.csv2csv.extensions
         /// <summary>
         /// 指定された文字列が　半角数(小数点可)　かどうか判定して返します。
         /// </summary>
-        public static bool IsHalfAmountDecimal(string value)
+        public static bool IsHalfAmountDecimal(this string value)
         {
             // Accepts "0", signed integers without leading zeros, and decimals with at least one
             // fractional digit. "-0", "1." and ".5" are rejected.
@@ -290,7 +290,7 @@ namespace lanrinia.jallator.translate.core.csv2csv.extensions
             return value.PadRight(padlen, paddingChar);
         }
 
-        private static int GetByteCount(string value)
+        private static int GetByteCount(this string value)
         {
             if (string.IsNullOrEmpty(value))
             {
