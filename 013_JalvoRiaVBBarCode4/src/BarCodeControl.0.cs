@@ -20,7 +20,7 @@ namespace JalvoRia.VBBarCode4
         private BarCode barCode = new BarCode();                //!< @brief 要素バーコード
 
         /// <summary>
-        /// Raised by SetError whenever ErrorNo is not NORMAL after a property change. An error that
+        /// Raised by SetError whenever ErrorNo is not None after a property change. An error that
         /// persists is therefore raised again on every later change.
         /// </summary>
         public event BarCodeErrorEventHandler Error;
@@ -949,9 +949,9 @@ namespace JalvoRia.VBBarCode4
 
         private void SetError()
         {
-            // Nothing is raised when ErrorNo returns to NORMAL, so handlers are not told that an
+            // Nothing is raised when ErrorNo returns to None, so handlers are not told that an
             // error has cleared.
-            if(this.barCode.ErrorNo != ErrorNo.NORMAL)
+            if(this.barCode.ErrorNo != ErrorNo.None)
             {
                 BarCodeErrorEventArgs e = new BarCodeErrorEventArgs(this.barCode.ErrorNo);
                 this.OnError(e);
