@@ -1,0 +1,813 @@
+' Stand-in for GrapeCity MultiRow (GrapeCity.Win.MultiRow.v60): the GcMultiRow grid control.
+' It hosts a WinForms DataGridView: every cell of Template.Row becomes a grid column named after the cell and bound
+' to its DataField; the header cells above a cell give the column header. Grid events are handed on as MultiRow events.
+
+Imports System.ComponentModel
+
+''' <summary>
+''' MultiRow グリッド。内部の DataGridView に列・行を表示する。
+''' </summary>
+<DefaultEvent("CellValueChanged")> _
+Public Class GcMultiRow
+    Inherits Control
+    Implements ISupportInitialize
+
+    Private WithEvents mGrid As MultiRowInnerGrid
+    Private mTemplate As Template
+    Private mDataSource As Object
+    Private ReadOnly mRows As RowCollection
+    Private mBuilding As Boolean
+    ''' <summary>列ごとの見出しセル（列幅変更の通知に使う）</summary>
+    Private ReadOnly mHeaderCells As New List(Of Cell)
+    Private mViewMode As ViewMode = ViewMode.Default
+
+    Public Event CellContentClick As EventHandler(Of CellEventArgs)
+    Public Event CellContentDoubleClick As EventHandler(Of CellEventArgs)
+    Public Event CellClick As EventHandler(Of CellEventArgs)
+    Public Event CellDoubleClick As EventHandler(Of CellEventArgs)
+    Public Event CellEnter As EventHandler(Of CellEventArgs)
+    Public Event CellLeave As EventHandler(Of CellEventArgs)
+    Public Event CellEndEdit As EventHandler(Of CellEndEditEventArgs)
+    Public Event CellValueChanged As EventHandler(Of CellEventArgs)
+    Public Event CellValidating As EventHandler(Of CellValidatingEventArgs)
+    Public Event CellValidated As EventHandler(Of CellEventArgs)
+    Public Event CellResizeCompleted As EventHandler(Of CellEventArgs)
+    Public Event RowValidating As EventHandler(Of CellCancelEventArgs)
+    Public Event RowValidated As EventHandler(Of CellEventArgs)
+    Public Event RowEnter As EventHandler(Of CellEventArgs)
+    Public Event RowLeave As EventHandler(Of CellEventArgs)
+    Public Event RowsAdding As EventHandler(Of RowsAddingEventArgs)
+    Public Event RowsAdded As EventHandler(Of RowsAddedEventArgs)
+    Public Event RowsRemoved As EventHandler(Of RowsRemovedEventArgs)
+    Public Event DataError As EventHandler(Of DataErrorEventArgs)
+    Public Event CurrentCellDirtyStateChanged As EventHandler
+    Public Event Scroll As ScrollEventHandler
+
+    Public Sub New()
+        mGrid = New MultiRowInnerGrid(Me)
+        With mGrid
+            .Dock = DockStyle.Fill
+            .AutoGenerateColumns = False
+            .RowHeadersVisible = False
+            .AllowUserToResizeRows = False
+            .AllowUserToAddRows = True
+            .SelectionMode = DataGridViewSelectionMode.CellSelect
+            .ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
+            .EditMode = DataGridViewEditMode.EditOnKeystrokeOrF2
+            .BackgroundColor = SystemColors.Window
+        End With
+        mRows = New RowCollection(Me)
+        Me.Controls.Add(mGrid)
+    End Sub
+
+    ''' <summary>内部の DataGridView</summary>
+    Friend ReadOnly Property InnerGrid() As MultiRowInnerGrid
+        Get
+            Return mGrid
+        End Get
+    End Property
+
+#Region "設定"
+    Public Property Template() As Template
+        Get
+            Return mTemplate
+        End Get
+        Set(ByVal value As Template)
+            mTemplate = value
+            If value IsNot Nothing Then value.Grid = Me
+            BuildColumns()
+        End Set
+    End Property
+
+    ''' <summary>連結するデータ（DataTable など）</summary>
+    <DefaultValue(CType(Nothing, Object))> _
+    Public Property DataSource() As Object
+        Get
+            Return mDataSource
+        End Get
+        Set(ByVal value As Object)
+            mDataSource = value
+            If value IsNot Nothing AndAlso mGrid.BindingContext Is Nothing Then Me.BindingContext = New BindingContext()
+            mGrid.DataSource = value
+            AttachAllRows()
+        End Set
+    End Property
+
+    Public Property DataMember() As String
+        Get
+            Return mGrid.DataMember
+        End Get
+        Set(ByVal value As String)
+            mGrid.DataMember = value
+        End Set
+    End Property
+
+    Public Property AllowUserToAddRows() As Boolean
+        Get
+            Return mGrid.AllowUserToAddRows
+        End Get
+        Set(ByVal value As Boolean)
+            mGrid.AllowUserToAddRows = value
+        End Set
+    End Property
+
+    Public Property AllowUserToDeleteRows() As Boolean
+        Get
+            Return mGrid.AllowUserToDeleteRows
+        End Get
+        Set(ByVal value As Boolean)
+            mGrid.AllowUserToDeleteRows = value
+        End Set
+    End Property
+
+    Public Property AllowUserToResize() As Boolean
+        Get
+            Return mGrid.AllowUserToResizeColumns
+        End Get
+        Set(ByVal value As Boolean)
+            mGrid.AllowUserToResizeColumns = value
+        End Set
+    End Property
+
+    Public Property MultiSelect() As Boolean
+        Get
+            Return mGrid.MultiSelect
+        End Get
+        Set(ByVal value As Boolean)
+            mGrid.MultiSelect = value
+        End Set
+    End Property
+
+    Public Property ScrollBars() As ScrollBars
+        Get
+            Return mGrid.ScrollBars
+        End Get
+        Set(ByVal value As ScrollBars)
+            mGrid.ScrollBars = value
+        End Set
+    End Property
+
+    ''' <summary>ListBox では行単位で選ぶ</summary>
+    Public Property ViewMode() As ViewMode
+        Get
+            Return mViewMode
+        End Get
+        Set(ByVal value As ViewMode)
+            mViewMode = value
+            mGrid.SelectionMode = If(value = ViewMode.ListBox, DataGridViewSelectionMode.FullRowSelect, DataGridViewSelectionMode.CellSelect)
+        End Set
+    End Property
+
+    Public Property [ReadOnly]() As Boolean
+        Get
+            Return mGrid.ReadOnly
+        End Get
+        Set(ByVal value As Boolean)
+            mGrid.ReadOnly = value
+        End Set
+    End Property
+
+    ' 設計時の設定（保持のみ）
+    Public Property AllowClipboard() As Boolean = True
+    Public Property AllowUserToZoom() As Boolean = True
+    Public Property ClipboardCopyMode() As ClipboardCopyMode
+    Public Property FreezeLeftCellName() As String = String.Empty
+    Public Property ShowResizeTip() As ResizeMode
+    Public Property SplitMode() As SplitMode
+
+    ''' <summary>ScrollRight / ScrollLeft 一回で動く量（ピクセル）</summary>
+    Public Property HorizontalScrollCount() As Integer = 20
+#End Region
+
+#Region "行・セル"
+    Public ReadOnly Property Rows() As RowCollection
+        Get
+            Return mRows
+        End Get
+    End Property
+
+    ''' <summary>列ヘッダーのセクション（テンプレートのもの）</summary>
+    Public ReadOnly Property ColumnHeaders() As ColumnHeaderSectionCollection
+        Get
+            If mTemplate Is Nothing Then Return New ColumnHeaderSectionCollection(Nothing)
+            Return mTemplate.ColumnHeaders
+        End Get
+    End Property
+
+    Default Public ReadOnly Property Item(ByVal rowIndex As Integer, ByVal cellIndex As Integer) As Cell
+        Get
+            Return mRows(rowIndex).Cells(cellIndex)
+        End Get
+    End Property
+
+    Default Public ReadOnly Property Item(ByVal rowIndex As Integer, ByVal cellName As String) As Cell
+        Get
+            Return mRows(rowIndex).Cells(cellName)
+        End Get
+    End Property
+
+    Public Function GetValue(ByVal rowIndex As Integer, ByVal cellName As String) As Object
+        Return Me(rowIndex, cellName).Value
+    End Function
+
+    Public Function GetValue(ByVal rowIndex As Integer, ByVal cellIndex As Integer) As Object
+        Return Me(rowIndex, cellIndex).Value
+    End Function
+
+    Public Sub SetValue(ByVal rowIndex As Integer, ByVal cellName As String, ByVal value As Object)
+        Me(rowIndex, cellName).Value = value
+    End Sub
+
+    Public Sub SetValue(ByVal rowIndex As Integer, ByVal cellIndex As Integer, ByVal value As Object)
+        Me(rowIndex, cellIndex).Value = value
+    End Sub
+
+    ''' <summary>現在のセル（行上のセル）</summary>
+    Public Property CurrentCell() As Cell
+        Get
+            Dim loCell As DataGridViewCell = mGrid.CurrentCell
+            If loCell Is Nothing Then Return Nothing
+            Return mRows(loCell.RowIndex).Cells(loCell.ColumnIndex)
+        End Get
+        Set(ByVal value As Cell)
+            If value Is Nothing Then
+                mGrid.CurrentCell = Nothing
+                Return
+            End If
+            Dim loRow As Row = value.GridRow()
+            If loRow Is Nothing Then Return
+            mGrid.CurrentCell = loRow.GridRow.Cells(value.CellIndex)
+        End Set
+    End Property
+
+    Public ReadOnly Property CurrentRow() As Row
+        Get
+            If mGrid.CurrentRow Is Nothing Then Return Nothing
+            Return GetRow(mGrid.CurrentRow)
+        End Get
+    End Property
+
+    Public ReadOnly Property SelectedRows() As IList(Of Row)
+        Get
+            Dim loList As New List(Of Row)
+            For Each loRow As DataGridViewRow In mGrid.SelectedRows
+                loList.Add(GetRow(loRow))
+            Next
+            loList.Sort(Function(a, b) a.Index.CompareTo(b.Index))
+            Return loList.AsReadOnly()
+        End Get
+    End Property
+
+    ''' <summary>編集中のコントロール（編集中でなければ Nothing）</summary>
+    Public ReadOnly Property EditingControl() As Control
+        Get
+            Return mGrid.EditingControl
+        End Get
+    End Property
+
+    Public ReadOnly Property IsCurrentCellInEditMode() As Boolean
+        Get
+            Return mGrid.IsCurrentCellInEditMode
+        End Get
+    End Property
+
+    Public Function BeginEdit(ByVal selectAll As Boolean) As Boolean
+        Return mGrid.BeginEdit(selectAll)
+    End Function
+
+    ''' <summary>編集を確定する</summary>
+    Public Function EndEdit() As Boolean
+        Return mGrid.EndEdit()
+    End Function
+
+    Public Function CancelEdit() As Boolean
+        Return mGrid.CancelEdit()
+    End Function
+#End Region
+
+#Region "並べ替え・スクロール"
+    Public Sub Sort(ByVal cellName As String)
+        Sort(New SortItem() {New SortItem(cellName)})
+    End Sub
+
+    Public Sub Sort(ByVal cellName As String, ByVal direction As SortOrder)
+        Sort(New SortItem() {New SortItem(cellName, direction)})
+    End Sub
+
+    ''' <summary>連結時はデータの並び（DataView.Sort）、非連結時はグリッドの列で並べ替える</summary>
+    Public Sub Sort(ByVal sortItems() As SortItem)
+        If sortItems Is Nothing OrElse sortItems.Length = 0 OrElse mTemplate Is Nothing Then Return
+        Dim loView As DataView = TryCast(If(mDataSource Is Nothing, Nothing, ListBindingHelper.GetList(mDataSource, mGrid.DataMember)), DataView)
+        If loView IsNot Nothing Then
+            Dim loParts As New List(Of String)
+            For Each loItem As SortItem In sortItems
+                Dim lsField As String = mTemplate.Row.Cells(loItem.CellName).DataField
+                loParts.Add("[" & lsField & "]" & If(loItem.Direction = SortOrder.Descending, " DESC", " ASC"))
+            Next
+            EndEdit()
+            loView.Sort = String.Join(", ", loParts.ToArray())
+            AttachAllRows()
+        Else
+            Dim loItem As SortItem = sortItems(0)
+            mGrid.Sort(mGrid.Columns(mTemplate.Row.Cells.IndexOf(loItem.CellName)), _
+                       If(loItem.Direction = SortOrder.Descending, ListSortDirection.Descending, ListSortDirection.Ascending))
+        End If
+    End Sub
+
+    Friend ReadOnly Property HorizontalOffset() As Integer
+        Get
+            Return mGrid.HorizontalScrollingOffset
+        End Get
+    End Property
+
+    ''' <summary>横スクロール位置を（範囲内に収めて）設定する</summary>
+    Friend Sub SetHorizontalOffset(ByVal piOffset As Integer)
+        Dim liMax As Integer = Math.Max(0, mGrid.MaxHorizontalOffset)
+        mGrid.HorizontalScrollingOffset = Math.Max(0, Math.Min(piOffset, liMax))
+    End Sub
+#End Region
+
+#Region "テンプレートから列を作る"
+    Private Sub BuildColumns()
+        Dim loSource As Object = mDataSource
+        mBuilding = True
+        Try
+            If mGrid.IsCurrentCellInEditMode Then mGrid.CancelEdit()
+            mGrid.DataSource = Nothing
+            mGrid.Columns.Clear()
+            mHeaderCells.Clear()
+            If mTemplate Is Nothing Then Return
+
+            Dim liRowHeight As Integer = 0
+            For Each loCell As Cell In mTemplate.Row.Cells
+                Dim loColumn As DataGridViewColumn = CreateColumn(loCell)
+                mGrid.Columns.Add(loColumn)
+                mHeaderCells.Add(FindHeaderCell(loCell))
+                liRowHeight = Math.Max(liRowHeight, loCell.Height)
+                ApplyColumn(loColumn, loCell)
+            Next
+
+            ' 表示順は左から（同じ X なら上から）
+            Dim loOrder As List(Of Cell) = mTemplate.Row.Cells.ToList()
+            loOrder.Sort(Function(a, b) If(a.Left <> b.Left, a.Left.CompareTo(b.Left), a.Top.CompareTo(b.Top)))
+            For liIndex As Integer = 0 To loOrder.Count - 1
+                mGrid.Columns(mTemplate.Row.Cells.IndexOf(loOrder(liIndex))).DisplayIndex = liIndex
+            Next
+
+            If liRowHeight <= 0 Then liRowHeight = mTemplate.Row.Height
+            mGrid.RowTemplate.Height = Math.Max(liRowHeight, 4)
+            mGrid.ColumnHeadersVisible = mTemplate.ColumnHeaders.Count > 0
+            If mGrid.ColumnHeadersVisible Then
+                mGrid.ColumnHeadersHeight = Math.Max(4, HeaderHeight())
+            End If
+        Finally
+            If loSource IsNot Nothing Then mGrid.DataSource = loSource
+            mBuilding = False
+        End Try
+        AttachAllRows()
+    End Sub
+
+    Private Function CreateColumn(ByVal poCell As Cell) As DataGridViewColumn
+        Dim loColumn As DataGridViewColumn
+        If TypeOf poCell Is CheckBoxCell Then
+            loColumn = New DataGridViewCheckBoxColumn()
+        ElseIf TypeOf poCell Is ButtonCell Then
+            Dim loButton As New DataGridViewButtonColumn()
+            loButton.Text = Convert.ToString(poCell.Value)
+            loButton.UseColumnTextForButtonValue = String.IsNullOrEmpty(poCell.DataField)
+            loButton.FlatStyle = DirectCast(poCell, ButtonCell).FlatStyle
+            loColumn = loButton
+        Else
+            loColumn = New MultiRowColumn()
+        End If
+        loColumn.Name = poCell.Name
+        loColumn.DataPropertyName = poCell.DataField
+        loColumn.SortMode = DataGridViewColumnSortMode.NotSortable
+        loColumn.MinimumWidth = 2
+        loColumn.Tag = poCell
+        Return loColumn
+    End Function
+
+    ''' <summary>原型セルの幅・見出し・スタイルを列に写す</summary>
+    Private Sub ApplyColumn(ByVal poColumn As DataGridViewColumn, ByVal poCell As Cell)
+        Dim liWidth As Integer = Math.Max(poCell.Width, 2)
+        poColumn.Width = liWidth
+        poColumn.Visible = poCell.Visible
+        Dim loHeader As Cell = mHeaderCells(poColumn.Index)
+        poColumn.HeaderText = If(loHeader Is Nothing, String.Empty, Convert.ToString(loHeader.Value))
+        If loHeader IsNot Nothing Then
+            ApplyStyle(poColumn.HeaderCell.Style, loHeader.Style, Color.Empty)
+        End If
+        ApplyStyle(poColumn.DefaultCellStyle, poCell.Style, mTemplate.Row.BackColor)
+        If TypeOf poCell Is HeaderCell Then
+            If poColumn.DefaultCellStyle.BackColor.IsEmpty Then poColumn.DefaultCellStyle.BackColor = SystemColors.Control
+        End If
+    End Sub
+
+    Private Shared Sub ApplyStyle(ByVal poTarget As DataGridViewCellStyle, ByVal poStyle As CellStyle, ByVal poRowBack As Color)
+        If Not poStyle.BackColor.IsEmpty Then
+            poTarget.BackColor = poStyle.BackColor
+        ElseIf Not poRowBack.IsEmpty Then
+            poTarget.BackColor = poRowBack
+        End If
+        If Not poStyle.ForeColor.IsEmpty Then poTarget.ForeColor = poStyle.ForeColor
+        If poStyle.Font IsNot Nothing Then poTarget.Font = poStyle.Font
+        If poStyle.TextAlign <> MultiRowContentAlignment.NotSet Then poTarget.Alignment = CellStyle.ToGridAlignment(poStyle.TextAlign)
+        If Not poStyle.SelectionBackColor.IsEmpty Then poTarget.SelectionBackColor = poStyle.SelectionBackColor
+        If Not poStyle.SelectionForeColor.IsEmpty Then poTarget.SelectionForeColor = poStyle.SelectionForeColor
+    End Sub
+
+    ''' <summary>セルの上にある見出しセル（同じ左端・同じ幅を優先し、無ければ左端を含むもの）</summary>
+    Private Function FindHeaderCell(ByVal poCell As Cell) As Cell
+        Dim loBest As Cell = Nothing
+        Dim liBestScore As Integer = -1
+        For Each loSection As ColumnHeaderSection In mTemplate.ColumnHeaders
+            For Each loHeader As Cell In loSection.Cells
+                If poCell.Left < loHeader.Left OrElse poCell.Left >= loHeader.Left + loHeader.Width Then Continue For
+                Dim liScore As Integer = 0
+                If loHeader.Left = poCell.Left Then liScore += 2
+                If loHeader.Width = poCell.Width Then liScore += 1
+                If liScore > liBestScore OrElse (liScore = liBestScore AndAlso loHeader.Top > loBest.Top) Then
+                    loBest = loHeader
+                    liBestScore = liScore
+                End If
+            Next
+        Next
+        Return loBest
+    End Function
+
+    Private Function HeaderHeight() As Integer
+        Dim liHeight As Integer = 0
+        For Each loSection As ColumnHeaderSection In mTemplate.ColumnHeaders
+            liHeight += loSection.Height
+        Next
+        Return liHeight
+    End Function
+
+    ''' <summary>テンプレートのセルが変わったとき（見出しの値・幅など）</summary>
+    Friend Sub TemplateCellChanged(ByVal poCell As Cell)
+        If mBuilding OrElse mTemplate Is Nothing Then Return
+        For liIndex As Integer = 0 To mGrid.Columns.Count - 1
+            Dim loColumn As DataGridViewColumn = mGrid.Columns(liIndex)
+            If loColumn.Tag Is poCell OrElse mHeaderCells(liIndex) Is poCell Then
+                mBuilding = True
+                Try
+                    ApplyColumn(loColumn, DirectCast(loColumn.Tag, Cell))
+                Finally
+                    mBuilding = False
+                End Try
+            End If
+        Next
+    End Sub
+
+    ''' <summary>行上のセルの幅変更を列幅と原型セルに反映する</summary>
+    Friend Sub SetColumnWidth(ByVal piCellIndex As Integer, ByVal piWidth As Integer)
+        If piCellIndex < 0 OrElse piCellIndex >= mGrid.Columns.Count Then Return
+        mBuilding = True
+        Try
+            mGrid.Columns(piCellIndex).Width = Math.Max(piWidth, 2)
+            Dim loPrototype As Cell = DirectCast(mGrid.Columns(piCellIndex).Tag, Cell)
+            If loPrototype.Width <> piWidth Then loPrototype.Width = piWidth
+        Finally
+            mBuilding = False
+        End Try
+    End Sub
+#End Region
+
+#Region "行の対応"
+    ''' <summary>DataGridView の行に対応する行（初回に原型セルを複製して作る）</summary>
+    Friend Function GetRow(ByVal poGridRow As DataGridViewRow) As Row
+        Dim loRow As Row = TryCast(poGridRow.Tag, Row)
+        If loRow Is Nothing AndAlso mTemplate IsNot Nothing Then
+            loRow = New Row(Me, poGridRow, mTemplate.Row)
+            poGridRow.Tag = loRow
+        End If
+        Return loRow
+    End Function
+
+    Private Sub AttachAllRows()
+        If mTemplate Is Nothing Then Return
+        For liIndex As Integer = 0 To mGrid.Rows.Count - 1
+            GetRow(mGrid.Rows(liIndex))
+        Next
+    End Sub
+
+    Private Function CellOf(ByVal piRowIndex As Integer, ByVal piColumnIndex As Integer) As Cell
+        If piRowIndex < 0 OrElse piColumnIndex < 0 OrElse piRowIndex >= mGrid.Rows.Count Then Return Nothing
+        Dim loRow As Row = GetRow(mGrid.Rows(piRowIndex))
+        If loRow Is Nothing OrElse piColumnIndex >= loRow.Cells.Count Then Return Nothing
+        Return loRow.Cells(piColumnIndex)
+    End Function
+
+    Private Function CellName(ByVal piColumnIndex As Integer) As String
+        If piColumnIndex < 0 OrElse piColumnIndex >= mGrid.Columns.Count Then Return String.Empty
+        Return mGrid.Columns(piColumnIndex).Name
+    End Function
+
+    Private Function NewCellArgs(ByVal piRowIndex As Integer, ByVal piColumnIndex As Integer) As CellEventArgs
+        Return New CellEventArgs(piRowIndex, piColumnIndex, CellName(piColumnIndex))
+    End Function
+
+    Friend Sub RaiseCellValueChanged(ByVal piRowIndex As Integer, ByVal piCellIndex As Integer)
+        If mBuilding Then Return
+        RaiseEvent CellValueChanged(Me, NewCellArgs(piRowIndex, piCellIndex))
+    End Sub
+
+    Friend Sub RaiseRowsAdding(ByVal e As RowsAddingEventArgs)
+        RaiseEvent RowsAdding(Me, e)
+    End Sub
+#End Region
+
+#Region "DataGridView のイベント"
+    Private Sub mGrid_CellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs) Handles mGrid.CellFormatting
+        Dim loCell As Cell = CellOf(e.RowIndex, e.ColumnIndex)
+        If loCell Is Nothing Then Return
+        Dim loRow As Row = DirectCast(loCell.Section, Row)
+
+        ' 色・フォント・配置（行ごとのセルのスタイル、行の背景色）
+        If Not loCell.Style.BackColor.IsEmpty Then
+            e.CellStyle.BackColor = loCell.Style.BackColor
+        ElseIf Not loRow.BackColor.IsEmpty Then
+            e.CellStyle.BackColor = loRow.BackColor
+        End If
+        If Not loCell.Enabled AndAlso Not loCell.Style.DisabledBackColor.IsEmpty Then e.CellStyle.BackColor = loCell.Style.DisabledBackColor
+        If Not loCell.Style.ForeColor.IsEmpty Then e.CellStyle.ForeColor = loCell.Style.ForeColor
+        If Not loCell.Enabled AndAlso Not loCell.Style.DisabledForeColor.IsEmpty Then e.CellStyle.ForeColor = loCell.Style.DisabledForeColor
+        If loCell.Style.Font IsNot Nothing Then e.CellStyle.Font = loCell.Style.Font
+        If loCell.Style.TextAlign <> MultiRowContentAlignment.NotSet Then e.CellStyle.Alignment = CellStyle.ToGridAlignment(loCell.Style.TextAlign)
+
+        If TypeOf loCell Is CheckBoxCell OrElse TypeOf loCell Is ButtonCell Then Return
+        If Not loCell.Visible Then
+            e.Value = String.Empty
+        ElseIf TypeOf loCell Is RowHeaderCell Then
+            e.Value = DirectCast(loCell, RowHeaderCell).RowText(e.RowIndex)
+        Else
+            Dim loValue As Object = e.Value
+            If loValue Is Nothing AndAlso Not loRow.IsNewRow AndAlso String.IsNullOrEmpty(loCell.DataField) Then loValue = loCell.TemplateValue
+            e.Value = loCell.FormatText(loValue, e.RowIndex)
+        End If
+        e.FormattingApplied = True
+    End Sub
+
+    Private Sub mGrid_CellParsing(ByVal sender As Object, ByVal e As DataGridViewCellParsingEventArgs) Handles mGrid.CellParsing
+        Dim loCell As Cell = CellOf(e.RowIndex, e.ColumnIndex)
+        If loCell Is Nothing OrElse TypeOf loCell Is CheckBoxCell OrElse TypeOf loCell Is ButtonCell Then Return
+        Try
+            e.Value = loCell.ParseText(Convert.ToString(e.Value), e.DesiredType)
+            If e.Value IsNot Nothing AndAlso Not IsDBNull(e.Value) AndAlso e.DesiredType IsNot Nothing _
+               AndAlso e.DesiredType IsNot GetType(Object) AndAlso Not e.DesiredType.IsInstanceOfType(e.Value) Then
+                e.Value = Convert.ChangeType(e.Value, If(Nullable.GetUnderlyingType(e.DesiredType), e.DesiredType))
+            End If
+        Catch ex As Exception
+            ' 値にできない入力はデータエラーとして知らせ、元の値に戻す
+            Dim loArgs As New DataErrorEventArgs(ex, e.RowIndex, e.ColumnIndex, CellName(e.ColumnIndex))
+            RaiseEvent DataError(Me, loArgs)
+            e.Value = mGrid.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
+        End Try
+        e.ParsingApplied = True
+    End Sub
+
+    Private Sub mGrid_CellBeginEdit(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs) Handles mGrid.CellBeginEdit
+        ' 新しい行への入力は行の追加になる
+        If e.RowIndex >= 0 AndAlso mGrid.Rows(e.RowIndex).IsNewRow Then
+            Dim loArgs As New RowsAddingEventArgs(e.RowIndex, 1)
+            RaiseEvent RowsAdding(Me, loArgs)
+            If loArgs.Cancel Then e.Cancel = True
+        End If
+    End Sub
+
+    Private Sub mGrid_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As EventArgs) Handles mGrid.CurrentCellDirtyStateChanged
+        ' チェックボックスはクリックで値が変わる
+        If mGrid.IsCurrentCellDirty AndAlso TypeOf mGrid.CurrentCell Is DataGridViewCheckBoxCell Then
+            mGrid.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        End If
+        RaiseEvent CurrentCellDirtyStateChanged(Me, e)
+    End Sub
+
+    Private Sub mGrid_CellValueChanged(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles mGrid.CellValueChanged
+        If mBuilding OrElse e.RowIndex < 0 Then Return
+        RaiseEvent CellValueChanged(Me, NewCellArgs(e.RowIndex, e.ColumnIndex))
+    End Sub
+
+    Private Sub mGrid_CellContentClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles mGrid.CellContentClick
+        RaiseEvent CellContentClick(Me, NewCellArgs(e.RowIndex, e.ColumnIndex))
+    End Sub
+
+    Private Sub mGrid_CellContentDoubleClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles mGrid.CellContentDoubleClick
+        RaiseEvent CellContentDoubleClick(Me, NewCellArgs(e.RowIndex, e.ColumnIndex))
+    End Sub
+
+    Private Sub mGrid_CellClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles mGrid.CellClick
+        RaiseEvent CellClick(Me, NewCellArgs(e.RowIndex, e.ColumnIndex))
+    End Sub
+
+    Private Sub mGrid_CellDoubleClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles mGrid.CellDoubleClick
+        RaiseEvent CellDoubleClick(Me, NewCellArgs(e.RowIndex, e.ColumnIndex))
+    End Sub
+
+    Private Sub mGrid_CellEnter(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles mGrid.CellEnter
+        If mBuilding Then Return
+        RaiseEvent CellEnter(Me, NewCellArgs(e.RowIndex, e.ColumnIndex))
+    End Sub
+
+    Private Sub mGrid_CellLeave(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles mGrid.CellLeave
+        If mBuilding Then Return
+        RaiseEvent CellLeave(Me, NewCellArgs(e.RowIndex, e.ColumnIndex))
+    End Sub
+
+    Private Sub mGrid_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles mGrid.CellEndEdit
+        RaiseEvent CellEndEdit(Me, New CellEndEditEventArgs(e.RowIndex, e.ColumnIndex, CellName(e.ColumnIndex)))
+    End Sub
+
+    Private Sub mGrid_CellValidating(ByVal sender As Object, ByVal e As DataGridViewCellValidatingEventArgs) Handles mGrid.CellValidating
+        If mBuilding OrElse e.RowIndex < 0 Then Return
+        Dim loArgs As New CellValidatingEventArgs(e.RowIndex, e.ColumnIndex, CellName(e.ColumnIndex), e.FormattedValue)
+        RaiseEvent CellValidating(Me, loArgs)
+        If loArgs.Cancel Then e.Cancel = True
+    End Sub
+
+    Private Sub mGrid_CellValidated(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles mGrid.CellValidated
+        If mBuilding OrElse e.RowIndex < 0 Then Return
+        Dim loArgs As CellEventArgs = NewCellArgs(e.RowIndex, e.ColumnIndex)
+        ' セルを離れるときの処理（確定後の値で）
+        Dim loCell As Cell = CellOf(e.RowIndex, e.ColumnIndex)
+        If loCell IsNot Nothing Then loCell.RaiseLeave(loArgs)
+        RaiseEvent CellValidated(Me, loArgs)
+    End Sub
+
+    Private Sub mGrid_RowValidating(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs) Handles mGrid.RowValidating
+        If mBuilding OrElse e.RowIndex < 0 Then Return
+        Dim loArgs As New CellCancelEventArgs(e.RowIndex, e.ColumnIndex, CellName(e.ColumnIndex))
+        RaiseEvent RowValidating(Me, loArgs)
+        If loArgs.Cancel Then e.Cancel = True
+    End Sub
+
+    Private Sub mGrid_RowValidated(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles mGrid.RowValidated
+        If mBuilding OrElse e.RowIndex < 0 Then Return
+        RaiseEvent RowValidated(Me, NewCellArgs(e.RowIndex, e.ColumnIndex))
+    End Sub
+
+    Private Sub mGrid_RowEnter(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles mGrid.RowEnter
+        If mBuilding Then Return
+        RaiseEvent RowEnter(Me, NewCellArgs(e.RowIndex, e.ColumnIndex))
+    End Sub
+
+    Private Sub mGrid_RowLeave(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles mGrid.RowLeave
+        If mBuilding Then Return
+        RaiseEvent RowLeave(Me, NewCellArgs(e.RowIndex, e.ColumnIndex))
+    End Sub
+
+    Private Sub mGrid_RowsAdded(ByVal sender As Object, ByVal e As DataGridViewRowsAddedEventArgs) Handles mGrid.RowsAdded
+        If mBuilding Then Return
+        For liIndex As Integer = e.RowIndex To Math.Min(e.RowIndex + e.RowCount, mGrid.Rows.Count) - 1
+            GetRow(mGrid.Rows(liIndex))
+        Next
+        RaiseEvent RowsAdded(Me, New RowsAddedEventArgs(e.RowIndex, e.RowCount))
+    End Sub
+
+    Private Sub mGrid_RowsRemoved(ByVal sender As Object, ByVal e As DataGridViewRowsRemovedEventArgs) Handles mGrid.RowsRemoved
+        If mBuilding Then Return
+        RaiseEvent RowsRemoved(Me, New RowsRemovedEventArgs(e.RowIndex, e.RowCount))
+    End Sub
+
+    Private Sub mGrid_DataError(ByVal sender As Object, ByVal e As DataGridViewDataErrorEventArgs) Handles mGrid.DataError
+        e.ThrowException = False
+        Dim loArgs As New DataErrorEventArgs(e.Exception, e.RowIndex, e.ColumnIndex, CellName(e.ColumnIndex))
+        RaiseEvent DataError(Me, loArgs)
+        e.Cancel = loArgs.Cancel
+        e.ThrowException = loArgs.ThrowException
+    End Sub
+
+    Private Sub mGrid_ColumnWidthChanged(ByVal sender As Object, ByVal e As DataGridViewColumnEventArgs) Handles mGrid.ColumnWidthChanged
+        If mBuilding OrElse mTemplate Is Nothing Then Return
+        ' 利用者が列幅を変えた：原型セルと見出しセルの幅を合わせ、見出しセルについて通知する
+        Dim liIndex As Integer = e.Column.Index
+        Dim loPrototype As Cell = DirectCast(e.Column.Tag, Cell)
+        Dim loHeader As Cell = mHeaderCells(liIndex)
+        mBuilding = True
+        Try
+            loPrototype.Width = e.Column.Width
+            If loHeader IsNot Nothing Then loHeader.Width = e.Column.Width
+        Finally
+            mBuilding = False
+        End Try
+        If loHeader IsNot Nothing Then
+            RaiseEvent CellResizeCompleted(Me, New CellEventArgs(-1, loHeader.CellIndex, loHeader.Name, CellScope.ColumnHeader))
+        Else
+            RaiseEvent CellResizeCompleted(Me, New CellEventArgs(-1, liIndex, loPrototype.Name))
+        End If
+    End Sub
+
+    Private Sub mGrid_Scroll(ByVal sender As Object, ByVal e As ScrollEventArgs) Handles mGrid.Scroll
+        RaiseEvent Scroll(Me, e)
+    End Sub
+#End Region
+
+    Protected Overrides Sub OnGotFocus(ByVal e As EventArgs)
+        MyBase.OnGotFocus(e)
+        mGrid.Focus()
+    End Sub
+
+    Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+    End Sub
+
+    Public Sub EndInit() Implements ISupportInitialize.EndInit
+    End Sub
+End Class
+
+''' <summary>セル編集終了のイベント引数</summary>
+Public Class CellEndEditEventArgs
+    Inherits CellEventArgs
+
+    Public Sub New(ByVal sectionIndex As Integer, ByVal cellIndex As Integer, ByVal cellName As String)
+        MyBase.New(sectionIndex, cellIndex, cellName)
+    End Sub
+
+    Public Property Cancel() As Boolean
+End Class
+
+''' <summary>GcMultiRow が内部に持つ DataGridView</summary>
+<ToolboxItem(False)> _
+Friend Class MultiRowInnerGrid
+    Inherits DataGridView
+
+    Friend ReadOnly Owner As GcMultiRow
+
+    Public Sub New(ByVal poOwner As GcMultiRow)
+        Owner = poOwner
+    End Sub
+
+    ''' <summary>横スクロールの最大位置</summary>
+    Friend ReadOnly Property MaxHorizontalOffset() As Integer
+        Get
+            Dim liTotal As Integer = 0
+            For Each loColumn As DataGridViewColumn In Me.Columns
+                If loColumn.Visible Then liTotal += loColumn.Width
+            Next
+            Dim liView As Integer = Me.DisplayRectangle.Width
+            If Me.RowHeadersVisible Then liView -= Me.RowHeadersWidth
+            If Me.VerticalScrollBar.Visible Then liView -= Me.VerticalScrollBar.Width
+            Return liTotal - liView
+        End Get
+    End Property
+End Class
+
+''' <summary>
+''' グリッドの行の一覧
+''' </summary>
+Public Class RowCollection
+    Implements IEnumerable(Of Row)
+
+    Private ReadOnly mOwner As GcMultiRow
+
+    Friend Sub New(ByVal poOwner As GcMultiRow)
+        mOwner = poOwner
+    End Sub
+
+    Public ReadOnly Property Count() As Integer
+        Get
+            Return mOwner.InnerGrid.Rows.Count
+        End Get
+    End Property
+
+    Default Public ReadOnly Property Item(ByVal index As Integer) As Row
+        Get
+            Return mOwner.GetRow(mOwner.InnerGrid.Rows(index))
+        End Get
+    End Property
+
+    ''' <summary>行を一つ追加する（連結時はデータに新しい行を足す）。追加した行の番号を返す。</summary>
+    Public Function Add() As Integer
+        Dim loGrid As DataGridView = mOwner.InnerGrid
+        Dim loArgs As New RowsAddingEventArgs(Math.Max(0, Me.Count - If(loGrid.AllowUserToAddRows, 1, 0)), 1)
+        mOwner.RaiseRowsAdding(loArgs)
+        If loArgs.Cancel Then Return -1
+        If loGrid.DataSource IsNot Nothing Then
+            Dim loManager As CurrencyManager = DirectCast(loGrid.BindingContext(loGrid.DataSource, loGrid.DataMember), CurrencyManager)
+            loManager.AddNew()
+            loManager.EndCurrentEdit()
+            Return loManager.Position
+        End If
+        Return loGrid.Rows.Add()
+    End Function
+
+    Public Sub RemoveAt(ByVal index As Integer)
+        mOwner.InnerGrid.Rows.RemoveAt(index)
+    End Sub
+
+    Public Sub Clear()
+        mOwner.InnerGrid.Rows.Clear()
+    End Sub
+
+    Public Function GetEnumerator() As IEnumerator(Of Row) Implements IEnumerable(Of Row).GetEnumerator
+        Dim loList As New List(Of Row)
+        For liIndex As Integer = 0 To Me.Count - 1
+            loList.Add(Me(liIndex))
+        Next
+        Return loList.GetEnumerator()
+    End Function
+
+    Private Function GetEnumerator1() As IEnumerator Implements IEnumerable.GetEnumerator
+        Return GetEnumerator()
+    End Function
+End Class
