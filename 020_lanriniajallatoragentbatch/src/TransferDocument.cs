@@ -456,7 +456,7 @@ namespace lanrinia.jallator.agent.batch
                     CommonProcs.putLog(string.Format("AGENT INFO 圧縮ファイル発見[target={0}]", filePath));
 
                     //ZIPファイルの拡張子を除き、通りすがりのEDIファイル拡張子にする
-                    using (ZipFile zf = ZipFile.Read(filePath, Encoding.UTF8))
+                    using (ZipFile zf = ZipFile.Read(filePath, new ReadOptions { Encoding = Encoding.UTF8 }))
                     {
                         zf.ExtractExistingFile = ExtractExistingFileAction.OverwriteSilently;
                         foreach (ZipEntry entry in zf)
