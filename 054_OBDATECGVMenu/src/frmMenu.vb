@@ -7,6 +7,12 @@ Imports OBDATEC.FW.SystemInfo
 Public Class frmMenu
 
     Private Sub frmMenu_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        ' 取引先パターンファイル取込 (011): its own ShowDialog() reads the settings and the imported list first.
+        AddMenuButton(Flp_S, "取引先パターンファイル取込", Sub()
+                                                              Using oForm As New lanrinia.jallator.agent.gui.frmGetParameterFile
+                                                                  oForm.ShowDialog()
+                                                              End Using
+                                                          End Sub)
         Dim oChecker As New clsMustFileChecker
         oChecker.CheckFiles()
         If Not oChecker.IsAllFileExists Then
