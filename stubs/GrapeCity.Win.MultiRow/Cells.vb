@@ -272,6 +272,7 @@ Public MustInherit Class Cell
 
     ''' <summary>OnCellFormatting を通した表示文字列</summary>
     Friend Function FormatText(ByVal value As Object, ByVal piRowIndex As Integer) As String
+        If TypeOf Me Is RowHeaderCell Then Return DirectCast(Me, RowHeaderCell).RowText(piRowIndex)
         Dim e As New CellFormattingEventArgs(piRowIndex, Me.CellIndex, Me.Name, value)
         Me.OnCellFormatting(e)
         Return FormatValue(e.Value)

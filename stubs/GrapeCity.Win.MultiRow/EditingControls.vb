@@ -243,15 +243,31 @@ Friend Class MultiRowGridCell
         End Get
     End Property
 
+    ''' <summary>入力された文字列をセルの型ごとに値にする（値にできなければ例外 → DataError）</summary>
+    Public Overrides Function ParseFormattedValue(ByVal formattedValue As Object, ByVal cellStyle As DataGridViewCellStyle, _
+                                                  ByVal formattedValueTypeConverter As System.ComponentModel.TypeConverter, _
+                                                  ByVal valueTypeConverter As System.ComponentModel.TypeConverter) As Object
+        Dim loGrid As GcMultiRow = DirectCast(Me.DataGridView, MultiRowInnerGrid).Owner
+        Dim loCell As Cell = loGrid.Rows(Me.RowIndex).Cells(Me.ColumnIndex)
+        Dim loType As Type = Me.ValueType
+        Dim loValue As Object = loCell.ParseText(Convert.ToString(formattedValue), loType)
+        If loValue IsNot Nothing AndAlso Not IsDBNull(loValue) AndAlso loType IsNot Nothing AndAlso loType IsNot GetType(Object) _
+           AndAlso Not loType.IsInstanceOfType(loValue) Then
+            loValue = Convert.ChangeType(loValue, If(Nullable.GetUnderlyingType(loType), loType))
+        End If
+        Return loValue
+    End Function
+
     Public Overrides Sub InitializeEditingControl(ByVal rowIndex As Integer, ByVal initialFormattedValue As Object, ByVal dataGridViewCellStyle As DataGridViewCellStyle)
         Dim loGrid As GcMultiRow = DirectCast(Me.DataGridView, MultiRowInnerGrid).Owner
         Dim loControl As Control = Me.DataGridView.EditingControl
         Dim loCell As Cell = loGrid.Rows(rowIndex).Cells(Me.ColumnIndex)
         Dim loRaw As Object = loCell.Value
 
+        ' 基底（テキストボックスセル）の初期化は共用の編集コントロールに差し替えるため呼ばない
         If TypeOf loControl Is TextBox Then
-            MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle)
             Dim loText As TextBox = DirectCast(loControl, TextBox)
+            loText.Text = Convert.ToString(initialFormattedValue)
             If TypeOf loCell Is NumericUpDownCell Then
                 ' 編集中は桁区切りなしの数値を出す
                 Dim loNum As NumericUpDownCell = DirectCast(loCell, NumericUpDownCell)
@@ -263,6 +279,8 @@ Friend Class MultiRowGridCell
             ElseIf TypeOf loCell Is TextBoxCell Then
                 loText.MaxLength = DirectCast(loCell, TextBoxCell).MaxLength
             End If
+            loText.Font = dataGridViewCellStyle.Font
+            DirectCast(loControl, IDataGridViewEditingControl).EditingControlDataGridView = Me.DataGridView
             loText.ImeMode = loCell.Style.ImeMode
         ElseIf TypeOf loControl Is MaskedTextBoxEditingControl Then
             Dim loMask As MaskedTextBoxEditingControl = DirectCast(loControl, MaskedTextBoxEditingControl)
@@ -290,7 +308,4 @@ Friend Class MultiRowGridCell
         loCell.RaiseInitializeEditingControl(rowIndex, initialFormattedValue)
     End Sub
 
-    Public Overrides Function Clone() As Object
-        Return MyBase.Clone()
-    End Function
 End Class

@@ -20,6 +20,14 @@ Public Class GcMultiRow
     ''' <summary>列ごとの見出しセル（列幅変更の通知に使う）</summary>
     Private ReadOnly mHeaderCells As New List(Of Cell)
     Private mViewMode As ViewMode = ViewMode.Default
+    ''' <summary>DataGridView が通知した行追加の数</summary>
+    Private mRowsAddedCount As Integer
+    ''' <summary>編集の確定後に通知するセル検証済み（行, 列）</summary>
+    Private mPendingValidated As Point = New Point(-1, -1)
+    ''' <summary>検証済みの現在行・列（行が変わったら離れた行を検証する）</summary>
+    Private mCurrentRowIndex As Integer = -1
+    Private mCurrentColumnIndex As Integer = -1
+    Private mReturning As Boolean
 
     Public Event CellContentClick As EventHandler(Of CellEventArgs)
     Public Event CellContentDoubleClick As EventHandler(Of CellEventArgs)
@@ -88,8 +96,14 @@ Public Class GcMultiRow
         Set(ByVal value As Object)
             mDataSource = value
             If value IsNot Nothing AndAlso mGrid.BindingContext Is Nothing Then Me.BindingContext = New BindingContext()
+            mRowsAddedCount = 0
+            mCurrentRowIndex = -1
             mGrid.DataSource = value
             AttachAllRows()
+            ' 連結で行ができたのに行追加が通知されなかったときは、ここで通知する
+            If mRowsAddedCount = 0 AndAlso mGrid.Rows.Count > 0 Then
+                RaiseEvent RowsAdded(Me, New RowsAddedEventArgs(0, mGrid.Rows.Count))
+            End If
         End Set
     End Property
 
@@ -261,6 +275,7 @@ Public Class GcMultiRow
     ''' <summary>編集中のコントロール（編集中でなければ Nothing）</summary>
     Public ReadOnly Property EditingControl() As Control
         Get
+            If Not mGrid.IsCurrentCellInEditMode Then Return Nothing
             Return mGrid.EditingControl
         End Get
     End Property
@@ -334,6 +349,7 @@ Public Class GcMultiRow
         Try
             If mGrid.IsCurrentCellInEditMode Then mGrid.CancelEdit()
             mGrid.DataSource = Nothing
+            mCurrentRowIndex = -1
             mGrid.Columns.Clear()
             mHeaderCells.Clear()
             If mTemplate Is Nothing Then Return
@@ -365,6 +381,8 @@ Public Class GcMultiRow
             mBuilding = False
         End Try
         AttachAllRows()
+        mCurrentRowIndex = mGrid.CurrentCellAddress.Y
+        mCurrentColumnIndex = mGrid.CurrentCellAddress.X
     End Sub
 
     Private Function CreateColumn(ByVal poCell As Cell) As DataGridViewColumn
@@ -549,24 +567,6 @@ Public Class GcMultiRow
         e.FormattingApplied = True
     End Sub
 
-    Private Sub mGrid_CellParsing(ByVal sender As Object, ByVal e As DataGridViewCellParsingEventArgs) Handles mGrid.CellParsing
-        Dim loCell As Cell = CellOf(e.RowIndex, e.ColumnIndex)
-        If loCell Is Nothing OrElse TypeOf loCell Is CheckBoxCell OrElse TypeOf loCell Is ButtonCell Then Return
-        Try
-            e.Value = loCell.ParseText(Convert.ToString(e.Value), e.DesiredType)
-            If e.Value IsNot Nothing AndAlso Not IsDBNull(e.Value) AndAlso e.DesiredType IsNot Nothing _
-               AndAlso e.DesiredType IsNot GetType(Object) AndAlso Not e.DesiredType.IsInstanceOfType(e.Value) Then
-                e.Value = Convert.ChangeType(e.Value, If(Nullable.GetUnderlyingType(e.DesiredType), e.DesiredType))
-            End If
-        Catch ex As Exception
-            ' 値にできない入力はデータエラーとして知らせ、元の値に戻す
-            Dim loArgs As New DataErrorEventArgs(ex, e.RowIndex, e.ColumnIndex, CellName(e.ColumnIndex))
-            RaiseEvent DataError(Me, loArgs)
-            e.Value = mGrid.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
-        End Try
-        e.ParsingApplied = True
-    End Sub
-
     Private Sub mGrid_CellBeginEdit(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs) Handles mGrid.CellBeginEdit
         ' 新しい行への入力は行の追加になる
         If e.RowIndex >= 0 AndAlso mGrid.Rows(e.RowIndex).IsNewRow Then
@@ -616,6 +616,10 @@ Public Class GcMultiRow
     End Sub
 
     Private Sub mGrid_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles mGrid.CellEndEdit
+        If mPendingValidated = New Point(e.ColumnIndex, e.RowIndex) Then
+            mPendingValidated = New Point(-1, -1)
+            RaiseCellLeft(e.RowIndex, e.ColumnIndex)
+        End If
         RaiseEvent CellEndEdit(Me, New CellEndEditEventArgs(e.RowIndex, e.ColumnIndex, CellName(e.ColumnIndex)))
     End Sub
 
@@ -628,23 +632,60 @@ Public Class GcMultiRow
 
     Private Sub mGrid_CellValidated(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles mGrid.CellValidated
         If mBuilding OrElse e.RowIndex < 0 Then Return
-        Dim loArgs As CellEventArgs = NewCellArgs(e.RowIndex, e.ColumnIndex)
-        ' セルを離れるときの処理（確定後の値で）
-        Dim loCell As Cell = CellOf(e.RowIndex, e.ColumnIndex)
+        If mGrid.IsCurrentCellInEditMode Then
+            ' 編集中の値はこの後で確定するので、確定（編集終了）後に通知する
+            mPendingValidated = New Point(e.ColumnIndex, e.RowIndex)
+        Else
+            RaiseCellLeft(e.RowIndex, e.ColumnIndex)
+        End If
+    End Sub
+
+    ''' <summary>セルを離れたとき（確定後の値で）：セルの OnLeave と CellValidated</summary>
+    Private Sub RaiseCellLeft(ByVal piRowIndex As Integer, ByVal piColumnIndex As Integer)
+        Dim loArgs As CellEventArgs = NewCellArgs(piRowIndex, piColumnIndex)
+        Dim loCell As Cell = CellOf(piRowIndex, piColumnIndex)
         If loCell IsNot Nothing Then loCell.RaiseLeave(loArgs)
         RaiseEvent CellValidated(Me, loArgs)
     End Sub
 
-    Private Sub mGrid_RowValidating(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs) Handles mGrid.RowValidating
-        If mBuilding OrElse e.RowIndex < 0 Then Return
-        Dim loArgs As New CellCancelEventArgs(e.RowIndex, e.ColumnIndex, CellName(e.ColumnIndex))
-        RaiseEvent RowValidating(Me, loArgs)
-        If loArgs.Cancel Then e.Cancel = True
+    ''' <summary>現在行が変わったとき、離れた行の検証（RowValidating / RowValidated）を行う。取り消されたら元の行に戻す。</summary>
+    Private Sub mGrid_CurrentCellChanged(ByVal sender As Object, ByVal e As EventArgs) Handles mGrid.CurrentCellChanged
+        If mBuilding OrElse mReturning Then Return
+        Dim liNewRow As Integer = mGrid.CurrentCellAddress.Y
+        Dim liOldRow As Integer = mCurrentRowIndex
+        Dim liOldColumn As Integer = mCurrentColumnIndex
+        mCurrentRowIndex = liNewRow
+        mCurrentColumnIndex = mGrid.CurrentCellAddress.X
+        If liOldRow < 0 OrElse liOldRow = liNewRow OrElse liOldRow >= mGrid.Rows.Count Then Return
+        If Not ValidateRow(liOldRow, liOldColumn) Then
+            mReturning = True
+            Try
+                mGrid.CurrentCell = mGrid.Rows(liOldRow).Cells(Math.Max(0, liOldColumn))
+                mCurrentRowIndex = liOldRow
+                mCurrentColumnIndex = mGrid.CurrentCellAddress.X
+            Finally
+                mReturning = False
+            End Try
+        End If
     End Sub
 
-    Private Sub mGrid_RowValidated(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles mGrid.RowValidated
-        If mBuilding OrElse e.RowIndex < 0 Then Return
-        RaiseEvent RowValidated(Me, NewCellArgs(e.RowIndex, e.ColumnIndex))
+    ''' <summary>行の検証。取り消されたら False。</summary>
+    Private Function ValidateRow(ByVal piRowIndex As Integer, ByVal piColumnIndex As Integer) As Boolean
+        Dim loArgs As New CellCancelEventArgs(piRowIndex, piColumnIndex, CellName(piColumnIndex))
+        RaiseEvent RowValidating(Me, loArgs)
+        If loArgs.Cancel Then Return False
+        RaiseEvent RowValidated(Me, NewCellArgs(piRowIndex, piColumnIndex))
+        Return True
+    End Function
+
+    ''' <summary>グリッドから離れるとき：編集を確定し、現在行を検証する</summary>
+    Protected Overrides Sub OnValidating(ByVal e As CancelEventArgs)
+        If mGrid.IsCurrentCellInEditMode AndAlso Not mGrid.EndEdit() Then
+            e.Cancel = True
+        ElseIf mCurrentRowIndex >= 0 AndAlso mCurrentRowIndex < mGrid.Rows.Count AndAlso mCurrentRowIndex = mGrid.CurrentCellAddress.Y Then
+            If Not ValidateRow(mCurrentRowIndex, mCurrentColumnIndex) Then e.Cancel = True
+        End If
+        MyBase.OnValidating(e)
     End Sub
 
     Private Sub mGrid_RowEnter(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles mGrid.RowEnter
@@ -659,6 +700,7 @@ Public Class GcMultiRow
 
     Private Sub mGrid_RowsAdded(ByVal sender As Object, ByVal e As DataGridViewRowsAddedEventArgs) Handles mGrid.RowsAdded
         If mBuilding Then Return
+        mRowsAddedCount += 1
         For liIndex As Integer = e.RowIndex To Math.Min(e.RowIndex + e.RowCount, mGrid.Rows.Count) - 1
             GetRow(mGrid.Rows(liIndex))
         Next
