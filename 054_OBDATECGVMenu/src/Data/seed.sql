@@ -1,0 +1,40 @@
+-- First rows of the program's database (run after schema.sql when the database file is created).
+-- '|DataDirectory|\…' values are made into folders under the program's data folder by the Jet stand-in.
+
+-- システム設定: the keys the program reads (区分名称, コード_値 → 内容).
+INSERT INTO [システム設定] ([区分名称], [コード_値], [内容]) VALUES
+    ('送受信', '送信フォルダ', '|DataDirectory|\Data\送受信\送信'),
+    ('送受信', '受信フォルダ', '|DataDirectory|\Data\送受信\受信'),
+    ('送受信', 'コピー先フォルダ', '|DataDirectory|\Data\送受信\コピー'),
+    ('受信データ保存', 'コピー先フォルダ', '|DataDirectory|\Data\受信データ保存'),
+    ('納品提案CSV取込', '', '|DataDirectory|\Data\納品提案CSV'),
+    ('データ受信', 'スリープ秒数', '5'),
+    ('データ受信', 'リトライ回数', '3'),
+    ('保存期間', '伝票データ保存期間', '13'),
+    ('保存期間', '情報系データ保存期間', '13'),
+    ('期限切れデータ削除', '実行済日', ''),
+    ('プリンタ名', '複写式伝票用', ''),
+    ('税率', '現行税率', '10,8'),
+    ('税率', '新税率', ''),
+    ('税率', '新税率適用開始日', ''),
+    ('システム設定', 'TAX_CHECK', '1'),
+    -- データ種別: the data type of a file the agent sends or receives (its name up to the first dot).
+    ('データ種別', 'POS売上（商品別集計）', 'SalesDataItem'),
+    ('データ種別', '返品', 'Pur_Return'),
+    ('データ種別', '返送', 'Con_Return'),
+    ('データ種別', '店頭在庫移動', 'InventoryTransfer'),
+    ('データ種別', '発注', 'Pur_Order'),
+    ('データ種別', '搬入依頼', 'Con_Order'),
+    ('データ種別', '検品受領_伝票', 'Pur_Receiving'),
+    ('データ種別', '搬入確認_伝票', 'Con_Receiving'),
+    ('データ種別', '入荷予定_伝票', 'Pur_Shipment'),
+    ('データ種別', '搬入予定_伝票', 'Con_Shipment'),
+    ('データ種別', '納品提案', 'Pur_Replenishment'),
+    ('データ種別', '搬入提案', 'Con_Replenishment'),
+    ('データ種別', '仕入計上', 'Invoice'),
+    ('データ種別', '支払案内', 'Payment'),
+    ('データ種別', 'ＰＯＳ売上', 'SalesData'),
+    ('データ種別', '店頭在庫', 'Inventory'),
+    ('データ種別', '値札発行指示', 'PriceTag'),
+    ('データ種別', '在庫需要状況', 'InventoryForecast'),
+    ('データ種別', '商品マスタ', 'CatalogueItem');
