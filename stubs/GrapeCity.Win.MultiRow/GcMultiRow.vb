@@ -412,7 +412,12 @@ Public Class GcMultiRow
         poColumn.Width = liWidth
         poColumn.Visible = poCell.Visible
         Dim loHeader As Cell = mHeaderCells(poColumn.Index)
-        poColumn.HeaderText = If(loHeader Is Nothing, String.Empty, Convert.ToString(loHeader.Value))
+        If TypeOf loHeader Is CheckBoxCell Then
+            ' 見出しのチェックボックスは印と文字で示す
+            poColumn.HeaderText = If(Object.Equals(loHeader.Value, True), "☑", "☐") & DirectCast(loHeader, CheckBoxCell).Text
+        Else
+            poColumn.HeaderText = If(loHeader Is Nothing, String.Empty, Convert.ToString(loHeader.Value))
+        End If
         If loHeader IsNot Nothing Then
             ApplyStyle(poColumn.HeaderCell.Style, loHeader.Style, Color.Empty)
         End If
@@ -591,6 +596,18 @@ Public Class GcMultiRow
 
     Private Sub mGrid_CellContentClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles mGrid.CellContentClick
         RaiseEvent CellContentClick(Me, NewCellArgs(e.RowIndex, e.ColumnIndex))
+    End Sub
+
+    ''' <summary>列見出しのチェックボックスセルのクリック（値は変えず、CellContentClick で知らせる）</summary>
+    Private Sub mGrid_ColumnHeaderMouseClick(ByVal sender As Object, ByVal e As DataGridViewCellMouseEventArgs) Handles mGrid.ColumnHeaderMouseClick
+        If mBuilding OrElse mTemplate Is Nothing OrElse e.ColumnIndex < 0 OrElse e.ColumnIndex >= mHeaderCells.Count Then Return
+        Dim loHeader As Cell = mHeaderCells(e.ColumnIndex)
+        If Not TypeOf loHeader Is CheckBoxCell Then Return
+        Dim liSection As Integer = 0
+        For liIndex As Integer = 0 To mTemplate.ColumnHeaders.Count - 1
+            If mTemplate.ColumnHeaders(liIndex).Cells.Contains(loHeader) Then liSection = liIndex
+        Next
+        RaiseEvent CellContentClick(Me, New CellEventArgs(liSection, loHeader.CellIndex, loHeader.Name, CellScope.ColumnHeader))
     End Sub
 
     Private Sub mGrid_CellContentDoubleClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles mGrid.CellContentDoubleClick

@@ -1,0 +1,123 @@
+Imports GrapeCity.Win.MultiRow
+Imports Xunit
+
+''' <summary>
+''' The colour master grid of M30100 (its template tmpColor, linked from 019) on the MultiRow stand-in:
+''' binding to the colour table, editing into it, and the row events the screen handles.
+''' </summary>
+<Collection("WinForms")>
+Public Class ColorTemplateGridTest
+
+    ''' <summary>The columns the screen's カラーマスタ table gives the template's DataFields.</summary>
+    Private Shared Function NewColorTable() As DataTable
+        Dim oTable As New DataTable("カラーマスタ")
+        oTable.Columns.Add("選択", GetType(Boolean))
+        oTable.Columns.Add("メーカーカラーコード", GetType(String))
+        oTable.Columns.Add("カラー名称", GetType(String))
+        oTable.Columns.Add("カラー名称半角カナ", GetType(String))
+        oTable.Columns.Add("標準カラーコード", GetType(String))
+        oTable.Rows.Add(False, "RED01", "赤", "ｱｶ", "10")
+        oTable.Rows.Add(False, "BLU02", "青", "ｱｵ", "20")
+        Return oTable
+    End Function
+
+    Private Shared Function NewGridOnForm(ByVal poForm As Form) As GcMultiRow
+        Dim oGrid As New GcMultiRow With {.Dock = DockStyle.Fill}
+        poForm.Controls.Add(oGrid)
+        oGrid.Template = New tmpColor()
+        poForm.Show()
+        Return oGrid
+    End Function
+
+    <Fact>
+    Public Sub BoundTemplateShowsTheTableRowsThenTheNewRow()
+        Using oForm As New Form
+            Dim oGrid As GcMultiRow = NewGridOnForm(oForm)
+            Dim iAdded As Integer = 0
+            AddHandler oGrid.RowsAdded, Sub(s, e) iAdded += e.RowCount
+            Dim oTable As DataTable = NewColorTable()
+
+            oGrid.DataSource = oTable
+
+            Assert.Equal(3, oGrid.Rows.Count)
+            Assert.True(iAdded >= 2)
+            Assert.Equal("青", oGrid.Rows(1).Cells("Mrt_ColorName").Value)
+            Assert.Equal("BLU02", oGrid.Rows(1)("Mrt_MColorCd").DisplayText)
+            Assert.Same(oTable.Rows(1), DirectCast(oGrid.Rows(1).DataBoundItem, DataRowView).Row)
+            Assert.Equal("2", oGrid.Rows(1).Cells("Mrl_No").DisplayText)
+            Assert.True(oGrid.Rows(2).IsNewRow)
+            Assert.Null(oGrid.Rows(2).DataBoundItem)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EditInTheGridReachesTheTableAndRaisesCellValueChanged()
+        Using oForm As New Form
+            Dim oGrid As GcMultiRow = NewGridOnForm(oForm)
+            Dim oTable As DataTable = NewColorTable()
+            oGrid.DataSource = oTable
+            Dim lstChanged As New List(Of String)
+            AddHandler oGrid.CellValueChanged, Sub(s, e) lstChanged.Add(e.RowIndex & ":" & e.CellName)
+
+            oGrid.CurrentCell = oGrid.Rows(0).Cells("Mrt_ColorName")
+            Assert.True(oGrid.BeginEdit(True))
+            oGrid.EditingControl.Text = "朱"
+            Assert.True(oGrid.EndEdit())
+            oGrid.Rows(1).Cells("Mrt_HColorCd").Value = "21"
+
+            Assert.Equal("朱", oTable.Rows(0)("カラー名称"))
+            Assert.Equal("21", oTable.Rows(1)("標準カラーコード"))
+            Assert.Equal({"0:Mrt_ColorName", "1:Mrt_HColorCd"}, lstChanged.ToArray())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RowValidatingCancelKeepsTheRowCurrentElseRowValidatedFollows()
+        Using oForm As New Form
+            Dim oGrid As GcMultiRow = NewGridOnForm(oForm)
+            oGrid.DataSource = NewColorTable()
+            Dim bCancel As Boolean = True
+            Dim lstEvents As New List(Of String)
+            AddHandler oGrid.RowValidating, Sub(s, e)
+                                                lstEvents.Add("validating " & e.RowIndex)
+                                                e.Cancel = bCancel
+                                            End Sub
+            AddHandler oGrid.RowValidated, Sub(s, e) lstEvents.Add("validated " & e.RowIndex)
+            oGrid.CurrentCell = oGrid.Rows(0).Cells("Mrt_ColorName")
+
+            oGrid.CurrentCell = oGrid.Rows(1).Cells("Mrt_ColorName")
+            Assert.Equal(0, oGrid.CurrentCell.RowIndex)
+
+            bCancel = False
+            oGrid.CurrentCell = oGrid.Rows(1).Cells("Mrt_ColorName")
+            Assert.Equal(1, oGrid.CurrentCell.RowIndex)
+            Assert.Equal({"validating 0", "validating 0", "validated 0"}, lstEvents.ToArray())
+        End Using
+    End Sub
+
+    ''' <summary>As clsMultirowUtil.cfDellColumn does: a column's header and row cells are removed from the grid's
+    ''' template, the cells on the right move left, and the template is assigned back.</summary>
+    <Fact>
+    Public Sub TemplateChangedAndAssignedBackRebuildsTheBoundGrid()
+        Using oForm As New Form
+            Dim oGrid As GcMultiRow = NewGridOnForm(oForm)
+            Dim oTable As DataTable = NewColorTable()
+            oGrid.DataSource = oTable
+            Dim oTemplate As Template = oGrid.Template
+            Dim oRemoved As Cell = oTemplate.Row.Cells("Mrt_ColorNHK")
+
+            oTemplate.ColumnHeaders(0).Cells.Remove(oTemplate.ColumnHeaders(0).Cells("headerCell3"))
+            oTemplate.Row.Cells.Remove(oRemoved)
+            For Each oCell As Cell In oTemplate.Row.Cells
+                If oCell.Left >= oRemoved.Left Then oCell.Location = New Point(oCell.Left - oRemoved.Width, oCell.Top)
+            Next
+            oTemplate.Width -= oRemoved.Width
+            oGrid.Template = oTemplate
+
+            Assert.False(oGrid.Rows(0).Cells.Contains("Mrt_ColorNHK"))
+            Assert.Equal(5, oGrid.Rows(0).Cells.Count)
+            Assert.Equal(429, oGrid.Rows(0).Cells("Mrt_HColorCd").Left)
+            Assert.Equal("20", oGrid.Rows(1).Cells("Mrt_HColorCd").Value)
+        End Using
+    End Sub
+End Class
