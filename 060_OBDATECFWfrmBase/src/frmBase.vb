@@ -26,6 +26,25 @@ Public Class frmBase
         InitializeComponent()
     End Sub
 
+#Region "ロード"
+
+    ''' <summary>
+    ''' ロード時処理
+    ''' 概要：企業情報マスタの登録を確認してから Load を発生させる。未登録なら rC1008 を出して画面を閉じる
+    ''' </summary>
+    Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+        If mIsCheckKigyoMst AndAlso Not Me.DesignMode Then
+            If clsAppConfig.Get仕入企業テーブル().Rows.Count = 0 Then
+                CsShowWarningMessage(clsWarningMessage.rC1008, String.Empty)
+                Me.Close()
+                Exit Sub
+            End If
+        End If
+        MyBase.OnLoad(e)
+    End Sub
+
+#End Region
+
 #Region "閉じる"
 
     ''' <summary>
