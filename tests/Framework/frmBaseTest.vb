@@ -102,6 +102,43 @@ Public Class frmBaseTest
         End Using
     End Sub
 
+    ''' <summary>A screen that keeps the base's start check of 企業情報マスタ.</summary>
+    Private Class CheckingScreen
+        Inherits frmBase
+        Public Loaded As Boolean = False
+        Public Sub New(ByVal psTitle As String)
+            MyBase.New()
+            setTitle(psTitle)
+            AddHandler Me.Load, Sub() Loaded = True
+            AddHandler Me.Shown, Sub() Me.Close()
+        End Sub
+    End Class
+
+    <Fact>
+    Public Sub ScreenDoesNotOpenUntilTheCompanyIsRegistered()
+        Const TITLE As String = "企業情報確認テスト"
+        TestDb.Fresh()
+        Using oParent As New TestScreen("親画面")
+            oParent.Show()
+
+            Dim oFirst As New CheckingScreen(TITLE)
+            Using oBoxes As New MessageBoxAnswerer(TITLE, DialogResult.OK)
+                oParent.CsOpenWindow(oFirst)
+                Assert.Equal({OBDATEC.FW.SystemInfo.clsWarningMessage.rC1008}, oBoxes.Texts)
+            End Using
+            Assert.False(oFirst.Loaded)
+
+            TestDb.Execute("INSERT INTO 企業情報マスタ (仕入企業ＧＬＮ, 仕入企業事業所ＧＬＮ, 仕入企業名称) VALUES (?, ?, ?)", "4500000000001", "4500000000002", "テスト商事")
+            Dim oSecond As New CheckingScreen(TITLE)
+            Using oBoxes As New MessageBoxAnswerer(TITLE)
+                oParent.CsOpenWindow(oSecond)
+                Assert.Empty(oBoxes.Texts)
+            End Using
+            Assert.True(oSecond.Loaded)
+        End Using
+    End Sub
+
+
     <Fact>
     Public Sub ButtonPushIsLoggedWithTheScreenTitle()
         Using oForm As New TestScreen("ボタンログテスト")
