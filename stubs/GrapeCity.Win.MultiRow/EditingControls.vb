@@ -248,7 +248,7 @@ Friend Class MultiRowGridCell
                                                   ByVal formattedValueTypeConverter As System.ComponentModel.TypeConverter, _
                                                   ByVal valueTypeConverter As System.ComponentModel.TypeConverter) As Object
         Dim loGrid As GcMultiRow = DirectCast(Me.DataGridView, MultiRowInnerGrid).Owner
-        Dim loCell As Cell = loGrid.Rows(Me.RowIndex).Cells(Me.ColumnIndex)
+        Dim loCell As Cell = loGrid.Rows(Me.RowIndex).Cells(loGrid.CellIndexOf(Me.ColumnIndex))
         Dim loType As Type = Me.ValueType
         Dim loValue As Object = loCell.ParseText(Convert.ToString(formattedValue), loType)
         If loValue IsNot Nothing AndAlso Not IsDBNull(loValue) AndAlso loType IsNot Nothing AndAlso loType IsNot GetType(Object) _
@@ -261,7 +261,7 @@ Friend Class MultiRowGridCell
     Public Overrides Sub InitializeEditingControl(ByVal rowIndex As Integer, ByVal initialFormattedValue As Object, ByVal dataGridViewCellStyle As DataGridViewCellStyle)
         Dim loGrid As GcMultiRow = DirectCast(Me.DataGridView, MultiRowInnerGrid).Owner
         Dim loControl As Control = Me.DataGridView.EditingControl
-        Dim loCell As Cell = loGrid.Rows(rowIndex).Cells(Me.ColumnIndex)
+        Dim loCell As Cell = loGrid.Rows(rowIndex).Cells(loGrid.CellIndexOf(Me.ColumnIndex))
         Dim loRaw As Object = loCell.Value
 
         ' 基底（テキストボックスセル）の初期化は共用の編集コントロールに差し替えるため呼ばない

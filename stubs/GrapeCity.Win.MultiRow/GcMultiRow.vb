@@ -19,6 +19,9 @@ Public Class GcMultiRow
     Private mBuilding As Boolean
     ''' <summary>列ごとの見出しセル（列幅変更の通知に使う）</summary>
     Private ReadOnly mHeaderCells As New List(Of Cell)
+    ''' <summary>列番号 → テンプレートの行のセル番号、セル番号 → 列番号</summary>
+    Private ReadOnly mCellOfColumn As New List(Of Integer)
+    Private ReadOnly mColumnOfCell As New List(Of Integer)
     Private mViewMode As ViewMode = ViewMode.Default
     ''' <summary>DataGridView が通知した行追加の数</summary>
     Private mRowsAddedCount As Integer
@@ -241,7 +244,7 @@ Public Class GcMultiRow
         Get
             Dim loCell As DataGridViewCell = mGrid.CurrentCell
             If loCell Is Nothing Then Return Nothing
-            Return mRows(loCell.RowIndex).Cells(loCell.ColumnIndex)
+            Return mRows(loCell.RowIndex).Cells(CellIndexOf(loCell.ColumnIndex))
         End Get
         Set(ByVal value As Cell)
             If value Is Nothing Then
@@ -250,7 +253,7 @@ Public Class GcMultiRow
             End If
             Dim loRow As Row = value.GridRow()
             If loRow Is Nothing Then Return
-            mGrid.CurrentCell = loRow.GridRow.Cells(value.CellIndex)
+            mGrid.CurrentCell = loRow.GridRow.Cells(ColumnIndexOf(value.CellIndex))
         End Set
     End Property
 
@@ -324,7 +327,7 @@ Public Class GcMultiRow
             AttachAllRows()
         Else
             Dim loItem As SortItem = sortItems(0)
-            mGrid.Sort(mGrid.Columns(mTemplate.Row.Cells.IndexOf(loItem.CellName)), _
+            mGrid.Sort(mGrid.Columns(ColumnIndexOf(mTemplate.Row.Cells.IndexOf(loItem.CellName))), _
                        If(loItem.Direction = SortOrder.Descending, ListSortDirection.Descending, ListSortDirection.Ascending))
         End If
     End Sub
@@ -352,22 +355,24 @@ Public Class GcMultiRow
             mCurrentRowIndex = -1
             mGrid.Columns.Clear()
             mHeaderCells.Clear()
+            mCellOfColumn.Clear()
+            mColumnOfCell.Clear()
             If mTemplate Is Nothing Then Return
 
             Dim liRowHeight As Integer = 0
-            For Each loCell As Cell In mTemplate.Row.Cells
+            ' 列は左から（同じ X なら上から）並べる。列番号とセル番号の対応を持つ。
+            Dim loOrder As List(Of Cell) = mTemplate.Row.Cells.ToList()
+            loOrder.Sort(Function(a, b) If(a.Left <> b.Left, a.Left.CompareTo(b.Left), a.Top.CompareTo(b.Top)))
+            mColumnOfCell.Clear()
+            mColumnOfCell.AddRange(New Integer(mTemplate.Row.Cells.Count - 1) {})
+            For Each loCell As Cell In loOrder
                 Dim loColumn As DataGridViewColumn = CreateColumn(loCell)
                 mGrid.Columns.Add(loColumn)
+                mCellOfColumn.Add(mTemplate.Row.Cells.IndexOf(loCell))
+                mColumnOfCell(mTemplate.Row.Cells.IndexOf(loCell)) = loColumn.Index
                 mHeaderCells.Add(FindHeaderCell(loCell))
                 liRowHeight = Math.Max(liRowHeight, loCell.Height)
                 ApplyColumn(loColumn, loCell)
-            Next
-
-            ' 表示順は左から（同じ X なら上から）
-            Dim loOrder As List(Of Cell) = mTemplate.Row.Cells.ToList()
-            loOrder.Sort(Function(a, b) If(a.Left <> b.Left, a.Left.CompareTo(b.Left), a.Top.CompareTo(b.Top)))
-            For liIndex As Integer = 0 To loOrder.Count - 1
-                mGrid.Columns(mTemplate.Row.Cells.IndexOf(loOrder(liIndex))).DisplayIndex = liIndex
             Next
 
             If liRowHeight <= 0 Then liRowHeight = mTemplate.Row.Height
@@ -485,11 +490,12 @@ Public Class GcMultiRow
 
     ''' <summary>行上のセルの幅変更を列幅と原型セルに反映する</summary>
     Friend Sub SetColumnWidth(ByVal piCellIndex As Integer, ByVal piWidth As Integer)
-        If piCellIndex < 0 OrElse piCellIndex >= mGrid.Columns.Count Then Return
+        Dim liColumn As Integer = ColumnIndexOf(piCellIndex)
+        If liColumn < 0 Then Return
         mBuilding = True
         Try
-            mGrid.Columns(piCellIndex).Width = Math.Max(piWidth, 2)
-            Dim loPrototype As Cell = DirectCast(mGrid.Columns(piCellIndex).Tag, Cell)
+            mGrid.Columns(liColumn).Width = Math.Max(piWidth, 2)
+            Dim loPrototype As Cell = DirectCast(mGrid.Columns(liColumn).Tag, Cell)
             If loPrototype.Width <> piWidth Then loPrototype.Width = piWidth
         Finally
             mBuilding = False
@@ -518,8 +524,21 @@ Public Class GcMultiRow
     Private Function CellOf(ByVal piRowIndex As Integer, ByVal piColumnIndex As Integer) As Cell
         If piRowIndex < 0 OrElse piColumnIndex < 0 OrElse piRowIndex >= mGrid.Rows.Count Then Return Nothing
         Dim loRow As Row = GetRow(mGrid.Rows(piRowIndex))
-        If loRow Is Nothing OrElse piColumnIndex >= loRow.Cells.Count Then Return Nothing
-        Return loRow.Cells(piColumnIndex)
+        Dim liCell As Integer = CellIndexOf(piColumnIndex)
+        If loRow Is Nothing OrElse liCell < 0 OrElse liCell >= loRow.Cells.Count Then Return Nothing
+        Return loRow.Cells(liCell)
+    End Function
+
+    ''' <summary>列番号に対応するセル番号（無ければ -1）</summary>
+    Friend Function CellIndexOf(ByVal piColumnIndex As Integer) As Integer
+        If piColumnIndex < 0 OrElse piColumnIndex >= mCellOfColumn.Count Then Return -1
+        Return mCellOfColumn(piColumnIndex)
+    End Function
+
+    ''' <summary>セル番号に対応する列番号（無ければ -1）</summary>
+    Friend Function ColumnIndexOf(ByVal piCellIndex As Integer) As Integer
+        If piCellIndex < 0 OrElse piCellIndex >= mColumnOfCell.Count Then Return -1
+        Return mColumnOfCell(piCellIndex)
     End Function
 
     Private Function CellName(ByVal piColumnIndex As Integer) As String
@@ -528,12 +547,12 @@ Public Class GcMultiRow
     End Function
 
     Private Function NewCellArgs(ByVal piRowIndex As Integer, ByVal piColumnIndex As Integer) As CellEventArgs
-        Return New CellEventArgs(piRowIndex, piColumnIndex, CellName(piColumnIndex))
+        Return New CellEventArgs(piRowIndex, CellIndexOf(piColumnIndex), CellName(piColumnIndex))
     End Function
 
     Friend Sub RaiseCellValueChanged(ByVal piRowIndex As Integer, ByVal piCellIndex As Integer)
         If mBuilding Then Return
-        RaiseEvent CellValueChanged(Me, NewCellArgs(piRowIndex, piCellIndex))
+        RaiseEvent CellValueChanged(Me, NewCellArgs(piRowIndex, ColumnIndexOf(piCellIndex)))
     End Sub
 
     Friend Sub RaiseRowsAdding(ByVal e As RowsAddingEventArgs)
@@ -637,12 +656,12 @@ Public Class GcMultiRow
             mPendingValidated = New Point(-1, -1)
             RaiseCellLeft(e.RowIndex, e.ColumnIndex)
         End If
-        RaiseEvent CellEndEdit(Me, New CellEndEditEventArgs(e.RowIndex, e.ColumnIndex, CellName(e.ColumnIndex)))
+        RaiseEvent CellEndEdit(Me, New CellEndEditEventArgs(e.RowIndex, CellIndexOf(e.ColumnIndex), CellName(e.ColumnIndex)))
     End Sub
 
     Private Sub mGrid_CellValidating(ByVal sender As Object, ByVal e As DataGridViewCellValidatingEventArgs) Handles mGrid.CellValidating
         If mBuilding OrElse e.RowIndex < 0 Then Return
-        Dim loArgs As New CellValidatingEventArgs(e.RowIndex, e.ColumnIndex, CellName(e.ColumnIndex), e.FormattedValue)
+        Dim loArgs As New CellValidatingEventArgs(e.RowIndex, CellIndexOf(e.ColumnIndex), CellName(e.ColumnIndex), e.FormattedValue)
         RaiseEvent CellValidating(Me, loArgs)
         If loArgs.Cancel Then e.Cancel = True
     End Sub
@@ -669,6 +688,8 @@ Public Class GcMultiRow
     Private Sub mGrid_CurrentCellChanged(ByVal sender As Object, ByVal e As EventArgs) Handles mGrid.CurrentCellChanged
         If mBuilding OrElse mReturning Then Return
         Dim liNewRow As Integer = mGrid.CurrentCellAddress.Y
+        ' 現在セルが一時的に無くなる（連結のやり直しなど）ときは検証しない
+        If liNewRow < 0 Then Return
         Dim liOldRow As Integer = mCurrentRowIndex
         Dim liOldColumn As Integer = mCurrentColumnIndex
         mCurrentRowIndex = liNewRow
@@ -688,7 +709,7 @@ Public Class GcMultiRow
 
     ''' <summary>行の検証。取り消されたら False。</summary>
     Private Function ValidateRow(ByVal piRowIndex As Integer, ByVal piColumnIndex As Integer) As Boolean
-        Dim loArgs As New CellCancelEventArgs(piRowIndex, piColumnIndex, CellName(piColumnIndex))
+        Dim loArgs As New CellCancelEventArgs(piRowIndex, CellIndexOf(piColumnIndex), CellName(piColumnIndex))
         RaiseEvent RowValidating(Me, loArgs)
         If loArgs.Cancel Then Return False
         RaiseEvent RowValidated(Me, NewCellArgs(piRowIndex, piColumnIndex))
@@ -731,7 +752,7 @@ Public Class GcMultiRow
 
     Private Sub mGrid_DataError(ByVal sender As Object, ByVal e As DataGridViewDataErrorEventArgs) Handles mGrid.DataError
         e.ThrowException = False
-        Dim loArgs As New DataErrorEventArgs(e.Exception, e.RowIndex, e.ColumnIndex, CellName(e.ColumnIndex))
+        Dim loArgs As New DataErrorEventArgs(e.Exception, e.RowIndex, CellIndexOf(e.ColumnIndex), CellName(e.ColumnIndex))
         RaiseEvent DataError(Me, loArgs)
         e.Cancel = loArgs.Cancel
         e.ThrowException = loArgs.ThrowException
@@ -753,7 +774,7 @@ Public Class GcMultiRow
         If loHeader IsNot Nothing Then
             RaiseEvent CellResizeCompleted(Me, New CellEventArgs(-1, loHeader.CellIndex, loHeader.Name, CellScope.ColumnHeader))
         Else
-            RaiseEvent CellResizeCompleted(Me, New CellEventArgs(-1, liIndex, loPrototype.Name))
+            RaiseEvent CellResizeCompleted(Me, New CellEventArgs(-1, CellIndexOf(liIndex), loPrototype.Name))
         End If
     End Sub
 

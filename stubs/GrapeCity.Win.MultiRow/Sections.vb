@@ -162,7 +162,7 @@ Public Class Row
 
     ''' <summary>セルに対応する DataGridView のセル</summary>
     Friend Function GridRowCell(ByVal poCell As Cell) As DataGridViewCell
-        Return mGridRow.Cells(poCell.CellIndex)
+        Return mGridRow.Cells(mGrid.ColumnIndexOf(poCell.CellIndex))
     End Function
 
     ''' <summary>セルの値（連結列はデータの値、非連結列はグリッドのセル値か原型の値）</summary>
@@ -197,7 +197,7 @@ Public Class Row
 
     Friend Sub InvalidateCell(ByVal poCell As Cell)
         If IsAttached AndAlso mGridRow.Index >= 0 Then
-            Dim liIndex As Integer = poCell.CellIndex
+            Dim liIndex As Integer = mGrid.ColumnIndexOf(poCell.CellIndex)
             If liIndex >= 0 AndAlso liIndex < mGridRow.DataGridView.Columns.Count Then
                 mGridRow.DataGridView.InvalidateCell(liIndex, mGridRow.Index)
             End If
