@@ -281,6 +281,8 @@ Public Class frmMain
 
                     '追加後の状態区分を編集
                     lrRow.入力状態区分 = 0
+                    ' Kept so that DataError can put this row back if the grid drops it while adding it.
+                    mdrLastProc = lrRow
                     ldrList.Cells(C_選択).Enabled = True
                     Exit For
                 End If
