@@ -25,22 +25,28 @@ Public NotInheritable Class TestDb
 
     ''' <summary>Runs Access SQL (? markers take the values in order) on the test database; returns the rows changed.</summary>
     Public Shared Function Execute(ByVal sql As String, ByVal ParamArray values() As Object) As Integer
-        Using cn As DbConnection = Jet.JetEngine.OpenConnection(OBDATEC.FW.SystemInfo.clsAppConfig.GetDB接続文字列())
+        Dim cn As DbConnection = Jet.JetEngine.OpenConnection(OBDATEC.FW.SystemInfo.clsAppConfig.GetDB接続文字列())
+        Try
             Using cmd As DbCommand = Jet.JetEngine.CreateCommand(cn, Nothing, sql, values)
                 Return cmd.ExecuteNonQuery()
             End Using
-        End Using
+        Finally
+            Jet.JetEngine.ReleaseConnection(cn)
+        End Try
     End Function
 
     ''' <summary>Runs an Access SELECT (? markers take the values in order) on the test database.</summary>
     Public Shared Function Query(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
-        Using cn As DbConnection = Jet.JetEngine.OpenConnection(OBDATEC.FW.SystemInfo.clsAppConfig.GetDB接続文字列())
+        Dim cn As DbConnection = Jet.JetEngine.OpenConnection(OBDATEC.FW.SystemInfo.clsAppConfig.GetDB接続文字列())
+        Try
             Using cmd As DbCommand = Jet.JetEngine.CreateCommand(cn, Nothing, sql, values)
                 Dim t As New DataTable
                 t.Load(Jet.JetEngine.ExecuteReader(cmd))
                 Return t
             End Using
-        End Using
+        Finally
+            Jet.JetEngine.ReleaseConnection(cn)
+        End Try
     End Function
 
 End Class

@@ -102,13 +102,13 @@ Public Class Connection
             mTransaction.Rollback()
             mTransaction = Nothing
         End If
-        mInner.Dispose()
+        JetEngine.ReleaseConnection(mInner)
         mInner = Nothing
     End Sub
 
     Public Function BeginTrans() As Integer
         If mTransaction IsNot Nothing Then Throw New InvalidOperationException("トランザクションは既に開始されています。")
-        mTransaction = Inner.BeginTransaction()
+        mTransaction = JetEngine.BeginTransaction(Inner)
         Return 1
     End Function
 

@@ -60,6 +60,7 @@ Public NotInheritable Class JetEngine
     Private Shared mFunctionsRegistered As Boolean
     Private Shared ReadOnly mNameMaps As New Dictionary(Of String, Dictionary(Of String, String))
     Private Shared ReadOnly mTables As New Dictionary(Of String, Dictionary(Of String, JetTableInfo))
+    Private Shared ReadOnly mShared As New Dictionary(Of String, SharedConnection)
 
     Private Sub New()
     End Sub
@@ -99,16 +100,58 @@ Public NotInheritable Class JetEngine
     End Function
 
     ''' <summary>
-    ''' 接続を開く（ファイルが無ければスキーマから作る）
+    ''' 接続を開く（ファイルが無ければスキーマから作る）。
+    ''' 同じファイルへの接続はプロセスの中で一つの SQLite 接続を共有する（Jet は行単位でロックするので、
+    ''' 一方の接続のトランザクション中に他方の接続が書き込める。SQLite はファイル単位でロックするため、
+    ''' 接続を分けると待ち合わせになる）。使い終わったら ReleaseConnection で返す
     ''' </summary>
     Public Shared Function OpenConnection(ByVal connectionString As String) As DbConnection
         RegisterFunctions()
         Dim path As String = GetDataFilePath(connectionString)
         If Not File.Exists(path) Then CreateDatabase(path)
-        Dim cn As New SqliteConnection("Data Source=" & path & ";Version=3;Default Timeout=10")
-        cn.Open()
-        Return cn
+        SyncLock mLock
+            Dim e As SharedConnection = Nothing
+            If mShared.TryGetValue(path, e) Then
+                e.RefCount += 1
+                Return e.Connection
+            End If
+            Dim cn As New SqliteConnection("Data Source=" & path & ";Version=3;Default Timeout=10")
+            cn.Open()
+            mShared(path) = New SharedConnection With {.Path = path, .Connection = cn, .RefCount = 1}
+            Return cn
+        End SyncLock
     End Function
+
+    ''' <summary>
+    ''' OpenConnection で開いた接続を返す（最後の利用者が返したら閉じる）
+    ''' </summary>
+    Public Shared Sub ReleaseConnection(ByVal cn As DbConnection)
+        SyncLock mLock
+            For Each e As SharedConnection In mShared.Values
+                If e.Connection Is cn Then
+                    e.RefCount -= 1
+                    If e.RefCount <= 0 Then
+                        mShared.Remove(e.Path)
+                        cn.Dispose()
+                    End If
+                    Return
+                End If
+            Next
+        End SyncLock
+    End Sub
+
+    ''' <summary>
+    ''' トランザクションを始める（共有の接続の上の SAVEPOINT。入れ子にできる）
+    ''' </summary>
+    Public Shared Function BeginTransaction(ByVal cn As DbConnection) As DbTransaction
+        Return New JetTransaction(cn)
+    End Function
+
+    Private Class SharedConnection
+        Public Path As String
+        Public Connection As DbConnection
+        Public RefCount As Integer
+    End Class
 
     ''' <summary>プログラムの Data フォルダ（スキーマと初期データの SQL の置き場）</summary>
     Private Shared Function GetSqlFolder() As String
@@ -270,12 +313,12 @@ Public NotInheritable Class JetEngine
 
     ''' <summary>
     ''' Access の SQL を書き換えたコマンドを作り、値を ? / @名前 の位置順に結び付ける
+    ''' （トランザクションは共有の接続全体の SAVEPOINT なので tr はコマンドに付けない）
     ''' </summary>
     Public Shared Function CreateCommand(ByVal cn As DbConnection, ByVal tr As DbTransaction, ByVal accessSql As String, ByVal values As IList(Of Object)) As DbCommand
         Dim rw As JetSqlRewriter.Result = JetSqlRewriter.Rewrite(accessSql, GetNameMap(cn))
         Dim cmd As DbCommand = cn.CreateCommand()
         cmd.CommandText = rw.Sql
-        If tr IsNot Nothing Then cmd.Transaction = tr
         Dim count As Integer = If(values Is Nothing, 0, values.Count)
         ' 名前付きの @x が繰り返されて値が名前の数しか無いときは、同じ名前に同じ値（最初に出た順）
         Dim distinctNames As New List(Of String)
@@ -432,4 +475,60 @@ Public NotInheritable Class JetEngine
 
 #End Region
 
+End Class
+
+''' <summary>
+''' トランザクション（SAVEPOINT。外側のものが終わると確定・取り消しになる）
+''' </summary>
+Public Class JetTransaction
+    Inherits DbTransaction
+
+    Private Shared mCounter As Integer
+    Private ReadOnly mConnection As DbConnection
+    Private ReadOnly mName As String
+    Private mDone As Boolean
+
+    Friend Sub New(ByVal cn As DbConnection)
+        mConnection = cn
+        mName = "jet_tr" & System.Threading.Interlocked.Increment(mCounter).ToString(CultureInfo.InvariantCulture)
+        Run("SAVEPOINT " & mName)
+    End Sub
+
+    Protected Overrides ReadOnly Property DbConnection As DbConnection
+        Get
+            Return mConnection
+        End Get
+    End Property
+
+    Public Overrides ReadOnly Property IsolationLevel As System.Data.IsolationLevel
+        Get
+            Return System.Data.IsolationLevel.Serializable
+        End Get
+    End Property
+
+    Public Overrides Sub Commit()
+        Finish("RELEASE " & mName)
+    End Sub
+
+    Public Overrides Sub Rollback()
+        Finish("ROLLBACK TO " & mName)
+        Run("RELEASE " & mName)
+    End Sub
+
+    Private Sub Finish(ByVal sql As String)
+        If mDone Then Throw New InvalidOperationException("このトランザクションは終了しています。")
+        mDone = True
+        Run(sql)
+    End Sub
+
+    ''' <summary>外側のトランザクションが先に終わって SAVEPOINT が無くなっていたら何もしない</summary>
+    Private Sub Run(ByVal sql As String)
+        Using cmd As DbCommand = mConnection.CreateCommand()
+            cmd.CommandText = sql
+            Try
+                cmd.ExecuteNonQuery()
+            Catch ex As SqliteException When ex.Message.Contains("no such savepoint")
+            End Try
+        End Using
+    End Sub
 End Class

@@ -100,7 +100,7 @@ Namespace Global.System.Data.OleDb
         Public Overrides Sub Close()
             If mInner Is Nothing Then Return
             If mTransaction IsNot Nothing Then mTransaction.Rollback()
-            mInner.Dispose()
+            Global.Jet.JetEngine.ReleaseConnection(mInner)
             mInner = Nothing
             OnStateChange(New StateChangeEventArgs(ConnectionState.Open, ConnectionState.Closed))
         End Sub
@@ -116,7 +116,7 @@ Namespace Global.System.Data.OleDb
         Protected Overrides Function BeginDbTransaction(ByVal isolationLevel As IsolationLevel) As DbTransaction
             If mInner Is Nothing Then Throw New InvalidOperationException("接続が開いていません。")
             If mTransaction IsNot Nothing Then Throw New InvalidOperationException("トランザクションは既に開始されています。")
-            mTransaction = New OleDbTransaction(Me, mInner.BeginTransaction())
+            mTransaction = New OleDbTransaction(Me, Global.Jet.JetEngine.BeginTransaction(mInner))
             Return mTransaction
         End Function
 

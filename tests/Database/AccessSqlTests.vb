@@ -13,7 +13,6 @@ Public Class AccessSqlTests
         TestDb.Execute("INSERT INTO 百貨店情報マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 百貨店店舗略称名) VALUES ('D1', 'S1', '本店'), ('D1', 'S2', '支店')")
         TestDb.Execute("INSERT INTO 品別番号マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 売場名称) VALUES ('D1', 'S1', '101', '婦人服'), ('D1', 'S2', '101', '紳士服'), ('D1', 'S2', '102', '靴')")
         TestDb.Execute("INSERT INTO 仕入計上伝票ヘダー (百貨店企業ＧＬＮ, 仕入企業ＧＬＮ, 計上店舗ＧＬＮ, 伝票番号_仕入_返品, 品別番号, 買掛計上日, 計上店舗名, 税区分) VALUES ('D1', 'P1', 'S1', '0001', '101', #2024/03/31#, ' ', '1'), ('D1', 'P1', 'S2', '0002', '101', #2024/04/01#, '支店売場', '9')")
-        TestDb.Execute("INSERT INTO コードリスト (区分, 番号, コード, 内容) VALUES (0, 19, '1', '外税')")
     End Sub
 
     Private Shared Function Fill(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
@@ -52,7 +51,7 @@ Public Class AccessSqlTests
 
     <Fact>
     Public Sub NestedJoinsAndMarkersBindByPosition()
-        ' 018: parenthesised joins over derived tables, an alias without AS; 059: & over MAX(SWITCH(…, TRUE, '')),
+        ' 018: parenthesised joins over derived tables (税区分 from the shipped コードリスト), an alias without AS; 059: & over MAX(SWITCH(…, TRUE, '')),
         ' a ? inside a subquery and IN (?, ?) lists, all bound in order of appearance.
         Dim t As DataTable = Fill(
             "SELECT A.伝票番号_仕入_返品, C1.内容 AS 税区分 FROM ((仕入計上伝票ヘダー A LEFT OUTER JOIN " &
