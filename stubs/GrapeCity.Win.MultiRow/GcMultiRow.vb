@@ -340,8 +340,7 @@ Public Class GcMultiRow
 
     ''' <summary>横スクロール位置を（範囲内に収めて）設定する</summary>
     Friend Sub SetHorizontalOffset(ByVal piOffset As Integer)
-        Dim liMax As Integer = Math.Max(0, mGrid.MaxHorizontalOffset)
-        mGrid.HorizontalScrollingOffset = Math.Max(0, Math.Min(piOffset, liMax))
+        mGrid.ScrollHorizontallyTo(piOffset)
     End Sub
 #End Region
 
@@ -817,19 +816,43 @@ Friend Class MultiRowInnerGrid
         Owner = poOwner
     End Sub
 
-    ''' <summary>横スクロールの最大位置</summary>
-    Friend ReadOnly Property MaxHorizontalOffset() As Integer
-        Get
-            Dim liTotal As Integer = 0
-            For Each loColumn As DataGridViewColumn In Me.Columns
-                If loColumn.Visible Then liTotal += loColumn.Width
-            Next
-            Dim liView As Integer = Me.DisplayRectangle.Width
-            If Me.RowHeadersVisible Then liView -= Me.RowHeadersWidth
-            If Me.VerticalScrollBar.Visible Then liView -= Me.VerticalScrollBar.Width
-            Return liTotal - liView
-        End Get
-    End Property
+    ''' <summary>現在セル移動の入れ子の深さ</summary>
+    Private mMoveDepth As Integer
+
+    ''' <summary>
+    ''' 現在セルの移動。新しい行から離れるときに基底が入れ子で新しい行へ戻そうとする移動は行わない
+    ''' （戻ると空の行がデータに確定してしまうため）。
+    ''' </summary>
+    Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean, _
+                                                          ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
+        If mMoveDepth > 0 AndAlso rowIndex >= 0 AndAlso Me.AllowUserToAddRows AndAlso rowIndex = Me.NewRowIndex Then Return True
+        mMoveDepth += 1
+        Try
+            Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+        Finally
+            mMoveDepth -= 1
+        End Try
+    End Function
+
+    ''' <summary>横スクロール位置を変え、Scroll を起こす（スクロールバーの操作と同じ経路）</summary>
+    Friend Sub ScrollHorizontallyTo(ByVal piOffset As Integer)
+        ' スクロールバーの範囲は描画時に決まるので、先に描画しておく
+        If Me.IsHandleCreated AndAlso Me.Visible Then Me.Refresh()
+        Dim liOld As Integer = Me.HorizontalScrollingOffset
+        Dim loBar As ScrollBar = Me.HorizontalScrollBar
+        Dim liMax As Integer = If(loBar.Visible, Math.Max(loBar.Minimum, loBar.Maximum - loBar.LargeChange + 1), 0)
+        Dim liNew As Integer = Math.Max(0, Math.Min(piOffset, liMax))
+        ' スクロールバーの Scroll を受ける内部処理（Mono）があればそれで列を送る。無ければ位置だけ設定する。
+        Dim loHandler As Reflection.MethodInfo = GetType(DataGridView).GetMethod("OnHScrollBarScroll", _
+            Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        If loHandler Is Nothing Then
+            Me.HorizontalScrollingOffset = liNew
+            Return
+        End If
+        If loBar.Visible Then loBar.Value = liNew
+        loHandler.Invoke(Me, New Object() {loBar, New ScrollEventArgs(ScrollEventType.ThumbPosition, liOld, liNew, ScrollOrientation.HorizontalScroll)})
+    End Sub
+
 End Class
 
 ''' <summary>

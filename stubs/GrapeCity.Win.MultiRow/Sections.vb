@@ -75,7 +75,7 @@ Public Class Row
             Me.Cells.Add(DirectCast(loCell.Clone(), Cell))
         Next
         For Each loCell As Cell In Me.Cells
-            If loCell.ReadOnly OrElse Not loCell.Enabled Then loCell.ReadOnly = loCell.ReadOnly
+            If loCell.ReadOnly OrElse Not loCell.Enabled OrElse loCell.IsDisplayOnly Then loCell.ReadOnly = loCell.ReadOnly
         Next
     End Sub
 
@@ -137,7 +137,14 @@ Public Class Row
             Return mGridRow Is Nothing OrElse mGridRow.Visible
         End Get
         Set(ByVal value As Boolean)
-            If mGridRow IsNot Nothing Then mGridRow.Visible = value
+            If mGridRow Is Nothing Then Return
+            Try
+                mGridRow.Visible = value
+            Catch ex As InvalidOperationException
+                ' 現在行は隠せないので、現在セルを外してから隠す
+                mGridRow.DataGridView.CurrentCell = Nothing
+                mGridRow.Visible = value
+            End Try
         End Set
     End Property
 

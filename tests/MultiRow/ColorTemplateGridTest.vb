@@ -120,4 +120,24 @@ Public Class ColorTemplateGridTest
             Assert.Equal("20", oGrid.Rows(1).Cells("Mrt_HColorCd").Value)
         End Using
     End Sub
+
+    ''' <summary>As B10110 and M20110 keep two grids in step: a ScrollRight of HorizontalScrollCount raises Scroll with
+    ''' the distance moved, and HorizontalScrollToFirstPage goes back to the left edge.</summary>
+    <Fact>
+    Public Sub ScrollActionsMoveByHorizontalScrollCountAndRaiseScroll()
+        Using oForm As New Form With {.Width = 300}
+            Dim oGrid As GcMultiRow = NewGridOnForm(oForm)
+            oGrid.DataSource = NewColorTable()
+            Dim lstMoves As New List(Of Integer)
+            AddHandler oGrid.Scroll, Sub(s, e)
+                                         If e.ScrollOrientation = ScrollOrientation.HorizontalScroll Then lstMoves.Add(e.NewValue - e.OldValue)
+                                     End Sub
+
+            oGrid.HorizontalScrollCount = 100
+            ScrollActions.ScrollRight.Execute(oGrid)
+            ScrollActions.HorizontalScrollToFirstPage.Execute(oGrid)
+
+            Assert.Equal({100, -100}, lstMoves.ToArray())
+        End Using
+    End Sub
 End Class
