@@ -290,7 +290,7 @@ Partial Public Class frmMain
 #End Region
 
 #Region "ファイル選択後処理"
-    Private Sub Txt_ReferenceFile_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Txt_ReferenceFile_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lbl_ReferenceFile.TextChanged
 
         'カウントのゼロクリア
         Call Zero_Set()
