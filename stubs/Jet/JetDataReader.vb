@@ -32,6 +32,7 @@ Public Class JetDataReader
             Dim row(n - 1) As Object
             For i As Integer = 0 To n - 1
                 row(i) = JetEngine.ConvertValue(mKinds(i), ReadRaw(r, i))
+                If mKinds(i) = JetKind.Unknown Then row(i) = ExpressionValue(row(i))
             Next
             mRows.Add(row)
         End While
@@ -57,6 +58,23 @@ Public Class JetDataReader
         Return r.GetString(i)
     End Function
 
+    ''' <summary>
+    ''' 式の列の値を Jet の型にする（整数は Long＝Int32、MAX(日付列) などの日付の形の文字列は日付）
+    ''' </summary>
+    Private Shared Function ExpressionValue(ByVal v As Object) As Object
+        If TypeOf v Is Long AndAlso CLng(v) >= Integer.MinValue AndAlso CLng(v) <= Integer.MaxValue Then Return CInt(v)
+        If TypeOf v Is String Then
+            Dim s As String = CStr(v)
+            If (s.Length = 10 OrElse s.Length = 19) AndAlso mStoredDate.IsMatch(s) Then
+                Dim d As Date
+                If JetEngine.TryParseDate(s, d) Then Return d
+            End If
+        End If
+        Return v
+    End Function
+
+    Private Shared ReadOnly mStoredDate As New System.Text.RegularExpressions.Regex("^\d{4}-\d{2}-\d{2}( \d{2}:\d{2}:\d{2})?$")
+
     ''' <summary>式の列の型（値から）</summary>
     Private Function InferType(ByVal i As Integer) As Type
         Dim found As Type = Nothing
@@ -66,7 +84,7 @@ Public Class JetDataReader
             If found Is Nothing Then
                 found = t
             ElseIf found IsNot t Then
-                If (found Is GetType(Long) OrElse found Is GetType(Double)) AndAlso (t Is GetType(Long) OrElse t Is GetType(Double)) Then
+                If (found Is GetType(Integer) OrElse found Is GetType(Long) OrElse found Is GetType(Double)) AndAlso (t Is GetType(Integer) OrElse t Is GetType(Long) OrElse t Is GetType(Double)) Then
                     found = GetType(Double)
                 Else
                     Return GetType(Object)

@@ -42,7 +42,7 @@ Public Class AccessSqlTests
         Assert.Equal("2024/03/31～101", t.Rows(0)("期間"))
         Assert.Equal("Y", t.Rows(0)("外税"))
         Assert.Equal("N", t.Rows(1)("外税"))
-        Assert.Equal(0L, t.Rows(0)("選択"))
+        Assert.Equal(0, t.Rows(0)("選択"))
         ' 008: FORMAT(NOW(), 'yyyy-MM-ddTHH:mm:ss'): MM after a date part is the month, mm after HH the minutes.
         Dim now As String = CStr(Fill("SELECT FORMAT(NOW(), 'yyyy-MM-ddTHH:mm:ss') AS 作成日時 FROM コードリスト").Rows(0)(0))
         Dim parsed As Date = Date.ParseExact(now, "yyyy-MM-ddTHH:mm:ss", Globalization.CultureInfo.InvariantCulture)
