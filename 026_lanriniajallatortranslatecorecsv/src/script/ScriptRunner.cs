@@ -45,7 +45,7 @@ namespace lanrinia.jallator.translate.core.csv2csv.script
         {
             // The domain is unloaded only when this object is finalized; there is no explicit
             // dispose, so domains may pile up until a garbage collection.
-            unloadLibrary();
+            if (!Environment.HasShutdownStarted) unloadLibrary();
         }
 
         /// <summary>

@@ -226,25 +226,14 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_orde
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:order:Japan:1")]
     public class ListOfOrderType {
-        private OrderType[] orderField;
         private VersionType contentVersionField;
         private VersionType documentStructureVersionField;
         private ExtensionInformationType extensionInformationField;
         private PartyIdentificationWithJdsaType buyerField;
         private PartyIdentificationType sellerField;
+        private OrderType[] orderField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute("order", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public OrderType[] order {
-            get {
-                return this.orderField;
-            }
-            set {
-                this.orderField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
         public VersionType contentVersion {
             get {
                 return this.contentVersionField;
@@ -255,7 +244,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_orde
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public VersionType documentStructureVersion {
             get {
                 return this.documentStructureVersionField;
@@ -266,7 +255,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_orde
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public ExtensionInformationType extensionInformation {
             get {
                 return this.extensionInformationField;
@@ -277,7 +266,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_orde
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
         public PartyIdentificationWithJdsaType buyer {
             get {
                 return this.buyerField;
@@ -288,13 +277,24 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_orde
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
         public PartyIdentificationType seller {
             get {
                 return this.sellerField;
             }
             set {
                 this.sellerField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute("order", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        public OrderType[] order {
+            get {
+                return this.orderField;
+            }
+            set {
+                this.orderField = value;
             }
         }
     }
@@ -572,7 +572,6 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_orde
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:order:Japan:1")]
     public class OrderLineItemType {
-        private ExtensionType extensionField;
         private OrderTradeSummaryDetailType tradeSummaryField;
         private OrderInspectionStatusType inspectionField;
         private NetAmountInformationType netPriceField;
@@ -584,19 +583,9 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_orde
         private PriceInformationType buyerPriceField;
         private PriceInformationType markdownPriceField;
         private OrderQuantityInformationType orderQuantityField;
+        private ExtensionType extensionField;
         /// <remarks/>
         [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public ExtensionType extension {
-            get {
-                return this.extensionField;
-            }
-            set {
-                this.extensionField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public OrderTradeSummaryDetailType tradeSummary {
             get {
                 return this.tradeSummaryField;
@@ -607,7 +596,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_orde
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public OrderInspectionStatusType inspection {
             get {
                 return this.inspectionField;
@@ -618,7 +607,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_orde
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public NetAmountInformationType netPrice {
             get {
                 return this.netPriceField;
@@ -640,7 +629,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_orde
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
         public TradeItemIdentificationType tradeItemID {
             get {
                 return this.tradeItemIDField;
@@ -651,7 +640,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_orde
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
         public TradeItemColorDescriptionWithStandardType color {
             get {
                 return this.colorField;
@@ -662,7 +651,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_orde
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=6)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
         public TradeItemSizeDescriptionWithStandardType size {
             get {
                 return this.sizeField;
@@ -673,7 +662,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_orde
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=7)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=6)]
         public PriceTagInformationType priceTagInfo {
             get {
                 return this.priceTagInfoField;
@@ -684,7 +673,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_orde
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=8)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=7)]
         public PriceInformationType buyerPrice {
             get {
                 return this.buyerPriceField;
@@ -695,7 +684,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_orde
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=9)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=8)]
         public PriceInformationType markdownPrice {
             get {
                 return this.markdownPriceField;
@@ -706,13 +695,24 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_orde
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=10)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=9)]
         public OrderQuantityInformationType orderQuantity {
             get {
                 return this.orderQuantityField;
             }
             set {
                 this.orderQuantityField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=10)]
+        public ExtensionType extension {
+            get {
+                return this.extensionField;
+            }
+            set {
+                this.extensionField = value;
             }
         }
     }
@@ -966,8 +966,6 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_orde
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:order:Japan:1")]
     public class OrderType {
-        private OrderLineItemType[] lineItemField;
-        private ExtensionType extensionField;
         private OrderTradeSummaryType tradeSummaryField;
         private OfficeIdentificationType sellerLocationField;
         private ShowcaseLocationIdentificationType displaySpaceField;
@@ -981,30 +979,10 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_orde
         private InspectionProvisoType inspectionField;
         private TradeTotalAmountWithTaxType totalAmountField;
         private TradeTotalQuantityType totalQuantityField;
+        private ExtensionType extensionField;
+        private OrderLineItemType[] lineItemField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute("lineItem", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public OrderLineItemType[] lineItem {
-            get {
-                return this.lineItemField;
-            }
-            set {
-                this.lineItemField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
-        public ExtensionType extension {
-            get {
-                return this.extensionField;
-            }
-            set {
-                this.extensionField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
         public OrderTradeSummaryType tradeSummary {
             get {
                 return this.tradeSummaryField;
@@ -1015,7 +993,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_orde
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public OfficeIdentificationType sellerLocation {
             get {
                 return this.sellerLocationField;
@@ -1026,7 +1004,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_orde
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public ShowcaseLocationIdentificationType displaySpace {
             get {
                 return this.displaySpaceField;
@@ -1037,7 +1015,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_orde
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
         public LogisticalInformationType logistics {
             get {
                 return this.logisticsField;
@@ -1048,7 +1026,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_orde
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=6)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
         public PriceTagInstructionType priceTagInstructions {
             get {
                 return this.priceTagInstructionsField;
@@ -1059,7 +1037,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_orde
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=7)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
         public StoreIdentificationType shipTo {
             get {
                 return this.shipToField;
@@ -1070,7 +1048,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_orde
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=8)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=6)]
         public StoreIdentificationType receiver {
             get {
                 return this.receiverField;
@@ -1081,7 +1059,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_orde
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=9)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=7)]
         public OfficeIdentificationType shipFrom {
             get {
                 return this.shipFromField;
@@ -1092,7 +1070,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_orde
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=10)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=8)]
         public ContactPersonInformationType buyerContactInfo {
             get {
                 return this.buyerContactInfoField;
@@ -1103,7 +1081,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_orde
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=11)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=9)]
         public TaxInformationType taxInfo {
             get {
                 return this.taxInfoField;
@@ -1114,7 +1092,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_orde
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=12)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=10)]
         public InspectionProvisoType inspection {
             get {
                 return this.inspectionField;
@@ -1125,7 +1103,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_orde
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=13)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=11)]
         public TradeTotalAmountWithTaxType totalAmount {
             get {
                 return this.totalAmountField;
@@ -1136,13 +1114,35 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_orde
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=14)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=12)]
         public TradeTotalQuantityType totalQuantity {
             get {
                 return this.totalQuantityField;
             }
             set {
                 this.totalQuantityField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=13)]
+        public ExtensionType extension {
+            get {
+                return this.extensionField;
+            }
+            set {
+                this.extensionField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute("lineItem", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=14)]
+        public OrderLineItemType[] lineItem {
+            get {
+                return this.lineItemField;
+            }
+            set {
+                this.lineItemField = value;
             }
         }
     }
@@ -1209,7 +1209,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_orde
         private string AuthorityField;
         private string ValueField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Order=0)]
+        [System.Xml.Serialization.XmlAttributeAttribute()]
         public string Authority {
             get {
                 return this.AuthorityField;
@@ -1220,7 +1220,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_orde
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Order=1)]
+        [System.Xml.Serialization.XmlTextAttribute()]
         public string Value {
             get {
                 return this.ValueField;

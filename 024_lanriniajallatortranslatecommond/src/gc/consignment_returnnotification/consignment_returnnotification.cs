@@ -9,26 +9,15 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_retu
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:deliver:Japan:1")]
     public class ConReturnNotificationLineItemType {
-        private ExtensionType extensionField;
         private RedeliverTradeSummaryDetailType tradeSummaryField;
         private string numberField;
         private TradeItemIdentificationType tradeItemIDField;
         private TradeItemColorDescriptionWithStandardType colorField;
         private TradeItemSizeDescriptionWithStandardType sizeField;
         private QuantityInformationType returnQuantityField;
+        private ExtensionType extensionField;
         /// <remarks/>
         [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public ExtensionType extension {
-            get {
-                return this.extensionField;
-            }
-            set {
-                this.extensionField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public RedeliverTradeSummaryDetailType tradeSummary {
             get {
                 return this.tradeSummaryField;
@@ -50,7 +39,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_retu
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public TradeItemIdentificationType tradeItemID {
             get {
                 return this.tradeItemIDField;
@@ -61,7 +50,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_retu
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public TradeItemColorDescriptionWithStandardType color {
             get {
                 return this.colorField;
@@ -72,7 +61,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_retu
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
         public TradeItemSizeDescriptionWithStandardType size {
             get {
                 return this.sizeField;
@@ -83,13 +72,24 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_retu
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
         public QuantityInformationType returnQuantity {
             get {
                 return this.returnQuantityField;
             }
             set {
                 this.returnQuantityField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        public ExtensionType extension {
+            get {
+                return this.extensionField;
+            }
+            set {
+                this.extensionField = value;
             }
         }
     }
@@ -101,17 +101,17 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_retu
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:deliver:Japan:1")]
     public class ConReturnNotificationType {
-        private ConReturnNotificationLineItemType[] lineItemField;
-        private ExtensionType extensionField;
         private RedeliverTradeSummaryType tradeSummaryField;
+        private ExtensionType extensionField;
+        private ConReturnNotificationLineItemType[] lineItemField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute("lineItem", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public ConReturnNotificationLineItemType[] lineItem {
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
+        public RedeliverTradeSummaryType tradeSummary {
             get {
-                return this.lineItemField;
+                return this.tradeSummaryField;
             }
             set {
-                this.lineItemField = value;
+                this.tradeSummaryField = value;
             }
         }
         
@@ -127,13 +127,13 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_retu
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
-        public RedeliverTradeSummaryType tradeSummary {
+        [System.Xml.Serialization.XmlElementAttribute("lineItem", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        public ConReturnNotificationLineItemType[] lineItem {
             get {
-                return this.tradeSummaryField;
+                return this.lineItemField;
             }
             set {
-                this.tradeSummaryField = value;
+                this.lineItemField = value;
             }
         }
     }
@@ -318,25 +318,14 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_retu
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:deliver:Japan:1")]
     public class ListOfConReturnNotificationType {
-        private ConReturnNotificationType[] conReturnNotificationField;
         private VersionType contentVersionField;
         private VersionType documentStructureVersionField;
         private ExtensionInformationType extensionInformationField;
         private PartyIdentificationWithJdsaType buyerField;
         private PartyIdentificationType sellerField;
+        private ConReturnNotificationType[] conReturnNotificationField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute("conReturnNotification", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public ConReturnNotificationType[] conReturnNotification {
-            get {
-                return this.conReturnNotificationField;
-            }
-            set {
-                this.conReturnNotificationField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
         public VersionType contentVersion {
             get {
                 return this.contentVersionField;
@@ -347,7 +336,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_retu
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public VersionType documentStructureVersion {
             get {
                 return this.documentStructureVersionField;
@@ -358,7 +347,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_retu
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public ExtensionInformationType extensionInformation {
             get {
                 return this.extensionInformationField;
@@ -369,7 +358,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_retu
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
         public PartyIdentificationWithJdsaType buyer {
             get {
                 return this.buyerField;
@@ -380,13 +369,24 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_retu
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
         public PartyIdentificationType seller {
             get {
                 return this.sellerField;
             }
             set {
                 this.sellerField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute("conReturnNotification", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        public ConReturnNotificationType[] conReturnNotification {
+            get {
+                return this.conReturnNotificationField;
+            }
+            set {
+                this.conReturnNotificationField = value;
             }
         }
     }
@@ -533,7 +533,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_retu
         private string AuthorityField;
         private string ValueField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Order=0)]
+        [System.Xml.Serialization.XmlAttributeAttribute()]
         public string Authority {
             get {
                 return this.AuthorityField;
@@ -544,7 +544,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_retu
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Order=1)]
+        [System.Xml.Serialization.XmlTextAttribute()]
         public string Value {
             get {
                 return this.ValueField;

@@ -202,25 +202,14 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_ship
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:deliver:Japan:1")]
     public class ListOfShipmentNotificationType {
-        private ShipmentType[] shipmentField;
         private PartyIdentificationWithJdsaType buyerField;
         private PartyIdentificationType sellerField;
         private VersionType contentVersionField;
         private VersionType documentStructureVersionField;
         private ExtensionInformationType extensionInformationField;
+        private ShipmentType[] shipmentField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute("shipment", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public ShipmentType[] shipment {
-            get {
-                return this.shipmentField;
-            }
-            set {
-                this.shipmentField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
         public PartyIdentificationWithJdsaType buyer {
             get {
                 return this.buyerField;
@@ -231,7 +220,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_ship
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public PartyIdentificationType seller {
             get {
                 return this.sellerField;
@@ -242,7 +231,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_ship
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public VersionType contentVersion {
             get {
                 return this.contentVersionField;
@@ -253,7 +242,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_ship
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
         public VersionType documentStructureVersion {
             get {
                 return this.documentStructureVersionField;
@@ -264,13 +253,24 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_ship
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
         public ExtensionInformationType extensionInformation {
             get {
                 return this.extensionInformationField;
             }
             set {
                 this.extensionInformationField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute("shipment", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        public ShipmentType[] shipment {
+            get {
+                return this.shipmentField;
+            }
+            set {
+                this.shipmentField = value;
             }
         }
     }
@@ -527,7 +527,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_ship
         private string AuthorityField;
         private string ValueField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Order=0)]
+        [System.Xml.Serialization.XmlAttributeAttribute()]
         public string Authority {
             get {
                 return this.AuthorityField;
@@ -538,7 +538,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_ship
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Order=1)]
+        [System.Xml.Serialization.XmlTextAttribute()]
         public string Value {
             get {
                 return this.ValueField;
@@ -741,7 +741,6 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_ship
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:deliver:Japan:1")]
     public class ShipmentNotificationLineItemType {
         private ShipmentTradeSummaryDetailType tradeSummaryField;
-        private ExtensionType extensionField;
         private string numberField;
         private TradeItemIdentificationType tradeItemIDField;
         private TradeItemColorDescriptionWithStandardType colorField;
@@ -751,6 +750,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_ship
         private QuantityInformationType orderQuantityField;
         private QuantityInformationType shippingQuantityField;
         private StockoutQuantityType stockoutField;
+        private ExtensionType extensionField;
         /// <remarks/>
         [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
         public ShipmentTradeSummaryDetailType tradeSummary {
@@ -759,17 +759,6 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_ship
             }
             set {
                 this.tradeSummaryField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
-        public ExtensionType extension {
-            get {
-                return this.extensionField;
-            }
-            set {
-                this.extensionField = value;
             }
         }
         
@@ -785,7 +774,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_ship
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public TradeItemIdentificationType tradeItemID {
             get {
                 return this.tradeItemIDField;
@@ -796,7 +785,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_ship
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public TradeItemColorDescriptionWithStandardType color {
             get {
                 return this.colorField;
@@ -807,7 +796,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_ship
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
         public TradeItemSizeDescriptionWithStandardType size {
             get {
                 return this.sizeField;
@@ -818,7 +807,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_ship
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
         public PriceInformationType buyerPrice {
             get {
                 return this.buyerPriceField;
@@ -829,7 +818,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_ship
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=6)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
         public NetAmountInformationType netPrice {
             get {
                 return this.netPriceField;
@@ -840,7 +829,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_ship
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=7)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=6)]
         public QuantityInformationType orderQuantity {
             get {
                 return this.orderQuantityField;
@@ -851,7 +840,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_ship
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=8)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=7)]
         public QuantityInformationType shippingQuantity {
             get {
                 return this.shippingQuantityField;
@@ -862,13 +851,24 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_ship
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=9)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=8)]
         public StockoutQuantityType stockout {
             get {
                 return this.stockoutField;
             }
             set {
                 this.stockoutField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=9)]
+        public ExtensionType extension {
+            get {
+                return this.extensionField;
+            }
+            set {
+                this.extensionField = value;
             }
         }
     }
@@ -880,25 +880,14 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_ship
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:deliver:Japan:1")]
     public class ShipmentNotificationType {
-        private ShipmentNotificationLineItemType[] lineItemField;
         private TaxInformationType taxInfoField;
         private ShipmentTradeSummaryType tradeSummaryField;
-        private ExtensionType extensionField;
         private OfficeIdentificationType sellerLocationField;
         private LogisticalSimpleInformationType logisticsField;
+        private ExtensionType extensionField;
+        private ShipmentNotificationLineItemType[] lineItemField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute("lineItem", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public ShipmentNotificationLineItemType[] lineItem {
-            get {
-                return this.lineItemField;
-            }
-            set {
-                this.lineItemField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
         public TaxInformationType taxInfo {
             get {
                 return this.taxInfoField;
@@ -909,7 +898,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_ship
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public ShipmentTradeSummaryType tradeSummary {
             get {
                 return this.tradeSummaryField;
@@ -920,18 +909,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_ship
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
-        public ExtensionType extension {
-            get {
-                return this.extensionField;
-            }
-            set {
-                this.extensionField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public OfficeIdentificationType sellerLocation {
             get {
                 return this.sellerLocationField;
@@ -942,13 +920,35 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_ship
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
         public LogisticalSimpleInformationType logistics {
             get {
                 return this.logisticsField;
             }
             set {
                 this.logisticsField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        public ExtensionType extension {
+            get {
+                return this.extensionField;
+            }
+            set {
+                this.extensionField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute("lineItem", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        public ShipmentNotificationLineItemType[] lineItem {
+            get {
+                return this.lineItemField;
+            }
+            set {
+                this.lineItemField = value;
             }
         }
     }
@@ -1122,26 +1122,15 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_ship
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:deliver:Japan:1")]
     public class ShipmentType {
-        private ShipmentNotificationType[] shipmentNotificationField;
         private ShippingScheduleInformationType shippingScheduleField;
         private StoreIdentificationType shipToField;
         private StoreIdentificationType receiverField;
         private DeliverTradeTermInformationType tradeSummaryField;
         private DeliverScheduleInformationType deliveryScheduleField;
         private ExtensionType extensionField;
+        private ShipmentNotificationType[] shipmentNotificationField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute("shipmentNotification", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public ShipmentNotificationType[] shipmentNotification {
-            get {
-                return this.shipmentNotificationField;
-            }
-            set {
-                this.shipmentNotificationField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
         public ShippingScheduleInformationType shippingSchedule {
             get {
                 return this.shippingScheduleField;
@@ -1152,7 +1141,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_ship
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public StoreIdentificationType shipTo {
             get {
                 return this.shipToField;
@@ -1163,7 +1152,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_ship
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public StoreIdentificationType receiver {
             get {
                 return this.receiverField;
@@ -1174,7 +1163,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_ship
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
         public DeliverTradeTermInformationType tradeSummary {
             get {
                 return this.tradeSummaryField;
@@ -1185,7 +1174,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_ship
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
         public DeliverScheduleInformationType deliverySchedule {
             get {
                 return this.deliveryScheduleField;
@@ -1196,13 +1185,24 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.consignment_ship
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=6)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
         public ExtensionType extension {
             get {
                 return this.extensionField;
             }
             set {
                 this.extensionField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute("shipmentNotification", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=6)]
+        public ShipmentNotificationType[] shipmentNotification {
+            get {
+                return this.shipmentNotificationField;
+            }
+            set {
+                this.shipmentNotificationField = value;
             }
         }
     }

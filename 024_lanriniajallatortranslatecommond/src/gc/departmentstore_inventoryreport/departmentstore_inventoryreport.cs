@@ -220,7 +220,6 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:report:Japan:1")]
     public class InventoryReportLineItemType {
-        private ExtensionType extensionField;
         private string numberField;
         private InventoryReportTradeSummaryDetailType tradeSummaryField;
         private InventoryInformationType inventoryInfoField;
@@ -229,17 +228,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         private TradeItemSizeDescriptionWithStandardType sizeField;
         private PriceInformationType buyerPriceField;
         private PriceInformationType makerPriceField;
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public ExtensionType extension {
-            get {
-                return this.extensionField;
-            }
-            set {
-                this.extensionField = value;
-            }
-        }
-        
+        private ExtensionType extensionField;
         /// <remarks/>
         [System.Xml.Serialization.XmlAttributeAttribute()]
         public string number {
@@ -252,7 +241,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
         public InventoryReportTradeSummaryDetailType tradeSummary {
             get {
                 return this.tradeSummaryField;
@@ -263,7 +252,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public InventoryInformationType inventoryInfo {
             get {
                 return this.inventoryInfoField;
@@ -274,7 +263,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public TradeItemIdentificationType tradeItemID {
             get {
                 return this.tradeItemIDField;
@@ -285,7 +274,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
         public TradeItemColorDescriptionWithStandardType color {
             get {
                 return this.colorField;
@@ -296,7 +285,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
         public TradeItemSizeDescriptionWithStandardType size {
             get {
                 return this.sizeField;
@@ -307,7 +296,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=6)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
         public PriceInformationType buyerPrice {
             get {
                 return this.buyerPriceField;
@@ -318,13 +307,24 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=7)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=6)]
         public PriceInformationType makerPrice {
             get {
                 return this.makerPriceField;
             }
             set {
                 this.makerPriceField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=7)]
+        public ExtensionType extension {
+            get {
+                return this.extensionField;
+            }
+            set {
+                this.extensionField = value;
             }
         }
     }
@@ -368,34 +368,12 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:report:Japan:1")]
     public class InventoryReportType {
-        private InventoryReportLineItemType[] lineItemField;
-        private ExtensionType extensionField;
         private StoreIdentificationType stockLocationField;
         private OfficeIdentificationType sellerLocationField;
+        private ExtensionType extensionField;
+        private InventoryReportLineItemType[] lineItemField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute("lineItem", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public InventoryReportLineItemType[] lineItem {
-            get {
-                return this.lineItemField;
-            }
-            set {
-                this.lineItemField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
-        public ExtensionType extension {
-            get {
-                return this.extensionField;
-            }
-            set {
-                this.extensionField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
         public StoreIdentificationType stockLocation {
             get {
                 return this.stockLocationField;
@@ -406,13 +384,35 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public OfficeIdentificationType sellerLocation {
             get {
                 return this.sellerLocationField;
             }
             set {
                 this.sellerLocationField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        public ExtensionType extension {
+            get {
+                return this.extensionField;
+            }
+            set {
+                this.extensionField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute("lineItem", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        public InventoryReportLineItemType[] lineItem {
+            get {
+                return this.lineItemField;
+            }
+            set {
+                this.lineItemField = value;
             }
         }
     }
@@ -424,25 +424,14 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:report:Japan:1")]
     public class ListOfInventoryReportType {
-        private InventoryReportType[] inventoryReportField;
         private VersionType contentVersionField;
         private VersionType documentStructureVersionField;
         private ExtensionInformationType extensionInformationField;
         private PartyIdentificationWithJdsaType buyerField;
         private PartyIdentificationType sellerField;
+        private InventoryReportType[] inventoryReportField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute("inventoryReport", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public InventoryReportType[] inventoryReport {
-            get {
-                return this.inventoryReportField;
-            }
-            set {
-                this.inventoryReportField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
         public VersionType contentVersion {
             get {
                 return this.contentVersionField;
@@ -453,7 +442,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public VersionType documentStructureVersion {
             get {
                 return this.documentStructureVersionField;
@@ -464,7 +453,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public ExtensionInformationType extensionInformation {
             get {
                 return this.extensionInformationField;
@@ -475,7 +464,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
         public PartyIdentificationWithJdsaType buyer {
             get {
                 return this.buyerField;
@@ -486,13 +475,24 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
         public PartyIdentificationType seller {
             get {
                 return this.sellerField;
             }
             set {
                 this.sellerField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute("inventoryReport", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        public InventoryReportType[] inventoryReport {
+            get {
+                return this.inventoryReportField;
+            }
+            set {
+                this.inventoryReportField = value;
             }
         }
     }
@@ -671,7 +671,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         private string AuthorityField;
         private string ValueField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Order=0)]
+        [System.Xml.Serialization.XmlAttributeAttribute()]
         public string Authority {
             get {
                 return this.AuthorityField;
@@ -682,7 +682,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Order=1)]
+        [System.Xml.Serialization.XmlTextAttribute()]
         public string Value {
             get {
                 return this.ValueField;

@@ -150,7 +150,6 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:report:Japan:1")]
     public class InventoryReportTransferLineItemType {
-        private ExtensionType extensionField;
         private InventoryReportTransferNetAmountType netPriceField;
         private string numberField;
         private InventoryReportTransferTradeLineSummaryType tradeSpecificsField;
@@ -161,19 +160,9 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         private TradeItemSizeDescriptionWithStandardType sizeField;
         private PriceInformationType buyerPriceField;
         private PriceInformationType makerPriceField;
+        private ExtensionType extensionField;
         /// <remarks/>
         [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public ExtensionType extension {
-            get {
-                return this.extensionField;
-            }
-            set {
-                this.extensionField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public InventoryReportTransferNetAmountType netPrice {
             get {
                 return this.netPriceField;
@@ -195,7 +184,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public InventoryReportTransferTradeLineSummaryType tradeSpecifics {
             get {
                 return this.tradeSpecificsField;
@@ -206,7 +195,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public InventoryReportTransferTradeSummaryDetailType tradeSummary {
             get {
                 return this.tradeSummaryField;
@@ -217,7 +206,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
         public InventoryTransferInformationType inventoryInfo {
             get {
                 return this.inventoryInfoField;
@@ -228,7 +217,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
         public TradeItemIdentificationType tradeItemID {
             get {
                 return this.tradeItemIDField;
@@ -239,7 +228,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=6)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
         public TradeItemColorDescriptionWithStandardType color {
             get {
                 return this.colorField;
@@ -250,7 +239,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=7)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=6)]
         public TradeItemSizeDescriptionWithStandardType size {
             get {
                 return this.sizeField;
@@ -261,7 +250,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=8)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=7)]
         public PriceInformationType buyerPrice {
             get {
                 return this.buyerPriceField;
@@ -272,13 +261,24 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=9)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=8)]
         public PriceInformationType makerPrice {
             get {
                 return this.makerPriceField;
             }
             set {
                 this.makerPriceField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=9)]
+        public ExtensionType extension {
+            get {
+                return this.extensionField;
+            }
+            set {
+                this.extensionField = value;
             }
         }
     }
@@ -450,36 +450,14 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:report:Japan:1")]
     public class InventoryReportTransferType {
-        private InventoryReportTransferLineItemType[] lineItemField;
-        private ExtensionType extensionField;
         private TransferSellerLocationType sellerField;
         private TransferAppropriationSectionType appropriationSectionField;
         private InventoryReportTransferTradeIdentificationType tradeIDField;
         private TradeTotalAmountType totalAmountField;
+        private ExtensionType extensionField;
+        private InventoryReportTransferLineItemType[] lineItemField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute("lineItem", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public InventoryReportTransferLineItemType[] lineItem {
-            get {
-                return this.lineItemField;
-            }
-            set {
-                this.lineItemField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
-        public ExtensionType extension {
-            get {
-                return this.extensionField;
-            }
-            set {
-                this.extensionField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
         public TransferSellerLocationType seller {
             get {
                 return this.sellerField;
@@ -490,7 +468,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public TransferAppropriationSectionType appropriationSection {
             get {
                 return this.appropriationSectionField;
@@ -501,7 +479,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public InventoryReportTransferTradeIdentificationType tradeID {
             get {
                 return this.tradeIDField;
@@ -512,13 +490,35 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
         public TradeTotalAmountType totalAmount {
             get {
                 return this.totalAmountField;
             }
             set {
                 this.totalAmountField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        public ExtensionType extension {
+            get {
+                return this.extensionField;
+            }
+            set {
+                this.extensionField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute("lineItem", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        public InventoryReportTransferLineItemType[] lineItem {
+            get {
+                return this.lineItemField;
+            }
+            set {
+                this.lineItemField = value;
             }
         }
     }
@@ -562,25 +562,14 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:report:Japan:1")]
     public class ListOfInventoryReportTransferType {
-        private InventoryReportTransferType[] inventoryReportTransferField;
         private VersionType contentVersionField;
         private VersionType documentStructureVersionField;
         private ExtensionInformationType extensionInformationField;
         private PartyIdentificationWithJdsaType buyerField;
         private PartyIdentificationType sellerField;
+        private InventoryReportTransferType[] inventoryReportTransferField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute("inventoryReportTransfer", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public InventoryReportTransferType[] inventoryReportTransfer {
-            get {
-                return this.inventoryReportTransferField;
-            }
-            set {
-                this.inventoryReportTransferField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
         public VersionType contentVersion {
             get {
                 return this.contentVersionField;
@@ -591,7 +580,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public VersionType documentStructureVersion {
             get {
                 return this.documentStructureVersionField;
@@ -602,7 +591,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public ExtensionInformationType extensionInformation {
             get {
                 return this.extensionInformationField;
@@ -613,7 +602,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
         public PartyIdentificationWithJdsaType buyer {
             get {
                 return this.buyerField;
@@ -624,13 +613,24 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
         public PartyIdentificationType seller {
             get {
                 return this.sellerField;
             }
             set {
                 this.sellerField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute("inventoryReportTransfer", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        public InventoryReportTransferType[] inventoryReportTransfer {
+            get {
+                return this.inventoryReportTransferField;
+            }
+            set {
+                this.inventoryReportTransferField = value;
             }
         }
     }
@@ -880,7 +880,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         private string AuthorityField;
         private string ValueField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Order=0)]
+        [System.Xml.Serialization.XmlAttributeAttribute()]
         public string Authority {
             get {
                 return this.AuthorityField;
@@ -891,7 +891,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Order=1)]
+        [System.Xml.Serialization.XmlTextAttribute()]
         public string Value {
             get {
                 return this.ValueField;

@@ -282,25 +282,14 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:pay:Japan:1")]
     public class ListOfPaymentType {
-        private PaymentType[] paymentField;
         private VersionType contentVersionField;
         private VersionType documentStructureVersionField;
         private ExtensionInformationType extensionInformationField;
         private PartyIdentificationWithJdsaType buyerField;
         private PartyIdentificationType sellerField;
+        private PaymentType[] paymentField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute("payment", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public PaymentType[] payment {
-            get {
-                return this.paymentField;
-            }
-            set {
-                this.paymentField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
         public VersionType contentVersion {
             get {
                 return this.contentVersionField;
@@ -311,7 +300,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public VersionType documentStructureVersion {
             get {
                 return this.documentStructureVersionField;
@@ -322,7 +311,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public ExtensionInformationType extensionInformation {
             get {
                 return this.extensionInformationField;
@@ -333,7 +322,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
         public PartyIdentificationWithJdsaType buyer {
             get {
                 return this.buyerField;
@@ -344,13 +333,24 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
         public PartyIdentificationType seller {
             get {
                 return this.sellerField;
             }
             set {
                 this.sellerField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute("payment", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        public PaymentType[] payment {
+            get {
+                return this.paymentField;
+            }
+            set {
+                this.paymentField = value;
             }
         }
     }
@@ -529,7 +529,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         private string AuthorityField;
         private string ValueField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Order=0)]
+        [System.Xml.Serialization.XmlAttributeAttribute()]
         public string Authority {
             get {
                 return this.AuthorityField;
@@ -540,7 +540,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Order=1)]
+        [System.Xml.Serialization.XmlTextAttribute()]
         public string Value {
             get {
                 return this.ValueField;
@@ -802,34 +802,12 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:pay:Japan:1")]
     public class PaymentAppropriationSectionType {
-        private PaymentRecordLineItemType[] lineItemField;
-        private ExtensionType extensionField;
         private AccountsTotalType accountsTotalField;
         private StoreIdentificationType ownershipLocationField;
+        private ExtensionType extensionField;
+        private PaymentRecordLineItemType[] lineItemField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute("lineItem", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public PaymentRecordLineItemType[] lineItem {
-            get {
-                return this.lineItemField;
-            }
-            set {
-                this.lineItemField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
-        public ExtensionType extension {
-            get {
-                return this.extensionField;
-            }
-            set {
-                this.extensionField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
         public AccountsTotalType accountsTotal {
             get {
                 return this.accountsTotalField;
@@ -840,13 +818,35 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public StoreIdentificationType ownershipLocation {
             get {
                 return this.ownershipLocationField;
             }
             set {
                 this.ownershipLocationField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        public ExtensionType extension {
+            get {
+                return this.extensionField;
+            }
+            set {
+                this.extensionField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute("lineItem", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        public PaymentRecordLineItemType[] lineItem {
+            get {
+                return this.lineItemField;
+            }
+            set {
+                this.lineItemField = value;
             }
         }
     }
@@ -916,7 +916,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
+        [System.Xml.Serialization.XmlTextAttribute()]
         public string Value {
             get {
                 return this.ValueField;
@@ -934,21 +934,10 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:pay:Japan:1")]
     public class PaymentRecordLineItemType {
-        private ExtensionType extensionField;
         private string numberField;
         private PaymentTradeSummaryType tradeSummaryField;
         private PayAccountsPayableType accountsPayableField;
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public ExtensionType extension {
-            get {
-                return this.extensionField;
-            }
-            set {
-                this.extensionField = value;
-            }
-        }
-        
+        private ExtensionType extensionField;
         /// <remarks/>
         [System.Xml.Serialization.XmlAttributeAttribute()]
         public string number {
@@ -961,7 +950,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
         public PaymentTradeSummaryType tradeSummary {
             get {
                 return this.tradeSummaryField;
@@ -972,13 +961,24 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public PayAccountsPayableType accountsPayable {
             get {
                 return this.accountsPayableField;
             }
             set {
                 this.accountsPayableField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        public ExtensionType extension {
+            get {
+                return this.extensionField;
+            }
+            set {
+                this.extensionField = value;
             }
         }
     }
@@ -1107,34 +1107,12 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:pay:Japan:1")]
     public class PaymentType {
-        private PaymentAppropriationSectionType[] appropriationSectionField;
-        private ExtensionType extensionField;
         private PartyPaymentInformationType paymentInfoField;
         private OfficeIdentificationType sellerLocationField;
+        private ExtensionType extensionField;
+        private PaymentAppropriationSectionType[] appropriationSectionField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute("appropriationSection", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public PaymentAppropriationSectionType[] appropriationSection {
-            get {
-                return this.appropriationSectionField;
-            }
-            set {
-                this.appropriationSectionField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
-        public ExtensionType extension {
-            get {
-                return this.extensionField;
-            }
-            set {
-                this.extensionField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
         public PartyPaymentInformationType paymentInfo {
             get {
                 return this.paymentInfoField;
@@ -1145,13 +1123,35 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public OfficeIdentificationType sellerLocation {
             get {
                 return this.sellerLocationField;
             }
             set {
                 this.sellerLocationField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        public ExtensionType extension {
+            get {
+                return this.extensionField;
+            }
+            set {
+                this.extensionField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute("appropriationSection", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        public PaymentAppropriationSectionType[] appropriationSection {
+            get {
+                return this.appropriationSectionField;
+            }
+            set {
+                this.appropriationSectionField = value;
             }
         }
     }

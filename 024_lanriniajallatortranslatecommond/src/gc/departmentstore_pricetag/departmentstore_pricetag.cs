@@ -23,7 +23,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
+        [System.Xml.Serialization.XmlTextAttribute()]
         public string Value {
             get {
                 return this.ValueField;
@@ -182,25 +182,14 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:order:Japan:1")]
     public class ListOfPriceTagType {
-        private PriceTagType[] priceTagField;
         private VersionType contentVersionField;
         private VersionType documentStructureVersionField;
         private ExtensionInformationType extensionInformationField;
         private PartyIdentificationWithJdsaType buyerField;
         private PartyIdentificationType sellerField;
+        private PriceTagType[] priceTagField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute("priceTag", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public PriceTagType[] priceTag {
-            get {
-                return this.priceTagField;
-            }
-            set {
-                this.priceTagField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
         public VersionType contentVersion {
             get {
                 return this.contentVersionField;
@@ -211,7 +200,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public VersionType documentStructureVersion {
             get {
                 return this.documentStructureVersionField;
@@ -222,7 +211,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public ExtensionInformationType extensionInformation {
             get {
                 return this.extensionInformationField;
@@ -233,7 +222,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
         public PartyIdentificationWithJdsaType buyer {
             get {
                 return this.buyerField;
@@ -244,13 +233,24 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
         public PartyIdentificationType seller {
             get {
                 return this.sellerField;
             }
             set {
                 this.sellerField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute("priceTag", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        public PriceTagType[] priceTag {
+            get {
+                return this.priceTagField;
+            }
+            set {
+                this.priceTagField = value;
             }
         }
     }
@@ -473,7 +473,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         private string AuthorityField;
         private string ValueField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Order=0)]
+        [System.Xml.Serialization.XmlAttributeAttribute()]
         public string Authority {
             get {
                 return this.AuthorityField;
@@ -484,7 +484,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Order=1)]
+        [System.Xml.Serialization.XmlTextAttribute()]
         public string Value {
             get {
                 return this.ValueField;
@@ -654,7 +654,6 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:order:Japan:1")]
     public class PriceTagLineItemType {
-        private ExtensionType extensionField;
         private PriceTagTradeSummaryDetailType tradeSummaryField;
         private string numberField;
         private TradeItemIdentificationType tradeItemIDField;
@@ -664,19 +663,9 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         private PriceTagPrintInformationType printInfoField;
         private PriceInformationType buyerPriceField;
         private QuantityInformationType orderQuantityField;
+        private ExtensionType extensionField;
         /// <remarks/>
         [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public ExtensionType extension {
-            get {
-                return this.extensionField;
-            }
-            set {
-                this.extensionField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public PriceTagTradeSummaryDetailType tradeSummary {
             get {
                 return this.tradeSummaryField;
@@ -698,7 +687,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public TradeItemIdentificationType tradeItemID {
             get {
                 return this.tradeItemIDField;
@@ -709,7 +698,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public TradeItemColorDescriptionWithStandardType color {
             get {
                 return this.colorField;
@@ -720,7 +709,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
         public TradeItemSizeDescriptionWithStandardType size {
             get {
                 return this.sizeField;
@@ -731,7 +720,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
         public PriceTagFormatType priceTagFormat {
             get {
                 return this.priceTagFormatField;
@@ -742,7 +731,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=6)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
         public PriceTagPrintInformationType printInfo {
             get {
                 return this.printInfoField;
@@ -753,7 +742,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=7)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=6)]
         public PriceInformationType buyerPrice {
             get {
                 return this.buyerPriceField;
@@ -764,13 +753,24 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=8)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=7)]
         public QuantityInformationType orderQuantity {
             get {
                 return this.orderQuantityField;
             }
             set {
                 this.orderQuantityField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=8)]
+        public ExtensionType extension {
+            get {
+                return this.extensionField;
+            }
+            set {
+                this.extensionField = value;
             }
         }
     }
@@ -782,27 +782,27 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:order:Japan:1")]
     public class PriceTagPrintInformationType {
-        private BarCodePrintInformationTypeText[] barCodeInfoField;
         private string commercialMessageField;
+        private BarCodePrintInformationTypeText[] barCodeInfoField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute("barCodeInfo", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public BarCodePrintInformationTypeText[] barCodeInfo {
-            get {
-                return this.barCodeInfoField;
-            }
-            set {
-                this.barCodeInfoField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
         public string commercialMessage {
             get {
                 return this.commercialMessageField;
             }
             set {
                 this.commercialMessageField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute("barCodeInfo", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
+        public BarCodePrintInformationTypeText[] barCodeInfo {
+            get {
+                return this.barCodeInfoField;
+            }
+            set {
+                this.barCodeInfoField = value;
             }
         }
     }
@@ -976,8 +976,6 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:order:Japan:1")]
     public class PriceTagType {
-        private PriceTagLineItemType[] lineItemField;
-        private ExtensionType extensionField;
         private PriceTagTradeSummaryType tradeSummaryField;
         private OfficeIdentificationType sellerLocationField;
         private LogisticalInformationType logisticsField;
@@ -985,30 +983,10 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         private StoreIdentificationType receiverField;
         private OfficeIdentificationType shipFromField;
         private TaxInformationWithNameType taxInfoField;
+        private ExtensionType extensionField;
+        private PriceTagLineItemType[] lineItemField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute("lineItem", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public PriceTagLineItemType[] lineItem {
-            get {
-                return this.lineItemField;
-            }
-            set {
-                this.lineItemField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
-        public ExtensionType extension {
-            get {
-                return this.extensionField;
-            }
-            set {
-                this.extensionField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
         public PriceTagTradeSummaryType tradeSummary {
             get {
                 return this.tradeSummaryField;
@@ -1019,7 +997,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public OfficeIdentificationType sellerLocation {
             get {
                 return this.sellerLocationField;
@@ -1030,7 +1008,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public LogisticalInformationType logistics {
             get {
                 return this.logisticsField;
@@ -1041,7 +1019,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
         public StoreIdentificationType shipTo {
             get {
                 return this.shipToField;
@@ -1052,7 +1030,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=6)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
         public StoreIdentificationType receiver {
             get {
                 return this.receiverField;
@@ -1063,7 +1041,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=7)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
         public OfficeIdentificationType shipFrom {
             get {
                 return this.shipFromField;
@@ -1074,13 +1052,35 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=8)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=6)]
         public TaxInformationWithNameType taxInfo {
             get {
                 return this.taxInfoField;
             }
             set {
                 this.taxInfoField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=7)]
+        public ExtensionType extension {
+            get {
+                return this.extensionField;
+            }
+            set {
+                this.extensionField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute("lineItem", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=8)]
+        public PriceTagLineItemType[] lineItem {
+            get {
+                return this.lineItemField;
+            }
+            set {
+                this.lineItemField = value;
             }
         }
     }

@@ -182,25 +182,14 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:pay:Japan:1")]
     public class ListOfPurchaseRecordType {
-        private PurchaseRecordAppropriationSectionType[] appropriationSectionField;
         private VersionType contentVersionField;
         private VersionType documentStructureVersionField;
         private ExtensionInformationType extensionInformationField;
         private PartyIdentificationWithJdsaType buyerField;
         private PartyIdentificationType sellerField;
+        private PurchaseRecordAppropriationSectionType[] appropriationSectionField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute("appropriationSection", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public PurchaseRecordAppropriationSectionType[] appropriationSection {
-            get {
-                return this.appropriationSectionField;
-            }
-            set {
-                this.appropriationSectionField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
         public VersionType contentVersion {
             get {
                 return this.contentVersionField;
@@ -211,7 +200,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public VersionType documentStructureVersion {
             get {
                 return this.documentStructureVersionField;
@@ -222,7 +211,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public ExtensionInformationType extensionInformation {
             get {
                 return this.extensionInformationField;
@@ -233,7 +222,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
         public PartyIdentificationWithJdsaType buyer {
             get {
                 return this.buyerField;
@@ -244,13 +233,24 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
         public PartyIdentificationType seller {
             get {
                 return this.sellerField;
             }
             set {
                 this.sellerField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute("appropriationSection", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        public PurchaseRecordAppropriationSectionType[] appropriationSection {
+            get {
+                return this.appropriationSectionField;
+            }
+            set {
+                this.appropriationSectionField = value;
             }
         }
     }
@@ -487,7 +487,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         private string AuthorityField;
         private string ValueField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Order=0)]
+        [System.Xml.Serialization.XmlAttributeAttribute()]
         public string Authority {
             get {
                 return this.AuthorityField;
@@ -498,7 +498,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Order=1)]
+        [System.Xml.Serialization.XmlTextAttribute()]
         public string Value {
             get {
                 return this.ValueField;
@@ -636,35 +636,13 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:pay:Japan:1")]
     public class PurchaseRecordAppropriationSectionType {
-        private PurchaseRecordType[] purchaseRecordField;
-        private ExtensionType extensionField;
         private CorporationIdentificationType payerField;
         private StoreIdentificationType ownershipLocationField;
         private OfficeIdentificationType sellerLocationField;
+        private ExtensionType extensionField;
+        private PurchaseRecordType[] purchaseRecordField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute("purchaseRecord", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public PurchaseRecordType[] purchaseRecord {
-            get {
-                return this.purchaseRecordField;
-            }
-            set {
-                this.purchaseRecordField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
-        public ExtensionType extension {
-            get {
-                return this.extensionField;
-            }
-            set {
-                this.extensionField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
         public CorporationIdentificationType payer {
             get {
                 return this.payerField;
@@ -675,7 +653,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public StoreIdentificationType ownershipLocation {
             get {
                 return this.ownershipLocationField;
@@ -686,13 +664,35 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public OfficeIdentificationType sellerLocation {
             get {
                 return this.sellerLocationField;
             }
             set {
                 this.sellerLocationField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        public ExtensionType extension {
+            get {
+                return this.extensionField;
+            }
+            set {
+                this.extensionField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute("purchaseRecord", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        public PurchaseRecordType[] purchaseRecord {
+            get {
+                return this.purchaseRecordField;
+            }
+            set {
+                this.purchaseRecordField = value;
             }
         }
     }
@@ -704,7 +704,6 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:pay:Japan:1")]
     public class PurchaseRecordLineItemType {
-        private ExtensionType extensionField;
         private PurchaseRecordPosInformationType tradeSummaryField;
         private NetAmountInformationType netPriceField;
         private string numberField;
@@ -716,19 +715,9 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         private PriceInformationType retailPriceField;
         private QuantityInformationType tradeQuantityField;
         private PurchaseRecordLineItemTransferDateType TransferDateField;
+        private ExtensionType extensionField;
         /// <remarks/>
         [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public ExtensionType extension {
-            get {
-                return this.extensionField;
-            }
-            set {
-                this.extensionField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public PurchaseRecordPosInformationType tradeSummary {
             get {
                 return this.tradeSummaryField;
@@ -739,7 +728,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public NetAmountInformationType netPrice {
             get {
                 return this.netPriceField;
@@ -761,7 +750,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public TradeItemIdentificationType tradeItemID {
             get {
                 return this.tradeItemIDField;
@@ -772,7 +761,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
         public string buyerUnitItemSubCode {
             get {
                 return this.buyerUnitItemSubCodeField;
@@ -783,7 +772,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
         public TradeItemColorDescriptionWithStandardType color {
             get {
                 return this.colorField;
@@ -794,7 +783,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=6)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
         public TradeItemSizeDescriptionWithStandardType size {
             get {
                 return this.sizeField;
@@ -805,7 +794,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=7)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=6)]
         public PriceInformationType buyerPrice {
             get {
                 return this.buyerPriceField;
@@ -816,7 +805,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=8)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=7)]
         public PriceInformationType retailPrice {
             get {
                 return this.retailPriceField;
@@ -827,7 +816,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=9)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=8)]
         public QuantityInformationType tradeQuantity {
             get {
                 return this.tradeQuantityField;
@@ -838,13 +827,24 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=10)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=9)]
         public PurchaseRecordLineItemTransferDateType TransferDate {
             get {
                 return this.TransferDateField;
             }
             set {
                 this.TransferDateField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=10)]
+        public ExtensionType extension {
+            get {
+                return this.extensionField;
+            }
+            set {
+                this.extensionField = value;
             }
         }
     }
@@ -888,34 +888,12 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:pay:Japan:1")]
     public class PurchaseRecordTradeLineItemType {
-        private PurchaseRecordLineItemType[] lineItemField;
-        private ExtensionType extensionField;
         private PurchaseRecordTradeSummaryDetailType tradeSummaryField;
         private PurchaseRecordTradeLineSummaryType tradeSpecificsField;
+        private ExtensionType extensionField;
+        private PurchaseRecordLineItemType[] lineItemField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute("lineItem", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public PurchaseRecordLineItemType[] lineItem {
-            get {
-                return this.lineItemField;
-            }
-            set {
-                this.lineItemField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
-        public ExtensionType extension {
-            get {
-                return this.extensionField;
-            }
-            set {
-                this.extensionField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
         public PurchaseRecordTradeSummaryDetailType tradeSummary {
             get {
                 return this.tradeSummaryField;
@@ -926,13 +904,35 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public PurchaseRecordTradeLineSummaryType tradeSpecifics {
             get {
                 return this.tradeSpecificsField;
             }
             set {
                 this.tradeSpecificsField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        public ExtensionType extension {
+            get {
+                return this.extensionField;
+            }
+            set {
+                this.extensionField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute("lineItem", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        public PurchaseRecordLineItemType[] lineItem {
+            get {
+                return this.lineItemField;
+            }
+            set {
+                this.lineItemField = value;
             }
         }
     }
@@ -1149,35 +1149,13 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:pay:Japan:1")]
     public class PurchaseRecordType {
-        private PurchaseRecordTradeLineItemType[] tradeLineItemField;
-        private ExtensionType extensionField;
         private PurchaseRecordTradeSummaryType tradeSummaryField;
         private TaxInformationType taxInfoField;
         private TradeTotalAmountWithTaxType totalAmountField;
+        private ExtensionType extensionField;
+        private PurchaseRecordTradeLineItemType[] tradeLineItemField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute("tradeLineItem", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public PurchaseRecordTradeLineItemType[] tradeLineItem {
-            get {
-                return this.tradeLineItemField;
-            }
-            set {
-                this.tradeLineItemField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
-        public ExtensionType extension {
-            get {
-                return this.extensionField;
-            }
-            set {
-                this.extensionField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
         public PurchaseRecordTradeSummaryType tradeSummary {
             get {
                 return this.tradeSummaryField;
@@ -1188,7 +1166,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public TaxInformationType taxInfo {
             get {
                 return this.taxInfoField;
@@ -1199,13 +1177,35 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public TradeTotalAmountWithTaxType totalAmount {
             get {
                 return this.totalAmountField;
             }
             set {
                 this.totalAmountField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        public ExtensionType extension {
+            get {
+                return this.extensionField;
+            }
+            set {
+                this.extensionField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute("tradeLineItem", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        public PurchaseRecordTradeLineItemType[] tradeLineItem {
+            get {
+                return this.tradeLineItemField;
+            }
+            set {
+                this.tradeLineItemField = value;
             }
         }
     }

@@ -9,25 +9,14 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:deliver:Japan:1")]
     public class ListOfPackageReceivingNotificationType {
-        private PackageReceivingType[] packageReceivingField;
         private VersionType contentVersionField;
         private VersionType documentStructureVersionField;
         private ExtensionInformationType extensionInformationField;
         private PartyIdentificationWithJdsaType buyerField;
         private PartyIdentificationType sellerField;
+        private PackageReceivingType[] packageReceivingField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute("packageReceiving", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public PackageReceivingType[] packageReceiving {
-            get {
-                return this.packageReceivingField;
-            }
-            set {
-                this.packageReceivingField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
         public VersionType contentVersion {
             get {
                 return this.contentVersionField;
@@ -38,7 +27,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public VersionType documentStructureVersion {
             get {
                 return this.documentStructureVersionField;
@@ -49,7 +38,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public ExtensionInformationType extensionInformation {
             get {
                 return this.extensionInformationField;
@@ -60,7 +49,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
         public PartyIdentificationWithJdsaType buyer {
             get {
                 return this.buyerField;
@@ -71,13 +60,24 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
         public PartyIdentificationType seller {
             get {
                 return this.sellerField;
             }
             set {
                 this.sellerField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute("packageReceiving", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        public PackageReceivingType[] packageReceiving {
+            get {
+                return this.packageReceivingField;
+            }
+            set {
+                this.packageReceivingField = value;
             }
         }
     }
@@ -133,7 +133,6 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:deliver:Japan:1")]
     public class PackageReceivingNotificationLineItemType {
-        private ExtensionType extensionField;
         private DeliverTradeTermInformationType tradeSummaryField;
         private string numberField;
         private TradeItemIdentificationType tradeItemIDField;
@@ -142,19 +141,9 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         private QuantityInformationType orderQuantityField;
         private ShippingQuantityInformationType shippingQuantityField;
         private ReceivingQuantityInformationType receiptQuantityField;
+        private ExtensionType extensionField;
         /// <remarks/>
         [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public ExtensionType extension {
-            get {
-                return this.extensionField;
-            }
-            set {
-                this.extensionField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public DeliverTradeTermInformationType tradeSummary {
             get {
                 return this.tradeSummaryField;
@@ -176,7 +165,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public TradeItemIdentificationType tradeItemID {
             get {
                 return this.tradeItemIDField;
@@ -187,7 +176,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public PriceInformationType buyerPrice {
             get {
                 return this.buyerPriceField;
@@ -198,7 +187,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
         public NetAmountInformationType netPrice {
             get {
                 return this.netPriceField;
@@ -209,7 +198,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
         public QuantityInformationType orderQuantity {
             get {
                 return this.orderQuantityField;
@@ -220,7 +209,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=6)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
         public ShippingQuantityInformationType shippingQuantity {
             get {
                 return this.shippingQuantityField;
@@ -231,13 +220,24 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=7)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=6)]
         public ReceivingQuantityInformationType receiptQuantity {
             get {
                 return this.receiptQuantityField;
             }
             set {
                 this.receiptQuantityField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=7)]
+        public ExtensionType extension {
+            get {
+                return this.extensionField;
+            }
+            set {
+                this.extensionField = value;
             }
         }
     }
@@ -249,37 +249,15 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:deliver:Japan:1")]
     public class PackageReceivingNotificationType {
-        private PackageReceivingNotificationLineItemType[] lineItemField;
-        private ExtensionType extensionField;
         private DeliverTradeTermInformationType tradeSummaryField;
         private OrderInspectionStatusType inspectionField;
         private string numberField;
         private PackageReceivingNotificationAsnInfoType asnInfoField;
         private ReturnTradeLineSummaryType tradeSpecificsField;
+        private ExtensionType extensionField;
+        private PackageReceivingNotificationLineItemType[] lineItemField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute("lineItem", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public PackageReceivingNotificationLineItemType[] lineItem {
-            get {
-                return this.lineItemField;
-            }
-            set {
-                this.lineItemField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
-        public ExtensionType extension {
-            get {
-                return this.extensionField;
-            }
-            set {
-                this.extensionField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
         public DeliverTradeTermInformationType tradeSummary {
             get {
                 return this.tradeSummaryField;
@@ -290,7 +268,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public OrderInspectionStatusType inspection {
             get {
                 return this.inspectionField;
@@ -312,7 +290,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public PackageReceivingNotificationAsnInfoType asnInfo {
             get {
                 return this.asnInfoField;
@@ -323,13 +301,35 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
         public ReturnTradeLineSummaryType tradeSpecifics {
             get {
                 return this.tradeSpecificsField;
             }
             set {
                 this.tradeSpecificsField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        public ExtensionType extension {
+            get {
+                return this.extensionField;
+            }
+            set {
+                this.extensionField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute("lineItem", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        public PackageReceivingNotificationLineItemType[] lineItem {
+            get {
+                return this.lineItemField;
+            }
+            set {
+                this.lineItemField = value;
             }
         }
     }
@@ -342,13 +342,13 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:deliver:Japan:1")]
     public class PackageReceivingType {
         private PackageReceivingPackageType packageField;
-        private PackageReceivingNotificationType[] packageReceivingNotificationField;
-        private ExtensionType extensionField;
         private StoreIdentificationType shipToField;
         private StoreIdentificationType receiverField;
         private DeliverTradeTermInformationType tradeSummaryField;
         private DeliverScheduleInformationType deliveryScheduleField;
         private OfficeIdentificationType sellerLocationField;
+        private ExtensionType extensionField;
+        private PackageReceivingNotificationType[] packageReceivingNotificationField;
         /// <remarks/>
         [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
         public PackageReceivingPackageType package {
@@ -361,29 +361,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute("packageReceivingNotification", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
-        public PackageReceivingNotificationType[] packageReceivingNotification {
-            get {
-                return this.packageReceivingNotificationField;
-            }
-            set {
-                this.packageReceivingNotificationField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
-        public ExtensionType extension {
-            get {
-                return this.extensionField;
-            }
-            set {
-                this.extensionField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public StoreIdentificationType shipTo {
             get {
                 return this.shipToField;
@@ -394,7 +372,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public StoreIdentificationType receiver {
             get {
                 return this.receiverField;
@@ -405,7 +383,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
         public DeliverTradeTermInformationType tradeSummary {
             get {
                 return this.tradeSummaryField;
@@ -416,7 +394,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=6)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
         public DeliverScheduleInformationType deliverySchedule {
             get {
                 return this.deliveryScheduleField;
@@ -427,13 +405,35 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=7)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
         public OfficeIdentificationType sellerLocation {
             get {
                 return this.sellerLocationField;
             }
             set {
                 this.sellerLocationField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=6)]
+        public ExtensionType extension {
+            get {
+                return this.extensionField;
+            }
+            set {
+                this.extensionField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute("packageReceivingNotification", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=7)]
+        public PackageReceivingNotificationType[] packageReceivingNotification {
+            get {
+                return this.packageReceivingNotificationField;
+            }
+            set {
+                this.packageReceivingNotificationField = value;
             }
         }
     }
@@ -1531,7 +1531,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         private string AuthorityField;
         private string ValueField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
+        [System.Xml.Serialization.XmlAttributeAttribute()]
         public string Authority {
             get {
                 return this.AuthorityField;
@@ -1542,7 +1542,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
+        [System.Xml.Serialization.XmlTextAttribute()]
         public string Value {
             get {
                 return this.ValueField;

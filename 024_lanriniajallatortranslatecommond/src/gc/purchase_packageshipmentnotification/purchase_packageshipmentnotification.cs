@@ -9,25 +9,14 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:deliver:Japan:1")]
     public class ListOfPackageShipmentNotificationType {
-        private PackageShipmentType[] packageShipmentField;
         private VersionType contentVersionField;
         private VersionType documentStructureVersionField;
         private ExtensionInformationType extensionInformationField;
         private PartyIdentificationWithJdsaType buyerField;
         private PartyIdentificationType sellerField;
+        private PackageShipmentType[] packageShipmentField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute("packageShipment", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public PackageShipmentType[] packageShipment {
-            get {
-                return this.packageShipmentField;
-            }
-            set {
-                this.packageShipmentField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
         public VersionType contentVersion {
             get {
                 return this.contentVersionField;
@@ -38,7 +27,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public VersionType documentStructureVersion {
             get {
                 return this.documentStructureVersionField;
@@ -49,7 +38,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public ExtensionInformationType extensionInformation {
             get {
                 return this.extensionInformationField;
@@ -60,7 +49,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
         public PartyIdentificationWithJdsaType buyer {
             get {
                 return this.buyerField;
@@ -71,13 +60,24 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
         public PartyIdentificationType seller {
             get {
                 return this.sellerField;
             }
             set {
                 this.sellerField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute("packageShipment", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        public PackageShipmentType[] packageShipment {
+            get {
+                return this.packageShipmentField;
+            }
+            set {
+                this.packageShipmentField = value;
             }
         }
     }
@@ -133,7 +133,6 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:deliver:Japan:1")]
     public class PackageShipmentNotificationLineItemType {
-        private ExtensionType extensionField;
         private PackageShipmentTradeSummaryDetailType tradeSummaryField;
         private string numberField;
         private TradeItemIdentificationType tradeItemIDField;
@@ -144,19 +143,9 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         private QuantityInformationType orderQuantityField;
         private QuantityInformationType shippingQuantityField;
         private StockoutQuantityType stockoutField;
+        private ExtensionType extensionField;
         /// <remarks/>
         [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public ExtensionType extension {
-            get {
-                return this.extensionField;
-            }
-            set {
-                this.extensionField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public PackageShipmentTradeSummaryDetailType tradeSummary {
             get {
                 return this.tradeSummaryField;
@@ -178,7 +167,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public TradeItemIdentificationType tradeItemID {
             get {
                 return this.tradeItemIDField;
@@ -189,7 +178,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public TradeItemColorDescriptionWithStandardType color {
             get {
                 return this.colorField;
@@ -200,7 +189,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
         public TradeItemSizeDescriptionWithStandardType size {
             get {
                 return this.sizeField;
@@ -211,7 +200,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
         public PriceInformationType buyerPrice {
             get {
                 return this.buyerPriceField;
@@ -222,7 +211,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=6)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
         public NetAmountInformationType netPrice {
             get {
                 return this.netPriceField;
@@ -233,7 +222,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=7)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=6)]
         public QuantityInformationType orderQuantity {
             get {
                 return this.orderQuantityField;
@@ -244,7 +233,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=8)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=7)]
         public QuantityInformationType shippingQuantity {
             get {
                 return this.shippingQuantityField;
@@ -255,13 +244,24 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=9)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=8)]
         public StockoutQuantityType stockout {
             get {
                 return this.stockoutField;
             }
             set {
                 this.stockoutField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=9)]
+        public ExtensionType extension {
+            get {
+                return this.extensionField;
+            }
+            set {
+                this.extensionField = value;
             }
         }
     }
@@ -273,38 +273,16 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:deliver:Japan:1")]
     public class PackageShipmentNotificationType {
-        private PackageShipmentNotificationLineItemType[] lineItemField;
-        private ExtensionType extensionField;
         private DeliverTradeTermInformationType tradeSummaryField;
         private PackageShipmentNotificationPackageInfoType packageInfoField;
         private OfficeIdentificationType sellerLocationField;
         private PackageShipmentNotificationPackagesType packagesField;
         private LogisticalSimpleInformationType logisticsField;
         private TaxInformationType taxInfoField;
+        private ExtensionType extensionField;
+        private PackageShipmentNotificationLineItemType[] lineItemField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute("lineItem", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public PackageShipmentNotificationLineItemType[] lineItem {
-            get {
-                return this.lineItemField;
-            }
-            set {
-                this.lineItemField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
-        public ExtensionType extension {
-            get {
-                return this.extensionField;
-            }
-            set {
-                this.extensionField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
         public DeliverTradeTermInformationType tradeSummary {
             get {
                 return this.tradeSummaryField;
@@ -315,7 +293,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public PackageShipmentNotificationPackageInfoType packageInfo {
             get {
                 return this.packageInfoField;
@@ -326,7 +304,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public OfficeIdentificationType sellerLocation {
             get {
                 return this.sellerLocationField;
@@ -337,7 +315,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
         public PackageShipmentNotificationPackagesType packages {
             get {
                 return this.packagesField;
@@ -348,7 +326,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=6)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
         public LogisticalSimpleInformationType logistics {
             get {
                 return this.logisticsField;
@@ -359,13 +337,35 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=7)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
         public TaxInformationType taxInfo {
             get {
                 return this.taxInfoField;
             }
             set {
                 this.taxInfoField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=6)]
+        public ExtensionType extension {
+            get {
+                return this.extensionField;
+            }
+            set {
+                this.extensionField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute("lineItem", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=7)]
+        public PackageShipmentNotificationLineItemType[] lineItem {
+            get {
+                return this.lineItemField;
+            }
+            set {
+                this.lineItemField = value;
             }
         }
     }
@@ -377,8 +377,6 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:deliver:Japan:1")]
     public class PackageShipmentType {
-        private PackageShipmentNotificationType[] packageShipmentNotificationField;
-        private ExtensionType extensionField;
         private ShippingScheduleInformationType shippingScheduleField;
         private StoreIdentificationType shipToField;
         private StoreIdentificationType receiverField;
@@ -386,30 +384,10 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         private DeliverScheduleInformationType deliveryScheduleField;
         private PackageShipmentPackageInfoType packageInfoField;
         private PackageShipmentAsnInfoType asnInfoField;
+        private ExtensionType extensionField;
+        private PackageShipmentNotificationType[] packageShipmentNotificationField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute("packageShipmentNotification", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public PackageShipmentNotificationType[] packageShipmentNotification {
-            get {
-                return this.packageShipmentNotificationField;
-            }
-            set {
-                this.packageShipmentNotificationField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
-        public ExtensionType extension {
-            get {
-                return this.extensionField;
-            }
-            set {
-                this.extensionField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
         public ShippingScheduleInformationType shippingSchedule {
             get {
                 return this.shippingScheduleField;
@@ -420,7 +398,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public StoreIdentificationType shipTo {
             get {
                 return this.shipToField;
@@ -431,7 +409,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public StoreIdentificationType receiver {
             get {
                 return this.receiverField;
@@ -442,7 +420,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
         public DeliverTradeTermInformationType tradeSummary {
             get {
                 return this.tradeSummaryField;
@@ -453,7 +431,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=6)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
         public DeliverScheduleInformationType deliverySchedule {
             get {
                 return this.deliveryScheduleField;
@@ -464,7 +442,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=7)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
         public PackageShipmentPackageInfoType packageInfo {
             get {
                 return this.packageInfoField;
@@ -475,13 +453,35 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=8)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=6)]
         public PackageShipmentAsnInfoType asnInfo {
             get {
                 return this.asnInfoField;
             }
             set {
                 this.asnInfoField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=7)]
+        public ExtensionType extension {
+            get {
+                return this.extensionField;
+            }
+            set {
+                this.extensionField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute("packageShipmentNotification", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=8)]
+        public PackageShipmentNotificationType[] packageShipmentNotification {
+            get {
+                return this.packageShipmentNotificationField;
+            }
+            set {
+                this.packageShipmentNotificationField = value;
             }
         }
     }
@@ -1714,7 +1714,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         private string AuthorityField;
         private string ValueField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
+        [System.Xml.Serialization.XmlAttributeAttribute()]
         public string Authority {
             get {
                 return this.AuthorityField;
@@ -1725,7 +1725,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_package
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
+        [System.Xml.Serialization.XmlTextAttribute()]
         public string Value {
             get {
                 return this.ValueField;

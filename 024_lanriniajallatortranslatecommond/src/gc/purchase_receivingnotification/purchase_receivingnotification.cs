@@ -202,25 +202,14 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_receivi
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:deliver:Japan:1")]
     public class ListOfReceivingNotificationType {
-        private ReceivingType[] receivingField;
         private VersionType contentVersionField;
         private VersionType documentStructureVersionField;
         private ExtensionInformationType extensionInformationField;
         private PartyIdentificationWithJdsaType buyerField;
         private PartyIdentificationType sellerField;
+        private ReceivingType[] receivingField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute("receiving", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public ReceivingType[] receiving {
-            get {
-                return this.receivingField;
-            }
-            set {
-                this.receivingField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
         public VersionType contentVersion {
             get {
                 return this.contentVersionField;
@@ -231,7 +220,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_receivi
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public VersionType documentStructureVersion {
             get {
                 return this.documentStructureVersionField;
@@ -242,7 +231,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_receivi
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public ExtensionInformationType extensionInformation {
             get {
                 return this.extensionInformationField;
@@ -253,7 +242,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_receivi
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
         public PartyIdentificationWithJdsaType buyer {
             get {
                 return this.buyerField;
@@ -264,13 +253,24 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_receivi
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
         public PartyIdentificationType seller {
             get {
                 return this.sellerField;
             }
             set {
                 this.sellerField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute("receiving", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        public ReceivingType[] receiving {
+            get {
+                return this.receivingField;
+            }
+            set {
+                this.receivingField = value;
             }
         }
     }
@@ -507,7 +507,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_receivi
         private string AuthorityField;
         private string ValueField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Order=0)]
+        [System.Xml.Serialization.XmlAttributeAttribute()]
         public string Authority {
             get {
                 return this.AuthorityField;
@@ -518,7 +518,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_receivi
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Order=1)]
+        [System.Xml.Serialization.XmlTextAttribute()]
         public string Value {
             get {
                 return this.ValueField;
@@ -676,7 +676,6 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_receivi
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:deliver:Japan:1")]
     public class ReceivingNotificationLineItemType {
-        private ExtensionType extensionField;
         private ReceivingTradeSummaryDetailType tradeSummaryField;
         private string numberField;
         private TradeItemIdentificationType tradeItemIDField;
@@ -685,19 +684,9 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_receivi
         private QuantityInformationType orderQuantityField;
         private QuantityInformationType shippingQuantityField;
         private ReceivingQuantityInformationType receiptQuantityField;
+        private ExtensionType extensionField;
         /// <remarks/>
         [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public ExtensionType extension {
-            get {
-                return this.extensionField;
-            }
-            set {
-                this.extensionField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public ReceivingTradeSummaryDetailType tradeSummary {
             get {
                 return this.tradeSummaryField;
@@ -719,7 +708,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_receivi
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public TradeItemIdentificationType tradeItemID {
             get {
                 return this.tradeItemIDField;
@@ -730,7 +719,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_receivi
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public PriceInformationType buyerPrice {
             get {
                 return this.buyerPriceField;
@@ -741,7 +730,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_receivi
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
         public NetAmountInformationType netPrice {
             get {
                 return this.netPriceField;
@@ -752,7 +741,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_receivi
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
         public QuantityInformationType orderQuantity {
             get {
                 return this.orderQuantityField;
@@ -763,7 +752,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_receivi
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=6)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
         public QuantityInformationType shippingQuantity {
             get {
                 return this.shippingQuantityField;
@@ -774,13 +763,24 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_receivi
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=7)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=6)]
         public ReceivingQuantityInformationType receiptQuantity {
             get {
                 return this.receiptQuantityField;
             }
             set {
                 this.receiptQuantityField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=7)]
+        public ExtensionType extension {
+            get {
+                return this.extensionField;
+            }
+            set {
+                this.extensionField = value;
             }
         }
     }
@@ -792,17 +792,17 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_receivi
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:deliver:Japan:1")]
     public class ReceivingNotificationType {
-        private ReceivingNotificationLineItemType[] lineItemField;
-        private ExtensionType extensionField;
         private ReceivingTradeSummaryType tradeSummaryField;
+        private ExtensionType extensionField;
+        private ReceivingNotificationLineItemType[] lineItemField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute("lineItem", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public ReceivingNotificationLineItemType[] lineItem {
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
+        public ReceivingTradeSummaryType tradeSummary {
             get {
-                return this.lineItemField;
+                return this.tradeSummaryField;
             }
             set {
-                this.lineItemField = value;
+                this.tradeSummaryField = value;
             }
         }
         
@@ -818,13 +818,13 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_receivi
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
-        public ReceivingTradeSummaryType tradeSummary {
+        [System.Xml.Serialization.XmlElementAttribute("lineItem", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        public ReceivingNotificationLineItemType[] lineItem {
             get {
-                return this.tradeSummaryField;
+                return this.lineItemField;
             }
             set {
-                this.tradeSummaryField = value;
+                this.lineItemField = value;
             }
         }
     }
@@ -1006,37 +1006,15 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_receivi
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:deliver:Japan:1")]
     public class ReceivingType {
-        private ReceivingNotificationType[] receivingNotificationField;
-        private ExtensionType extensionField;
         private StoreIdentificationType shipToField;
         private StoreIdentificationType receiverField;
         private DeliverTradeTermInformationType tradeSummaryField;
         private DeliverCheckScheduleInformationType deliveryScheduleField;
         private OfficeIdentificationType sellerLocationField;
+        private ExtensionType extensionField;
+        private ReceivingNotificationType[] receivingNotificationField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute("receivingNotification", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public ReceivingNotificationType[] receivingNotification {
-            get {
-                return this.receivingNotificationField;
-            }
-            set {
-                this.receivingNotificationField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
-        public ExtensionType extension {
-            get {
-                return this.extensionField;
-            }
-            set {
-                this.extensionField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
         public StoreIdentificationType shipTo {
             get {
                 return this.shipToField;
@@ -1047,7 +1025,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_receivi
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public StoreIdentificationType receiver {
             get {
                 return this.receiverField;
@@ -1058,7 +1036,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_receivi
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public DeliverTradeTermInformationType tradeSummary {
             get {
                 return this.tradeSummaryField;
@@ -1069,7 +1047,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_receivi
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
         public DeliverCheckScheduleInformationType deliverySchedule {
             get {
                 return this.deliveryScheduleField;
@@ -1080,13 +1058,35 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_receivi
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=6)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
         public OfficeIdentificationType sellerLocation {
             get {
                 return this.sellerLocationField;
             }
             set {
                 this.sellerLocationField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        public ExtensionType extension {
+            get {
+                return this.extensionField;
+            }
+            set {
+                this.extensionField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute("receivingNotification", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=6)]
+        public ReceivingNotificationType[] receivingNotification {
+            get {
+                return this.receivingNotificationField;
+            }
+            set {
+                this.receivingNotificationField = value;
             }
         }
     }

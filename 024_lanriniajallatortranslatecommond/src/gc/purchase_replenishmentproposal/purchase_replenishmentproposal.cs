@@ -150,25 +150,14 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_repleni
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:plan:Japan:1")]
     public class ListOfReplenishmentProposalType {
-        private ReplenishmentProposalType[] replenishmentProposalField;
         private VersionType contentVersionField;
         private VersionType documentStructureVersionField;
         private ExtensionInformationType extensionInformationField;
         private PartyIdentificationWithJdsaType buyerField;
         private PartyIdentificationType sellerField;
+        private ReplenishmentProposalType[] replenishmentProposalField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute("replenishmentProposal", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public ReplenishmentProposalType[] replenishmentProposal {
-            get {
-                return this.replenishmentProposalField;
-            }
-            set {
-                this.replenishmentProposalField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
         public VersionType contentVersion {
             get {
                 return this.contentVersionField;
@@ -179,7 +168,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_repleni
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public VersionType documentStructureVersion {
             get {
                 return this.documentStructureVersionField;
@@ -190,7 +179,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_repleni
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public ExtensionInformationType extensionInformation {
             get {
                 return this.extensionInformationField;
@@ -201,7 +190,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_repleni
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
         public PartyIdentificationWithJdsaType buyer {
             get {
                 return this.buyerField;
@@ -212,13 +201,24 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_repleni
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
         public PartyIdentificationType seller {
             get {
                 return this.sellerField;
             }
             set {
                 this.sellerField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute("replenishmentProposal", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        public ReplenishmentProposalType[] replenishmentProposal {
+            get {
+                return this.replenishmentProposalField;
+            }
+            set {
+                this.replenishmentProposalField = value;
             }
         }
     }
@@ -507,7 +507,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_repleni
         private string AuthorityField;
         private string ValueField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Order=0)]
+        [System.Xml.Serialization.XmlAttributeAttribute()]
         public string Authority {
             get {
                 return this.AuthorityField;
@@ -518,7 +518,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_repleni
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Order=1)]
+        [System.Xml.Serialization.XmlTextAttribute()]
         public string Value {
             get {
                 return this.ValueField;
@@ -861,7 +861,6 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_repleni
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:plan:Japan:1")]
     public class ReplenishmentProposalLineItemType {
-        private ExtensionType extensionField;
         private ProposalTradeSummaryDetailType tradeSummaryField;
         private NetAmountInformationType netPriceField;
         private string numberField;
@@ -872,19 +871,9 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_repleni
         private OrderUnitInformationType orderQuantityField;
         private QuantityInformationType proposalQuantityField;
         private QuantityInformationType inventoryQuantityField;
+        private ExtensionType extensionField;
         /// <remarks/>
         [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public ExtensionType extension {
-            get {
-                return this.extensionField;
-            }
-            set {
-                this.extensionField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public ProposalTradeSummaryDetailType tradeSummary {
             get {
                 return this.tradeSummaryField;
@@ -895,7 +884,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_repleni
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public NetAmountInformationType netPrice {
             get {
                 return this.netPriceField;
@@ -917,7 +906,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_repleni
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public TradeItemIdentificationType tradeItemID {
             get {
                 return this.tradeItemIDField;
@@ -928,7 +917,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_repleni
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
         public TradeItemColorDescriptionWithStandardType color {
             get {
                 return this.colorField;
@@ -939,7 +928,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_repleni
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
         public TradeItemSizeDescriptionWithStandardType size {
             get {
                 return this.sizeField;
@@ -950,7 +939,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_repleni
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=6)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
         public PriceInformationType buyerPrice {
             get {
                 return this.buyerPriceField;
@@ -961,7 +950,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_repleni
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=7)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=6)]
         public OrderUnitInformationType orderQuantity {
             get {
                 return this.orderQuantityField;
@@ -972,7 +961,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_repleni
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=8)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=7)]
         public QuantityInformationType proposalQuantity {
             get {
                 return this.proposalQuantityField;
@@ -983,13 +972,24 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_repleni
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=9)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=8)]
         public QuantityInformationType inventoryQuantity {
             get {
                 return this.inventoryQuantityField;
             }
             set {
                 this.inventoryQuantityField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=9)]
+        public ExtensionType extension {
+            get {
+                return this.extensionField;
+            }
+            set {
+                this.extensionField = value;
             }
         }
     }
@@ -1001,8 +1001,6 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_repleni
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:plan:Japan:1")]
     public class ReplenishmentProposalType {
-        private ReplenishmentProposalLineItemType[] lineItemField;
-        private ExtensionType extensionField;
         private ProposalTradeSummaryType tradeSummaryField;
         private OfficeIdentificationType sellerLocationField;
         private ShowcaseLocationIdentificationType displaySpaceField;
@@ -1013,30 +1011,10 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_repleni
         private TaxInformationType taxInfoField;
         private TradeTotalAmountOptionWithTaxType totalAmountField;
         private TradeTotalQuantityType totalQuantityField;
+        private ExtensionType extensionField;
+        private ReplenishmentProposalLineItemType[] lineItemField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute("lineItem", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public ReplenishmentProposalLineItemType[] lineItem {
-            get {
-                return this.lineItemField;
-            }
-            set {
-                this.lineItemField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
-        public ExtensionType extension {
-            get {
-                return this.extensionField;
-            }
-            set {
-                this.extensionField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
         public ProposalTradeSummaryType tradeSummary {
             get {
                 return this.tradeSummaryField;
@@ -1047,7 +1025,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_repleni
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public OfficeIdentificationType sellerLocation {
             get {
                 return this.sellerLocationField;
@@ -1058,7 +1036,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_repleni
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public ShowcaseLocationIdentificationType displaySpace {
             get {
                 return this.displaySpaceField;
@@ -1069,7 +1047,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_repleni
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
         public LogisticalSimpleInformationType logistics {
             get {
                 return this.logisticsField;
@@ -1080,7 +1058,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_repleni
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=6)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
         public StoreIdentificationType shipTo {
             get {
                 return this.shipToField;
@@ -1091,7 +1069,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_repleni
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=7)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
         public StoreIdentificationType receiver {
             get {
                 return this.receiverField;
@@ -1102,7 +1080,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_repleni
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=8)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=6)]
         public OfficeIdentificationType shipFrom {
             get {
                 return this.shipFromField;
@@ -1113,7 +1091,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_repleni
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=9)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=7)]
         public TaxInformationType taxInfo {
             get {
                 return this.taxInfoField;
@@ -1124,7 +1102,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_repleni
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=10)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=8)]
         public TradeTotalAmountOptionWithTaxType totalAmount {
             get {
                 return this.totalAmountField;
@@ -1135,13 +1113,35 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_repleni
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=11)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=9)]
         public TradeTotalQuantityType totalQuantity {
             get {
                 return this.totalQuantityField;
             }
             set {
                 this.totalQuantityField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=10)]
+        public ExtensionType extension {
+            get {
+                return this.extensionField;
+            }
+            set {
+                this.extensionField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute("lineItem", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=11)]
+        public ReplenishmentProposalLineItemType[] lineItem {
+            get {
+                return this.lineItemField;
+            }
+            set {
+                this.lineItemField = value;
             }
         }
     }

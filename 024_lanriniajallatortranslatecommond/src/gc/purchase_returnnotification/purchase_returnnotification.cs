@@ -150,25 +150,14 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_returnn
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:deliver:Japan:1")]
     public class ListOfPurReturnNotificationType {
-        private PurReturnNotificationType[] purReturnNotificationField;
         private VersionType contentVersionField;
         private VersionType documentStructureVersionField;
         private ExtensionInformationType extensionInformationField;
         private PartyIdentificationWithJdsaType buyerField;
         private PartyIdentificationType sellerField;
+        private PurReturnNotificationType[] purReturnNotificationField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute("purReturnNotification", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public PurReturnNotificationType[] purReturnNotification {
-            get {
-                return this.purReturnNotificationField;
-            }
-            set {
-                this.purReturnNotificationField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
         public VersionType contentVersion {
             get {
                 return this.contentVersionField;
@@ -179,7 +168,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_returnn
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public VersionType documentStructureVersion {
             get {
                 return this.documentStructureVersionField;
@@ -190,7 +179,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_returnn
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public ExtensionInformationType extensionInformation {
             get {
                 return this.extensionInformationField;
@@ -201,7 +190,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_returnn
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
         public PartyIdentificationWithJdsaType buyer {
             get {
                 return this.buyerField;
@@ -212,13 +201,24 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_returnn
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
         public PartyIdentificationType seller {
             get {
                 return this.sellerField;
             }
             set {
                 this.sellerField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute("purReturnNotification", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        public PurReturnNotificationType[] purReturnNotification {
+            get {
+                return this.purReturnNotificationField;
+            }
+            set {
+                this.purReturnNotificationField = value;
             }
         }
     }
@@ -397,7 +397,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_returnn
         private string AuthorityField;
         private string ValueField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Order=0)]
+        [System.Xml.Serialization.XmlAttributeAttribute()]
         public string Authority {
             get {
                 return this.AuthorityField;
@@ -408,7 +408,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_returnn
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Order=1)]
+        [System.Xml.Serialization.XmlTextAttribute()]
         public string Value {
             get {
                 return this.ValueField;
@@ -514,36 +514,14 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_returnn
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(Namespace="urn:SecondGenEDI:deliver:Japan:1")]
     public class PurReturnNotificationType {
-        private PurReturnNotificationLineItemType[] lineItemField;
-        private ExtensionType extensionField;
         private ReturnTradeSummaryType tradeSummaryField;
         private TaxInformationType taxInfoField;
         private OfficeIdentificationType sellerLocationField;
         private TradeTotalAmountWithTaxType totalAmountField;
+        private ExtensionType extensionField;
+        private PurReturnNotificationLineItemType[] lineItemField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute("lineItem", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
-        public PurReturnNotificationLineItemType[] lineItem {
-            get {
-                return this.lineItemField;
-            }
-            set {
-                this.lineItemField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
-        public ExtensionType extension {
-            get {
-                return this.extensionField;
-            }
-            set {
-                this.extensionField = value;
-            }
-        }
-        
-        /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=0)]
         public ReturnTradeSummaryType tradeSummary {
             get {
                 return this.tradeSummaryField;
@@ -554,7 +532,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_returnn
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=1)]
         public TaxInformationType taxInfo {
             get {
                 return this.taxInfoField;
@@ -565,7 +543,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_returnn
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=2)]
         public OfficeIdentificationType sellerLocation {
             get {
                 return this.sellerLocationField;
@@ -576,13 +554,35 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_returnn
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=3)]
         public TradeTotalAmountWithTaxType totalAmount {
             get {
                 return this.totalAmountField;
             }
             set {
                 this.totalAmountField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute(Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=4)]
+        public ExtensionType extension {
+            get {
+                return this.extensionField;
+            }
+            set {
+                this.extensionField = value;
+            }
+        }
+        
+        /// <remarks/>
+        [System.Xml.Serialization.XmlElementAttribute("lineItem", Form=System.Xml.Schema.XmlSchemaForm.Unqualified, Order=5)]
+        public PurReturnNotificationLineItemType[] lineItem {
+            get {
+                return this.lineItemField;
+            }
+            set {
+                this.lineItemField = value;
             }
         }
     }

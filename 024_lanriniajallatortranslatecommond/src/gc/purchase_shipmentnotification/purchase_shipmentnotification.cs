@@ -407,7 +407,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_shipmen
         private string AuthorityField;
         private string ValueField;
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Order=0)]
+        [System.Xml.Serialization.XmlAttributeAttribute()]
         public string Authority {
             get {
                 return this.AuthorityField;
@@ -418,7 +418,7 @@ namespace lanrinia.jallator.translate.common.department.v1_0.gc.purchase_shipmen
         }
         
         /// <remarks/>
-        [System.Xml.Serialization.XmlElementAttribute(Order=1)]
+        [System.Xml.Serialization.XmlTextAttribute()]
         public string Value {
             get {
                 return this.ValueField;
