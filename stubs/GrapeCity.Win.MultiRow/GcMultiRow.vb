@@ -31,6 +31,10 @@ Public Class GcMultiRow
     Private mCurrentRowIndex As Integer = -1
     Private mCurrentColumnIndex As Integer = -1
     Private mReturning As Boolean
+    ''' <summary>利用者が行を追加できるか（連結時は新しい行を自前で持つ）</summary>
+    Private mAllowUserToAddRows As Boolean = True
+    ''' <summary>連結時の新しい行（DataView.AddNew の追加途中の行）</summary>
+    Private mPendingNew As DataRowView
 
     Public Event CellContentClick As EventHandler(Of CellEventArgs)
     Public Event CellContentDoubleClick As EventHandler(Of CellEventArgs)
@@ -97,11 +101,14 @@ Public Class GcMultiRow
             Return mDataSource
         End Get
         Set(ByVal value As Object)
+            CancelPendingNewRow()
             mDataSource = value
             If value IsNot Nothing AndAlso mGrid.BindingContext Is Nothing Then Me.BindingContext = New BindingContext()
             mRowsAddedCount = 0
             mCurrentRowIndex = -1
+            mGrid.AllowUserToAddRows = mAllowUserToAddRows AndAlso BoundView() Is Nothing
             mGrid.DataSource = value
+            EnsurePendingNewRow()
             AttachAllRows()
             ' 連結で行ができたのに行追加が通知されなかったときは、ここで通知する
             If mRowsAddedCount = 0 AndAlso mGrid.Rows.Count > 0 Then
@@ -121,10 +128,17 @@ Public Class GcMultiRow
 
     Public Property AllowUserToAddRows() As Boolean
         Get
-            Return mGrid.AllowUserToAddRows
+            Return mAllowUserToAddRows
         End Get
         Set(ByVal value As Boolean)
-            mGrid.AllowUserToAddRows = value
+            mAllowUserToAddRows = value
+            If BoundView() Is Nothing Then
+                mGrid.AllowUserToAddRows = value
+            ElseIf value Then
+                EnsurePendingNewRow()
+            Else
+                CancelPendingNewRow()
+            End If
         End Set
     End Property
 
@@ -323,7 +337,9 @@ Public Class GcMultiRow
                 loParts.Add("[" & lsField & "]" & If(loItem.Direction = SortOrder.Descending, " DESC", " ASC"))
             Next
             EndEdit()
+            CancelPendingNewRow()
             loView.Sort = String.Join(", ", loParts.ToArray())
+            EnsurePendingNewRow()
             AttachAllRows()
         Else
             Dim loItem As SortItem = sortItems(0)
@@ -559,7 +575,110 @@ Public Class GcMultiRow
     End Sub
 #End Region
 
-#Region "DataGridView のイベント"
+#Region "連結時の新しい行"
+    ' 連結時は DataGridView の新しい行（Mono では入力で落ちる）を使わず、DataView.AddNew の追加途中の行を
+    ' 末尾の新しい行として見せる。入力してその行を離れるとデータに加わり、次の新しい行を用意する。
+    ' 入力の無いまま離れた行はデータに残さない。
+
+    ''' <summary>連結している DataView（DataTable 連結時はその DefaultView）</summary>
+    Private Function BoundView() As DataView
+        If mDataSource Is Nothing Then Return Nothing
+        Return TryCast(ListBindingHelper.GetList(mDataSource, mGrid.DataMember), DataView)
+    End Function
+
+    ''' <summary>新しい行（追加途中の行）を用意する</summary>
+    Private Sub EnsurePendingNewRow()
+        If Not mAllowUserToAddRows OrElse mTemplate Is Nothing Then Return
+        Dim loView As DataView = BoundView()
+        If loView Is Nothing OrElse Not loView.AllowNew Then Return
+        If mPendingNew IsNot Nothing AndAlso mPendingNew.IsNew AndAlso mPendingNew.DataView Is loView Then Return
+        mPendingNew = loView.AddNew()
+        AttachAllRows()
+    End Sub
+
+    Private Sub CancelPendingNewRow()
+        If mPendingNew IsNot Nothing AndAlso mPendingNew.IsNew Then mPendingNew.CancelEdit()
+        mPendingNew = Nothing
+    End Sub
+
+    ''' <summary>グリッドの行が連結時の新しい行か</summary>
+    Friend Function IsPendingNewRow(ByVal poGridRow As DataGridViewRow) As Boolean
+        If mPendingNew Is Nothing OrElse Not mPendingNew.IsNew Then Return False
+        Dim loView As DataRowView = TryCast(poGridRow.DataBoundItem, DataRowView)
+        Return loView IsNot Nothing AndAlso loView.Row Is mPendingNew.Row
+    End Function
+
+    ''' <summary>値が一つも入っていない行か</summary>
+    Private Shared Function IsEmptyRow(ByVal poRow As DataRow) As Boolean
+        For Each loColumn As DataColumn In poRow.Table.Columns
+            Dim loValue As Object = poRow(loColumn)
+            If Not (IsDBNull(loValue) OrElse Object.Equals(loValue, loColumn.DefaultValue)) Then Return False
+        Next
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' 新しい行を離れたとき：入力が無ければ（確定されていれば取り除いて）新しい行のままにし、False を返す（行の検証はしない）。
+    ''' 入力があればデータに加え、次の新しい行を用意して True を返す。
+    ''' </summary>
+    Private Function LeavePendingNewRow(ByVal poRow As DataRow) As Boolean
+        Dim loPending As DataRowView = mPendingNew
+        If IsEmptyRow(poRow) Then
+            If Not loPending.IsNew Then
+                mPendingNew = Nothing
+                RunLater(Sub()
+                             If poRow.RowState <> DataRowState.Detached Then poRow.Delete()
+                             ResyncRows()
+                             EnsurePendingNewRow()
+                         End Sub)
+            End If
+            Return False
+        End If
+        mPendingNew = Nothing
+        RunLater(Sub()
+                     If loPending.IsNew Then loPending.EndEdit()
+                     ResyncRows()
+                     EnsurePendingNewRow()
+                 End Sub)
+        Return True
+    End Function
+
+    ''' <summary>グリッドの行数がデータと合わなくなったとき（Mono の連結は追加の確定で行を余分に足す）、連結し直して現在セルを戻す</summary>
+    Private Sub ResyncRows()
+        Dim loView As DataView = BoundView()
+        If loView Is Nothing OrElse mGrid.Rows.Count = loView.Count Then Return
+        Dim ptCurrent As Point = mGrid.CurrentCellAddress
+        mBuilding = True
+        Try
+            mGrid.DataSource = Nothing
+            mGrid.DataSource = mDataSource
+        Finally
+            mBuilding = False
+        End Try
+        AttachAllRows()
+        If ptCurrent.Y >= 0 AndAlso ptCurrent.Y < mGrid.Rows.Count AndAlso ptCurrent.X >= 0 Then
+            mReturning = True
+            Try
+                mGrid.CurrentCell = mGrid.Rows(ptCurrent.Y).Cells(ptCurrent.X)
+            Finally
+                mReturning = False
+            End Try
+        End If
+        mCurrentRowIndex = mGrid.CurrentCellAddress.Y
+        mCurrentColumnIndex = mGrid.CurrentCellAddress.X
+    End Sub
+
+    ''' <summary>グリッドの処理が終わってから行う（ハンドルが無ければすぐ行う）</summary>
+    Private Sub RunLater(ByVal poAction As Action)
+        If Me.IsHandleCreated Then
+            Me.BeginInvoke(poAction)
+        Else
+            poAction()
+        End If
+    End Sub
+#End Region
+
+    #Region "DataGridView のイベント"
     Private Sub mGrid_CellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs) Handles mGrid.CellFormatting
         Dim loCell As Cell = CellOf(e.RowIndex, e.ColumnIndex)
         If loCell Is Nothing Then Return
@@ -592,7 +711,9 @@ Public Class GcMultiRow
 
     Private Sub mGrid_CellBeginEdit(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs) Handles mGrid.CellBeginEdit
         ' 新しい行への入力は行の追加になる
-        If e.RowIndex >= 0 AndAlso mGrid.Rows(e.RowIndex).IsNewRow Then
+        If e.RowIndex < 0 OrElse mTemplate Is Nothing Then Return
+        Dim loView As DataRowView = TryCast(mGrid.Rows(e.RowIndex).DataBoundItem, DataRowView)
+        If GetRow(mGrid.Rows(e.RowIndex)).IsNewRow AndAlso (loView Is Nothing OrElse IsEmptyRow(loView.Row)) Then
             Dim loArgs As New RowsAddingEventArgs(e.RowIndex, 1)
             RaiseEvent RowsAdding(Me, loArgs)
             If loArgs.Cancel Then e.Cancel = True
@@ -694,6 +815,11 @@ Public Class GcMultiRow
         mCurrentRowIndex = liNewRow
         mCurrentColumnIndex = mGrid.CurrentCellAddress.X
         If liOldRow < 0 OrElse liOldRow = liNewRow OrElse liOldRow >= mGrid.Rows.Count Then Return
+        Dim loLeftView As DataRowView = TryCast(mGrid.Rows(liOldRow).DataBoundItem, DataRowView)
+        If mPendingNew IsNot Nothing AndAlso loLeftView IsNot Nothing AndAlso loLeftView.Row Is mPendingNew.Row Then
+            ' 連結時の新しい行を離れた：入力が無ければ検証しない
+            If Not LeavePendingNewRow(loLeftView.Row) Then Return
+        End If
         If Not ValidateRow(liOldRow, liOldColumn) Then
             mReturning = True
             Try
@@ -815,24 +941,6 @@ Friend Class MultiRowInnerGrid
     Public Sub New(ByVal poOwner As GcMultiRow)
         Owner = poOwner
     End Sub
-
-    ''' <summary>現在セル移動の入れ子の深さ</summary>
-    Private mMoveDepth As Integer
-
-    ''' <summary>
-    ''' 現在セルの移動。新しい行から離れるときに基底が入れ子で新しい行へ戻そうとする移動は行わない
-    ''' （戻ると空の行がデータに確定してしまうため）。
-    ''' </summary>
-    Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean, _
-                                                          ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
-        If mMoveDepth > 0 AndAlso rowIndex >= 0 AndAlso Me.AllowUserToAddRows AndAlso rowIndex = Me.NewRowIndex Then Return True
-        mMoveDepth += 1
-        Try
-            Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
-        Finally
-            mMoveDepth -= 1
-        End Try
-    End Function
 
     ''' <summary>横スクロール位置を変え、Scroll を起こす（スクロールバーの操作と同じ経路）</summary>
     Friend Sub ScrollHorizontallyTo(ByVal piOffset As Integer)

@@ -119,7 +119,7 @@ Public Class Row
 
     Public ReadOnly Property IsNewRow() As Boolean
         Get
-            Return mGridRow IsNot Nothing AndAlso mGridRow.IsNewRow
+            Return mGridRow IsNot Nothing AndAlso (mGridRow.IsNewRow OrElse (mGrid IsNot Nothing AndAlso mGrid.IsPendingNewRow(mGridRow)))
         End Get
     End Property
 
@@ -127,7 +127,7 @@ Public Class Row
     Public ReadOnly Property DataBoundItem() As Object
         Get
             If mGridRow Is Nothing OrElse mGridRow.DataGridView Is Nothing Then Return Nothing
-            If mGridRow.IsNewRow Then Return Nothing
+            If Me.IsNewRow Then Return Nothing
             Return mGridRow.DataBoundItem
         End Get
     End Property
@@ -173,20 +173,28 @@ Public Class Row
     End Function
 
     ''' <summary>セルの値（連結列はデータの値、非連結列はグリッドのセル値か原型の値）</summary>
+    ''' <summary>連結しているデータ行（新しい行の追加途中のものも含む）</summary>
+    Private ReadOnly Property BoundRowView() As DataRowView
+        Get
+            If Not IsAttached Then Return Nothing
+            Return TryCast(mGridRow.DataBoundItem, DataRowView)
+        End Get
+    End Property
+
     Friend Function GetCellValue(ByVal poCell As Cell) As Object
         Dim loGridCell As DataGridViewCell = GridRowCell(poCell)
-        Dim loView As DataRowView = TryCast(Me.DataBoundItem, DataRowView)
+        Dim loView As DataRowView = Me.BoundRowView
         If loView IsNot Nothing AndAlso poCell.DataField <> String.Empty AndAlso loView.Row.Table.Columns.Contains(poCell.DataField) Then
             Return loView(poCell.DataField)
         End If
         Dim loValue As Object = loGridCell.Value
-        If loValue Is Nothing AndAlso Not mGridRow.IsNewRow Then Return poCell.TemplateValue
+        If loValue Is Nothing AndAlso Not Me.IsNewRow Then Return poCell.TemplateValue
         Return loValue
     End Function
 
     ''' <summary>セルに値を入れる（連結列はデータ行の列へ書く）</summary>
     Friend Sub SetCellValue(ByVal poCell As Cell, ByVal value As Object)
-        Dim loView As DataRowView = TryCast(Me.DataBoundItem, DataRowView)
+        Dim loView As DataRowView = Me.BoundRowView
         If loView IsNot Nothing AndAlso poCell.DataField <> String.Empty AndAlso loView.Row.Table.Columns.Contains(poCell.DataField) Then
             Dim loColumn As DataColumn = loView.Row.Table.Columns(poCell.DataField)
             Dim loNew As Object = value

@@ -140,4 +140,36 @@ Public Class ColorTemplateGridTest
             Assert.Equal({100, -100}, lstMoves.ToArray())
         End Using
     End Sub
+
+    ''' <summary>The new row at the end: leaving it untouched adds nothing; typing into it raises RowsAdding once and,
+    ''' on leaving the row, adds the row to the table and offers the next new row.</summary>
+    <Fact>
+    Public Sub NewRowBecomesATableRowOnlyWhenSomethingWasEntered()
+        Using oForm As New Form
+            Dim oGrid As GcMultiRow = NewGridOnForm(oForm)
+            Dim oTable As DataTable = NewColorTable()
+            oGrid.DataSource = oTable
+            Dim iAdding As Integer = 0
+            AddHandler oGrid.RowsAdding, Sub(s, e) iAdding += 1
+
+            oGrid.CurrentCell = oGrid.Rows(2).Cells("Mrt_ColorName")
+            oGrid.CurrentCell = oGrid.Rows(0).Cells("Mrt_ColorName")
+            Application.DoEvents()
+            Assert.Equal(2, oTable.Rows.Count)
+            Assert.Equal(3, oGrid.Rows.Count)
+
+            oGrid.CurrentCell = oGrid.Rows(2).Cells("Mrt_ColorName")
+            oGrid.BeginEdit(True)
+            oGrid.EditingControl.Text = "緑"
+            oGrid.EndEdit()
+            oGrid.CurrentCell = oGrid.Rows(0).Cells("Mrt_ColorName")
+            Application.DoEvents()
+
+            Assert.Equal(1, iAdding)
+            Assert.Equal(3, oTable.Rows.Count)
+            Assert.Equal("緑", oTable.Rows(2)("カラー名称"))
+            Assert.Equal(4, oGrid.Rows.Count)
+            Assert.True(oGrid.Rows(3).IsNewRow)
+        End Using
+    End Sub
 End Class
