@@ -35,6 +35,8 @@ Public Class GcMultiRow
     Private mAllowUserToAddRows As Boolean = True
     ''' <summary>連結時の新しい行（DataView.AddNew の追加途中の行）</summary>
     Private mPendingNew As DataRowView
+    ''' <summary>変更を見ている DataView</summary>
+    Private mWatchedView As DataView
 
     Public Event CellContentClick As EventHandler(Of CellEventArgs)
     Public Event CellContentDoubleClick As EventHandler(Of CellEventArgs)
@@ -102,7 +104,10 @@ Public Class GcMultiRow
         End Get
         Set(ByVal value As Object)
             CancelPendingNewRow()
+            If mWatchedView IsNot Nothing Then RemoveHandler mWatchedView.ListChanged, AddressOf BoundView_ListChanged
             mDataSource = value
+            mWatchedView = BoundView()
+            If mWatchedView IsNot Nothing Then AddHandler mWatchedView.ListChanged, AddressOf BoundView_ListChanged
             If value IsNot Nothing AndAlso mGrid.BindingContext Is Nothing Then Me.BindingContext = New BindingContext()
             mRowsAddedCount = 0
             mCurrentRowIndex = -1
@@ -599,6 +604,17 @@ Public Class GcMultiRow
     Private Sub CancelPendingNewRow()
         If mPendingNew IsNot Nothing AndAlso mPendingNew.IsNew Then mPendingNew.CancelEdit()
         mPendingNew = Nothing
+    End Sub
+
+    ''' <summary>データが作り直された（Clear など）ときは新しい行を用意し直す</summary>
+    Private Sub BoundView_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
+        If e.ListChangedType <> System.ComponentModel.ListChangedType.Reset Then Return
+        If mAllowUserToAddRows AndAlso (mPendingNew Is Nothing OrElse Not mPendingNew.IsNew) Then
+            RunLater(Sub()
+                         ResyncRows()
+                         EnsurePendingNewRow()
+                     End Sub)
+        End If
     End Sub
 
     ''' <summary>グリッドの行が連結時の新しい行か</summary>

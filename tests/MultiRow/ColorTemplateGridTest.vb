@@ -118,6 +118,8 @@ Public Class ColorTemplateGridTest
             Assert.Equal(5, oGrid.Rows(0).Cells.Count)
             Assert.Equal(429, oGrid.Rows(0).Cells("Mrt_HColorCd").Left)
             Assert.Equal("20", oGrid.Rows(1).Cells("Mrt_HColorCd").Value)
+            Assert.Equal(2, oTable.Rows.Count)
+            Assert.True(oGrid.Rows(2).IsNewRow)
         End Using
     End Sub
 
