@@ -15,11 +15,20 @@ Public NotInheritable Class TestDb
     Private Sub New()
     End Sub
 
-    ''' <summary>Points |DataDirectory| at a new empty temporary folder and returns that folder.</summary>
+    Private Shared mLast As String
+
+    ''' <summary>Points |DataDirectory| at a new empty temporary folder and returns that folder (the previous one is removed).</summary>
     Public Shared Function Fresh() As String
+        If mLast IsNot Nothing Then
+            Try
+                Directory.Delete(mLast, True)
+            Catch ex As IOException
+            End Try
+        End If
         Dim dir As String = Path.Combine(Path.GetTempPath(), "obdatec-test-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
         AppDomain.CurrentDomain.SetData("DataDirectory", dir)
+        mLast = dir
         Return dir
     End Function
 

@@ -196,9 +196,14 @@ Public NotInheritable Class JetEngine
         End SyncLock
     End Sub
 
-    ''' <summary>初期データの '|DataDirectory|\…' をこの環境のフォルダにする</summary>
+    ''' <summary>初期データの '|DataDirectory|\…' をこの環境のフォルダにする（フォルダも作る）</summary>
     Private Shared Function ExpandDataDirectoryValues(ByVal sql As String) As String
-        Return Regex.Replace(sql, "\|DataDirectory\|[^']*", Function(m) ExpandPath(m.Value).Replace("'", "''"))
+        Return Regex.Replace(sql, "(?<=')\|DataDirectory\|[^']*",
+            Function(m)
+                Dim folder As String = ExpandPath(m.Value)
+                Directory.CreateDirectory(folder)
+                Return folder.Replace("'", "''")
+            End Function)
     End Function
 
 #End Region

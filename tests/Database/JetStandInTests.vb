@@ -16,6 +16,7 @@ Public Class JetStandInTests
         Dim dir As String = CStr(AppDomain.CurrentDomain.GetData("DataDirectory"))
         Dim folder As String = clsAppConfig.Getシステム設定("送受信", "送信フォルダ")
         Assert.Equal(IO.Path.Combine(dir, "Data", "送受信", "送信"), folder)
+        Assert.True(IO.Directory.Exists(folder))
         Assert.True(IO.File.Exists(IO.Path.Combine(dir, "Data", "BMS.mdb")))
         ' A key that is not there reads as empty, as the callers test for.
         Assert.Equal("", clsAppConfig.Getシステム設定("送受信", "無いコード"))

@@ -1,5 +1,6 @@
 -- First rows of the program's database (run after schema.sql when the database file is created).
--- '|DataDirectory|\…' values are made into folders under the program's data folder by the Jet stand-in.
+-- Folder values that start with the DataDirectory marker become folders under the program's data folder
+-- (created with the database by the Jet stand-in).
 
 -- システム設定: the keys the program reads (区分名称, コード_値 → 内容).
 INSERT INTO [システム設定] ([区分名称], [コード_値], [内容]) VALUES
