@@ -49,6 +49,10 @@ Public NotInheritable Class JetSqlRewriter
         "AND", "OR", "NOT", "IN", "ON", "WHERE", "SELECT", "FROM", "JOIN", "AS", "WHEN", "THEN", "ELSE", "BY",
         "VALUES", "SET", "EXISTS", "HAVING", "LIKE", "BETWEEN", "INTO", "UNION", "IS"}
 
+    ''' <summary>Access の関数 → 登録した関数の名前</summary>
+    Private Shared ReadOnly mFunctions As New Dictionary(Of String, String) From {
+        {"ISNULL", "JETISNULL"}, {"SWITCH", "JETSWITCH"}, {"FORMAT", "JETFORMAT"}, {"NOW", "JETNOW"}}
+
     Private Sub New()
     End Sub
 
@@ -222,13 +226,8 @@ Public NotInheritable Class JetSqlRewriter
                     Dim isCall As Boolean = t.Kind = TK.Word AndAlso nx < seq.Count AndAlso seq(nx).Kind = TK.Group
                     Dim qualified As Boolean = pv >= 0 AndAlso IsPunct(seq(pv), ".")
                     Dim upper As String = t.Text.ToUpperInvariant()
-                    If isCall Then
-                        Select Case upper
-                            Case "ISNULL" : t.Text = "JETISNULL"
-                            Case "SWITCH" : t.Text = "JETSWITCH"
-                            Case "FORMAT" : t.Text = "JETFORMAT"
-                            Case "NOW" : t.Text = "JETNOW"
-                        End Select
+                    If isCall AndAlso mFunctions.ContainsKey(upper) Then
+                        t.Text = mFunctions(upper)
                     ElseIf t.Kind = TK.Word AndAlso Not qualified AndAlso (upper = "TRUE" OrElse upper = "FALSE") Then
                         t.Kind = TK.Num
                         t.Text = If(upper = "TRUE", "1", "0")
