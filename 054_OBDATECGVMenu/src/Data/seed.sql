@@ -19,7 +19,8 @@ INSERT INTO [システム設定] ([区分名称], [コード_値], [内容]) VAL
     ('税率', '新税率', ''),
     ('税率', '新税率適用開始日', ''),
     ('システム設定', 'TAX_CHECK', '1'),
-    -- データ種別: the data type of a file the agent sends or receives (its name up to the first dot).
+    -- データ種別: the data type id of a file the agent sends or receives (its name up to the first dot), as the
+    -- BizX client's appl_data_config.xml lists them (stubs/BizXClient/conf and the four the sosConfig tool adds).
     ('データ種別', 'POS売上（商品別集計）', 'SalesDataItem'),
     ('データ種別', '返品', 'Pur_Return'),
     ('データ種別', '返送', 'Con_Return'),
@@ -32,13 +33,13 @@ INSERT INTO [システム設定] ([区分名称], [コード_値], [内容]) VAL
     ('データ種別', '搬入予定_伝票', 'Con_Shipment'),
     ('データ種別', '納品提案', 'Pur_Replenishment'),
     ('データ種別', '搬入提案', 'Con_Replenishment'),
-    ('データ種別', '仕入計上', 'Invoice'),
+    ('データ種別', '仕入計上', 'Purchase'),
     ('データ種別', '支払案内', 'Payment'),
     ('データ種別', 'ＰＯＳ売上', 'SalesData'),
     ('データ種別', '店頭在庫', 'Inventory'),
     ('データ種別', '値札発行指示', 'PriceTag'),
     ('データ種別', '在庫需要状況', 'InventoryForecast'),
-    ('データ種別', '商品マスタ', 'CatalogueItem');
+    ('データ種別', '商品マスタ', 'CatalogItem');
 
 -- コードリスト: list names are the rows 区分 0, 番号 0 (コード = the list's 番号, 内容 = its 項目名称, as the
 -- combos look them up); the entries are 区分 0, 番号 = list. Numbers are the ones the program's SQL uses
