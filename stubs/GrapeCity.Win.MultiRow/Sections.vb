@@ -22,6 +22,18 @@ Public Class Section
         End Get
     End Property
 
+    Default Public ReadOnly Property Item(ByVal cellName As String) As Cell
+        Get
+            Return Me.Cells(cellName)
+        End Get
+    End Property
+
+    Default Public ReadOnly Property Item(ByVal cellIndex As Integer) As Cell
+        Get
+            Return Me.Cells(cellIndex)
+        End Get
+    End Property
+
     Public Property Name() As String = String.Empty
     Public Property Height() As Integer = 21
     Public Property Width() As Integer
@@ -95,18 +107,6 @@ Public Class Row
         Get
             If mGrid IsNot Nothing Then Return mGrid
             Return MyBase.GcMultiRow
-        End Get
-    End Property
-
-    Default Public ReadOnly Property Item(ByVal cellName As String) As Cell
-        Get
-            Return Me.Cells(cellName)
-        End Get
-    End Property
-
-    Default Public ReadOnly Property Item(ByVal cellIndex As Integer) As Cell
-        Get
-            Return Me.Cells(cellIndex)
         End Get
     End Property
 
