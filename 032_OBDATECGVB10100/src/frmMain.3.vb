@@ -8,8 +8,6 @@ Imports OBDATEC.FW.SystemInfo
 Partial Public Class frmMain
     Inherits OBDATEC.FW.frmBase.frmBase
 
-    '''<summary>入力モデル</summary>
-    Public Property MainModel As ClsMainModel
     'ADD START ③.3G増築対応・百貨店商品コードの入力制限掛ける対応 2015/06/26
     '***************************************************************
     ''' <summary>百貨店商品コード名</summary>

@@ -11,11 +11,6 @@ Partial Public Class frmMain
 
 
 #Region "プロパティ" '-----------------------------------------------------------
-    ''' <summary>メインモデル</summary>
-    ''' <value></value>
-    ''' <returns></returns>
-    ''' <remarks></remarks>
-    Public Property MainModel() As ClsMainModel
 
 #End Region
 

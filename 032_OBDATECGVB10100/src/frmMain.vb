@@ -49,6 +49,8 @@ Partial Public Class frmMain
             Return mMainModel
         End Get
         Set(ByVal value As ClsMainModel)
+            ' The input mode given to the constructor stays with the screen.
+            value.InputMode = mMainModel.InputMode
             mMainModel = value
         End Set
     End Property
@@ -103,6 +105,7 @@ Partial Public Class frmMain
     Public Sub New(ByVal sDTKbn As String, ByVal sInputMode As Int32)
 
         mMainModel.InputMode = sInputMode
+        mMainModel.DTKbn = sDTKbn
 
         ' この呼び出しは、Windows フォーム デザイナで必要です。
         InitializeComponent()
@@ -161,6 +164,7 @@ Partial Public Class frmMain
 
         Dim oDept As New clsDeptInfo
         oDept.LoadDeptInfo()
+        oDeptInfo = oDept
         Lbl_Hinbetsu.Text = oDept.GetHinbetsu(Cmb_Company.SelectedDeptGLN)
 
         '初期選択処理
