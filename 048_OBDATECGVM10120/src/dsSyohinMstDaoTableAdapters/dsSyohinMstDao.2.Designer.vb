@@ -1,4 +1,4 @@
-Option Strict Off
+﻿Option Strict Off
 Option Explicit On
 
 Namespace dsSyohinMstDaoTableAdapters
@@ -99,26 +99,26 @@ Namespace dsSyohinMstDaoTableAdapters
         ''' <summary>
         ''' 存在チェック用件数取得
         ''' </summary>
-        Public Function GetCountByPk(ByVal pintRowIndex As Integer) As Integer
+        Public Function GetCountByPk(ByVal pintRowIndex As Integer) As Integer Implements OBDATEC.FW.DBUtil.ILoopControllable.GetCountByPk
             Dim drw As dsSyohinMstDao.商品マスタ_カタログ_型番Row
             drw = Me.moUpdateTbl.Rows(pintRowIndex)
             Return Me.GetDataBy(drw.取引先型番).Rows.Count
         End Function
 
-        Public Function GetCountTargetRows() As Integer
+        Public Function GetCountTargetRows() As Integer Implements OBDATEC.FW.DBUtil.ILoopControllable.GetCountTargetRows
             Return Me.moUpdateTbl.Rows.Count
         End Function
 
-        Public Function BeginTransaction() As System.Data.OleDb.OleDbTransaction
+        Public Function BeginTransaction() As System.Data.Common.DbTransaction Implements OBDATEC.FW.DBUtil.ILoopControllable.BeginTransaction
             Transaction = Me.Connection.BeginTransaction
             Return Transaction
         End Function
 
-        Public Sub CloseConnection()
+        Public Sub CloseConnection() Implements OBDATEC.FW.DBUtil.ILoopControllable.CloseConnection
             Me.Connection.Close()
         End Sub
 
-        Public Sub OpenConnection()
+        Public Sub OpenConnection() Implements OBDATEC.FW.DBUtil.ILoopControllable.OpenConnection
             Me.Connection.Open()
         End Sub
 
@@ -126,7 +126,7 @@ Namespace dsSyohinMstDaoTableAdapters
         ''' Connection　を設定コマンドを取得する。
         ''' </summary>
         ''' <returns>System.Data.OleDb.OleDbCommand を返します。</returns>
-        Public Overloads Function GetCommand() As System.Data.OleDb.OleDbCommand
+        Public Overloads Function GetCommand() As System.Data.Common.DbCommand Implements OBDATEC.FW.DBUtil.ILoopControllable.GetCommand
             Dim valCmd As System.Data.OleDb.OleDbCommand = MyBase.GetCommand()
             valCmd.Connection = Me.Connection
             Return valCmd

@@ -46,7 +46,7 @@ Namespace dsSyohinMstDaoTableAdapters
 
         End Sub
 
-        Public Function CreateUpdateSQL(ByVal pintRowNum As Integer) As String
+        Public Function CreateUpdateSQL(ByVal pintRowNum As Integer) As String Implements OBDATEC.FW.DBUtil.IUpDelInsertable.CreateUpdateSQL
 
             Dim lrowObj As dsSyohinMstDao.商品マスタ_カタログ_単品Row = moUpdateTbl.Item(pintRowNum)
             Dim strNowDate As String = FormatDateTime(Now(), DateFormat.GeneralDate)
@@ -105,7 +105,7 @@ Namespace dsSyohinMstDaoTableAdapters
 
         End Function
 
-        Public Function CreateDeleteSQL(ByVal pintRowNum As Integer) As String
+        Public Function CreateDeleteSQL(ByVal pintRowNum As Integer) As String Implements OBDATEC.FW.DBUtil.IUpDelInsertable.CreateDeleteSQL
 
             Dim lrowObj As dsSyohinMstDao.商品マスタ_カタログ_単品Row = moUpdateTbl.Item(pintRowNum)
             Dim loSB As New StringBuilder()
@@ -117,7 +117,7 @@ Namespace dsSyohinMstDaoTableAdapters
             Return loSB.ToString()
         End Function
 
-        Public Function CreateInsertSQL(ByVal pintRowNum As Integer) As String
+        Public Function CreateInsertSQL(ByVal pintRowNum As Integer) As String Implements OBDATEC.FW.DBUtil.IUpDelInsertable.CreateInsertSQL
 
             Dim lrowObj As dsSyohinMstDao.商品マスタ_カタログ_単品Row = moUpdateTbl.Item(pintRowNum)
             Dim strNowDate As String = FormatDateTime(Now(), DateFormat.GeneralDate)
@@ -219,26 +219,26 @@ Namespace dsSyohinMstDaoTableAdapters
             Return loSb.ToString()
         End Function
 
-        Public Shadows Function BeginTransaction() As OleDb.OleDbTransaction
+        Public Shadows Function BeginTransaction() As System.Data.Common.DbTransaction Implements OBDATEC.FW.DBUtil.ILoopControllable.BeginTransaction
             Transaction = Connection.BeginTransaction()
             Return Transaction
         End Function
 
-        Public Shadows Sub CloseConnection()
+        Public Shadows Sub CloseConnection() Implements OBDATEC.FW.DBUtil.ILoopControllable.CloseConnection
             Connection.Close()
         End Sub
 
-        Public Shadows Sub OpenConnection()
+        Public Shadows Sub OpenConnection() Implements OBDATEC.FW.DBUtil.ILoopControllable.OpenConnection
             Connection.Open()
         End Sub
 
-        Public Shadows Function GetCommand() As OleDb.OleDbCommand
+        Public Shadows Function GetCommand() As System.Data.Common.DbCommand Implements OBDATEC.FW.DBUtil.ILoopControllable.GetCommand
             Dim loCmd As OleDb.OleDbCommand = MyBase.GetCommand()
             loCmd.Connection = Connection
             Return loCmd
         End Function
 
-        Public Function GetCountByPk(ByVal pintRowIndex As Integer) As Integer
+        Public Function GetCountByPk(ByVal pintRowIndex As Integer) As Integer Implements OBDATEC.FW.DBUtil.ILoopControllable.GetCountByPk
 
             Dim lrowObj As dsSyohinMstDao.商品マスタ_カタログ_単品Row = CType(moUpdateTbl.Item(pintRowIndex), dsSyohinMstDao.商品マスタ_カタログ_単品Row)
 
@@ -246,14 +246,14 @@ Namespace dsSyohinMstDaoTableAdapters
 
         End Function
 
-        Public Function GetCountTargetRows() As Integer
+        Public Function GetCountTargetRows() As Integer Implements OBDATEC.FW.DBUtil.ILoopControllable.GetCountTargetRows
 
             Return moUpdateTbl.Rows.Count
 
         End Function
 
 
-        Public Function GetInputJotaiKbn(ByVal pintRowNum As Integer) As Integer
+        Public Function GetInputJotaiKbn(ByVal pintRowNum As Integer) As Integer Implements OBDATEC.FW.DBUtil.IUpDelInsertable.GetInputJotaiKbn
             Dim lrowObj As dsSyohinMstDao.商品マスタ_カタログ_単品Row = CType(moUpdateTbl.Item(pintRowNum), dsSyohinMstDao.商品マスタ_カタログ_単品Row)
 
             Return lrowObj.入力状態区分
