@@ -267,7 +267,9 @@ Namespace dsDaoTableAdapters
                 For Each LTenpo As String In LTenpoValues
                     LPlaceholders.Add("?")
                 Next
-                .Append("      AND HJM.百貨店店舗ＧＬＮ IN (" + String.Join(",", LPlaceholders) + ")")
+                If LPlaceholders.Count > 0 Then
+                    .Append("      AND HJM.百貨店店舗ＧＬＮ IN (" + String.Join(",", LPlaceholders) + ")")
+                End If
 
             End With
 
@@ -384,20 +386,20 @@ Namespace dsDaoTableAdapters
 
         End Function
         
-        Public Function BeginTransaction() As System.Data.OleDb.OleDbTransaction Implements OBDATEC.FW.DBUtil.IUpDelInsertable.BeginTransaction
+        Public Shadows Function BeginTransaction() As System.Data.Common.DbTransaction Implements OBDATEC.FW.DBUtil.IUpDelInsertable.BeginTransaction
             Me.Transaction = Me.Connection.BeginTransaction
             Return Me.Transaction
         End Function
         
-        Public Sub CloseConnection() Implements OBDATEC.FW.DBUtil.IUpDelInsertable.CloseConnection
+        Public Shadows Sub CloseConnection() Implements OBDATEC.FW.DBUtil.IUpDelInsertable.CloseConnection
             Me.Connection.Close()
         End Sub
         
-        Public Sub OpenConnection() Implements OBDATEC.FW.DBUtil.IUpDelInsertable.OpenConnection
+        Public Shadows Sub OpenConnection() Implements OBDATEC.FW.DBUtil.IUpDelInsertable.OpenConnection
             Me.Connection.Open()
         End Sub
         
-        Public Overloads Function GetCommand() As System.Data.OleDb.OleDbCommand Implements OBDATEC.FW.DBUtil.IUpDelInsertable.GetCommand
+        Public Overloads Function GetCommand() As System.Data.Common.DbCommand Implements OBDATEC.FW.DBUtil.IUpDelInsertable.GetCommand
             Dim cmd As OleDb.OleDbCommand = MyBase.GetCommand
             cmd.Connection = Me.Connection
             Return cmd
@@ -423,7 +425,7 @@ Namespace dsDaoTableAdapters
 
         End Function
         
-        Public Sub SetUpdateTarget(ByVal poUpdateTbl As dsDao.品別番号マスタ全店DataTable) Implements OBDATEC.FW.DBUtil.IUpDelInsertable.SetUpdateTarget
+        Public Sub SetUpdateTarget(ByVal poUpdateTbl As dsDao.品別番号マスタ全店DataTable)
 
             moUpdateTbl = poUpdateTbl
 

@@ -1,0 +1,110 @@
+Imports Xunit
+Imports S20110 = OBDATEC.GV.S20110
+
+''' <summary>
+''' 品別番号登録 (S20110): the search over the chosen stores (none chosen: all), the check bus's rules and
+''' the update bus on a fresh database (new, edited and deleted numbers; a deleted number's uses go too).
+''' </summary>
+<Collection("WinForms")>
+Public Class S20110Test
+
+    Private Const DEPT As String = "4900000000001"
+
+    Private Shared Function Search(ByVal psTenpo As String) As S20110.clsMainModel
+        Dim oBus As New S20110.clsSearchBus(New S20110.clsMainModel With {.DeptGLN = DEPT, .TenpoGLN = psTenpo, .SearchTenpoGLN = psTenpo})
+        oBus.CsActionBus()
+        Return oBus.Model
+    End Function
+
+    Private Shared Function AddRow(ByVal poTable As S20110.dsDao.品別番号マスタ全店DataTable, ByVal pbSentaku As Boolean, ByVal piStatus As Integer,
+                                   ByVal piKeyHojo As Integer, ByVal psTenpo As String, ByVal psNo As String, ByVal psName As String) As S20110.dsDao.品別番号マスタ全店Row
+        Dim oRow As S20110.dsDao.品別番号マスタ全店Row = poTable.New品別番号マスタ全店Row()
+        oRow.選択 = pbSentaku
+        oRow.入力状態区分 = piStatus
+        oRow.主キー補助 = piKeyHojo
+        oRow.百貨店店舗ＧＬＮ = psTenpo
+        oRow.品別番号 = psNo
+        oRow.売場名称 = psName
+        poTable.Add品別番号マスタ全店Row(oRow)
+        Return oRow
+    End Function
+
+    Private Shared Sub FreshStores()
+        TestDb.Fresh()
+        TestDb.Execute("INSERT INTO 百貨店情報マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 百貨店店舗名) VALUES (?, ?, ?)", DEPT, "4900000000101", "本店")
+        TestDb.Execute("INSERT INTO 百貨店情報マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 百貨店店舗名) VALUES (?, ?, ?)", DEPT, "4900000000102", "支店")
+    End Sub
+
+    <Fact>
+    Public Sub SearchWithoutStoresShowsEveryStoreAndStoresWithoutNumbersAsDefaultRows()
+        FreshStores()
+        TestDb.Execute("INSERT INTO 品別番号マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 売場名称) VALUES (?, ?, ?, ?)", DEPT, "4900000000101", "0101", "婦人")
+
+        Dim oModel As S20110.clsMainModel = Search(String.Empty)
+        Assert.Equal(2, oModel.HinbetsuList.Count)
+        Dim oDefault As S20110.dsDao.品別番号マスタ全店Row = oModel.HinbetsuList.First(Function(r) r.百貨店店舗ＧＬＮ = "4900000000102")
+        Assert.True(oDefault.デフォルト行)
+        Assert.All(oModel.HinbetsuList, Sub(r) Assert.Equal(-1, r.入力状態区分))
+
+        Assert.Equal(1, Search("'4900000000101'").HinbetsuList.Count)
+    End Sub
+
+    <Fact>
+    Public Sub CheckBusNeedsARetailerAndOneNumberPerStoreAmongLiveRows()
+        Dim oModel As New S20110.clsMainModel
+        Dim oBus As New S20110.clsCheckBus(oModel, S20110.clsCheckBus.CheckFuncKey.PageCheck)
+        oBus.CsActionBus()
+        Assert.StartsWith("rE1016", oModel.ModelMsg)
+
+        oModel.HinbetsuList = New S20110.dsDao.品別番号マスタ全店DataTable
+        Dim oDeleted = AddRow(oModel.HinbetsuList, False, 2, 1, "4900000000101", "0101", "婦人")
+        AddRow(oModel.HinbetsuList, True, 1, 1, "4900000000101", "0101", "紳士")
+        oBus = New S20110.clsCheckBus(oModel, S20110.clsCheckBus.CheckFuncKey.Kakutei)
+        oBus.CsActionBus()
+        Assert.Equal(String.Empty, oModel.ModelMsg)
+        Assert.True(oBus.PfIsExistChangedRow())
+        Assert.True(oBus.PfIsExistCheckedRow())
+
+        oDeleted.入力状態区分 = 0
+        oBus.CsActionBus()
+        Assert.StartsWith("rE1521", oModel.ModelMsg)
+    End Sub
+
+    <Fact>
+    Public Sub UpdateBusWritesNewEditedAndDeletedNumbersAndDropsTheDeletedNumbersUses()
+        FreshStores()
+        TestDb.Execute("INSERT INTO 品別番号マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 売場名称) VALUES (?, ?, ?, ?)", DEPT, "4900000000101", "0101", "婦人")
+        TestDb.Execute("INSERT INTO 品別番号マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 売場名称) VALUES (?, ?, ?, ?)", DEPT, "4900000000101", "0102", "紳士")
+        TestDb.Execute("INSERT INTO 取引条件マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 取引条件) VALUES (?, ?, ?, ?)", DEPT, "4900000000101", "0102", "01")
+        TestDb.Execute("INSERT INTO 百貨店商品コードマスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 百貨店商品コード) VALUES (?, ?, ?, ?)", DEPT, "4900000000101", "0101", "100001")
+
+        Dim oModel As S20110.clsMainModel = Search(String.Empty)
+        Dim oList As S20110.dsDao.品別番号マスタ全店DataTable = oModel.HinbetsuList
+        Dim oEdited = oList.First(Function(r) Not r.Is品別番号Null AndAlso r.品別番号 = "0101")
+        oEdited.売場名称 = "婦人服"
+        oEdited.入力状態区分 = 0
+        Dim oDeleted = oList.First(Function(r) Not r.Is品別番号Null AndAlso r.品別番号 = "0102")
+        oDeleted.入力状態区分 = 2
+        ' The store without numbers gets one; a number typed again after its deletion is written back.
+        Dim oDefault = oList.First(Function(r) r.デフォルト行)
+        oDefault.品別番号 = "0201"
+        oDefault.売場名称 = "食品"
+        oDefault.入力状態区分 = 0
+        AddRow(oList, False, 1, 2, "4900000000101", "0102", "紳士服")
+        oModel.DeleteHinbetsuList.Add(New S20110.clsHinbetsu With {.HKigyoGLN = DEPT, .HTenpoGLN = "4900000000101", .Hinbetsu = "0102"})
+
+        Dim oBus As New S20110.clsUpdateBus(oModel)
+        oBus.CsActionBus()
+
+        Dim oRows As DataTable = TestDb.Query("SELECT 百貨店店舗ＧＬＮ, 品別番号, 売場名称 FROM 品別番号マスタ ORDER BY 百貨店店舗ＧＬＮ, 品別番号")
+        Assert.Equal(3, oRows.Rows.Count)
+        Assert.Equal("婦人服", oRows.Rows(0)("売場名称"))
+        Assert.Equal("紳士服", oRows.Rows(1)("売場名称"))
+        Assert.Equal("0201", oRows.Rows(2)("品別番号"))
+        Assert.Equal(0, TestDb.Query("SELECT * FROM 取引条件マスタ").Rows.Count)
+        Assert.Equal(1, TestDb.Query("SELECT * FROM 百貨店商品コードマスタ").Rows.Count)
+        ' The model holds the list read again.
+        Assert.Equal(3, oBus.Model.HinbetsuList.Count)
+    End Sub
+
+End Class
