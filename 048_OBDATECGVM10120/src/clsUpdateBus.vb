@@ -42,7 +42,6 @@ Public Class clsUpdateBus
             Dim oKataTbl As dsSyohinMstDao.商品マスタ_カタログ_型番DataTable = oKataTA.GetDataBy(moModel.Kataban)
             PsSetKataRow(oKataTbl(0))
             oKataTA.SetUpdateTarget(oKataTbl)
-            oUpdater.CsAddUpdateList(oKataTA, AddressOf oKataTA.getUpdateSQL)
 
             '税区分の変更：型番の全JANの小売別商品マスタを削除、その他の変更：再送信
             oProfileTargets.Add(PfTarget(Nothing, mintUpdateType = 2 OrElse mintUpdateType = 3))
@@ -62,6 +61,11 @@ Public Class clsUpdateBus
         oJanTA.SetUpdateTarget(oJanTbl)
         oJanTA.setZeikbn(moModel.ZeiKbn)
         oUpdater.CsAddDelUpsertList(oJanTA, AddressOf oJanTA.CreateUpdateSQL, AddressOf oJanTA.CreateInsertSQL, AddressOf oJanTA.CreateDeleteSQL)
+
+        '型番はJANの後（JANの存在確認は型番の税区分で売価を読むため、変更前の税区分で行う）
+        If mintUpdateType <> 0 Then
+            oUpdater.CsAddUpdateList(oKataTA, AddressOf oKataTA.getUpdateSQL)
+        End If
 
         '小売別商品マスタ
         oProfileTA.SetUpdateTarget(oProfileTargets)
