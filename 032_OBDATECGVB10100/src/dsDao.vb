@@ -5,10 +5,11 @@ Partial Class dsDao
         Implements OBDATEC.FW.CommonProc.IDtOverZeroCheckable
 
         ''' <summary>
-        ''' 必須列（登録前の明細チェック）
+        ''' 必須列（登録前の商品コードチェック・行の検証）
         ''' </summary>
+        ''' <remarks>数量は GetOverZeroColumns で登録前に調べる</remarks>
         Public Function GetNoNullColumns() As List(Of Global.System.Data.DataColumn) Implements OBDATEC.FW.CommonProc.IDtNullCheckable.GetNoNullColumns
-            Return New List(Of Global.System.Data.DataColumn) From {Me.百貨店商品コードColumn, Me.取引条件コードColumn, Me.納品提案数量Column}
+            Return New List(Of Global.System.Data.DataColumn) From {Me.百貨店商品コードColumn}
         End Function
 
         ''' <summary>
