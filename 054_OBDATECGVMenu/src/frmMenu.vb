@@ -19,6 +19,7 @@ Public Class frmMenu
         AddMenuButton(Flp_S, "S10100 環境設定", Sub() OpenScreen(New OBDATEC.GV.S10100.frmMain))
         AddMenuButton(Flp_S, "S20100 店舗情報登録", Sub() OpenScreen(New OBDATEC.GV.S20100.frmMain))
         AddMenuButton(Flp_S, "S20110 品別番号登録", Sub() OpenScreen(New OBDATEC.GV.S20110.frmMain))
+        AddMenuButton(Flp_S, "S20130 店出場所登録", Sub() OpenScreen(New OBDATEC.GV.S20130.frmMain))
         Dim oChecker As New clsMustFileChecker
         oChecker.CheckFiles()
         If Not oChecker.IsAllFileExists Then
