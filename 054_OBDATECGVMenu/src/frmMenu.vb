@@ -20,6 +20,7 @@ Public Class frmMenu
         AddMenuButton(Flp_S, "S20100 店舗情報登録", Sub() OpenScreen(New OBDATEC.GV.S20100.frmMain))
         AddMenuButton(Flp_S, "S20110 品別番号登録", Sub() OpenScreen(New OBDATEC.GV.S20110.frmMain))
         AddMenuButton(Flp_S, "S20130 店出場所登録", Sub() OpenScreen(New OBDATEC.GV.S20130.frmMain))
+        AddMenuButton(Flp_S, "S20160 販売場所登録", Sub() OpenScreen(New OBDATEC.GV.S20160.frmMain))
         Dim oChecker As New clsMustFileChecker
         oChecker.CheckFiles()
         If Not oChecker.IsAllFileExists Then
