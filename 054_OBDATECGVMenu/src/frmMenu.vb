@@ -21,6 +21,8 @@ Public Class frmMenu
         AddMenuButton(Flp_S, "S20110 品別番号登録", Sub() OpenScreen(New OBDATEC.GV.S20110.frmMain))
         AddMenuButton(Flp_S, "S20130 店出場所登録", Sub() OpenScreen(New OBDATEC.GV.S20130.frmMain))
         AddMenuButton(Flp_S, "S20160 販売場所登録", Sub() OpenScreen(New OBDATEC.GV.S20160.frmMain))
+        AddMenuButton(Flp_S, "S20140 百貨店商品コード登録", Sub() OpenScreen(New OBDATEC.GV.S20140.frmMain))
+        AddMenuButton(Flp_S, "S20150 取引条件登録", Sub() OpenScreen(New OBDATEC.GV.S20150.frmMain))
         Dim oChecker As New clsMustFileChecker
         oChecker.CheckFiles()
         If Not oChecker.IsAllFileExists Then

@@ -1,0 +1,223 @@
+Imports OBDATEC.FW.CommonProc
+Imports OBDATEC.FW.SystemInfo
+
+''' <summary>
+''' 画面名    ：百貨店商品コード登録
+''' 説明      ：小売・店舗・品別番号を選んで百貨店商品コードマスタを一覧し、追加・変更・削除して確定する
+''' </summary>
+Public Class frmMain
+
+#Region "Field"
+
+    ''' <summary>選択のセル名</summary>
+    Private Const MRC_SENTAKU As String = "Mrc_Sentaku"
+    ''' <summary>コードのセル名</summary>
+    Private Const MRT_CODE As String = "Mrt_ShohinCd"
+
+#End Region
+
+#Region "コンストラクタ"
+
+    ''' <summary>
+    ''' コンストラクタ
+    ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+        setTitle("百貨店商品コード登録")
+    End Sub
+
+#End Region
+
+#Region "イベント"
+
+    ''' <summary>
+    ''' ロード：小売→店舗→品別番号のコンボボックスをつなぎ、一覧のコンボボックスセルを用意する
+    ''' </summary>
+    Private Sub frmMain_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        Try
+            Cmb_Dept.AddObserver(Cmb_Tenpo)
+            Cmb_Tenpo.AddObserver(Cmb_Hinbetsu)
+
+            Dim loTemplate As New tmpHsyohin
+        DirectCast(loTemplate.Row.Cells("Tcl_Cmb_TaxKbn"), OBDATEC.UserControll.Tcl_Cmb_ZeiKbn).Init()
+            Tbl_HSyohin.Template = loTemplate
+            Tbl_HSyohin.AllowUserToAddRows = False
+        Catch ex As Exception
+            CsShowExceptionMessage(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 検索ボタン
+    ''' </summary>
+    Private Sub Btn_Search_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_Search.Click
+        Try
+            WriteBtnPushLog(sender, False)
+
+            Dim loCheckBus As New clsCheckBus(PfGetFormInputModel(), 1)
+            loCheckBus.CsActionBus()
+            If CsShowModelMsg(loCheckBus.Model) <> DialogResult.OK Then
+                Exit Sub
+            End If
+
+            Dim loSearchBus As New clsSearchBus(loCheckBus.Model)
+            loSearchBus.CsActionBus()
+            PsViewModel(loSearchBus.Model)
+        Catch ex As Exception
+            CsShowExceptionMessage(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 確定ボタン
+    ''' </summary>
+    Private Sub Btn_Deside_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_Decide.Click
+        Try
+            WriteBtnPushLog(sender, False)
+
+            Dim loModel As clsMainModel = PfGetFormInputModel()
+            If loModel.HSyohinList Is Nothing Then
+                Exit Sub
+            End If
+
+            Dim loCheckBus As New clsCheckBus(loModel, 2)
+            loCheckBus.CsActionBus()
+            If CsShowModelMsg(loCheckBus.Model) <> DialogResult.OK Then
+                Exit Sub
+            End If
+
+            If CsShowQuestionMessage(clsQuestionMessage.rQ1001, String.Empty) = DialogResult.Cancel Then
+                Exit Sub
+            End If
+
+            Dim loUpdateBus As New clsUpdateBus(loCheckBus.Model)
+            loUpdateBus.CsActionBus()
+
+            CsShowInfomationMessage(clsInformationMessage.rI1005, String.Empty)
+            PsViewModel(loUpdateBus.Model)
+        Catch ex As Exception
+            CsShowExceptionMessage(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 削除ボタン：選択した行のうち、新規行は一覧から除き、登録済の行は削除（2）にする
+    ''' </summary>
+    Private Sub Btn_Delete_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_Delete.Click
+        Try
+            WriteBtnPushLog(sender, False)
+
+            If Tbl_HSyohin.DataSource Is Nothing Then
+                Exit Sub
+            End If
+
+            Dim loTable As dsDao.百貨店商品コードマスタDataTable = DirectCast(Tbl_HSyohin.DataSource, dsDao.百貨店商品コードマスタDataTable)
+            Dim loRemove As New List(Of dsDao.百貨店商品コードマスタRow)
+            Dim lbSelected As Boolean = False
+            For Each loRow As dsDao.百貨店商品コードマスタRow In loTable
+                If loRow.入力状態区分 <> 2 AndAlso Not loRow.Is選択Null AndAlso loRow.選択 Then
+                    lbSelected = True
+                    If loRow.入力状態区分 = 1 Then
+                        loRemove.Add(loRow)
+                    Else
+                        loRow.入力状態区分 = 2
+                    End If
+                End If
+            Next
+            For Each loRow As dsDao.百貨店商品コードマスタRow In loRemove
+                loTable.Remove百貨店商品コードマスタRow(loRow)
+            Next
+
+            If Not lbSelected Then
+                CsShowErrMessage(clsWarningMessage.rC1502, String.Empty)
+                Exit Sub
+            End If
+            clsMultirowUtil.CsChangeStyle(Tbl_HSyohin)
+        Catch ex As Exception
+            CsShowExceptionMessage(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' セルの値が変わったとき：読み込んだままの行を変更（0）にする（選択のチェックは除く）
+    ''' </summary>
+    Private Sub Grid_CellValueChanged(ByVal sender As Object, ByVal e As GrapeCity.Win.MultiRow.CellEventArgs) Handles Tbl_HSyohin.CellValueChanged
+        Try
+            Dim loRow As dsDao.百貨店商品コードマスタRow = PfGetBindRow(Tbl_HSyohin.Rows(e.RowIndex))
+            If loRow Is Nothing OrElse loRow.Is入力状態区分Null OrElse e.CellName = MRC_SENTAKU Then
+                Exit Sub
+            End If
+            If loRow.入力状態区分 = -1 Then
+                loRow.入力状態区分 = 0
+                clsMultirowUtil.CsChangeStyle(Tbl_HSyohin)
+            End If
+        Catch ex As Exception
+            CsShowExceptionMessage(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 閉じるとき：未確定の変更があれば確認する
+    ''' </summary>
+    Protected Overrides Function CsCheckCloseBtn() As DialogResult
+        Dim loCheckBus As New clsCheckBus(PfGetFormInputModel(), 3)
+        loCheckBus.CsActionBus()
+        If loCheckBus.Model.ModelMsg <> String.Empty Then
+            Return CsShowQuestionMessage(loCheckBus.Model.ModelMsg, String.Empty)
+        End If
+        Return DialogResult.OK
+    End Function
+
+#End Region
+
+#Region "ロジック"
+
+    ''' <summary>
+    ''' 画面の入力項目からモデルを作る
+    ''' </summary>
+    Private Function PfGetFormInputModel() As clsMainModel
+        Dim loModel As New clsMainModel
+        If Cmb_Dept.SelectedValue IsNot Nothing Then
+            loModel.DeptGLN = Cmb_Dept.SelectedValue.ToString
+        End If
+        If Cmb_Tenpo.SelectedValue IsNot Nothing Then
+            loModel.TenpoGLN = Cmb_Tenpo.SelectedValue.ToString
+        End If
+        If Cmb_Hinbetsu.SelectedValue IsNot Nothing Then
+            loModel.HinbetsuNo = Cmb_Hinbetsu.SelectedValue.ToString
+        End If
+        If Tbl_HSyohin.DataSource IsNot Nothing Then
+            loModel.HSyohinList = DirectCast(Tbl_HSyohin.DataSource, dsDao.百貨店商品コードマスタDataTable)
+        End If
+        Return loModel
+    End Function
+
+    ''' <summary>
+    ''' モデルを画面に表示する
+    ''' </summary>
+    Private Sub PsViewModel(ByVal poModel As clsMainModel)
+        Tbl_HSyohin.AllowUserToAddRows = False
+        Tbl_HSyohin.DataSource = poModel.HSyohinList
+        If poModel.HSyohinList IsNot Nothing Then
+            Tbl_HSyohin.AllowUserToAddRows = True
+        End If
+        clsMultirowUtil.CsChangeStyle(Tbl_HSyohin)
+        For Each loGcRow As GrapeCity.Win.MultiRow.Row In Tbl_HSyohin.Rows
+            Dim loRow As dsDao.百貨店商品コードマスタRow = PfGetBindRow(loGcRow)
+            If loRow IsNot Nothing AndAlso loRow.入力状態区分 = -1 Then
+                clsMultirowUtil.CsSetReadOnly(loGcRow.Cells(MRT_CODE), True)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' グリッドの行に連結したデータの行
+    ''' </summary>
+    Private Function PfGetBindRow(ByVal poGcRow As GrapeCity.Win.MultiRow.Row) As dsDao.百貨店商品コードマスタRow
+        If poGcRow Is Nothing OrElse poGcRow.DataBoundItem Is Nothing Then Return Nothing
+        Return DirectCast(DirectCast(poGcRow.DataBoundItem, DataRowView).Row, dsDao.百貨店商品コードマスタRow)
+    End Function
+
+#End Region
+
+End Class

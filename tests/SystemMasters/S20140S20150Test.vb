@@ -1,0 +1,108 @@
+Imports Xunit
+Imports S20140 = OBDATEC.GV.S20140
+Imports S20150 = OBDATEC.GV.S20150
+
+''' <summary>
+''' 百貨店商品コード (S20140) and 取引条件 (S20150): the check buses' rules and the update buses on a fresh
+''' database (new, edited and deleted rows by 入力状態区分) under one retailer, store and 品別番号.
+''' </summary>
+<Collection("WinForms")>
+Public Class S20140S20150Test
+
+    Private Const DEPT As String = "4900000000001"
+    Private Const TENPO As String = "4900000000101"
+    Private Const HIN As String = "0101"
+
+    Private Shared Function AddCode(ByVal poTable As S20140.dsDao.百貨店商品コードマスタDataTable, ByVal psCode As String, ByVal psName As String,
+                                    ByVal piStatus As Integer, Optional ByVal piKeyHojo As Integer = 1) As S20140.dsDao.百貨店商品コードマスタRow
+        Dim oRow As S20140.dsDao.百貨店商品コードマスタRow = poTable.New百貨店商品コードマスタRow()
+        oRow.百貨店商品コード = psCode
+        oRow.百貨店商品コード名称 = psName
+        oRow.税区分 = "1"
+        oRow.入力状態区分 = piStatus
+        oRow.主キー補助 = piKeyHojo
+        poTable.Add百貨店商品コードマスタRow(oRow)
+        Return oRow
+    End Function
+
+    Private Shared Function AddJoken(ByVal poTable As S20150.dsDao.取引条件マスタDataTable, ByVal psCode As String, ByVal pdRate As Decimal,
+                                     ByVal piStatus As Integer) As S20150.dsDao.取引条件マスタRow
+        Dim oRow As S20150.dsDao.取引条件マスタRow = poTable.New取引条件マスタRow()
+        oRow.取引条件 = psCode
+        oRow.取引条件名称 = "条件" & psCode
+        oRow.仕入区分 = "1"
+        oRow.原価率 = pdRate
+        oRow.入力状態区分 = piStatus
+        poTable.Add取引条件マスタRow(oRow)
+        Return oRow
+    End Function
+
+    <Fact>
+    Public Sub CheckBusesNeedTheSelectionAndNoTwoLiveRowsWithOneCode()
+        Dim oModel As New S20140.clsMainModel With {.DeptGLN = DEPT, .TenpoGLN = TENPO}
+        Dim oBus As New S20140.clsCheckBus(oModel, 1)
+        oBus.CsActionBus()
+        Assert.Equal("Cmb_Hinbetsu", oModel.ModelMsgTarget)
+
+        oModel.HSyohinList = New S20140.dsDao.百貨店商品コードマスタDataTable
+        AddCode(oModel.HSyohinList, "100001", "ブラウス", -1)
+        Dim oDeleted = AddCode(oModel.HSyohinList, "100002", "スカート", 2, 2)
+        AddCode(oModel.HSyohinList, "100002", "スカート２", 1)
+        oBus = New S20140.clsCheckBus(oModel, 2)
+        oBus.CsActionBus()
+        Assert.Equal(String.Empty, oModel.ModelMsg)
+        oDeleted.入力状態区分 = 0
+        oBus.CsActionBus()
+        Assert.StartsWith("rE1046", oModel.ModelMsg)
+        Call New S20140.clsCheckBus(oModel, 3).CsActionBus()
+        Assert.StartsWith("rQ1013", oModel.ModelMsg)
+
+        Dim oJoken As New S20150.clsMainModel With {.DeptGLN = DEPT, .TenpoGLN = TENPO, .HinbetsuNo = HIN, .TorihikiList = New S20150.dsDao.取引条件マスタDataTable}
+        AddJoken(oJoken.TorihikiList, "01", 60D, -1)
+        Dim oClose As New S20150.clsCheckBus(oJoken, 3)
+        oClose.CsActionBus()
+        Assert.Equal(String.Empty, oJoken.ModelMsg)
+        oJoken.TorihikiList(0).選択 = True
+        oClose.CsActionBus()
+        Assert.StartsWith("rQ1013", oJoken.ModelMsg)
+    End Sub
+
+    <Fact>
+    Public Sub UpdateBusesInsertUpdateAndDeleteByInputState()
+        TestDb.Fresh()
+        Dim oModel As New S20140.clsMainModel With {.DeptGLN = DEPT, .TenpoGLN = TENPO, .HinbetsuNo = HIN, .HSyohinList = New S20140.dsDao.百貨店商品コードマスタDataTable}
+        AddCode(oModel.HSyohinList, "100001", "ブラウス", 1)
+        AddCode(oModel.HSyohinList, "100002", "スカート", 1)
+        Dim oBus As New S20140.clsUpdateBus(oModel)
+        oBus.CsActionBus()
+        Dim oList = oBus.Model.HSyohinList
+        Assert.Equal(2, oList.Count)
+        oList(0).百貨店商品コード名称 = "ブラウス春"
+        oList(0).入力状態区分 = 0
+        oList(1).入力状態区分 = 2
+        Call New S20140.clsUpdateBus(oBus.Model).CsActionBus()
+        Dim oRows As DataTable = TestDb.Query("SELECT 百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 百貨店商品コード名称, 税区分 FROM 百貨店商品コードマスタ")
+        Assert.Equal(1, oRows.Rows.Count)
+        Assert.Equal("ブラウス春", oRows.Rows(0)("百貨店商品コード名称"))
+        Assert.Equal(HIN, oRows.Rows(0)("品別番号"))
+        Assert.Equal("1", oRows.Rows(0)("税区分"))
+
+        Dim oJoken As New S20150.clsMainModel With {.DeptGLN = DEPT, .TenpoGLN = TENPO, .HinbetsuNo = HIN, .TorihikiList = New S20150.dsDao.取引条件マスタDataTable}
+        AddJoken(oJoken.TorihikiList, "01", 60.5D, 1)
+        AddJoken(oJoken.TorihikiList, "02", 70D, 1)
+        Dim oJBus As New S20150.clsUpdateBus(oJoken)
+        oJBus.CsActionBus()
+        Dim oJList = oJBus.Model.TorihikiList
+        Assert.Equal(60.5D, oJList(0).原価率)
+        oJList(0).原価率 = 55D
+        oJList(0).入力状態区分 = 0
+        oJList(1).入力状態区分 = 2
+        AddJoken(oJList, "03", 65D, 1)
+        Call New S20150.clsUpdateBus(oJBus.Model).CsActionBus()
+        Dim oJRows As DataTable = TestDb.Query("SELECT 取引条件, 原価率 FROM 取引条件マスタ ORDER BY 取引条件")
+        Assert.Equal(2, oJRows.Rows.Count)
+        Assert.Equal(55D, Convert.ToDecimal(oJRows.Rows(0)("原価率")))
+        Assert.Equal("03", oJRows.Rows(1)("取引条件"))
+    End Sub
+
+End Class
