@@ -75,7 +75,7 @@ Partial Class frmMain
         '
         Me.Txt_ShiireKigyoGLN.Location = New System.Drawing.Point(175, 20)
         Me.Txt_ShiireKigyoGLN.Name = "Txt_ShiireKigyoGLN"
-        Me.Txt_ShiireKigyoGLN.Size = New System.Drawing.Size(220, 20)
+        Me.Txt_ShiireKigyoGLN.Size = New System.Drawing.Size(200, 20)
         Me.Txt_ShiireKigyoGLN.TabIndex = 0
         Me.Txt_ShiireKigyoGLN.MaxLength = 13
         '
@@ -90,7 +90,7 @@ Partial Class frmMain
         '
         Me.Txt_ShiireKigyoCd.Location = New System.Drawing.Point(175, 50)
         Me.Txt_ShiireKigyoCd.Name = "Txt_ShiireKigyoCd"
-        Me.Txt_ShiireKigyoCd.Size = New System.Drawing.Size(220, 20)
+        Me.Txt_ShiireKigyoCd.Size = New System.Drawing.Size(200, 20)
         Me.Txt_ShiireKigyoCd.TabIndex = 1
         Me.Txt_ShiireKigyoCd.MaxLength = 6
         '
@@ -105,7 +105,7 @@ Partial Class frmMain
         '
         Me.Txt_ShiireKigyoNm.Location = New System.Drawing.Point(175, 80)
         Me.Txt_ShiireKigyoNm.Name = "Txt_ShiireKigyoNm"
-        Me.Txt_ShiireKigyoNm.Size = New System.Drawing.Size(220, 20)
+        Me.Txt_ShiireKigyoNm.Size = New System.Drawing.Size(200, 20)
         Me.Txt_ShiireKigyoNm.TabIndex = 2
         Me.Txt_ShiireKigyoNm.MaxLength = 30
         '
@@ -120,7 +120,7 @@ Partial Class frmMain
         '
         Me.Txt_ShiireKigyo_J_GLN.Location = New System.Drawing.Point(175, 110)
         Me.Txt_ShiireKigyo_J_GLN.Name = "Txt_ShiireKigyo_J_GLN"
-        Me.Txt_ShiireKigyo_J_GLN.Size = New System.Drawing.Size(220, 20)
+        Me.Txt_ShiireKigyo_J_GLN.Size = New System.Drawing.Size(200, 20)
         Me.Txt_ShiireKigyo_J_GLN.TabIndex = 3
         Me.Txt_ShiireKigyo_J_GLN.MaxLength = 13
         '
@@ -135,7 +135,7 @@ Partial Class frmMain
         '
         Me.Txt_ShiireKigyo_J_Cd.Location = New System.Drawing.Point(175, 140)
         Me.Txt_ShiireKigyo_J_Cd.Name = "Txt_ShiireKigyo_J_Cd"
-        Me.Txt_ShiireKigyo_J_Cd.Size = New System.Drawing.Size(220, 20)
+        Me.Txt_ShiireKigyo_J_Cd.Size = New System.Drawing.Size(200, 20)
         Me.Txt_ShiireKigyo_J_Cd.TabIndex = 4
         Me.Txt_ShiireKigyo_J_Cd.MaxLength = 8
         '
@@ -150,7 +150,7 @@ Partial Class frmMain
         '
         Me.Txt_ShiireKigyo_J_Nm.Location = New System.Drawing.Point(175, 170)
         Me.Txt_ShiireKigyo_J_Nm.Name = "Txt_ShiireKigyo_J_Nm"
-        Me.Txt_ShiireKigyo_J_Nm.Size = New System.Drawing.Size(220, 20)
+        Me.Txt_ShiireKigyo_J_Nm.Size = New System.Drawing.Size(200, 20)
         Me.Txt_ShiireKigyo_J_Nm.TabIndex = 5
         Me.Txt_ShiireKigyo_J_Nm.MaxLength = 30
         '
@@ -165,7 +165,7 @@ Partial Class frmMain
         '
         Me.Txt_ShukkaMotoGLN.Location = New System.Drawing.Point(175, 200)
         Me.Txt_ShukkaMotoGLN.Name = "Txt_ShukkaMotoGLN"
-        Me.Txt_ShukkaMotoGLN.Size = New System.Drawing.Size(220, 20)
+        Me.Txt_ShukkaMotoGLN.Size = New System.Drawing.Size(200, 20)
         Me.Txt_ShukkaMotoGLN.TabIndex = 6
         Me.Txt_ShukkaMotoGLN.MaxLength = 13
         '
@@ -180,7 +180,7 @@ Partial Class frmMain
         '
         Me.Cmb_ItemCategory.Location = New System.Drawing.Point(175, 230)
         Me.Cmb_ItemCategory.Name = "Cmb_ItemCategory"
-        Me.Cmb_ItemCategory.Size = New System.Drawing.Size(220, 20)
+        Me.Cmb_ItemCategory.Size = New System.Drawing.Size(200, 20)
         Me.Cmb_ItemCategory.TabIndex = 7
         '
         'Lbl_TantoushaNm
@@ -194,7 +194,7 @@ Partial Class frmMain
         '
         Me.Txt_TantoushaNm.Location = New System.Drawing.Point(175, 260)
         Me.Txt_TantoushaNm.Name = "Txt_TantoushaNm"
-        Me.Txt_TantoushaNm.Size = New System.Drawing.Size(220, 20)
+        Me.Txt_TantoushaNm.Size = New System.Drawing.Size(200, 20)
         Me.Txt_TantoushaNm.TabIndex = 8
         Me.Txt_TantoushaNm.MaxLength = 20
         '
@@ -209,110 +209,110 @@ Partial Class frmMain
         '
         Me.Txt_TelNo.Location = New System.Drawing.Point(175, 290)
         Me.Txt_TelNo.Name = "Txt_TelNo"
-        Me.Txt_TelNo.Size = New System.Drawing.Size(220, 20)
+        Me.Txt_TelNo.Size = New System.Drawing.Size(200, 20)
         Me.Txt_TelNo.TabIndex = 9
         Me.Txt_TelNo.MaxLength = 20
         '
         'Lbl_Printer_Shukka
         '
-        Me.Lbl_Printer_Shukka.Location = New System.Drawing.Point(440, 23)
+        Me.Lbl_Printer_Shukka.Location = New System.Drawing.Point(420, 23)
         Me.Lbl_Printer_Shukka.Name = "Lbl_Printer_Shukka"
         Me.Lbl_Printer_Shukka.Size = New System.Drawing.Size(150, 20)
         Me.Lbl_Printer_Shukka.Text = "出荷明細書プリンタ"
         '
         'Cmb_Printer_Shukka
         '
-        Me.Cmb_Printer_Shukka.Location = New System.Drawing.Point(595, 20)
+        Me.Cmb_Printer_Shukka.Location = New System.Drawing.Point(575, 20)
         Me.Cmb_Printer_Shukka.Name = "Cmb_Printer_Shukka"
-        Me.Cmb_Printer_Shukka.Size = New System.Drawing.Size(220, 20)
+        Me.Cmb_Printer_Shukka.Size = New System.Drawing.Size(200, 20)
         Me.Cmb_Printer_Shukka.TabIndex = 10
         '
         'Lbl_Printer_Fukusha
         '
-        Me.Lbl_Printer_Fukusha.Location = New System.Drawing.Point(440, 53)
+        Me.Lbl_Printer_Fukusha.Location = New System.Drawing.Point(420, 53)
         Me.Lbl_Printer_Fukusha.Name = "Lbl_Printer_Fukusha"
         Me.Lbl_Printer_Fukusha.Size = New System.Drawing.Size(150, 20)
         Me.Lbl_Printer_Fukusha.Text = "複写式伝票プリンタ"
         '
         'Cmb_Printer_Fukusha
         '
-        Me.Cmb_Printer_Fukusha.Location = New System.Drawing.Point(595, 50)
+        Me.Cmb_Printer_Fukusha.Location = New System.Drawing.Point(575, 50)
         Me.Cmb_Printer_Fukusha.Name = "Cmb_Printer_Fukusha"
-        Me.Cmb_Printer_Fukusha.Size = New System.Drawing.Size(220, 20)
+        Me.Cmb_Printer_Fukusha.Size = New System.Drawing.Size(200, 20)
         Me.Cmb_Printer_Fukusha.TabIndex = 11
         '
         'Lbl_DenpyoDataKeep
         '
-        Me.Lbl_DenpyoDataKeep.Location = New System.Drawing.Point(440, 83)
+        Me.Lbl_DenpyoDataKeep.Location = New System.Drawing.Point(420, 83)
         Me.Lbl_DenpyoDataKeep.Name = "Lbl_DenpyoDataKeep"
         Me.Lbl_DenpyoDataKeep.Size = New System.Drawing.Size(150, 20)
         Me.Lbl_DenpyoDataKeep.Text = "伝票データ保存期間"
         '
         'Txt_DenpyoDataKeep
         '
-        Me.Txt_DenpyoDataKeep.Location = New System.Drawing.Point(595, 80)
+        Me.Txt_DenpyoDataKeep.Location = New System.Drawing.Point(575, 80)
         Me.Txt_DenpyoDataKeep.Name = "Txt_DenpyoDataKeep"
-        Me.Txt_DenpyoDataKeep.Size = New System.Drawing.Size(220, 20)
+        Me.Txt_DenpyoDataKeep.Size = New System.Drawing.Size(200, 20)
         Me.Txt_DenpyoDataKeep.TabIndex = 12
         Me.Txt_DenpyoDataKeep.MaxLength = 3
         '
         'Lbl_JouhouDataKeep
         '
-        Me.Lbl_JouhouDataKeep.Location = New System.Drawing.Point(440, 113)
+        Me.Lbl_JouhouDataKeep.Location = New System.Drawing.Point(420, 113)
         Me.Lbl_JouhouDataKeep.Name = "Lbl_JouhouDataKeep"
         Me.Lbl_JouhouDataKeep.Size = New System.Drawing.Size(150, 20)
         Me.Lbl_JouhouDataKeep.Text = "情報系データ保存期間"
         '
         'Txt_JouhouDataKeep
         '
-        Me.Txt_JouhouDataKeep.Location = New System.Drawing.Point(595, 110)
+        Me.Txt_JouhouDataKeep.Location = New System.Drawing.Point(575, 110)
         Me.Txt_JouhouDataKeep.Name = "Txt_JouhouDataKeep"
-        Me.Txt_JouhouDataKeep.Size = New System.Drawing.Size(220, 20)
+        Me.Txt_JouhouDataKeep.Size = New System.Drawing.Size(200, 20)
         Me.Txt_JouhouDataKeep.TabIndex = 13
         Me.Txt_JouhouDataKeep.MaxLength = 3
         '
         'Lbl_TaxNow
         '
-        Me.Lbl_TaxNow.Location = New System.Drawing.Point(440, 143)
+        Me.Lbl_TaxNow.Location = New System.Drawing.Point(420, 143)
         Me.Lbl_TaxNow.Name = "Lbl_TaxNow"
         Me.Lbl_TaxNow.Size = New System.Drawing.Size(150, 20)
         Me.Lbl_TaxNow.Text = "現行税率"
         '
         'Txt_TaxNow
         '
-        Me.Txt_TaxNow.Location = New System.Drawing.Point(595, 140)
+        Me.Txt_TaxNow.Location = New System.Drawing.Point(575, 140)
         Me.Txt_TaxNow.Name = "Txt_TaxNow"
-        Me.Txt_TaxNow.Size = New System.Drawing.Size(220, 20)
+        Me.Txt_TaxNow.Size = New System.Drawing.Size(200, 20)
         Me.Txt_TaxNow.TabIndex = 14
         Me.Txt_TaxNow.MaxLength = 20
         '
         'Lbl_TaxNew
         '
-        Me.Lbl_TaxNew.Location = New System.Drawing.Point(440, 173)
+        Me.Lbl_TaxNew.Location = New System.Drawing.Point(420, 173)
         Me.Lbl_TaxNew.Name = "Lbl_TaxNew"
         Me.Lbl_TaxNew.Size = New System.Drawing.Size(150, 20)
         Me.Lbl_TaxNew.Text = "新税率"
         '
         'Txt_TaxNew
         '
-        Me.Txt_TaxNew.Location = New System.Drawing.Point(595, 170)
+        Me.Txt_TaxNew.Location = New System.Drawing.Point(575, 170)
         Me.Txt_TaxNew.Name = "Txt_TaxNew"
-        Me.Txt_TaxNew.Size = New System.Drawing.Size(220, 20)
+        Me.Txt_TaxNew.Size = New System.Drawing.Size(200, 20)
         Me.Txt_TaxNew.TabIndex = 15
         Me.Txt_TaxNew.MaxLength = 20
         '
         'Lbl_TaxTekiyoubi
         '
-        Me.Lbl_TaxTekiyoubi.Location = New System.Drawing.Point(440, 203)
+        Me.Lbl_TaxTekiyoubi.Location = New System.Drawing.Point(420, 203)
         Me.Lbl_TaxTekiyoubi.Name = "Lbl_TaxTekiyoubi"
         Me.Lbl_TaxTekiyoubi.Size = New System.Drawing.Size(150, 20)
         Me.Lbl_TaxTekiyoubi.Text = "新税率適用開始日"
         '
         'Txt_TaxTekiyoubi
         '
-        Me.Txt_TaxTekiyoubi.Location = New System.Drawing.Point(595, 200)
+        Me.Txt_TaxTekiyoubi.Location = New System.Drawing.Point(575, 200)
         Me.Txt_TaxTekiyoubi.Name = "Txt_TaxTekiyoubi"
-        Me.Txt_TaxTekiyoubi.Size = New System.Drawing.Size(220, 20)
+        Me.Txt_TaxTekiyoubi.Size = New System.Drawing.Size(200, 20)
         Me.Txt_TaxTekiyoubi.TabIndex = 16
         Me.Txt_TaxTekiyoubi.MaxLength = 10
         '
