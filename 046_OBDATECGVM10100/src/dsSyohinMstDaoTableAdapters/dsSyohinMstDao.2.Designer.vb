@@ -11,7 +11,7 @@ Namespace dsSyohinMstDaoTableAdapters
 
 #Region "汎用関数"
 
-        Public Sub SetUpdateTarget(ByVal poUpdateTbl As DataTable) Implements ILoopControllable.SetUpdateTarget
+        Public Sub SetUpdateTarget(ByVal poUpdateTbl As DataTable)
             moTbl = poUpdateTbl
         End Sub
 
@@ -25,7 +25,7 @@ Namespace dsSyohinMstDaoTableAdapters
 
         End Sub
 
-        Public Function GetInsertSQL(ByVal pintRowIndex As Integer) As String Implements ILoopControllable.GetInsertSQL
+        Public Function GetInsertSQL(ByVal pintRowIndex As Integer) As String
 
             Dim article As dsSyohinMstDao.商品マスタ_カタログ_単品Row = moTbl(pintRowIndex)
 
@@ -123,7 +123,7 @@ Namespace dsSyohinMstDaoTableAdapters
             Return sb.ToString
         End Function
 
-        Public Function GetUpdateSQL(ByVal pintRowIndex As Integer) As String Implements ILoopControllable.GetUpdateSQL
+        Public Function GetUpdateSQL(ByVal pintRowIndex As Integer) As String
 
             Dim article As dsSyohinMstDao.商品マスタ_カタログ_単品Row = moTbl(pintRowIndex)
 
@@ -172,7 +172,7 @@ Namespace dsSyohinMstDaoTableAdapters
 
         End Function
 
-        Public Function BeginTransaction() As System.Data.OleDb.OleDbTransaction Implements OBDATEC.FW.DBUtil.ILoopControllable.BeginTransaction
+        Public Function BeginTransaction() As System.Data.Common.DbTransaction Implements OBDATEC.FW.DBUtil.ILoopControllable.BeginTransaction
             Transaction = Connection.BeginTransaction
             Return Transaction
         End Function
@@ -191,7 +191,7 @@ Namespace dsSyohinMstDaoTableAdapters
 
         End Function
 
-        Public Overloads Function GetCommand() As System.Data.OleDb.OleDbCommand
+        Public Overloads Function GetCommand() As System.Data.Common.DbCommand Implements OBDATEC.FW.DBUtil.ILoopControllable.GetCommand
 
             Dim lobjCmd As System.Data.OleDb.OleDbCommand
 

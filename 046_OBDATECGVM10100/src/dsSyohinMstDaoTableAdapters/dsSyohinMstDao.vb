@@ -14,7 +14,7 @@ Namespace dsSyohinMstDaoTableAdapters
         ''' The caller's dataset is replaced by a new one, so rows already in it are not kept and
         ''' ClearBeforeFill has no effect here.
         ''' </summary>
-        Public Sub Fill(ByRef pdsSyohinMst As dsSyohinMstDao, ByVal pstrGroupCd As String, _
+        Public Overloads Sub Fill(ByRef pdsSyohinMst As dsSyohinMstDao, ByVal pstrGroupCd As String, _
                                                               ByVal pstrFKatabanCd As String, _
                                                               ByVal pstrTKatabanCd As String, _
                                                               ByVal pstrMBrand As String, _
@@ -47,7 +47,7 @@ Namespace dsSyohinMstDaoTableAdapters
             pdsSyohinMst = ds
         End Sub
 
-        Public Function GetData(ByVal pstrGroupCd As String, _
+        Public Overloads Function GetData(ByVal pstrGroupCd As String, _
                        ByVal pstrFKatabanCd As String, _
                        ByVal pstrTKatabanCd As String, _
                        ByVal pstrMBrand As String, _
