@@ -382,6 +382,8 @@ Partial Class frmMain
         '
         'frmMain
         '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(794, 568)
         Me.Controls.Add(Me.Lbl_ShiireKigyoGLN)
         Me.Controls.Add(Me.Txt_ShiireKigyoGLN)
@@ -426,6 +428,9 @@ Partial Class frmMain
         Me.Controls.Add(Me.Dgv_NouhinTeianNo)
         Me.Controls.Add(Me.Btn_Deside)
         Me.Name = "frmMain"
+        Me.Btn_Close.Location = New System.Drawing.Point(692, 526)
+        Me.Btn_Close.Size = New System.Drawing.Size(90, 30)
+        Me.Controls.SetChildIndex(Me.Btn_Close, 0)
         CType(Me.Dgv_NouhinTeianNo, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()

@@ -132,12 +132,17 @@ Partial Class frmMain
         '
         'frmMain
         '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(964, 568)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.Tbl_Torihikijk)
         Me.Controls.Add(Me.Btn_Delete)
         Me.Controls.Add(Me.Btn_Decide)
         Me.Name = "frmMain"
+        Me.Btn_Close.Location = New System.Drawing.Point(862, 526)
+        Me.Btn_Close.Size = New System.Drawing.Size(90, 30)
+        Me.Controls.SetChildIndex(Me.Btn_Close, 0)
         Me.GroupBox1.ResumeLayout(False)
         Me.ResumeLayout(False)
 
