@@ -28,13 +28,13 @@ Partial Class frmMain
         '
         'Btn_Close
         '
-        Me.Btn_Close.Location = New System.Drawing.Point(1176, 662)
+        Me.Btn_Close.Location = New System.Drawing.Point(898, 558)
         '
         'Btn_Delete
         '
         Me.Btn_Delete.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Btn_Delete.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Btn_Delete.Location = New System.Drawing.Point(1076, 662)
+        Me.Btn_Delete.Location = New System.Drawing.Point(798, 558)
         Me.Btn_Delete.Name = "Btn_Delete"
         Me.Btn_Delete.Size = New System.Drawing.Size(90, 30)
         Me.Btn_Delete.TabIndex = 1
@@ -50,7 +50,7 @@ Partial Class frmMain
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Tbl_Kataban.Location = New System.Drawing.Point(12, 12)
         Me.Tbl_Kataban.Name = "Tbl_Kataban"
-        Me.Tbl_Kataban.Size = New System.Drawing.Size(1254, 640)
+        Me.Tbl_Kataban.Size = New System.Drawing.Size(976, 536)
         Me.Tbl_Kataban.TabIndex = 0
         Me.Tbl_Kataban.Template = Me.Template1
         '
@@ -58,7 +58,7 @@ Partial Class frmMain
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(1278, 704)
+        Me.ClientSize = New System.Drawing.Size(1000, 600)
         Me.Controls.Add(Me.Tbl_Kataban)
         Me.Controls.Add(Me.Btn_Delete)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)

@@ -51,7 +51,8 @@ Public Class clsUpdateBus
         oJanTbl = CType(moModel.JANList.Clone, dsSyohinMstDao.商品マスタ_カタログ_単品DataTable)
         For Each oRow As dsSyohinMstDao.商品マスタ_カタログ_単品Row In moModel.JANList
             If oRow.RowState = DataRowState.Deleted OrElse oRow.Is入力状態区分Null OrElse oRow.入力状態区分 = -1 Then Continue For
-            oJanTbl.ImportRow(oRow)
+            '画面で編集中の行は編集中の値（ItemArray）を写す
+            oJanTbl.Rows.Add(oRow.ItemArray)
             If oRow.入力状態区分 = 2 Then
                 oProfileTargets.Add(PfTarget(oRow.商品コード_ＧＴＩＮ, True))
             ElseIf oRow.入力状態区分 = 0 Then

@@ -72,7 +72,7 @@ Partial Class frmJANOp
         '
         'Btn_Close
         '
-        Me.Btn_Close.Location = New System.Drawing.Point(370, 660)
+        Me.Btn_Close.Location = New System.Drawing.Point(370, 560)
         Me.Btn_Close.TabIndex = 99
         '
         'Lbl_JANCd
@@ -91,329 +91,329 @@ Partial Class frmJANOp
         '
         'Label1
         '
-        Me.Label1.Location = New System.Drawing.Point(12, 45)
+        Me.Label1.Location = New System.Drawing.Point(12, 41)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(150, 20)
         Me.Label1.Text = "レシート商品名半角カナ"
         '
         'Txt_ReciptNHalf
         '
-        Me.Txt_ReciptNHalf.Location = New System.Drawing.Point(170, 42)
+        Me.Txt_ReciptNHalf.Location = New System.Drawing.Point(170, 38)
         Me.Txt_ReciptNHalf.Name = "Txt_ReciptNHalf"
         Me.Txt_ReciptNHalf.Size = New System.Drawing.Size(290, 19)
         Me.Txt_ReciptNHalf.TabIndex = 0
         '
         'Label2
         '
-        Me.Label2.Location = New System.Drawing.Point(12, 71)
+        Me.Label2.Location = New System.Drawing.Point(12, 63)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(150, 20)
         Me.Label2.Text = "商品単品名称"
         '
         'Txt_SyohinTanpinN
         '
-        Me.Txt_SyohinTanpinN.Location = New System.Drawing.Point(170, 68)
+        Me.Txt_SyohinTanpinN.Location = New System.Drawing.Point(170, 60)
         Me.Txt_SyohinTanpinN.Name = "Txt_SyohinTanpinN"
         Me.Txt_SyohinTanpinN.Size = New System.Drawing.Size(290, 19)
         Me.Txt_SyohinTanpinN.TabIndex = 1
         '
         'Label3
         '
-        Me.Label3.Location = New System.Drawing.Point(12, 97)
+        Me.Label3.Location = New System.Drawing.Point(12, 85)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(150, 20)
         Me.Label3.Text = "商品単品名称半角カナ"
         '
         'Txt_SyohinTanpinNHalf
         '
-        Me.Txt_SyohinTanpinNHalf.Location = New System.Drawing.Point(170, 94)
+        Me.Txt_SyohinTanpinNHalf.Location = New System.Drawing.Point(170, 82)
         Me.Txt_SyohinTanpinNHalf.Name = "Txt_SyohinTanpinNHalf"
         Me.Txt_SyohinTanpinNHalf.Size = New System.Drawing.Size(290, 19)
         Me.Txt_SyohinTanpinNHalf.TabIndex = 2
         '
         'Label4
         '
-        Me.Label4.Location = New System.Drawing.Point(12, 123)
+        Me.Label4.Location = New System.Drawing.Point(12, 107)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(150, 20)
         Me.Label4.Text = "商品属性（単品）０"
         '
         'Txt_SyohinTanpin00
         '
-        Me.Txt_SyohinTanpin00.Location = New System.Drawing.Point(170, 120)
+        Me.Txt_SyohinTanpin00.Location = New System.Drawing.Point(170, 104)
         Me.Txt_SyohinTanpin00.Name = "Txt_SyohinTanpin00"
         Me.Txt_SyohinTanpin00.Size = New System.Drawing.Size(290, 19)
         Me.Txt_SyohinTanpin00.TabIndex = 3
         '
         'Label5
         '
-        Me.Label5.Location = New System.Drawing.Point(12, 149)
+        Me.Label5.Location = New System.Drawing.Point(12, 129)
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(150, 20)
         Me.Label5.Text = "商品属性（単品）１"
         '
         'Txt_SyohinTanpin01
         '
-        Me.Txt_SyohinTanpin01.Location = New System.Drawing.Point(170, 146)
+        Me.Txt_SyohinTanpin01.Location = New System.Drawing.Point(170, 126)
         Me.Txt_SyohinTanpin01.Name = "Txt_SyohinTanpin01"
         Me.Txt_SyohinTanpin01.Size = New System.Drawing.Size(290, 19)
         Me.Txt_SyohinTanpin01.TabIndex = 4
         '
         'Label6
         '
-        Me.Label6.Location = New System.Drawing.Point(12, 175)
+        Me.Label6.Location = New System.Drawing.Point(12, 151)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(150, 20)
         Me.Label6.Text = "商品属性（単品）２"
         '
         'Txt_SyohinTanpin02
         '
-        Me.Txt_SyohinTanpin02.Location = New System.Drawing.Point(170, 172)
+        Me.Txt_SyohinTanpin02.Location = New System.Drawing.Point(170, 148)
         Me.Txt_SyohinTanpin02.Name = "Txt_SyohinTanpin02"
         Me.Txt_SyohinTanpin02.Size = New System.Drawing.Size(290, 19)
         Me.Txt_SyohinTanpin02.TabIndex = 5
         '
         'Label7
         '
-        Me.Label7.Location = New System.Drawing.Point(12, 201)
+        Me.Label7.Location = New System.Drawing.Point(12, 173)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(150, 20)
         Me.Label7.Text = "商品属性（単品）３"
         '
         'Txt_SyohinTanpin03
         '
-        Me.Txt_SyohinTanpin03.Location = New System.Drawing.Point(170, 198)
+        Me.Txt_SyohinTanpin03.Location = New System.Drawing.Point(170, 170)
         Me.Txt_SyohinTanpin03.Name = "Txt_SyohinTanpin03"
         Me.Txt_SyohinTanpin03.Size = New System.Drawing.Size(290, 19)
         Me.Txt_SyohinTanpin03.TabIndex = 6
         '
         'Label8
         '
-        Me.Label8.Location = New System.Drawing.Point(12, 227)
+        Me.Label8.Location = New System.Drawing.Point(12, 195)
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(150, 20)
         Me.Label8.Text = "商品属性（単品）４"
         '
         'Txt_SyohinTanpin04
         '
-        Me.Txt_SyohinTanpin04.Location = New System.Drawing.Point(170, 224)
+        Me.Txt_SyohinTanpin04.Location = New System.Drawing.Point(170, 192)
         Me.Txt_SyohinTanpin04.Name = "Txt_SyohinTanpin04"
         Me.Txt_SyohinTanpin04.Size = New System.Drawing.Size(290, 19)
         Me.Txt_SyohinTanpin04.TabIndex = 7
         '
         'Label9
         '
-        Me.Label9.Location = New System.Drawing.Point(12, 253)
+        Me.Label9.Location = New System.Drawing.Point(12, 217)
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(150, 20)
         Me.Label9.Text = "商品属性（単品）５"
         '
         'Txt_SyohinTanpin05
         '
-        Me.Txt_SyohinTanpin05.Location = New System.Drawing.Point(170, 250)
+        Me.Txt_SyohinTanpin05.Location = New System.Drawing.Point(170, 214)
         Me.Txt_SyohinTanpin05.Name = "Txt_SyohinTanpin05"
         Me.Txt_SyohinTanpin05.Size = New System.Drawing.Size(290, 19)
         Me.Txt_SyohinTanpin05.TabIndex = 8
         '
         'Label10
         '
-        Me.Label10.Location = New System.Drawing.Point(12, 279)
+        Me.Label10.Location = New System.Drawing.Point(12, 239)
         Me.Label10.Name = "Label10"
         Me.Label10.Size = New System.Drawing.Size(150, 20)
         Me.Label10.Text = "商品属性（単品）６"
         '
         'Txt_SyohinTanpin06
         '
-        Me.Txt_SyohinTanpin06.Location = New System.Drawing.Point(170, 276)
+        Me.Txt_SyohinTanpin06.Location = New System.Drawing.Point(170, 236)
         Me.Txt_SyohinTanpin06.Name = "Txt_SyohinTanpin06"
         Me.Txt_SyohinTanpin06.Size = New System.Drawing.Size(290, 19)
         Me.Txt_SyohinTanpin06.TabIndex = 9
         '
         'Label11
         '
-        Me.Label11.Location = New System.Drawing.Point(12, 305)
+        Me.Label11.Location = New System.Drawing.Point(12, 261)
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(150, 20)
         Me.Label11.Text = "商品属性（単品）７"
         '
         'Txt_SyohinTanpin07
         '
-        Me.Txt_SyohinTanpin07.Location = New System.Drawing.Point(170, 302)
+        Me.Txt_SyohinTanpin07.Location = New System.Drawing.Point(170, 258)
         Me.Txt_SyohinTanpin07.Name = "Txt_SyohinTanpin07"
         Me.Txt_SyohinTanpin07.Size = New System.Drawing.Size(290, 19)
         Me.Txt_SyohinTanpin07.TabIndex = 10
         '
         'Label12
         '
-        Me.Label12.Location = New System.Drawing.Point(12, 331)
+        Me.Label12.Location = New System.Drawing.Point(12, 283)
         Me.Label12.Name = "Label12"
         Me.Label12.Size = New System.Drawing.Size(150, 20)
         Me.Label12.Text = "商品属性（単品）８"
         '
         'Txt_SyohinTanpin08
         '
-        Me.Txt_SyohinTanpin08.Location = New System.Drawing.Point(170, 328)
+        Me.Txt_SyohinTanpin08.Location = New System.Drawing.Point(170, 280)
         Me.Txt_SyohinTanpin08.Name = "Txt_SyohinTanpin08"
         Me.Txt_SyohinTanpin08.Size = New System.Drawing.Size(290, 19)
         Me.Txt_SyohinTanpin08.TabIndex = 11
         '
         'Label13
         '
-        Me.Label13.Location = New System.Drawing.Point(12, 357)
+        Me.Label13.Location = New System.Drawing.Point(12, 305)
         Me.Label13.Name = "Label13"
         Me.Label13.Size = New System.Drawing.Size(150, 20)
         Me.Label13.Text = "商品属性（単品）９"
         '
         'Txt_SyohinTanpin09
         '
-        Me.Txt_SyohinTanpin09.Location = New System.Drawing.Point(170, 354)
+        Me.Txt_SyohinTanpin09.Location = New System.Drawing.Point(170, 302)
         Me.Txt_SyohinTanpin09.Name = "Txt_SyohinTanpin09"
         Me.Txt_SyohinTanpin09.Size = New System.Drawing.Size(290, 19)
         Me.Txt_SyohinTanpin09.TabIndex = 12
         '
         'Label14
         '
-        Me.Label14.Location = New System.Drawing.Point(12, 383)
+        Me.Label14.Location = New System.Drawing.Point(12, 327)
         Me.Label14.Name = "Label14"
         Me.Label14.Size = New System.Drawing.Size(150, 20)
         Me.Label14.Text = "商品属性（単品）１０"
         '
         'Txt_SyohinTanpin10
         '
-        Me.Txt_SyohinTanpin10.Location = New System.Drawing.Point(170, 380)
+        Me.Txt_SyohinTanpin10.Location = New System.Drawing.Point(170, 324)
         Me.Txt_SyohinTanpin10.Name = "Txt_SyohinTanpin10"
         Me.Txt_SyohinTanpin10.Size = New System.Drawing.Size(290, 19)
         Me.Txt_SyohinTanpin10.TabIndex = 13
         '
         'Label15
         '
-        Me.Label15.Location = New System.Drawing.Point(12, 409)
+        Me.Label15.Location = New System.Drawing.Point(12, 349)
         Me.Label15.Name = "Label15"
         Me.Label15.Size = New System.Drawing.Size(150, 20)
         Me.Label15.Text = "商品属性（単品）１１"
         '
         'Txt_SyohinTanpin11
         '
-        Me.Txt_SyohinTanpin11.Location = New System.Drawing.Point(170, 406)
+        Me.Txt_SyohinTanpin11.Location = New System.Drawing.Point(170, 346)
         Me.Txt_SyohinTanpin11.Name = "Txt_SyohinTanpin11"
         Me.Txt_SyohinTanpin11.Size = New System.Drawing.Size(290, 19)
         Me.Txt_SyohinTanpin11.TabIndex = 14
         '
         'Label16
         '
-        Me.Label16.Location = New System.Drawing.Point(12, 435)
+        Me.Label16.Location = New System.Drawing.Point(12, 371)
         Me.Label16.Name = "Label16"
         Me.Label16.Size = New System.Drawing.Size(150, 20)
         Me.Label16.Text = "商品属性（単品）１２"
         '
         'Txt_SyohinTanpin12
         '
-        Me.Txt_SyohinTanpin12.Location = New System.Drawing.Point(170, 432)
+        Me.Txt_SyohinTanpin12.Location = New System.Drawing.Point(170, 368)
         Me.Txt_SyohinTanpin12.Name = "Txt_SyohinTanpin12"
         Me.Txt_SyohinTanpin12.Size = New System.Drawing.Size(290, 19)
         Me.Txt_SyohinTanpin12.TabIndex = 15
         '
         'Label17
         '
-        Me.Label17.Location = New System.Drawing.Point(12, 461)
+        Me.Label17.Location = New System.Drawing.Point(12, 393)
         Me.Label17.Name = "Label17"
         Me.Label17.Size = New System.Drawing.Size(150, 20)
         Me.Label17.Text = "商品属性（単品）１３"
         '
         'Txt_SyohinTanpin13
         '
-        Me.Txt_SyohinTanpin13.Location = New System.Drawing.Point(170, 458)
+        Me.Txt_SyohinTanpin13.Location = New System.Drawing.Point(170, 390)
         Me.Txt_SyohinTanpin13.Name = "Txt_SyohinTanpin13"
         Me.Txt_SyohinTanpin13.Size = New System.Drawing.Size(290, 19)
         Me.Txt_SyohinTanpin13.TabIndex = 16
         '
         'Label18
         '
-        Me.Label18.Location = New System.Drawing.Point(12, 487)
+        Me.Label18.Location = New System.Drawing.Point(12, 415)
         Me.Label18.Name = "Label18"
         Me.Label18.Size = New System.Drawing.Size(150, 20)
         Me.Label18.Text = "商品属性（単品）１４"
         '
         'Txt_SyohinTanpin14
         '
-        Me.Txt_SyohinTanpin14.Location = New System.Drawing.Point(170, 484)
+        Me.Txt_SyohinTanpin14.Location = New System.Drawing.Point(170, 412)
         Me.Txt_SyohinTanpin14.Name = "Txt_SyohinTanpin14"
         Me.Txt_SyohinTanpin14.Size = New System.Drawing.Size(290, 19)
         Me.Txt_SyohinTanpin14.TabIndex = 17
         '
         'Label19
         '
-        Me.Label19.Location = New System.Drawing.Point(12, 513)
+        Me.Label19.Location = New System.Drawing.Point(12, 437)
         Me.Label19.Name = "Label19"
         Me.Label19.Size = New System.Drawing.Size(150, 20)
         Me.Label19.Text = "商品属性（単品）１５"
         '
         'Txt_SyohinTanpin15
         '
-        Me.Txt_SyohinTanpin15.Location = New System.Drawing.Point(170, 510)
+        Me.Txt_SyohinTanpin15.Location = New System.Drawing.Point(170, 434)
         Me.Txt_SyohinTanpin15.Name = "Txt_SyohinTanpin15"
         Me.Txt_SyohinTanpin15.Size = New System.Drawing.Size(290, 19)
         Me.Txt_SyohinTanpin15.TabIndex = 18
         '
         'Label20
         '
-        Me.Label20.Location = New System.Drawing.Point(12, 539)
+        Me.Label20.Location = New System.Drawing.Point(12, 459)
         Me.Label20.Name = "Label20"
         Me.Label20.Size = New System.Drawing.Size(150, 20)
         Me.Label20.Text = "商品属性（単品）１６"
         '
         'Txt_SyohinTanpin16
         '
-        Me.Txt_SyohinTanpin16.Location = New System.Drawing.Point(170, 536)
+        Me.Txt_SyohinTanpin16.Location = New System.Drawing.Point(170, 456)
         Me.Txt_SyohinTanpin16.Name = "Txt_SyohinTanpin16"
         Me.Txt_SyohinTanpin16.Size = New System.Drawing.Size(290, 19)
         Me.Txt_SyohinTanpin16.TabIndex = 19
         '
         'Label21
         '
-        Me.Label21.Location = New System.Drawing.Point(12, 565)
+        Me.Label21.Location = New System.Drawing.Point(12, 481)
         Me.Label21.Name = "Label21"
         Me.Label21.Size = New System.Drawing.Size(150, 20)
         Me.Label21.Text = "商品属性（単品）１７"
         '
         'Txt_SyohinTanpin17
         '
-        Me.Txt_SyohinTanpin17.Location = New System.Drawing.Point(170, 562)
+        Me.Txt_SyohinTanpin17.Location = New System.Drawing.Point(170, 478)
         Me.Txt_SyohinTanpin17.Name = "Txt_SyohinTanpin17"
         Me.Txt_SyohinTanpin17.Size = New System.Drawing.Size(290, 19)
         Me.Txt_SyohinTanpin17.TabIndex = 20
         '
         'Label22
         '
-        Me.Label22.Location = New System.Drawing.Point(12, 591)
+        Me.Label22.Location = New System.Drawing.Point(12, 503)
         Me.Label22.Name = "Label22"
         Me.Label22.Size = New System.Drawing.Size(150, 20)
         Me.Label22.Text = "商品属性（単品）１８"
         '
         'Txt_SyohinTanpin18
         '
-        Me.Txt_SyohinTanpin18.Location = New System.Drawing.Point(170, 588)
+        Me.Txt_SyohinTanpin18.Location = New System.Drawing.Point(170, 500)
         Me.Txt_SyohinTanpin18.Name = "Txt_SyohinTanpin18"
         Me.Txt_SyohinTanpin18.Size = New System.Drawing.Size(290, 19)
         Me.Txt_SyohinTanpin18.TabIndex = 21
         '
         'Label23
         '
-        Me.Label23.Location = New System.Drawing.Point(12, 617)
+        Me.Label23.Location = New System.Drawing.Point(12, 525)
         Me.Label23.Name = "Label23"
         Me.Label23.Size = New System.Drawing.Size(150, 20)
         Me.Label23.Text = "商品属性（単品）１９"
         '
         'Txt_SyohinTanpin19
         '
-        Me.Txt_SyohinTanpin19.Location = New System.Drawing.Point(170, 614)
+        Me.Txt_SyohinTanpin19.Location = New System.Drawing.Point(170, 522)
         Me.Txt_SyohinTanpin19.Name = "Txt_SyohinTanpin19"
         Me.Txt_SyohinTanpin19.Size = New System.Drawing.Size(290, 19)
         Me.Txt_SyohinTanpin19.TabIndex = 22
         '
         'Btn_Decision
         '
-        Me.Btn_Decision.Location = New System.Drawing.Point(270, 660)
+        Me.Btn_Decision.Location = New System.Drawing.Point(270, 560)
         Me.Btn_Decision.Name = "Btn_Decision"
         Me.Btn_Decision.Size = New System.Drawing.Size(90, 30)
         Me.Btn_Decision.TabIndex = 50
@@ -424,7 +424,7 @@ Partial Class frmJANOp
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(474, 702)
+        Me.ClientSize = New System.Drawing.Size(474, 600)
         Me.Controls.Add(Me.Lbl_JANCd)
         Me.Controls.Add(Me.Lbl_JANCd_Disp)
         Me.Controls.Add(Me.Label1)
