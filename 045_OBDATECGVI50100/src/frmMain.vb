@@ -39,7 +39,7 @@ Public Class frmMain
                 ' 0 means book stock (Rdo_Tyobo) and 1 means stocktake stock.
                 .SuuryoKbn = CInt(IIf(Rdo_Tyobo.Checked, 0, 1))
             End With
-        Else
+        ElseIf Me._oModel IsNot Nothing Then
             oResult = Me._oModel
         End If
         ' A new search, or an empty grid, always starts with no result table. Otherwise the table
