@@ -225,6 +225,8 @@ Partial Public Class frmMain
             End If
             '明細
             If Not MlcR_Denpyou.DataSource Is Nothing Then
+                ' A line typed into the new row and left by pressing the button gets its number here.
+                setRowNumber()
                 objModel.TeianList = MlcR_Denpyou.DataSource
             End If
 
