@@ -116,8 +116,8 @@ Public Class frmMain
             Dim decKekkin As Decimal = udrMeisai.数量 - decShukka
             If udrMeisai.Is欠品数量Null OrElse udrMeisai.欠品数量 <> decKekkin Then udrMeisai.欠品数量 = decKekkin
             decSuryo += decShukka
-            If Not udrMeisai.IsNull("原価") Then decGenka += CDec(udrMeisai("原価"))
-            If Not udrMeisai.IsNull("売価") Then decBaika += CDec(udrMeisai("売価"))
+            decGenka += udrMeisai.表示用_原単価 * decShukka
+            decBaika += udrMeisai.表示用_売単価 * decShukka
         Next
         mMainModel.ChangedTotalSuryo = decSuryo
         mMainModel.ChangedTotalGenka = decGenka
