@@ -115,7 +115,7 @@ Namespace dsDaoTableAdapters
             moTbl = poUpdateTbl
         End Sub
 
-        Public Overloads Function CreateDeleteSQL(ByVal pintRowNum As Integer) As String
+        Public Overloads Function CreateDeleteSQL(ByVal pintRowNum As Integer) As String Implements IUpDelInsertable.CreateDeleteSQL
 
             Dim mrow As dsDao.実績明細Row
             mrow = moTbl(pintRowNum)
@@ -131,27 +131,28 @@ Namespace dsDaoTableAdapters
 
         End Function
 
-        Public Function BeginTransaction() As OleDb.OleDbTransaction
+        Public Function BeginTransaction() As System.Data.Common.DbTransaction Implements ILoopControllable.BeginTransaction
             Me.Transaction = Me.Connection.BeginTransaction
             Return Me.Transaction
         End Function
 
-        Public Sub CloseConnection()
+        Public Sub CloseConnection() Implements ILoopControllable.CloseConnection
             Me.Connection.Close()
         End Sub
 
-        Public Function GetCommand() As System.Data.OleDb.OleDbCommand
+        Public Function GetCommand() As System.Data.Common.DbCommand Implements ILoopControllable.GetCommand
             Dim myCommand As System.Data.OleDb.OleDbCommand = MyBase.GetCommand()
             myCommand.Connection = Me.Connection
+            mCommand = myCommand
             Return myCommand
 
         End Function
 
-        Public Sub OpenConnection()
+        Public Sub OpenConnection() Implements ILoopControllable.OpenConnection
             Me.Connection.Open()
         End Sub
 
-        Public Overloads Function GetCountByPk(ByVal pintRowIndex As Integer) As Integer
+        Public Overloads Function GetCountByPk(ByVal pintRowIndex As Integer) As Integer Implements ILoopControllable.GetCountByPk
 
             Dim mrow As dsDao.実績明細Row
             mrow = moTbl(pintRowIndex)
@@ -162,13 +163,13 @@ Namespace dsDaoTableAdapters
 
         End Function
 
-        Public Function GetCountTargetRows() As Integer
+        Public Function GetCountTargetRows() As Integer Implements ILoopControllable.GetCountTargetRows
 
             Return moTbl.Rows.Count
 
         End Function
 
-        Public Overloads Function GetInputJotaiKbn(ByVal pintRowNum As Integer) As Integer
+        Public Overloads Function GetInputJotaiKbn(ByVal pintRowNum As Integer) As Integer Implements IUpDelInsertable.GetInputJotaiKbn
 
             Dim mrow As dsDao.実績明細Row
             mrow = moTbl(pintRowNum)
@@ -181,7 +182,7 @@ Namespace dsDaoTableAdapters
     End Class
 
     '2011/10/20 標準設定に合わせて修正 STA
-    <Global.System.Diagnostics.DesignerCategoryAttribute("code"), _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"), _
      Global.System.ComponentModel.ToolboxItem(True), _
      Global.System.ComponentModel.DataObjectAttribute(True), _
      Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner" & _
