@@ -15,6 +15,8 @@ Public Class frmMenu
                                                           End Sub)
         AddMenuButton(Flp_M, "M10100 商品登録", Sub() OpenScreen(New OBDATEC.GV.M10100.frmMain))
         AddMenuButton(Flp_M, "M10110 商品一覧", Sub() OpenScreen(New OBDATEC.GV.M10110.frmMain))
+        AddMenuButton(Flp_B, "B10100 納品提案入力（単品）", Sub() OpenScreen(New OBDATEC.GV.B10100.frmMain("J", OBDATEC.GV.B10100.emSysInputMode.Regist)))
+        AddMenuButton(Flp_B, "B10100 納品提案入力（ダラー）", Sub() OpenScreen(New OBDATEC.GV.B10100.frmMain("D", OBDATEC.GV.B10100.emSysInputMode.Regist)))
         AddMenuButton(Flp_M, "M30100 カラーマスタ照会/登録", Sub() OpenScreen(New OBDATEC.GV.M30100.frmMain))
         AddMenuButton(Flp_M, "M30110 サイズマスタ照会/登録", Sub() OpenScreen(New OBDATEC.GV.M30110.frmMain))
         AddMenuButton(Flp_M, "M40100 各種マスタ取込", Sub() OpenScreen(New OBDATEC.GV.M40100.frmMain))
