@@ -3,6 +3,7 @@ Imports OBDATEC.GV.I30100.clsMainModel.menGridType
 
 Public Class clsSearchBus
     Inherits OBDATEC.FW.MVCCommon.clsBaseBus(Of clsMainModel)
+    Implements OBDATEC.GV.C10130.ICSVOutput
 
     ''' <summary>処理タイプ</summary>
     Public Enum menCheckType
@@ -42,6 +43,11 @@ Public Class clsSearchBus
         End Select
 
     End Sub
+
+    ''' <summary>CSV出力データ</summary>
+    Public Function GetCSVData() As DataTable Implements OBDATEC.GV.C10130.ICSVOutput.GetCSVData
+        Return moModel.CsvData
+    End Function
 
 #Region "データ取得・整形関連"
     ''' <summary>一覧データを取得します。</summary>

@@ -520,7 +520,23 @@ CREATE TABLE [日別売上実績] (
 );
 
 CREATE TABLE [日別売上レシート集計] (
-    [売上日] DATETIME
+    [売上日] DATETIME,
+    [百貨店企業ＧＬＮ] TEXT,
+    [計上店舗ＧＬＮ] TEXT,
+    [品別番号] TEXT,
+    [商品コード] TEXT,
+    [商品コード_ＧＴＩＮ] TEXT,
+    [取引先型番] TEXT,
+    [カラー名称] TEXT,
+    [サイズ名称] TEXT,
+    [百貨店商品コード] TEXT,
+    [取引条件コード] TEXT,
+    [売上取引区分] TEXT,
+    [実売単価税抜] CURRENCY,
+    [実売単価税込] CURRENCY,
+    [合計売上数量] CURRENCY,
+    [合計実売金額税抜] CURRENCY,
+    [合計実売金額税込] CURRENCY
 );
 
 CREATE TABLE [売上商品別集計] (
