@@ -21,6 +21,7 @@ Public Class frmMenu
         AddMenuButton(Flp_M, "M30110 サイズマスタ照会/登録", Sub() OpenScreen(New OBDATEC.GV.M30110.frmMain))
         AddMenuButton(Flp_M, "M40100 各種マスタ取込", Sub() OpenScreen(New OBDATEC.GV.M40100.frmMain))
         AddMenuButton(Flp_I, "I30100 単品別日別売上照会", Sub() OpenScreen(New OBDATEC.GV.I30100.frmMain))
+        AddMenuButton(Flp_I, "I30120 売上レシート明細照会", Sub() OpenScreen(New OBDATEC.GV.I30120.frmMain))
         AddMenuButton(Flp_I, "I50100 店頭在庫照会", Sub() OpenScreen(New OBDATEC.GV.I50100.frmMain))
         AddMenuButton(Flp_S, "S10100 環境設定", Sub() OpenScreen(New OBDATEC.GV.S10100.frmMain))
         AddMenuButton(Flp_S, "S20100 店舗情報登録", Sub() OpenScreen(New OBDATEC.GV.S20100.frmMain))
