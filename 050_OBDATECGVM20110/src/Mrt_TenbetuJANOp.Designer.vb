@@ -255,7 +255,7 @@ Partial Class Mrt_TenbetuJANOp
         CellStyle12.Border = Border12
         CellStyle12.Format = ""
         CellStyle12.ImeMode = System.Windows.Forms.ImeMode.Off
-        CellStyle12.WordWrap = GrapeCity.Win.MultiRow.MultiRowTriState.Yes
+        CellStyle12.WordWrap = GrapeCity.Win.MultiRow.MultiRowTriState.[True]
         Me.Mrt_GTINKeikaku.Style = CellStyle12
         Me.Mrt_GTINKeikaku.TabIndex = 3
         '
