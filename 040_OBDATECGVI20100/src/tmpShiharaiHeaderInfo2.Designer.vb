@@ -63,7 +63,7 @@ Partial Class tmpShiharaiHeaderInfo2
         '
         'TextBoxCell4
         '
-        Me.TextBoxCell4.DataField = "今回支払高"
+        Me.TextBoxCell4.DataField = "事業者登録番号１"
         Me.TextBoxCell4.Location = New System.Drawing.Point(100, 0)
         Me.TextBoxCell4.Name = "TextBoxCell4"
         Me.TextBoxCell4.Selectable = False
@@ -87,7 +87,7 @@ Partial Class tmpShiharaiHeaderInfo2
         '
         'TextBoxCell7
         '
-        Me.TextBoxCell7.DataField = "今回支払高"
+        Me.TextBoxCell7.DataField = "事業者登録番号２"
         Me.TextBoxCell7.Location = New System.Drawing.Point(100, 21)
         Me.TextBoxCell7.Name = "TextBoxCell7"
         Me.TextBoxCell7.Selectable = False

@@ -24,6 +24,7 @@ Public Class frmMenu
         AddMenuButton(Flp_I, "I30120 売上レシート明細照会", Sub() OpenScreen(New OBDATEC.GV.I30120.frmMain))
         AddMenuButton(Flp_I, "I50100 店頭在庫照会", Sub() OpenScreen(New OBDATEC.GV.I50100.frmMain))
         AddMenuButton(Flp_I, "I10100 仕入計上照会", Sub() OpenScreen(New OBDATEC.GV.I10100.frmMain))
+        AddMenuButton(Flp_I, "I20100 支払案内照会", Sub() OpenScreen(New OBDATEC.GV.I20100.frmMain))
         AddMenuButton(Flp_S, "S10100 環境設定", Sub() OpenScreen(New OBDATEC.GV.S10100.frmMain))
         AddMenuButton(Flp_S, "S20100 店舗情報登録", Sub() OpenScreen(New OBDATEC.GV.S20100.frmMain))
         AddMenuButton(Flp_S, "S20110 品別番号登録", Sub() OpenScreen(New OBDATEC.GV.S20110.frmMain))
