@@ -26,6 +26,7 @@ Partial Class frmMain
         Me.Gbx_SearchCatalog = New System.Windows.Forms.GroupBox()
         Me.Btn_GroupSelect = New System.Windows.Forms.Button()
         Me.Btn_SearchCatalog = New System.Windows.Forms.Button()
+        Me.Btn_TenpoSelect = New System.Windows.Forms.Button()
         Me.Lbl_Company = New System.Windows.Forms.Label()
         Me.Cmb_Size = New OBDATEC.UserControll.Cmb_Size()
         Me.Cmb_Depart = New OBDATEC.UserControll.Cmb_Company()
@@ -76,6 +77,7 @@ Partial Class frmMain
         Me.Gbx_SearchCatalog.BackColor = System.Drawing.Color.Transparent
         Me.Gbx_SearchCatalog.Controls.Add(Me.Btn_GroupSelect)
         Me.Gbx_SearchCatalog.Controls.Add(Me.Btn_SearchCatalog)
+        Me.Gbx_SearchCatalog.Controls.Add(Me.Btn_TenpoSelect)
         Me.Gbx_SearchCatalog.Controls.Add(Me.Lbl_Company)
         Me.Gbx_SearchCatalog.Controls.Add(Me.Cmb_Size)
         Me.Gbx_SearchCatalog.Controls.Add(Me.Cmb_Depart)
@@ -117,6 +119,17 @@ Partial Class frmMain
         Me.Btn_SearchCatalog.TabIndex = 9
         Me.Btn_SearchCatalog.Text = "検索"
         Me.Btn_SearchCatalog.UseVisualStyleBackColor = False
+        '
+        'Btn_TenpoSelect
+        '
+        Me.Btn_TenpoSelect.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.Btn_TenpoSelect.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Btn_TenpoSelect.Location = New System.Drawing.Point(906, 16)
+        Me.Btn_TenpoSelect.Name = "Btn_TenpoSelect"
+        Me.Btn_TenpoSelect.Size = New System.Drawing.Size(75, 23)
+        Me.Btn_TenpoSelect.TabIndex = 10
+        Me.Btn_TenpoSelect.Text = "店舗選択"
+        Me.Btn_TenpoSelect.UseVisualStyleBackColor = False
         '
         'Lbl_Company
         '
@@ -512,6 +525,7 @@ Partial Class frmMain
     Friend WithEvents Lbl_Size As System.Windows.Forms.Label
     Friend WithEvents Cmb_Size As OBDATEC.UserControll.Cmb_Size
     Friend WithEvents Btn_SearchCatalog As System.Windows.Forms.Button
+    Friend WithEvents Btn_TenpoSelect As System.Windows.Forms.Button
     Friend WithEvents Gbx_CatalogLst As System.Windows.Forms.GroupBox
     Friend WithEvents Lbl_Company As System.Windows.Forms.Label
     Friend WithEvents Cmb_Depart As OBDATEC.UserControll.Cmb_Company

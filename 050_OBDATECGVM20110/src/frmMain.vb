@@ -678,6 +678,32 @@ Public Class frmMain
 
     End Sub
 
+    ''' <summary>
+    ''' 店舗選択ボタンクリック（小売の店舗から、小売別商品一覧に出す店舗を選ぶ）
+    ''' </summary>
+    ''' <param name="sender"></param>
+    ''' <param name="e"></param>
+    ''' <remarks>選んだ店舗は moTenpoLst に残り、次に型番を選んだときの一覧に使う</remarks>
+    Private Sub Btn_TenpoSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_TenpoSelect.Click
+
+        Dim oSelectTenpo As C10110.frmMain = Nothing
+
+        Try
+            WriteBtnPushLog(sender, False)
+
+            oSelectTenpo = New C10110.frmMain
+            oSelectTenpo.DeptCd = Cmb_Depart.SelectedDeptGLN
+            oSelectTenpo.TenpoSource = moTenpoLst
+            oSelectTenpo.ShowDialog()
+
+            moTenpoLst = oSelectTenpo.TenpoSource
+
+        Catch ex As Exception
+            CsShowExceptionMessage(ex)
+        End Try
+
+    End Sub
+
 #End Region
 
 #Region "イベント"
