@@ -227,7 +227,7 @@ Namespace dsSyohinMstDaoTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"), _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"), _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], True)> _
-        Public Overridable Function GetData() As dsSyohinMstDao.単品_型番DataTable
+        Public Overridable Overloads Function GetData() As dsSyohinMstDao.単品_型番DataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
             Dim dataTable As dsSyohinMstDao.単品_型番DataTable = New dsSyohinMstDao.単品_型番DataTable()
             Me.Adapter.Fill(dataTable)
