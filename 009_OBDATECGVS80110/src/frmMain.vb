@@ -396,6 +396,13 @@ Public Class frmMain
             ' Other exceptions, including failed CDec conversions and database errors, are shown
             ' here; the caller adds nothing further.
             Return C_例外
+        Finally
+            ' An error, a cancel or an exception after BeginTrans rolls the transaction back and
+            ' closes the connection (after CommitTrans it is already closed).
+            If aoConnection IsNot Nothing AndAlso aoConnection.State = ADODB.ObjectStateEnum.adStateOpen Then
+                aoConnection.RollbackTrans()
+                aoConnection.Close()
+            End If
         End Try
 
         Return C_OK

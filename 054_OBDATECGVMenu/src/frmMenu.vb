@@ -32,11 +32,16 @@ Public Class frmMenu
         AddMenuButton(Flp_S, "S20160 販売場所登録", Sub() OpenScreen(New OBDATEC.GV.S20160.frmMain))
         AddMenuButton(Flp_S, "S20140 百貨店商品コード登録", Sub() OpenScreen(New OBDATEC.GV.S20140.frmMain))
         AddMenuButton(Flp_S, "S20150 取引条件登録", Sub() OpenScreen(New OBDATEC.GV.S20150.frmMain))
+        AddMenuButton(Flp_S, "S80110 パターンファイル取込", Sub() OpenScreen(New OBDATEC.GV.S80110.frmMain))
         Dim oChecker As New clsMustFileChecker
         oChecker.CheckFiles()
         If Not oChecker.IsAllFileExists Then
             MessageBox.Show(clsErrorMessage.rE2038 & oChecker.NotFoundFileNm, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
+        ' 期限切れデータ削除 (S80130), at most once a day. It takes LogDir from the current folder: the program
+        ' folder, as the logger does.
+        Environment.CurrentDirectory = Application.StartupPath
+        OBDATEC.GV.S80130.DataDelete.Exec()
     End Sub
 
     ''' <summary>Adds one menu button that opens a screen or runs a tool.</summary>

@@ -471,6 +471,10 @@ Public Class Recordset
         End If
         If sql.Length > 0 Then
             Using cmd As DbCommand = JetEngine.CreateCommand(mCn.Inner, mCn.InnerTransaction, sql.ToString(), values)
+                ' テキストの列には日付の形の文字列も書いたとおりに置く（Jet と同じ）
+                For k As Integer = 0 To cols.Count - 1
+                    If mTable.FindColumn(mNames(cols(k))).Kind = JetKind.Text AndAlso TypeOf row.Values(cols(k)) Is String Then cmd.Parameters(k).Value = row.Values(cols(k))
+                Next
                 If cmd.ExecuteNonQuery() = 0 Then Throw New InvalidOperationException("更新する行が見つかりません。別のユーザーが変更した可能性があります。")
             End Using
         End If
