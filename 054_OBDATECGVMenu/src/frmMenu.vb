@@ -21,6 +21,7 @@ Public Class frmMenu
         AddMenuButton(Flp_M, "M30110 サイズマスタ照会/登録", Sub() OpenScreen(New OBDATEC.GV.M30110.frmMain))
         AddMenuButton(Flp_M, "M40100 各種マスタ取込", Sub() OpenScreen(New OBDATEC.GV.M40100.frmMain))
         AddMenuButton(Flp_I, "I30100 単品別日別売上照会", Sub() OpenScreen(New OBDATEC.GV.I30100.frmMain))
+        AddMenuButton(Flp_I, "I30110 売上商品別集計照会", Sub() OpenScreen(New OBDATEC.GV.I30110.frmMain))
         AddMenuButton(Flp_I, "I30120 売上レシート明細照会", Sub() OpenScreen(New OBDATEC.GV.I30120.frmMain))
         AddMenuButton(Flp_I, "I50100 店頭在庫照会", Sub() OpenScreen(New OBDATEC.GV.I50100.frmMain))
         AddMenuButton(Flp_I, "I10100 仕入計上照会", Sub() OpenScreen(New OBDATEC.GV.I10100.frmMain))

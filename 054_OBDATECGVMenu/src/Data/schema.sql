@@ -542,7 +542,24 @@ CREATE TABLE [日別売上レシート集計] (
 );
 
 CREATE TABLE [売上商品別集計] (
-    [売上日] DATETIME
+    [売上日] DATETIME,
+    [百貨店企業ＧＬＮ] TEXT,
+    [計上店舗ＧＬＮ] TEXT,
+    [品別番号] TEXT,
+    [百貨店商品コード] TEXT,
+    [百貨店商品補助コード] TEXT,
+    [取引条件コード] TEXT,
+    [商品コード_ＧＴＩＮ] TEXT,
+    [取引先型番] TEXT,
+    [商品名称] TEXT,
+    [カラー名称] TEXT,
+    [サイズ名称] TEXT,
+    [実売単価税抜] CURRENCY,
+    [実売単価税込] CURRENCY,
+    [売上数量] CURRENCY,
+    [実売金額税抜] CURRENCY,
+    [実売金額税込] CURRENCY,
+    [値引額] CURRENCY
 );
 
 CREATE TABLE [店頭在庫履歴] (
