@@ -23,6 +23,7 @@ Public Class frmMenu
         AddMenuButton(Flp_I, "I30100 単品別日別売上照会", Sub() OpenScreen(New OBDATEC.GV.I30100.frmMain))
         AddMenuButton(Flp_I, "I30110 売上商品別集計照会", Sub() OpenScreen(New OBDATEC.GV.I30110.frmMain))
         AddMenuButton(Flp_I, "I30120 売上レシート明細照会", Sub() OpenScreen(New OBDATEC.GV.I30120.frmMain))
+        AddMenuButton(Flp_I, "I40100 ギフト出荷照会", Sub() OpenScreen(New OBDATEC.GV.I40100.frmMain))
         AddMenuButton(Flp_I, "I50100 店頭在庫照会", Sub() OpenScreen(New OBDATEC.GV.I50100.frmMain))
         AddMenuButton(Flp_I, "I10100 仕入計上照会", Sub() OpenScreen(New OBDATEC.GV.I10100.frmMain))
         AddMenuButton(Flp_I, "I20100 支払案内照会", Sub() OpenScreen(New OBDATEC.GV.I20100.frmMain))
