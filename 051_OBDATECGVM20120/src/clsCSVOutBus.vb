@@ -11,6 +11,12 @@ Imports OBDATEC.FW.CommonProc
 ''' ------------------------------------------------------------------------
 Public Class clsCSVOutBus
     Inherits clsBaseBus(Of clsMainModel)
+    Implements OBDATEC.GV.C10130.ICSVOutput
+
+    ''' <summary>CSV 出力データ（C10130 が保存する）</summary>
+    Public Function GetCSVData() As DataTable Implements OBDATEC.GV.C10130.ICSVOutput.GetCSVData
+        Return moModel.CsvData
+    End Function
 
     ''' ------------------------------------------------------------------------
     ''' <summary>
