@@ -152,14 +152,14 @@ Partial Class frmMain
         '
         Me.Tbl_Catalog.Location = New System.Drawing.Point(8, 66)
         Me.Tbl_Catalog.Name = "Tbl_Catalog"
-        Me.Tbl_Catalog.Size = New System.Drawing.Size(984, 250)
+        Me.Tbl_Catalog.Size = New System.Drawing.Size(984, 200)
         Me.Tbl_Catalog.TabIndex = 8
         Me.Tbl_Catalog.Template = New Mrt_DispKataJAN
         Me.Tbl_Catalog.AllowUserToAddRows = False
         '
         'Btn_TenpoSelect
         '
-        Me.Btn_TenpoSelect.Location = New System.Drawing.Point(8, 322)
+        Me.Btn_TenpoSelect.Location = New System.Drawing.Point(8, 272)
         Me.Btn_TenpoSelect.Name = "Btn_TenpoSelect"
         Me.Btn_TenpoSelect.Size = New System.Drawing.Size(90, 23)
         Me.Btn_TenpoSelect.TabIndex = 9
@@ -167,9 +167,9 @@ Partial Class frmMain
         '
         'Tbl_Profile
         '
-        Me.Tbl_Profile.Location = New System.Drawing.Point(8, 350)
+        Me.Tbl_Profile.Location = New System.Drawing.Point(8, 300)
         Me.Tbl_Profile.Name = "Tbl_Profile"
-        Me.Tbl_Profile.Size = New System.Drawing.Size(984, 296)
+        Me.Tbl_Profile.Size = New System.Drawing.Size(984, 270)
         Me.Tbl_Profile.TabIndex = 10
         Me.Tbl_Profile.Template = New Mrt_InputProfile
         Me.Tbl_Profile.AllowUserToAddRows = False
@@ -177,7 +177,7 @@ Partial Class frmMain
         'Btn_Decision
         '
         Me.Btn_Decision.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Btn_Decision.Location = New System.Drawing.Point(802, 658)
+        Me.Btn_Decision.Location = New System.Drawing.Point(806, 580)
         Me.Btn_Decision.Name = "Btn_Decision"
         Me.Btn_Decision.Size = New System.Drawing.Size(90, 30)
         Me.Btn_Decision.TabIndex = 11
@@ -187,7 +187,7 @@ Partial Class frmMain
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(1000, 700)
+        Me.ClientSize = New System.Drawing.Size(1000, 620)
         Me.Controls.Add(Me.Gbx_Search)
         Me.Controls.Add(Me.Tbl_Catalog)
         Me.Controls.Add(Me.Btn_TenpoSelect)
@@ -195,6 +195,9 @@ Partial Class frmMain
         Me.Controls.Add(Me.Btn_Decision)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "frmMain"
+        Me.Btn_Close.Location = New System.Drawing.Point(902, 580)
+        Me.Btn_Close.Size = New System.Drawing.Size(90, 30)
+        Me.Controls.SetChildIndex(Me.Btn_Close, 0)
         Me.Gbx_Search.ResumeLayout(False)
         Me.Gbx_Search.PerformLayout()
         Me.ResumeLayout(False)

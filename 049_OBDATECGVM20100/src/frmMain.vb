@@ -76,8 +76,9 @@ Public Class frmMain
             oSelectTenpo = New C10110.frmMain
             oSelectTenpo.DeptCd = Cmb_Depart.SelectedDeptGLN
             oSelectTenpo.TenpoSource = moTenpoLst
+            '店舗選択は閉じるときに自身を破棄するため、閉じた時点の一覧を受け取る
+            AddHandler oSelectTenpo.FormClosed, Sub() moTenpoLst = oSelectTenpo.TenpoSource
             oSelectTenpo.ShowDialog()
-            moTenpoLst = oSelectTenpo.TenpoSource
             If moTenpoLst Is Nothing Then Exit Sub
 
             For Each oTenpo As C10110.dsDao.店舗選択テーブルRow In moTenpoLst

@@ -694,9 +694,9 @@ Public Class frmMain
             oSelectTenpo = New C10110.frmMain
             oSelectTenpo.DeptCd = Cmb_Depart.SelectedDeptGLN
             oSelectTenpo.TenpoSource = moTenpoLst
+            '店舗選択は閉じるときに自身を破棄するため、閉じた時点の一覧を受け取る
+            AddHandler oSelectTenpo.FormClosed, Sub() moTenpoLst = oSelectTenpo.TenpoSource
             oSelectTenpo.ShowDialog()
-
-            moTenpoLst = oSelectTenpo.TenpoSource
 
         Catch ex As Exception
             CsShowExceptionMessage(ex)

@@ -245,14 +245,14 @@ Partial Class frmMain
         '
         Me.Tbl_Profile.Location = New System.Drawing.Point(8, 130)
         Me.Tbl_Profile.Name = "Tbl_Profile"
-        Me.Tbl_Profile.Size = New System.Drawing.Size(984, 420)
+        Me.Tbl_Profile.Size = New System.Drawing.Size(984, 360)
         Me.Tbl_Profile.TabIndex = 24
         Me.Tbl_Profile.Template = New tplProfileList
         Me.Tbl_Profile.AllowUserToAddRows = False
         '
         'Lbl_Change
         '
-        Me.Lbl_Change.Location = New System.Drawing.Point(8, 560)
+        Me.Lbl_Change.Location = New System.Drawing.Point(8, 500)
         Me.Lbl_Change.Name = "Lbl_Change"
         Me.Lbl_Change.Size = New System.Drawing.Size(120, 18)
         Me.Lbl_Change.TabIndex = 25
@@ -260,7 +260,7 @@ Partial Class frmMain
         '
         'Lbl_Bef
         '
-        Me.Lbl_Bef.Location = New System.Drawing.Point(8, 584)
+        Me.Lbl_Bef.Location = New System.Drawing.Point(8, 527)
         Me.Lbl_Bef.Name = "Lbl_Bef"
         Me.Lbl_Bef.Size = New System.Drawing.Size(48, 18)
         Me.Lbl_Bef.TabIndex = 26
@@ -268,28 +268,28 @@ Partial Class frmMain
         '
         'Cmb_BHinbetsu
         '
-        Me.Cmb_BHinbetsu.Location = New System.Drawing.Point(60, 581)
+        Me.Cmb_BHinbetsu.Location = New System.Drawing.Point(60, 524)
         Me.Cmb_BHinbetsu.Name = "Cmb_BHinbetsu"
         Me.Cmb_BHinbetsu.Size = New System.Drawing.Size(90, 20)
         Me.Cmb_BHinbetsu.TabIndex = 27
         '
         'Cmb_BHSyohin
         '
-        Me.Cmb_BHSyohin.Location = New System.Drawing.Point(156, 581)
+        Me.Cmb_BHSyohin.Location = New System.Drawing.Point(156, 524)
         Me.Cmb_BHSyohin.Name = "Cmb_BHSyohin"
         Me.Cmb_BHSyohin.Size = New System.Drawing.Size(120, 20)
         Me.Cmb_BHSyohin.TabIndex = 28
         '
         'Cmb_BTrjk
         '
-        Me.Cmb_BTrjk.Location = New System.Drawing.Point(282, 581)
+        Me.Cmb_BTrjk.Location = New System.Drawing.Point(282, 524)
         Me.Cmb_BTrjk.Name = "Cmb_BTrjk"
         Me.Cmb_BTrjk.Size = New System.Drawing.Size(90, 20)
         Me.Cmb_BTrjk.TabIndex = 29
         '
         'Lbl_Af
         '
-        Me.Lbl_Af.Location = New System.Drawing.Point(8, 610)
+        Me.Lbl_Af.Location = New System.Drawing.Point(8, 553)
         Me.Lbl_Af.Name = "Lbl_Af"
         Me.Lbl_Af.Size = New System.Drawing.Size(48, 18)
         Me.Lbl_Af.TabIndex = 30
@@ -297,28 +297,28 @@ Partial Class frmMain
         '
         'Cmb_AHinbetsu
         '
-        Me.Cmb_AHinbetsu.Location = New System.Drawing.Point(60, 607)
+        Me.Cmb_AHinbetsu.Location = New System.Drawing.Point(60, 550)
         Me.Cmb_AHinbetsu.Name = "Cmb_AHinbetsu"
         Me.Cmb_AHinbetsu.Size = New System.Drawing.Size(90, 20)
         Me.Cmb_AHinbetsu.TabIndex = 31
         '
         'Cmb_AHSyohin
         '
-        Me.Cmb_AHSyohin.Location = New System.Drawing.Point(156, 607)
+        Me.Cmb_AHSyohin.Location = New System.Drawing.Point(156, 550)
         Me.Cmb_AHSyohin.Name = "Cmb_AHSyohin"
         Me.Cmb_AHSyohin.Size = New System.Drawing.Size(120, 20)
         Me.Cmb_AHSyohin.TabIndex = 32
         '
         'Cmb_ATrjk
         '
-        Me.Cmb_ATrjk.Location = New System.Drawing.Point(282, 607)
+        Me.Cmb_ATrjk.Location = New System.Drawing.Point(282, 550)
         Me.Cmb_ATrjk.Name = "Cmb_ATrjk"
         Me.Cmb_ATrjk.Size = New System.Drawing.Size(90, 20)
         Me.Cmb_ATrjk.TabIndex = 33
         '
         'Lbl_AYukobi
         '
-        Me.Lbl_AYukobi.Location = New System.Drawing.Point(380, 610)
+        Me.Lbl_AYukobi.Location = New System.Drawing.Point(380, 553)
         Me.Lbl_AYukobi.Name = "Lbl_AYukobi"
         Me.Lbl_AYukobi.Size = New System.Drawing.Size(60, 18)
         Me.Lbl_AYukobi.TabIndex = 34
@@ -326,14 +326,14 @@ Partial Class frmMain
         '
         'Txt_AYukobi
         '
-        Me.Txt_AYukobi.Location = New System.Drawing.Point(442, 607)
+        Me.Txt_AYukobi.Location = New System.Drawing.Point(442, 550)
         Me.Txt_AYukobi.Name = "Txt_AYukobi"
         Me.Txt_AYukobi.Size = New System.Drawing.Size(80, 19)
         Me.Txt_AYukobi.TabIndex = 35
         '
         'Btn_ChangeCd
         '
-        Me.Btn_ChangeCd.Location = New System.Drawing.Point(530, 605)
+        Me.Btn_ChangeCd.Location = New System.Drawing.Point(530, 548)
         Me.Btn_ChangeCd.Name = "Btn_ChangeCd"
         Me.Btn_ChangeCd.Size = New System.Drawing.Size(90, 23)
         Me.Btn_ChangeCd.TabIndex = 36
@@ -343,7 +343,7 @@ Partial Class frmMain
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(1000, 700)
+        Me.ClientSize = New System.Drawing.Size(1000, 620)
         Me.Controls.Add(Me.Lbl_Company)
         Me.Controls.Add(Me.Cmb_CompanyCd)
         Me.Controls.Add(Me.Lbl_Jokyo)
@@ -383,6 +383,9 @@ Partial Class frmMain
         Me.Controls.Add(Me.Btn_ChangeCd)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "frmMain"
+        Me.Btn_Close.Location = New System.Drawing.Point(902, 580)
+        Me.Btn_Close.Size = New System.Drawing.Size(90, 30)
+        Me.Controls.SetChildIndex(Me.Btn_Close, 0)
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
