@@ -27,6 +27,11 @@ Public Class clsSearchBus
                 Dim udtList As New dsDao.実績ヘダーDataTable
                 Call New dsDaoTableAdapters.実績ヘダーTableAdapter().Fill(udtList, moModel.Status, moModel.CompanyGln, moModel.ShiireKigyouGln, _
                                                                          moModel.DateType, moModel.FromDate, moModel.EndDate, moModel.DenpyouNo)
+                '選択は未選択（False）で表示する
+                For Each udrRow As dsDao.実績ヘダーRow In udtList
+                    udrRow.選択 = False
+                Next
+                udtList.AcceptChanges()
                 moModel.DenpyouList = udtList
             Case 2
                 Dim udtCsv As New dsDao.実績CsvDataTable
