@@ -15,6 +15,28 @@ Public Class frmMenu
                                                           End Sub)
         AddMenuButton(Flp_M, "M10100 商品登録", Sub() OpenScreen(New OBDATEC.GV.M10100.frmMain))
         AddMenuButton(Flp_M, "M10110 商品一覧", Sub() OpenScreen(New OBDATEC.GV.M10110.frmMain))
+        AddMenuButton(Flp_M, "M20100 小売別商品登録", Sub() OpenScreen(New OBDATEC.GV.M20100.frmMain))
+        AddMenuButton(Flp_M, "M20110 小売別商品修正", Sub() OpenScreen(New OBDATEC.GV.M20110.frmMain))
+        AddMenuButton(Flp_M, "M20120 小売別商品確認", Sub() OpenScreen(New OBDATEC.GV.M20120.frmMain))
+        ' C10110 店舗選択: the stores of the first retailer; C10120 コピー店舗選択 (its caller, a 他店舗コピー button, is not in the code): an example copying from the first store's first 品別番号.
+        AddMenuButton(Flp_C, "C10110 店舗選択", Sub()
+                                                     Dim oDept As New OBDATEC.UserControll.dsDao.百貨店企業マスタDataTable
+                                                     Call (New OBDATEC.UserControll.dsDaoTableAdapters.百貨店企業マスタTableAdapter).Fill(oDept)
+                                                     Dim oForm As New OBDATEC.GV.C10110.frmMain
+                                                     If oDept.Rows.Count > 0 Then oForm.DeptCd = oDept(0).百貨店企業ＧＬＮ
+                                                     oForm.ShowDialog()
+                                                 End Sub)
+        AddMenuButton(Flp_C, "C10120 コピー店舗選択（例）", Sub()
+                                                            Dim oHin As New OBDATEC.UserControll.dsDao.品別番号マスタDataTable
+                                                            Call (New OBDATEC.UserControll.dsDaoTableAdapters.品別番号マスタTableAdapter).Fill(oHin)
+                                                            Dim oForm As New OBDATEC.GV.C10120.frmMain
+                                                            If oHin.Rows.Count > 0 Then
+                                                                oForm.Dept = oHin(0).百貨店企業ＧＬＮ
+                                                                oForm.Ten = oHin(0).百貨店店舗ＧＬＮ
+                                                                oForm.HinbetsuNo = oHin(0).品別番号
+                                                            End If
+                                                            oForm.ShowDialog()
+                                                        End Sub)
         AddMenuButton(Flp_B, "B10100 納品提案入力（単品）", Sub() OpenScreen(New OBDATEC.GV.B10100.frmMain("J", OBDATEC.GV.B10100.emSysInputMode.Regist)))
         AddMenuButton(Flp_B, "B10100 納品提案入力（ダラー）", Sub() OpenScreen(New OBDATEC.GV.B10100.frmMain("D", OBDATEC.GV.B10100.emSysInputMode.Regist)))
         AddMenuButton(Flp_M, "M30100 カラーマスタ照会/登録", Sub() OpenScreen(New OBDATEC.GV.M30100.frmMain))
