@@ -352,9 +352,11 @@ Public Class frmSub
                         処理結果 = B90140.clsPriceTagMove.PriceTagMove(srcfile, dstfile)
 
                     Case データ種別_返品
+                        dstfile = 送受信_コピー先フォルダ & "\" & func & "." & 小売名称 & "." & Format(Now, "yyyy.MM.dd.HH.mm.ss") & ".csv"
                         処理結果 = B90150.clsPriceTagMove.PriceTagMove(srcfile, dstfile)
 
                     Case データ種別_返送
+                        dstfile = 送受信_コピー先フォルダ & "\" & func & "." & 小売名称 & "." & Format(Now, "yyyy.MM.dd.HH.mm.ss") & ".csv"
                         処理結果 = B90160.clsPriceTagMove.PriceTagMove(srcfile, dstfile)
 
 
@@ -377,6 +379,7 @@ Public Class frmSub
                         処理結果 = I90150.clsSalesDataSUpdate.SalesDataSUpdate(srcfile)
 
                     Case データ種別_店頭在庫移動
+                        dstfile = 送受信_コピー先フォルダ & "\" & func & "." & 小売名称 & "." & Format(Now, "yyyy.MM.dd.HH.mm.ss") & ".csv"
                         処理結果 = I90160.clsPriceTagMove.PriceTagMove(srcfile, dstfile)
 
                     ' RI.ReturnCode is always "A000" here, never "X000", so the file stays in the
