@@ -1,0 +1,198 @@
+Imports OBDATEC.FW.SystemInfo.clsSystemStructure
+Imports OBDATEC.FW.SystemInfo
+
+''' <summary>
+''' Receive import of 在庫需要状況 files (the translator's 在庫・売上予測受信CSV, 59 fields a line): the store
+''' stock each line reports (ship-to store, 品別番号, product, stock date) is written to 店頭在庫履歴, the
+''' rows I50100 lists; a line without a stock date is passed over.
+''' </summary>
+Public Class clsStockDemandUpdate
+
+    Private Const C_在庫需要項目数 As Long = 59
+
+    ''' <summary>
+    ''' Zero-based field positions within one CSV record. Fields 0 to 20 are not read by this class.
+    ''' </summary>
+    Private Enum 在庫需要メッセージ
+        百貨店企業ＧＬＮ = 21
+        百貨店企業コード = 22
+        百貨店企業名 = 23
+        仕入企業ＧＬＮ = 24
+        仕入企業コード = 25
+        仕入企業名 = 26
+        在庫店舗ＧＬＮ = 29
+        在庫店舗名 = 30
+        仕入区分 = 32
+        商品コード_ＧＴＩＮ = 34
+        取引先型番 = 35
+        取引先型番補助 = 36
+        品別番号 = 37
+        取引条件コード = 38
+        百貨店商品コード = 39
+        商品名称 = 40
+        商品名称半角カナ = 41
+        メーカーカラーコード = 42
+        カラー名称 = 43
+        カラー名称半角カナ = 44
+        メーカーサイズコード = 45
+        サイズ名称 = 46
+        サイズ名称半角カナ = 47
+        百貨店商品補助コード = 48
+        メーカー希望小売価格税込 = 49
+        小売指示売単価税込 = 50
+        メーカー希望小売価格税抜 = 51
+        小売指示売単価税抜 = 52
+        棚卸在庫数量 = 53
+        帳簿在庫数量 = 54
+        在庫日付 = 55
+    End Enum
+
+    ''' <summary>
+    ''' Makes two passes over the file. The first checks the field count of every record, and the
+    ''' second writes to the database in one transaction. Returns X000 on success, X001 for a wrong
+    ''' field count and X999 on an exception.
+    ''' </summary>
+    Public Shared Function StockDemandUpdate(ByVal 処理ファイル名 As String) As 処理結果
+
+        Dim Abort As Boolean = False
+        Dim RowCount As Long = 0
+        Dim ImportCount As Long = 0
+        Dim ProgressCount As Integer = 0
+        Dim CN As ADODB.Connection = Nothing
+        Dim frm As New frmProgress
+        frm.Show()
+
+        frm.Lbl_状況.Text = "在庫需要状況データチェック中"
+        frm.Refresh()
+
+        StockDemandUpdate.ExecCount = 0
+        StockDemandUpdate.ReturnCode = ""
+        StockDemandUpdate.ErrorMessage = ""
+
+        Try
+            Dim tfp As New Microsoft.VisualBasic.FileIO.TextFieldParser(処理ファイル名, System.Text.Encoding.Default)
+            tfp.TextFieldType = FileIO.FieldType.Delimited
+            tfp.SetDelimiters(",")
+
+            While Not tfp.EndOfData
+                RowCount = RowCount + 1
+                Dim Row As String() = tfp.ReadFields()
+                'レコード項目数チェック
+                If Row.Count <> C_在庫需要項目数 Then
+                    Abort = True
+                    StockDemandUpdate.ExecCount = 0
+                    StockDemandUpdate.ReturnCode = "X001"
+                    StockDemandUpdate.ErrorMessage = CStr(RowCount) & "レコード目の項目数が正しくありません。(項目数:" & Row.Count & ")"
+                    Exit While
+                End If
+                ProgressCount = ProgressCount + 1
+                If ProgressCount > 100 Then ProgressCount = 0
+                frm.pgb_進行状況.Value = ProgressCount
+                frm.pgb_進行状況.Refresh()
+            End While
+            tfp.Close()
+
+            If Abort = False Then
+                frm.Lbl_状況.Text = "在庫需要状況データ更新中"
+                frm.Refresh()
+                tfp = New Microsoft.VisualBasic.FileIO.TextFieldParser(処理ファイル名, System.Text.Encoding.Default)
+                tfp.TextFieldType = FileIO.FieldType.Delimited
+                tfp.SetDelimiters(",")
+
+                CN = New ADODB.Connection
+                CN.Open(clsAppConfig.GetDB接続文字列)
+                CN.BeginTrans()
+
+                While Not tfp.EndOfData
+                    Dim Row As String() = tfp.ReadFields()
+                    ImportCount = ImportCount + 1
+                    Fs_店頭在庫履歴更新(CN, Row)
+                    frm.pgb_進行状況.Value = CInt(ImportCount / RowCount * 100)
+                    frm.pgb_進行状況.Refresh()
+                End While
+
+                CN.CommitTrans()
+                CN.Close()
+                tfp.Close()
+
+                StockDemandUpdate.ExecCount = ImportCount
+                StockDemandUpdate.ReturnCode = "X000"
+                StockDemandUpdate.ErrorMessage = "正常終了"
+            End If
+            frm.Close()
+
+        Catch ex As Exception
+            If CN IsNot Nothing AndAlso CN.State <> 0 Then
+                CN.RollbackTrans()
+                CN.Close()
+            End If
+            frm.CsShowExceptionMessage(ex)
+            frm.Close()
+            StockDemandUpdate.ExecCount = ImportCount
+            StockDemandUpdate.ReturnCode = "X999"
+            StockDemandUpdate.ErrorMessage = "例外発生:" & ex.Message
+        End Try
+
+    End Function
+
+    ''' <summary>
+    ''' Opens an updatable recordset on SQL whose ? markers take the given values in order.
+    ''' </summary>
+    Private Shared Function Fs_レコードセット(ByVal CN As ADODB.Connection, ByVal SQLtxt As String, ByVal ParamArray 値() As Object) As ADODB.Recordset
+        Dim cmd As New ADODB.Command
+        cmd.ActiveConnection = CN
+        cmd.CommandText = SQLtxt
+        For Each v As Object In 値
+            cmd.Parameters.Append(cmd.CreateParameter("", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, 255, v))
+        Next
+        Dim resultRS As New ADODB.Recordset
+        resultRS.Open(cmd, CN, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockPessimistic)
+        Return resultRS
+    End Function
+
+    ''' <summary>A blank field is stored as Null.</summary>
+    Private Shared Function Fs_値(ByVal 項目 As String) As Object
+        If Trim(項目) = "" Then Return DBNull.Value
+        Return Trim(項目)
+    End Function
+
+
+    ''' <summary>
+    ''' Writes (or rewrites) the record's stock row. The product code is the GTIN ("J"), or the
+    ''' department store's product code where the GTIN is blank ("D").
+    ''' </summary>
+    Private Shared Sub Fs_店頭在庫履歴更新(ByVal CN As ADODB.Connection, ByVal Row As String())
+        If Trim(Row(在庫需要メッセージ.在庫日付)) = "" Then Exit Sub
+        Dim 単品ダラー区分 As String = If(Trim(Row(在庫需要メッセージ.商品コード_ＧＴＩＮ)) = "", "D", "J")
+        Dim 商品コード As String = Trim(If(単品ダラー区分 = "J", Row(在庫需要メッセージ.商品コード_ＧＴＩＮ), Row(在庫需要メッセージ.百貨店商品コード)))
+        Dim resultRS As ADODB.Recordset = Fs_レコードセット(CN, _
+            "SELECT * FROM 店頭在庫履歴 WHERE 百貨店企業ＧＬＮ = ? AND 仕入企業ＧＬＮ = ? AND 在庫店舗ＧＬＮ = ? AND 品別番号 = ? AND 商品コード = ? AND 在庫日付 = ?", _
+            Row(在庫需要メッセージ.百貨店企業ＧＬＮ), Row(在庫需要メッセージ.仕入企業ＧＬＮ), Row(在庫需要メッセージ.在庫店舗ＧＬＮ), _
+            Row(在庫需要メッセージ.品別番号), 商品コード, CDate(Row(在庫需要メッセージ.在庫日付)))
+        If resultRS.EOF Then
+            resultRS.AddNew()
+            resultRS.Fields("百貨店企業ＧＬＮ").Value = Row(在庫需要メッセージ.百貨店企業ＧＬＮ)
+            resultRS.Fields("仕入企業ＧＬＮ").Value = Row(在庫需要メッセージ.仕入企業ＧＬＮ)
+            resultRS.Fields("在庫店舗ＧＬＮ").Value = Row(在庫需要メッセージ.在庫店舗ＧＬＮ)
+            resultRS.Fields("品別番号").Value = Row(在庫需要メッセージ.品別番号)
+            resultRS.Fields("商品コード").Value = 商品コード
+            resultRS.Fields("在庫日付").Value = CDate(Row(在庫需要メッセージ.在庫日付))
+            resultRS.Fields("初回作成日").Value = Now
+        End If
+        resultRS.Fields("単品ダラー区分").Value = 単品ダラー区分
+        resultRS.Fields("帳簿在庫数量").Value = Fs_値(Row(在庫需要メッセージ.帳簿在庫数量))
+        resultRS.Fields("棚卸在庫数量").Value = Fs_値(Row(在庫需要メッセージ.棚卸在庫数量))
+        For Each 項目 As String In New String() {"百貨店企業コード", "百貨店企業名", "仕入企業コード", "仕入企業名", "在庫店舗名", "仕入区分", _
+                                                 "商品コード_ＧＴＩＮ", "取引先型番", "取引先型番補助", "取引条件コード", "百貨店商品コード", "百貨店商品補助コード", _
+                                                 "商品名称", "商品名称半角カナ", "メーカーカラーコード", "カラー名称", "カラー名称半角カナ", _
+                                                 "メーカーサイズコード", "サイズ名称", "サイズ名称半角カナ", "小売指示売単価税抜", "小売指示売単価税込", _
+                                                 "メーカー希望小売価格税抜", "メーカー希望小売価格税込"}
+            ' Each column takes the field of the same name.
+            resultRS.Fields(項目).Value = Fs_値(Row(CInt([Enum].Parse(GetType(在庫需要メッセージ), 項目))))
+        Next
+        resultRS.Fields("最終更新日").Value = Now
+        resultRS.Update()
+        resultRS.Close()
+    End Sub
+
+End Class
