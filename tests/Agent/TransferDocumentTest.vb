@@ -11,13 +11,6 @@ Public Class TransferDocumentTest
 
     Private Const StoreGLN As String = "4918711330001"
 
-    ''' <summary>
-    ''' Skipped until 026 is mended: ScriptRunner's finalizer unloads the script AppDomain, which hangs
-    ''' Mono (the agent's next Process.Start/WaitForExit never returns), and TranslateScript takes the
-    ''' script references from Assembly.Location, a shadow copy under the test host.
-    ''' </summary>
-    Private Const WaitsForTranslator As String = "026 ScriptRunner finalizer unload hangs Mono; TranslateScript references from shadow-copy Location"
-
     ''' <summary>A 納品提案 (replenishment proposal) line as B90100 writes it: 81 columns.</summary>
     Private Shared Function ReplenishmentCsv() As String
         Dim v(80) As String
@@ -38,7 +31,7 @@ Public Class TransferDocumentTest
         Return File.ReadAllText(Path.Combine(BizXTestHome.BinDir, "..", "tests", "Agent", "Data", "Pur_Order.xml"))
     End Function
 
-    <Fact(Skip:=WaitsForTranslator)>
+    <Fact>
     Public Sub SendTranslatesTheCsvAndTheClientMovesTheXmlToOutok()
         ' B90100's send: the CSV becomes <type>.<party>.U<time>.xml in out, the client takes it to outok,
         ' and the CSV goes to the bkup folder beside it.
@@ -59,7 +52,7 @@ Public Class TransferDocumentTest
         Assert.True(File.Exists(Path.Combine(send, "bkup", Path.GetFileName(csv))))
     End Sub
 
-    <Fact(Skip:=WaitsForTranslator)>
+    <Fact>
     Public Sub ReceiveTurnsTheWaitingXmlIntoACsvWithItsDataType()
         ' S80100's receive: the client brings the order waiting on the server into in; the agent names the
         ' data type from the file name, writes <type>.<GLN>.U<time>.csv into the receive folder and keeps
@@ -85,7 +78,7 @@ Public Class TransferDocumentTest
         Assert.Single(Directory.GetFiles(recv))
     End Sub
 
-    <Fact(Skip:=WaitsForTranslator)>
+    <Fact>
     Public Sub ReceiveReportsTheTranslatorCodeForAnOrderTheSchemaRejects()
         ' The translator's code comes back as "T" + 3 digits with its message; no CSV is written and the
         ' received file still leaves in for bkup.

@@ -44,8 +44,9 @@ namespace lanrinia.jallator.translate.core.csv2csv.script
         ~ScriptRunner()
         {
             // The domain is unloaded only when this object is finalized; there is no explicit
-            // dispose, so domains may pile up until a garbage collection.
-            if (!Environment.HasShutdownStarted) unloadLibrary();
+            // dispose, so domains may pile up until a garbage collection. The unload runs off the
+            // finalizer thread: Mono hangs unloading a domain from it.
+            if (!Environment.HasShutdownStarted) System.Threading.ThreadPool.QueueUserWorkItem(state => unloadLibrary());
         }
 
         /// <summary>

@@ -168,9 +168,9 @@ namespace lanrinia.jallator.translate.core.csv2csv.script
         /// assembly, so the three translate DLLs must sit beside it.
         /// </summary>
         private static string[] assemblyNames = new string[]{
-                System.IO.Path.Combine(System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location), "lanrinia.jallator.translate.common.dll"),
-                System.IO.Path.Combine(System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location), "lanrinia.jallator.translate.core.config.dll"),
-                System.IO.Path.Combine(System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location), "lanrinia.jallator.translate.core.csv2csv.dll"),
+                System.IO.Path.Combine(System.IO.Path.GetDirectoryName(new Uri(System.Reflection.Assembly.GetExecutingAssembly().CodeBase).LocalPath), "lanrinia.jallator.translate.common.dll"),
+                System.IO.Path.Combine(System.IO.Path.GetDirectoryName(new Uri(System.Reflection.Assembly.GetExecutingAssembly().CodeBase).LocalPath), "lanrinia.jallator.translate.core.config.dll"),
+                System.IO.Path.Combine(System.IO.Path.GetDirectoryName(new Uri(System.Reflection.Assembly.GetExecutingAssembly().CodeBase).LocalPath), "lanrinia.jallator.translate.core.csv2csv.dll"),
                 "mscorlib.dll",
                 "System.dll"
             };
