@@ -17,8 +17,9 @@ Public Class ReplenishmentSendTest
     End Function
 
     ''' <summary>
-    ''' Passes (A000, XML in outok) with xunit's shadow copy off (xunit.runner.json "shadowCopy": false): the
-    ''' translator (026) compiles its script against Assembly.Location, a shadow copy under the test host (T099).
+    ''' Skipped like the agent's send test: under xunit's shadow copy the translator (026) compiles its script
+    ''' against Assembly.Location, a shadow copy (T099, so the send fails); with shadow copy off
+    ''' (xunit.runner.json "shadowCopy": false) the send answers A000, but the run can hang after it.
     ''' </summary>
     <Fact(Skip:="026 TranslateScript references from the shadow-copy Location under the test host (T099)")>
     Public Sub ConfirmedProposalIsNumberedWrittenSentAndLogged()

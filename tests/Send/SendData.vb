@@ -32,8 +32,8 @@ Friend NotInheritable Class SendData
         TestDb.Execute("INSERT INTO 実績ヘダー (百貨店企業ＧＬＮ, 仕入企業ＧＬＮ, 伝票番号, 百貨店企業名, 送受信ステータス, ダラー単品区分, 納品提案番号, 発注伝票番号, 仕入区分, 納入提案日, 発注希望日, 納入指定日, 税区分, 税率) VALUES (?, ?, ?, '百貨店', ?, 'J', ?, ?, ?, ?, ?, ?, '1', 10)",
                        psGln, Shiire, psNo, piStatus, "T" & psNo, "H" & psNo, psSiireKbn, #12/1/2026#, #12/3/2026#, #12/10/2026#)
         For i As Integer = 1 To 2
-            TestDb.Execute("INSERT INTO 実績明細 (百貨店企業ＧＬＮ, 仕入企業ＧＬＮ, 伝票番号, 伝票行番号, 取引先型番, 商品名称, [商品コード_ＧＴＩＮ], 原単価税抜, 小売指示売単価税抜, 納品提案数量, 発注数量, 出荷数量) VALUES (?, ?, ?, ?, ?, ?, ?, 100, 200, ?, ?, ?)",
-                           psGln, Shiire, psNo, i, "K" & i, "商品" & i, "490000000000" & i, 4 - i, 4 - i, 4 - i)
+            TestDb.Execute("INSERT INTO 実績明細 (百貨店企業ＧＬＮ, 仕入企業ＧＬＮ, 伝票番号, 伝票行番号, 取引先型番, 商品名称, [商品コード_ＧＴＩＮ], 原単価税抜, 小売指示売単価税抜, 納品提案数量, 発注数量, 出荷数量, 発注伝票行番号) VALUES (?, ?, ?, ?, ?, ?, ?, 100, 200, ?, ?, ?, ?)",
+                           psGln, Shiire, psNo, i, "K" & i, "商品" & i, "490000000000" & i, 4 - i, 4 - i, 4 - i, i)
         Next
     End Sub
 
