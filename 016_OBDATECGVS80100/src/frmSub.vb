@@ -29,6 +29,7 @@ Public Class frmSub
     Private データ種別_店頭在庫移動 As String = String.Empty
     Private データ種別_返品 As String = String.Empty
     Private データ種別_返送 As String = String.Empty
+    Private mShown As Boolean = False
     Private スリープ秒数 As Integer = 1
     Private リトライ回数 As Integer = 3
 
@@ -89,6 +90,8 @@ Public Class frmSub
             dt.Dispose()
 
             送受信_受信フォルダ = OBDATEC.FW.SystemInfo.clsAppConfig.Getシステム設定("送受信", "受信フォルダ")
+            ' 取込んだファイル・破棄したファイルの移動先
+            System.IO.Directory.CreateDirectory(送受信_受信フォルダ & "\bkup")
             送受信_コピー先フォルダ = OBDATEC.FW.SystemInfo.clsAppConfig.Getシステム設定("送受信", "コピー先フォルダ")
 
             データ種別_発注 = OBDATEC.FW.SystemInfo.clsAppConfig.Getシステム設定("データ種別", "発注")
@@ -129,6 +132,9 @@ Public Class frmSub
     'フォーム表示後処理
     '----------------------------------------------------------------------------
     Private Sub frmSub_Shown(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Shown
+        ' Mono raises Shown again each time the receive loop makes the form visible; the receive runs once.
+        If mShown Then Exit Sub
+        mShown = True
         Try
             Call Ps_受信処理(Me.DeptMeisyo, Me.DeptGLN)
         Catch ex As Exception
@@ -352,9 +358,11 @@ Public Class frmSub
                         処理結果 = B90140.clsPriceTagMove.PriceTagMove(srcfile, dstfile)
 
                     Case データ種別_返品
+                        dstfile = 送受信_コピー先フォルダ & "\" & func & "." & 小売名称 & "." & Format(Now, "yyyy.MM.dd.HH.mm.ss") & ".csv"
                         処理結果 = B90150.clsPriceTagMove.PriceTagMove(srcfile, dstfile)
 
                     Case データ種別_返送
+                        dstfile = 送受信_コピー先フォルダ & "\" & func & "." & 小売名称 & "." & Format(Now, "yyyy.MM.dd.HH.mm.ss") & ".csv"
                         処理結果 = B90160.clsPriceTagMove.PriceTagMove(srcfile, dstfile)
 
 
@@ -377,6 +385,7 @@ Public Class frmSub
                         処理結果 = I90150.clsSalesDataSUpdate.SalesDataSUpdate(srcfile)
 
                     Case データ種別_店頭在庫移動
+                        dstfile = 送受信_コピー先フォルダ & "\" & func & "." & 小売名称 & "." & Format(Now, "yyyy.MM.dd.HH.mm.ss") & ".csv"
                         処理結果 = I90160.clsPriceTagMove.PriceTagMove(srcfile, dstfile)
 
                     ' RI.ReturnCode is always "A000" here, never "X000", so the file stays in the

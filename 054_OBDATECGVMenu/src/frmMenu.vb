@@ -62,6 +62,7 @@ Public Class frmMenu
         AddMenuButton(Flp_S, "S20140 百貨店商品コード登録", Sub() OpenScreen(New OBDATEC.GV.S20140.frmMain))
         AddMenuButton(Flp_S, "S20150 取引条件登録", Sub() OpenScreen(New OBDATEC.GV.S20150.frmMain))
         AddMenuButton(Flp_S, "S80110 パターンファイル取込", Sub() OpenScreen(New OBDATEC.GV.S80110.frmMain))
+        AddMenuButton(Flp_S, "S80100 送受信状況", Sub() OpenScreen(New OBDATEC.GV.S80100.frmMain))
         Dim oChecker As New clsMustFileChecker
         oChecker.CheckFiles()
         If Not oChecker.IsAllFileExists Then
