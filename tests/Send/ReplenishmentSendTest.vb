@@ -16,12 +16,7 @@ Public Class ReplenishmentSendTest
         Return p
     End Function
 
-    ''' <summary>
-    ''' Skipped like the agent's send test: under xunit's shadow copy the translator (026) compiles its script
-    ''' against Assembly.Location, a shadow copy (T099, so the send fails); with shadow copy off
-    ''' (xunit.runner.json "shadowCopy": false) the send answers A000, but the run can hang after it.
-    ''' </summary>
-    <Fact(Skip:="026 TranslateScript references from the shadow-copy Location under the test host (T099)")>
+    <Fact>
     Public Sub ConfirmedProposalIsNumberedWrittenSentAndLogged()
         SendData.Fresh("納品提案バージョン")
         SendData.AddSlip(SendData.Dept, "P1", 1, "01")
