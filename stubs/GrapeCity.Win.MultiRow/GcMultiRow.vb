@@ -575,6 +575,37 @@ Public Class GcMultiRow
         RaiseEvent CellValueChanged(Me, NewCellArgs(piRowIndex, ColumnIndexOf(piCellIndex)))
     End Sub
 
+    ''' <summary>
+    ''' 現在行を隠す：現在セルを下の（無ければ上の）見える行へ行の検証をせずに移してから隠す。見える行が無ければ、
+    ''' 連結の現在位置を一時外して隠す（DataGridView は連結の現在位置の行を隠せない）。
+    ''' </summary>
+    Friend Sub HideCurrentRow(ByVal poGridRow As DataGridViewRow)
+        Dim liRow As Integer = mGrid.Rows.GetNextRow(poGridRow.Index, DataGridViewElementStates.Visible)
+        If liRow < 0 Then liRow = mGrid.Rows.GetPreviousRow(poGridRow.Index, DataGridViewElementStates.Visible)
+        mReturning = True
+        Try
+            mGrid.CurrentCell = If(liRow < 0, Nothing, mGrid.Rows(liRow).Cells(Math.Max(0, mGrid.CurrentCellAddress.X)))
+        Finally
+            mReturning = False
+        End Try
+        mCurrentRowIndex = mGrid.CurrentCellAddress.Y
+        mCurrentColumnIndex = mGrid.CurrentCellAddress.X
+        If liRow >= 0 OrElse mGrid.DataSource Is Nothing Then
+            poGridRow.Visible = False
+            Return
+        End If
+        Dim loManager As CurrencyManager = DirectCast(mGrid.BindingContext(mGrid.DataSource, mGrid.DataMember), CurrencyManager)
+        Dim loPosition As Reflection.FieldInfo = GetType(CurrencyManager).GetField("listposition", _
+            Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        Dim liPosition As Integer = loManager.Position
+        loPosition.SetValue(loManager, -1)
+        Try
+            poGridRow.Visible = False
+        Finally
+            loPosition.SetValue(loManager, liPosition)
+        End Try
+    End Sub
+
     Friend Sub RaiseRowsAdding(ByVal e As RowsAddingEventArgs)
         RaiseEvent RowsAdding(Me, e)
     End Sub
@@ -635,7 +666,7 @@ Public Class GcMultiRow
 
     ''' <summary>
     ''' 新しい行を離れたとき：入力が無ければ（確定されていれば取り除いて）新しい行のままにし、False を返す（行の検証はしない）。
-    ''' 入力があればデータに加え、次の新しい行を用意して True を返す。
+    ''' 入力があれば新しい行でなくし（行の検証の後に EndPendingNewRow でデータに加える）、True を返す。
     ''' </summary>
     Private Function LeavePendingNewRow(ByVal poRow As DataRow) As Boolean
         Dim loPending As DataRowView = mPendingNew
@@ -651,13 +682,26 @@ Public Class GcMultiRow
             Return False
         End If
         mPendingNew = Nothing
-        RunLater(Sub()
-                     If loPending.IsNew Then loPending.EndEdit()
-                     ResyncRows()
-                     EnsurePendingNewRow()
-                 End Sub)
         Return True
     End Function
+
+    ''' <summary>
+    ''' 入力のある新しい行の検証の後：取り消されたら新しい行のまま（入力は残す）にし、通ったらデータに加えて次の新しい行を
+    ''' 用意する（pbNow でなければグリッドの処理が終わってから）。
+    ''' </summary>
+    Private Sub EndPendingNewRow(ByVal poPending As DataRowView, ByVal pbValid As Boolean, ByVal pbNow As Boolean)
+        If poPending Is Nothing Then Return
+        If Not pbValid AndAlso poPending.IsNew Then
+            mPendingNew = poPending
+            Return
+        End If
+        Dim loCommit As Action = Sub()
+                                     If poPending.IsNew Then poPending.EndEdit()
+                                     ResyncRows()
+                                     EnsurePendingNewRow()
+                                 End Sub
+        If pbNow Then loCommit() Else RunLater(loCommit)
+    End Sub
 
     ''' <summary>グリッドの行数がデータと合わなくなったとき（Mono の連結は追加の確定で行を余分に足す）、連結し直して現在セルを戻す</summary>
     Private Sub ResyncRows()
@@ -832,11 +876,15 @@ Public Class GcMultiRow
         mCurrentColumnIndex = mGrid.CurrentCellAddress.X
         If liOldRow < 0 OrElse liOldRow = liNewRow OrElse liOldRow >= mGrid.Rows.Count Then Return
         Dim loLeftView As DataRowView = TryCast(mGrid.Rows(liOldRow).DataBoundItem, DataRowView)
+        Dim loLeftNew As DataRowView = Nothing
         If mPendingNew IsNot Nothing AndAlso loLeftView IsNot Nothing AndAlso loLeftView.Row Is mPendingNew.Row Then
             ' 連結時の新しい行を離れた：入力が無ければ検証しない
+            loLeftNew = mPendingNew
             If Not LeavePendingNewRow(loLeftView.Row) Then Return
         End If
-        If Not ValidateRow(liOldRow, liOldColumn) Then
+        Dim lbValid As Boolean = ValidateRow(liOldRow, liOldColumn)
+        EndPendingNewRow(loLeftNew, lbValid, False)
+        If Not lbValid Then
             mReturning = True
             Try
                 mGrid.CurrentCell = mGrid.Rows(liOldRow).Cells(Math.Max(0, liOldColumn))
@@ -857,12 +905,17 @@ Public Class GcMultiRow
         Return True
     End Function
 
-    ''' <summary>グリッドから離れるとき：編集を確定し、現在行を検証する</summary>
+    ''' <summary>グリッドから離れるとき：編集を確定し、現在行を検証する（入力のある新しい行はデータに加える）</summary>
     Protected Overrides Sub OnValidating(ByVal e As CancelEventArgs)
         If mGrid.IsCurrentCellInEditMode AndAlso Not mGrid.EndEdit() Then
             e.Cancel = True
         ElseIf mCurrentRowIndex >= 0 AndAlso mCurrentRowIndex < mGrid.Rows.Count AndAlso mCurrentRowIndex = mGrid.CurrentCellAddress.Y Then
-            If Not ValidateRow(mCurrentRowIndex, mCurrentColumnIndex) Then e.Cancel = True
+            Dim loLeftNew As DataRowView = If(IsPendingNewRow(mGrid.Rows(mCurrentRowIndex)), mPendingNew, Nothing)
+            If loLeftNew Is Nothing OrElse LeavePendingNewRow(loLeftNew.Row) Then
+                Dim lbValid As Boolean = ValidateRow(mCurrentRowIndex, mCurrentColumnIndex)
+                EndPendingNewRow(loLeftNew, lbValid, True)
+                If Not lbValid Then e.Cancel = True
+            End If
         End If
         MyBase.OnValidating(e)
     End Sub

@@ -141,9 +141,8 @@ Public Class Row
             Try
                 mGridRow.Visible = value
             Catch ex As InvalidOperationException
-                ' 現在行は隠せないので、現在セルを外してから隠す
-                mGridRow.DataGridView.CurrentCell = Nothing
-                mGridRow.Visible = value
+                ' 現在行はそのままでは隠せない
+                mGrid.HideCurrentRow(mGridRow)
             End Try
         End Set
     End Property

@@ -174,4 +174,75 @@ Public Class ColorTemplateGridTest
             Assert.True(oGrid.Rows(3).IsNewRow)
         End Using
     End Sub
+
+    ''' <summary>As 確定 is clicked straight after typing into the new row: the grid losing focus ends the edit and
+    ''' adds the row to the table before the button's handler reads it.</summary>
+    <Fact>
+    Public Sub LeavingTheGridAddsTheNewRowBeingEdited()
+        Using oForm As New Form
+            Dim oButton As New Button With {.Dock = DockStyle.Bottom}
+            oForm.Controls.Add(oButton)
+            Dim oGrid As GcMultiRow = NewGridOnForm(oForm)
+            Dim oTable As DataTable = NewColorTable()
+            oGrid.DataSource = oTable
+            oGrid.Focus()
+
+            oGrid.CurrentCell = oGrid.Rows(2).Cells("Mrt_ColorName")
+            oGrid.BeginEdit(True)
+            oGrid.EditingControl.Text = "緑"
+            oButton.Focus()
+
+            Assert.Equal(3, oTable.Rows.Count)
+            Assert.Equal("緑", oTable.Rows(2)("カラー名称"))
+        End Using
+    End Sub
+
+    ''' <summary>As M30100 rejects a new row with a message box (rE1017) when another row is clicked: after OK the
+    ''' entered row stays current and the grid goes on working.</summary>
+    <Fact>
+    Public Sub RowRejectedWithAMessageBoxStaysCurrent()
+        Using oForm As New Form, oAnswerer As New MessageBoxAnswerer("MultiRowTest")
+            Dim oGrid As GcMultiRow = NewGridOnForm(oForm)
+            Dim oTable As DataTable = NewColorTable()
+            oGrid.DataSource = oTable
+            AddHandler oGrid.RowValidating, Sub(s, e)
+                                                If oGrid.Rows(e.RowIndex).Cells("Mrt_MColorCd").Value Is DBNull.Value Then
+                                                    MessageBox.Show("rE1017", "MultiRowTest")
+                                                    e.Cancel = True
+                                                End If
+                                            End Sub
+
+            oGrid.CurrentCell = oGrid.Rows(2).Cells("Mrt_ColorName")
+            oGrid.BeginEdit(True)
+            oGrid.EditingControl.Text = "緑"
+            oGrid.EndEdit()
+            oGrid.CurrentCell = oGrid.Rows(0).Cells("Mrt_ColorName")
+            Application.DoEvents()
+
+            Assert.Equal({"rE1017"}, oAnswerer.Texts.ToArray())
+            Assert.Equal(2, oGrid.CurrentCell.RowIndex)
+            Assert.Equal("緑", oGrid.Rows(2).Cells("Mrt_ColorName").Value)
+        End Using
+    End Sub
+
+    ''' <summary>As 削除 hides the ticked rows (clsMultirowUtil.CsChangeStyle): the current row can be hidden too; the
+    ''' current cell moves to the next visible row, and when none is left (a grid without a new row) the row is hidden all the same.</summary>
+    <Fact>
+    Public Sub TheCurrentRowCanBeHidden()
+        Using oForm As New Form
+            Dim oGrid As GcMultiRow = NewGridOnForm(oForm)
+            Dim oTable As DataTable = NewColorTable()
+            oGrid.AllowUserToAddRows = False
+            oGrid.DataSource = oTable
+            oGrid.CurrentCell = oGrid.Rows(0).Cells("Mrt_ColorName")
+
+            oGrid.Rows(0).Visible = False
+            Assert.Equal(1, oGrid.CurrentCell.RowIndex)
+            oGrid.Rows(1).Visible = False
+
+            Assert.False(oGrid.Rows(0).Visible)
+            Assert.False(oGrid.Rows(1).Visible)
+            Assert.Equal(2, oTable.Rows.Count)
+        End Using
+    End Sub
 End Class
