@@ -79,7 +79,7 @@ namespace lanrinia.jallator.translate.core.csv2csv.script
             Random rand = new Random();
             string name = Convert.ToString(rand.Next(), 16) + Convert.ToString(rand.Next(), 16)
                 + Convert.ToString(rand.Next(), 16) + Convert.ToString(rand.Next(), 16);
-            domain = AppDomain.CreateDomain(name, null, new AppDomainSetup { ApplicationBase = System.IO.Path.GetDirectoryName(Assembly.GetExecutingAssembly().Location) });
+            domain = AppDomain.CreateDomain(name, null, new AppDomainSetup { ApplicationBase = System.IO.Path.GetDirectoryName(new Uri(Assembly.GetExecutingAssembly().CodeBase).LocalPath) });
             // ScriptCompiler must be loadable by this assembly name in the new domain and must
             // cross the domain boundary as a proxy.
             compiler = (ScriptCompiler)domain.CreateInstanceAndUnwrap("lanrinia.jallator.translate.core.csv2csv", "lanrinia.jallator.translate.core.csv2csv.script.ScriptCompiler");
