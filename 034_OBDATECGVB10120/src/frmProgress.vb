@@ -4,6 +4,7 @@
 Public Class frmProgress
     Public Sub New()
         InitializeComponent()
+        mIsCheckKigyoMst = False
     End Sub
 
 End Class
