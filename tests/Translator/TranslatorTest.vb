@@ -203,6 +203,22 @@ Public Class TranslatorTest
     End Sub
 
     <Fact>
+    Public Sub I90120_SalesReceipt_KeepsSalesTime()
+        ' 販売時刻 is an xs:time in the message: a received receipt line keeps its time of sale
+        Dim it As Object() = Header(76, "DepartmentStore_SalesDataReportReceipt")
+        it(29) = "4500000000019" : it(41) = "1" : it(44) = "1" : it(45) = "R1" : it(46) = "01" : it(47) = "04900000000073"
+        it(50) = "20" : it(64) = "1000" : it(70) = "1000" : it(72) = "1" : it(73) = "2026-12-01" : it(74) = "10:15:00"
+        Dim csv As String = WriteSendCsv("pos.csv", New List(Of Object()) From {it})
+        Dim xml As String = Path.Combine(work, "pos.xml")
+        Assert.Equal(0, Translate(26, csv, xml).ReturnCode)
+        Assert.StartsWith("10:15:00", Text(LoadXml(xml), "posInfo/salesTime"))
+
+        Dim back As String = Path.Combine(work, "pos_back.csv")
+        Assert.Equal(0, Translate(11, xml, back).ReturnCode)
+        Assert.Equal("10:15:00", ReadCsv(back).Single()(74))
+    End Sub
+
+    <Fact>
     Public Sub I90110_Payment_XmlToCsv()
         Dim csv As String = Path.Combine(work, "pay.csv")
         Assert.Equal(0, Translate(10, DataFile("payment.xml"), csv).ReturnCode)
