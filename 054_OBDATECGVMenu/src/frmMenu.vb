@@ -15,6 +15,7 @@ Public Class frmMenu
                                                           End Sub)
         AddMenuButton(Flp_B, "B10100 納品提案入力（単品）", Sub() OpenScreen(New OBDATEC.GV.B10100.frmMain("J", OBDATEC.GV.B10100.emSysInputMode.Regist)))
         AddMenuButton(Flp_B, "B10100 納品提案入力（ダラー）", Sub() OpenScreen(New OBDATEC.GV.B10100.frmMain("D", OBDATEC.GV.B10100.emSysInputMode.Regist)))
+        AddMenuButton(Flp_B, "B10110 納品提案入力（複数店舗）", Sub() OpenScreen(New OBDATEC.GV.B10110.frmMain()))
         AddMenuButton(Flp_B, "B10120 納品提案CSV取込", Sub() Call (New OBDATEC.GV.B10120.clsReplenishmentProposalCsv).CsImportCsvFiles())
         AddMenuButton(Flp_B, "B20100 納品提案修正確定", Sub() OpenScreen(New OBDATEC.GV.B20100.frmMain(1) With {.Statsu = 1}))
         AddMenuButton(Flp_B, "B20100 納品提案済確認", Sub() OpenScreen(New OBDATEC.GV.B20100.frmMain(2) With {.Statsu = 2}))

@@ -31,6 +31,8 @@ Public Class GcMultiRow
     Private mCurrentRowIndex As Integer = -1
     Private mCurrentColumnIndex As Integer = -1
     Private mReturning As Boolean
+    ''' <summary>行の検証中（その処理が現在セルを動かしても、検証をやり直さない）</summary>
+    Private mValidatingRow As Boolean
     ''' <summary>利用者が行を追加できるか（連結時は新しい行を自前で持つ）</summary>
     Private mAllowUserToAddRows As Boolean = True
     ''' <summary>連結時の新しい行（DataView.AddNew の追加途中の行）</summary>
@@ -866,7 +868,7 @@ Public Class GcMultiRow
 
     ''' <summary>現在行が変わったとき、離れた行の検証（RowValidating / RowValidated）を行う。取り消されたら元の行に戻す。</summary>
     Private Sub mGrid_CurrentCellChanged(ByVal sender As Object, ByVal e As EventArgs) Handles mGrid.CurrentCellChanged
-        If mBuilding OrElse mReturning Then Return
+        If mBuilding OrElse mReturning OrElse mValidatingRow Then Return
         Dim liNewRow As Integer = mGrid.CurrentCellAddress.Y
         ' 現在セルが一時的に無くなる（連結のやり直しなど）ときは検証しない
         If liNewRow < 0 Then Return
@@ -899,7 +901,12 @@ Public Class GcMultiRow
     ''' <summary>行の検証。取り消されたら False。</summary>
     Private Function ValidateRow(ByVal piRowIndex As Integer, ByVal piColumnIndex As Integer) As Boolean
         Dim loArgs As New CellCancelEventArgs(piRowIndex, CellIndexOf(piColumnIndex), CellName(piColumnIndex))
-        RaiseEvent RowValidating(Me, loArgs)
+        mValidatingRow = True
+        Try
+            RaiseEvent RowValidating(Me, loArgs)
+        Finally
+            mValidatingRow = False
+        End Try
         If loArgs.Cancel Then Return False
         RaiseEvent RowValidated(Me, NewCellArgs(piRowIndex, piColumnIndex))
         Return True
@@ -909,7 +916,7 @@ Public Class GcMultiRow
     Protected Overrides Sub OnValidating(ByVal e As CancelEventArgs)
         If mGrid.IsCurrentCellInEditMode AndAlso Not mGrid.EndEdit() Then
             e.Cancel = True
-        ElseIf mCurrentRowIndex >= 0 AndAlso mCurrentRowIndex < mGrid.Rows.Count AndAlso mCurrentRowIndex = mGrid.CurrentCellAddress.Y Then
+        ElseIf Not mValidatingRow AndAlso mCurrentRowIndex >= 0 AndAlso mCurrentRowIndex < mGrid.Rows.Count AndAlso mCurrentRowIndex = mGrid.CurrentCellAddress.Y Then
             Dim loLeftNew As DataRowView = If(IsPendingNewRow(mGrid.Rows(mCurrentRowIndex)), mPendingNew, Nothing)
             If loLeftNew Is Nothing OrElse LeavePendingNewRow(loLeftNew.Row) Then
                 Dim lbValid As Boolean = ValidateRow(mCurrentRowIndex, mCurrentColumnIndex)

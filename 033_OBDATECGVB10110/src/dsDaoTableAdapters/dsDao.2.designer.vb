@@ -256,7 +256,7 @@ Namespace dsDaoTableAdapters
 
         End Function
 
-        Public Shadows Function BeginTransaction() As System.Data.OleDb.OleDbTransaction Implements OBDATEC.FW.DBUtil.ILoopControllable.BeginTransaction
+        Public Shadows Function BeginTransaction() As System.Data.Common.DbTransaction Implements OBDATEC.FW.DBUtil.ILoopControllable.BeginTransaction
             Me.Transaction = Me.Connection.BeginTransaction
             Return Me.Transaction
         End Function
@@ -265,7 +265,7 @@ Namespace dsDaoTableAdapters
             Me.Connection.Close()
         End Sub
 
-        Public Shadows Function GetCommand() As System.Data.OleDb.OleDbCommand Implements OBDATEC.FW.DBUtil.ILoopControllable.GetCommand
+        Public Shadows Function GetCommand() As System.Data.Common.DbCommand Implements OBDATEC.FW.DBUtil.ILoopControllable.GetCommand
             Dim oCommand As System.Data.OleDb.OleDbCommand = MyBase.GetCommand
             oCommand.Connection = Me.Connection
             Return oCommand
