@@ -799,11 +799,11 @@ Public Class frmMain
         Dim iAction As IAction = Nothing
         Dim iNum As Integer = 0
 
+        If e.ScrollOrientation <> ScrollOrientation.HorizontalScroll Then Exit Sub
+
+        If Not bIsExecuteScroll Then Exit Sub
+
         Try
-            If e.ScrollOrientation <> ScrollOrientation.HorizontalScroll Then Exit Sub
-
-            If Not bIsExecuteScroll Then Exit Sub
-
             ' Executing a scroll on the other grid raises that grid's Scroll event. With the flag
             ' False, that handler exits at once, so the two grids do not keep scrolling each
             ' other.
@@ -957,10 +957,10 @@ Public Class frmMain
         Dim iAction As IAction = Nothing
         Dim iNum As Integer = 0
 
-        Try
-            If e.ScrollOrientation <> ScrollOrientation.HorizontalScroll Then Exit Sub
+        If e.ScrollOrientation <> ScrollOrientation.HorizontalScroll Then Exit Sub
 
-            If Not bIsExecuteScroll Then Exit Sub
+        If Not bIsExecuteScroll Then Exit Sub
+        Try
             ' Same guard as the header side. The flag blocks the echo Scroll event that Tbl_Head
             ' raises when it is scrolled from here.
             bIsExecuteScroll = False
