@@ -1024,7 +1024,10 @@ Friend Class MultiRowInnerGrid
         If Me.IsHandleCreated AndAlso Me.Visible Then Me.Refresh()
         Dim liOld As Integer = Me.HorizontalScrollingOffset
         Dim loBar As ScrollBar = Me.HorizontalScrollBar
-        Dim liMax As Integer = If(loBar.Visible, Math.Max(loBar.Minimum, loBar.Maximum - loBar.LargeChange + 1), 0)
+        ' 横スクロールバーを出さないグリッド（ScrollBars = Vertical）も、列が表示幅を超える分だけ送れる
+        Dim liMax As Integer = If(loBar.Visible, Math.Max(loBar.Minimum, loBar.Maximum - loBar.LargeChange + 1), _
+            Math.Max(0, Me.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Sum(Function(c) c.Width) _
+                        + If(Me.RowHeadersVisible, Me.RowHeadersWidth, 0) - Me.ClientSize.Width))
         Dim liNew As Integer = Math.Max(0, Math.Min(piOffset, liMax))
         ' スクロールバーの Scroll を受ける内部処理（Mono）があればそれで列を送る。無ければ位置だけ設定する。
         Dim loHandler As Reflection.MethodInfo = GetType(DataGridView).GetMethod("OnHScrollBarScroll", _
