@@ -822,6 +822,15 @@ Public Class clsDenpyoPrinter
         pnXPoint = 2.535 * (pnXPoint - 2) + 12.5
         pnYPoint = 4.22 * (pnYPoint - 1) + 0
 
+        ' Mono's GDI+ applies no PageUnit to text: it draws in the print surface's points, with the
+        ' font sized for a 96 dpi screen. There the point goes in 1/96 inch, on a world scaled by
+        ' 72/96 (set, not multiplied: Mono keeps one Graphics for all pages).
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then
+            g.Transform = New Drawing2D.Matrix(72 / 96.0F, 0, 0, 72 / 96.0F, 0, 0)
+            pnXPoint = pnXPoint * 96 / 25.4F
+            pnYPoint = pnYPoint * 96 / 25.4F
+        End If
+
         ' The point given is the top-left corner of the text.
         g.DrawString(psPrintStr, drawFont, Brushes.Black, pnXPoint, pnYPoint)
 
