@@ -27,6 +27,7 @@ Public Class frmMenu
         AddMenuButton(Flp_M, "M20100 小売別商品登録", Sub() OpenScreen(New OBDATEC.GV.M20100.frmMain))
         AddMenuButton(Flp_M, "M20110 小売別商品修正", Sub() OpenScreen(New OBDATEC.GV.M20110.frmMain))
         AddMenuButton(Flp_M, "M20120 小売別商品確認", Sub() OpenScreen(New OBDATEC.GV.M20120.frmMain))
+        AddMenuButton(Flp_M, "M90100 商品マスタ確定送信", AddressOf SendCatalogItems)
         ' C10110 店舗選択: the stores of the first retailer; C10120 コピー店舗選択 (its caller, a 他店舗コピー button, is not in the code): an example copying from the first store's first 品別番号.
         AddMenuButton(Flp_C, "C10110 店舗選択", Sub()
                                                      Dim oDept As New OBDATEC.UserControll.dsDao.百貨店企業マスタDataTable
@@ -81,6 +82,21 @@ Public Class frmMenu
         Dim oBtn As New Button With {.Text = psCaption, .Size = New Size(230, 36), .BackgroundImage = My.Resources.btn_Blue, .BackgroundImageLayout = ImageLayout.Stretch}
         AddHandler oBtn.Click, Sub() poOpen()
         poGroup.Controls.Add(oBtn)
+    End Sub
+
+    ''' <summary>
+    ''' M90100 商品マスタ確定送信: the retailer is chosen on a plain screen with the 小売 combo (the screen closes with
+    ''' rC1008 while no company is entered); the supplier is the first 企業情報マスタ row, as B20100 takes it.
+    ''' </summary>
+    Private Sub SendCatalogItems()
+        Using oForm As New OBDATEC.FW.frmBase.frmBase With {.Text = "M90100 商品マスタ確定送信", .ClientSize = New Size(300, 90)}
+            Dim oCmb As New OBDATEC.UserControll.Cmb_Company With {.Location = New Point(12, 12), .Width = 276}
+            Dim oBtn As New Button With {.Text = "確定送信", .Location = New Point(12, 48), .Size = New Size(90, 30), .DialogResult = DialogResult.OK}
+            oForm.Controls.AddRange({oCmb, oBtn})
+            If oForm.ShowDialog(Me) = DialogResult.OK AndAlso oCmb.SelectedDeptGLN <> "" Then
+                OBDATEC.GV.M90100.CatalogItemSend.Kakutei(New clsSystemStructure.商品マスタ確定送信 With {.百貨店企業ＧＬＮ = oCmb.SelectedDeptGLN, .仕入企業ＧＬＮ = clsAppConfig.Get仕入企業テーブル().Rows(0)("仕入企業ＧＬＮ").ToString})
+            End If
+        End Using
     End Sub
 
     ''' <summary>Opens a screen modally and disposes it when it closes.</summary>
