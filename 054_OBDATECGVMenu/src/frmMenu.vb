@@ -91,7 +91,7 @@ Public Class frmMenu
     Private Sub SendCatalogItems()
         Using oForm As New OBDATEC.FW.frmBase.frmBase With {.Text = "M90100 商品マスタ確定送信", .ClientSize = New Size(300, 90)}
             Dim oCmb As New OBDATEC.UserControll.Cmb_Company With {.Location = New Point(12, 12), .Width = 276}
-            Dim oBtn As New Button With {.Text = "確定送信", .Location = New Point(12, 48), .Size = New Size(90, 30), .DialogResult = DialogResult.OK}
+            Dim oBtn As New Button With {.Text = "確定送信", .Location = New Point(198, 48), .Size = New Size(90, 30), .DialogResult = DialogResult.OK}
             oForm.Controls.AddRange({oCmb, oBtn})
             If oForm.ShowDialog(Me) = DialogResult.OK AndAlso oCmb.SelectedDeptGLN <> "" Then
                 OBDATEC.GV.M90100.CatalogItemSend.Kakutei(New clsSystemStructure.商品マスタ確定送信 With {.百貨店企業ＧＬＮ = oCmb.SelectedDeptGLN, .仕入企業ＧＬＮ = clsAppConfig.Get仕入企業テーブル().Rows(0)("仕入企業ＧＬＮ").ToString})

@@ -24,8 +24,8 @@ Partial Class frmBase
         '
         'Btn_Close
         '
-        Me.Btn_Close.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Btn_Close.Location = New System.Drawing.Point(692, 526)
+        Me.Btn_Close.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Btn_Close.Location = New System.Drawing.Point(12, 526)
         Me.Btn_Close.Name = "Btn_Close"
         Me.Btn_Close.Size = New System.Drawing.Size(90, 30)
         Me.Btn_Close.TabIndex = 99
