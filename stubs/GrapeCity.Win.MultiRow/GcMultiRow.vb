@@ -531,7 +531,6 @@ Public Class GcMultiRow
         Dim loRow As Row = TryCast(poGridRow.Tag, Row)
         If loRow Is Nothing AndAlso mTemplate IsNot Nothing Then
             loRow = New Row(Me, poGridRow, mTemplate.Row)
-            poGridRow.Tag = loRow
         End If
         Return loRow
     End Function
@@ -710,6 +709,12 @@ Public Class GcMultiRow
         Dim loView As DataView = BoundView()
         If loView Is Nothing OrElse mGrid.Rows.Count = loView.Count Then Return
         Dim ptCurrent As Point = mGrid.CurrentCellAddress
+        ' 行ごとの設定（行の色、セルの色・読み取り専用）は、連結し直した後も同じデータ行の行に残す
+        Dim loKept As New Dictionary(Of DataRow, Row)
+        For Each loGridRow As DataGridViewRow In mGrid.Rows
+            Dim loItem As DataRowView = TryCast(loGridRow.DataBoundItem, DataRowView)
+            If loItem IsNot Nothing AndAlso loGridRow.Tag IsNot Nothing Then loKept(loItem.Row) = DirectCast(loGridRow.Tag, Row)
+        Next
         mBuilding = True
         Try
             mGrid.DataSource = Nothing
@@ -717,6 +722,10 @@ Public Class GcMultiRow
         Finally
             mBuilding = False
         End Try
+        For Each loGridRow As DataGridViewRow In mGrid.Rows
+            Dim loItem As DataRowView = TryCast(loGridRow.DataBoundItem, DataRowView)
+            If loItem IsNot Nothing AndAlso loKept.ContainsKey(loItem.Row) Then loKept(loItem.Row).Attach(loGridRow)
+        Next
         AttachAllRows()
         If ptCurrent.Y >= 0 AndAlso ptCurrent.Y < mGrid.Rows.Count AndAlso ptCurrent.X >= 0 Then
             mReturning = True
@@ -866,37 +875,38 @@ Public Class GcMultiRow
         RaiseEvent CellValidated(Me, loArgs)
     End Sub
 
-    ''' <summary>現在行が変わったとき、離れた行の検証（RowValidating / RowValidated）を行う。取り消されたら元の行に戻す。</summary>
+    ''' <summary>現在セルを覚える（行の検証は行を移る前に LeaveCurrentRow で行う）</summary>
     Private Sub mGrid_CurrentCellChanged(ByVal sender As Object, ByVal e As EventArgs) Handles mGrid.CurrentCellChanged
-        If mBuilding OrElse mReturning OrElse mValidatingRow Then Return
-        Dim liNewRow As Integer = mGrid.CurrentCellAddress.Y
-        ' 現在セルが一時的に無くなる（連結のやり直しなど）ときは検証しない
-        If liNewRow < 0 Then Return
-        Dim liOldRow As Integer = mCurrentRowIndex
-        Dim liOldColumn As Integer = mCurrentColumnIndex
-        mCurrentRowIndex = liNewRow
+        ' 現在セルが一時的に無くなる（連結のやり直しなど）ときは覚えない
+        If mBuilding OrElse mReturning OrElse mGrid.CurrentCellAddress.Y < 0 Then Return
+        mCurrentRowIndex = mGrid.CurrentCellAddress.Y
         mCurrentColumnIndex = mGrid.CurrentCellAddress.X
-        If liOldRow < 0 OrElse liOldRow = liNewRow OrElse liOldRow >= mGrid.Rows.Count Then Return
-        Dim loLeftView As DataRowView = TryCast(mGrid.Rows(liOldRow).DataBoundItem, DataRowView)
-        Dim loLeftNew As DataRowView = Nothing
-        If mPendingNew IsNot Nothing AndAlso loLeftView IsNot Nothing AndAlso loLeftView.Row Is mPendingNew.Row Then
-            ' 連結時の新しい行を離れた：入力が無ければ検証しない
-            loLeftNew = mPendingNew
-            If Not LeavePendingNewRow(loLeftView.Row) Then Return
-        End If
-        Dim lbValid As Boolean = ValidateRow(liOldRow, liOldColumn)
-        EndPendingNewRow(loLeftNew, lbValid, False)
-        If Not lbValid Then
+    End Sub
+
+    ''' <summary>
+    ''' 別の行へ移る前（DataGridView は移るときに連結の位置を動かし、追加途中の行を確定する）：編集を確定し、離れる行を
+    ''' 検証する（RowValidating / RowValidated）。取り消されたら False（移らない）。入力の無い新しい行は取り消して用意し直す。
+    ''' </summary>
+    Friend Function LeaveCurrentRow(ByVal piNewRow As Integer) As Boolean
+        Dim liOldRow As Integer = mGrid.CurrentCellAddress.Y
+        If mBuilding OrElse mReturning OrElse mValidatingRow OrElse piNewRow < 0 OrElse liOldRow < 0 OrElse liOldRow = piNewRow Then Return True
+        If mGrid.IsCurrentCellInEditMode AndAlso Not mGrid.EndEdit() Then Return False
+        Dim loLeftNew As DataRowView = If(IsPendingNewRow(mGrid.Rows(liOldRow)), mPendingNew, Nothing)
+        If loLeftNew IsNot Nothing AndAlso IsEmptyRow(loLeftNew.Row) Then
             mReturning = True
             Try
-                mGrid.CurrentCell = mGrid.Rows(liOldRow).Cells(Math.Max(0, liOldColumn))
-                mCurrentRowIndex = liOldRow
-                mCurrentColumnIndex = mGrid.CurrentCellAddress.X
+                CancelPendingNewRow()
             Finally
                 mReturning = False
             End Try
+            RunLater(AddressOf EnsurePendingNewRow)
+            Return True
         End If
-    End Sub
+        If loLeftNew IsNot Nothing Then LeavePendingNewRow(loLeftNew.Row)
+        Dim lbValid As Boolean = ValidateRow(liOldRow, mGrid.CurrentCellAddress.X)
+        EndPendingNewRow(loLeftNew, lbValid, False)
+        Return lbValid
+    End Function
 
     ''' <summary>行の検証。取り消されたら False。</summary>
     Private Function ValidateRow(ByVal piRowIndex As Integer, ByVal piColumnIndex As Integer) As Boolean
@@ -1017,6 +1027,13 @@ Friend Class MultiRowInnerGrid
     Public Sub New(ByVal poOwner As GcMultiRow)
         Owner = poOwner
     End Sub
+
+    ''' <summary>別の行へ移る前に、離れる行を GcMultiRow に検証させる（取り消されたら移らない）</summary>
+    Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean, _
+                                                           ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
+        If Not Owner.LeaveCurrentRow(rowIndex) Then Return False
+        Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+    End Function
 
     ''' <summary>横スクロール位置を変え、Scroll を起こす（スクロールバーの操作と同じ経路）</summary>
     Friend Sub ScrollHorizontallyTo(ByVal piOffset As Integer)

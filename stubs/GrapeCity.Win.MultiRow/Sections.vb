@@ -80,12 +80,18 @@ Public Class Row
     ''' <summary>グリッドの行として作る（テンプレートのセルを複製する）</summary>
     Friend Sub New(ByVal poGrid As GcMultiRow, ByVal poGridRow As DataGridViewRow, ByVal poTemplateRow As Row)
         mGrid = poGrid
-        mGridRow = poGridRow
         Me.Height = poTemplateRow.Height
         Me.Width = poTemplateRow.Width
         For Each loCell As Cell In poTemplateRow.Cells
             Me.Cells.Add(DirectCast(loCell.Clone(), Cell))
         Next
+        Attach(poGridRow)
+    End Sub
+
+    ''' <summary>DataGridView の行に付ける（連結し直したときは新しい行に付け替える）。セルの読み取り専用を行に写す。</summary>
+    Friend Sub Attach(ByVal poGridRow As DataGridViewRow)
+        mGridRow = poGridRow
+        poGridRow.Tag = Me
         For Each loCell As Cell In Me.Cells
             If loCell.ReadOnly OrElse Not loCell.Enabled OrElse loCell.IsDisplayOnly Then loCell.ReadOnly = loCell.ReadOnly
         Next
@@ -200,8 +206,8 @@ Public Class Row
             If loNew Is Nothing OrElse (TypeOf loNew Is String AndAlso loNew.ToString() = String.Empty AndAlso loColumn.DataType IsNot GetType(String)) Then
                 loNew = DBNull.Value
             End If
-            If Object.Equals(loView(poCell.DataField), loNew) Then Return
-            loView(poCell.DataField) = loNew
+            ' 同じ値の設定でもデータはそのままで、値の変更は通知する（DataGridView と同じ）
+            If Not Object.Equals(loView(poCell.DataField), loNew) Then loView(poCell.DataField) = loNew
             mGrid.RaiseCellValueChanged(Me.Index, poCell.CellIndex)
         Else
             GridRowCell(poCell).Value = value
