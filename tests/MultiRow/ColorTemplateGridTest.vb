@@ -245,4 +245,20 @@ Public Class ColorTemplateGridTest
             Assert.Equal(2, oTable.Rows.Count)
         End Using
     End Sub
+
+    ''' <summary>As M20110 assigns a profile's 品別番号 again after its combo's Init has already selected it: the
+    ''' assignment still raises CellValueChanged, through which the combo's observers fill 百貨店商品コード and 取引条件.</summary>
+    <Fact>
+    Public Sub AssigningABoundCellItsCurrentValueRaisesCellValueChanged()
+        Using oForm As New Form
+            Dim oGrid As GcMultiRow = NewGridOnForm(oForm)
+            oGrid.DataSource = NewColorTable()
+            Dim iChanged As Integer = 0
+            AddHandler oGrid.CellValueChanged, Sub(s, e) iChanged += 1
+
+            oGrid.Rows(0).Cells("Mrt_ColorName").Value = "赤"
+
+            Assert.Equal(1, iChanged)
+        End Using
+    End Sub
 End Class
