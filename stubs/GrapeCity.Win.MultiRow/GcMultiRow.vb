@@ -805,6 +805,11 @@ Public Class GcMultiRow
     End Sub
 
     Private Sub mGrid_CellContentClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles mGrid.CellContentClick
+        ' Mono のチェックボックスはクリックで編集中の値を変えるだけなので、連結した行まで書く（行を移らずにボタンで表を読む画面がある）
+        If TypeOf mGrid.CurrentCell Is DataGridViewCheckBoxCell AndAlso mGrid.IsCurrentCellInEditMode AndAlso mGrid.EndEdit() Then
+            Dim loView As DataRowView = TryCast(mGrid.CurrentRow.DataBoundItem, DataRowView)
+            If loView IsNot Nothing AndAlso Not loView.IsNew Then loView.EndEdit()
+        End If
         RaiseEvent CellContentClick(Me, NewCellArgs(e.RowIndex, e.ColumnIndex))
     End Sub
 

@@ -261,4 +261,22 @@ Public Class ColorTemplateGridTest
             Assert.Equal(1, iChanged)
         End Using
     End Sub
+
+    ''' <summary>As I10100 (CSV出力) and I20100 (確定) read the table right after a box is ticked, without leaving the row:
+    ''' the tick is already in the table row, not only proposed in its edit.</summary>
+    <Fact>
+    Public Sub TickingACheckBoxPutsTheValueInTheTableRowAtOnce()
+        Using oForm As New Form
+            Dim oGrid As GcMultiRow = NewGridOnForm(oForm)
+            Dim oTable As DataTable = NewColorTable()
+            oGrid.DataSource = oTable
+            oGrid.CurrentCell = oGrid.Rows(0).Cells("Mrc_Sentaku")
+            Dim oInner As DataGridView = oGrid.Controls.OfType(Of DataGridView)().First()
+
+            ' a click on the box: Mono's cell only changes its editing value, then CellContentClick follows
+            GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(oInner, {New DataGridViewCellEventArgs(oInner.CurrentCell.ColumnIndex, 0)})
+
+            Assert.Equal(1, oTable.Select("選択 = True").Length)
+        End Using
+    End Sub
 End Class
