@@ -473,7 +473,7 @@ Public Class GcMultiRow
         Dim liBestScore As Integer = -1
         For Each loSection As ColumnHeaderSection In mTemplate.ColumnHeaders
             For Each loHeader As Cell In loSection.Cells
-                If poCell.Left < loHeader.Left OrElse poCell.Left >= loHeader.Left + loHeader.Width Then Continue For
+                If Not loHeader.Visible OrElse poCell.Left < loHeader.Left OrElse poCell.Left >= loHeader.Left + loHeader.Width Then Continue For
                 Dim liScore As Integer = 0
                 If loHeader.Left = poCell.Left Then liScore += 2
                 If loHeader.Width = poCell.Width Then liScore += 1

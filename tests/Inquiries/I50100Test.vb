@@ -79,4 +79,26 @@ Public Class I50100Test
         Assert.StartsWith("rC1507", oModel.ModelMsg)
     End Sub
 
+    ''' <summary>The screen's list heads each chosen store's column with the store's name (the template's own hidden
+    ''' 店舗 header cell lies under the first one).</summary>
+    <Fact>
+    Public Sub ListHeadsEachStoreColumnWithTheStoreName()
+        TestDb.Fresh()
+        TestDb.Execute("INSERT INTO 企業情報マスタ (仕入企業ＧＬＮ, 仕入企業事業所ＧＬＮ) VALUES ('4500000000001', '4500000000001')")
+        TestDb.Execute("INSERT INTO 百貨店企業マスタ (百貨店企業ＧＬＮ, 百貨店企業コード, 百貨店企業名) VALUES (?, '01', '百貨店')", DEPT)
+        TestDb.Execute("INSERT INTO 百貨店情報マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 百貨店店舗コード, 百貨店店舗略称名) VALUES (?, ?, '101', '本店'), (?, ?, '102', '支店')", DEPT, TEN1, DEPT, TEN2)
+        AddStock(TEN1, New Date(2026, 12, 1), "0101", "4912345000011", "AB-100", 5D, 4D)
+        Using oForm As New I50100.frmMain
+            oForm.Show()
+            DirectCast(oForm.Controls.Find("Cmb_Kouri", True)(0), ComboBox).SelectedValue = DEPT
+            DirectCast(oForm.Controls.Find("Uco_TenpoList", True)(0), OBDATEC.UserControll.Uco_TenpoList).SetAllItemChecked(True)
+            oForm.Controls.Find("Txt_ZaikoDate", True)(0).Text = "2026/12/01"
+            DirectCast(oForm.Controls.Find("Btn_Search", True)(0), Button).PerformClick()
+
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = DirectCast(oForm.Controls.Find("Mrs_ZaikoList", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
+            Dim oColumns = oGrid.Controls.OfType(Of DataGridView)().First().Columns.Cast(Of DataGridViewColumn)()
+            Assert.Equal({"本店", "支店"}, oColumns.Where(Function(c) c.Visible AndAlso c.Name.StartsWith("CELL_R_")).Select(Function(c) c.HeaderText).ToArray())
+        End Using
+    End Sub
+
 End Class
