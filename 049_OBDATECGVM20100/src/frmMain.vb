@@ -112,12 +112,13 @@ Public Class frmMain
             oRow = CType(CType(oGcRow.DataBoundItem, DataRowView).Row, dsSyohinMstDao.プロファイル情報Row)
             oHinCmb = CType(oGcRow.Cells("Mrc_Hinbetsu"), Tcl_Cmb_Hinbetsu)
             oTrjkCmb = CType(oGcRow.Cells("Mrc_Trjk"), Tcl_Cmb_Trjk)
-            oHinCmb.Init(Cmb_Depart.SelectedDeptGLN, oRow.店舗GLN)
             oHinCmb.AddObserver(oGcRow.Cells("Mrc_Hsyohin"))
             oHinCmb.AddObserver(oGcRow.Cells("Mrc_Trjk"))
             oTrjkCmb.AddObserver(oGcRow.Cells("Mrt_SirKbn"))
             oTrjkCmb.AddObserver(oGcRow.Cells("Mrt_GenkaInputKbn"))
             oTrjkCmb.AddObserver(oGcRow.Cells("Mrt_Genka"))
+            '品別番号が一つだけの店舗は初期化で選ばれるので、連動先を登録してから初期化する
+            oHinCmb.Init(Cmb_Depart.SelectedDeptGLN, oRow.店舗GLN)
         Next
     End Sub
 

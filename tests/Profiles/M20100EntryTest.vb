@@ -1,0 +1,72 @@
+Imports GrapeCity.Win.MultiRow
+Imports Xunit
+
+''' <summary>
+''' 小売別商品登録 (M20100) entered on its form: a style ticked in the list, the stores chosen in C10110, a row per
+''' store whose only 品別番号 is chosen on its own and fills 百貨店商品コード and the 取引条件 list, and 確定.
+''' </summary>
+<Collection("WinForms")>
+Public Class M20100EntryTest
+
+    Private Shared Function Find(Of T As Control)(ByVal poForm As Form, ByVal psName As String) As T
+        Return DirectCast(poForm.Controls.Find(psName, True)(0), T)
+    End Function
+
+    ''' <summary>C10110 opened by 店舗選択: all stores ticked and confirmed</summary>
+    Private Shared Sub ChooseAllStores(ByVal sender As Object, ByVal e As EventArgs)
+        For Each oForm As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If oForm.Modal AndAlso TypeOf oForm Is OBDATEC.GV.C10110.frmMain Then
+                Find(Of Button)(oForm, "Btn_ZentenOn").PerformClick()
+                Find(Of Button)(oForm, "Btn_TenpoSelectDecision").PerformClick()
+            End If
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub TickedStyleIsRegisteredForTheChosenStores()
+        ProfileBusTest.PsSeed()
+        TestDb.Execute("INSERT INTO 百貨店企業マスタ (百貨店企業ＧＬＮ, 百貨店企業コード, 百貨店企業名) VALUES (?, '01', '丸越')", ProfileBusTest.DEPT)
+        TestDb.Execute("INSERT INTO 百貨店商品コードマスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 百貨店商品コード, 百貨店商品コード名称, 税区分) SELECT 百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 'A01', 'ブラウス', '1' FROM 品別番号マスタ")
+        TestDb.Execute("INSERT INTO 取引条件マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 取引条件, 取引条件名称, 仕入区分, 原価入力区分, 原価算出区分, 原価率) SELECT 百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 'T1', '買取', '01', '01', '1', 0 FROM 品別番号マスタ")
+        Using oForm As New OBDATEC.GV.M20100.frmMain
+            oForm.Show()
+            Find(Of ComboBox)(oForm, "Cmb_Depart").SelectedValue = ProfileBusTest.DEPT
+            Find(Of TextBox)(oForm, "Txt_Group").Text = "000001"
+            Find(Of Button)(oForm, "Btn_Search").PerformClick()
+
+            ' 対象 ticked with a click on the box (Mono's grid toggles the cell in OnCellContentClick)
+            Dim oCatalog As GcMultiRow = Find(Of GcMultiRow)(oForm, "Tbl_Catalog")
+            oCatalog.CurrentCell = oCatalog.Rows(0).Cells("Mrt_Check")
+            Dim oInner As DataGridView = oCatalog.Controls.OfType(Of DataGridView)().First()
+            GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(oInner, {New DataGridViewCellEventArgs(oInner.CurrentCell.ColumnIndex, 0)})
+            Dim oTenpoSelect As Button = Find(Of Button)(oForm, "Btn_TenpoSelect")
+            AddHandler Application.Idle, AddressOf ChooseAllStores
+            Try
+                oTenpoSelect.PerformClick()
+            Finally
+                RemoveHandler Application.Idle, AddressOf ChooseAllStores
+            End Try
+
+            Dim oProfile As GcMultiRow = Find(Of GcMultiRow)(oForm, "Tbl_Profile")
+            Assert.Equal(2, oProfile.Rows.Count)
+            For Each oRow As Row In oProfile.Rows
+                Assert.Equal("A01", oRow.Cells("Mrc_Hsyohin").Value)
+                oRow.Cells("Mrt_Yukobi").Value = "2026/04/01"
+                oRow.Cells("Mrc_Trjk").Value = "T1"
+                oRow.Cells("Mrt_Genka").Value = 600
+            Next
+
+            Using oAnswerer As New MessageBoxAnswerer(oForm.Text, DialogResult.OK, DialogResult.OK), oPlain As New MessageBoxAnswerer(String.Empty)
+                Find(Of Button)(oForm, "Btn_Decision").PerformClick()
+                Assert.Empty(oPlain.Texts)
+                Assert.Equal({"rQ1001：確定処理を実行します。よろしいですか？", "rI1005：確定処理が終了しました。"}, oAnswerer.Texts.ToArray())
+            End Using
+        End Using
+
+        Dim oRows As DataTable = TestDb.Query("SELECT 百貨店商品コード, 取引条件コード, 仕入区分, 店別原単価税抜 FROM 商品マスタ_プロファイル ORDER BY 百貨店店舗ＧＬＮ")
+        Assert.Equal(2, oRows.Rows.Count)
+        Assert.Equal({"A01", "T1", "01"}, {oRows.Rows(1)(0), oRows.Rows(1)(1), oRows.Rows(1)(2)})
+        Assert.Equal(600D, CDec(oRows.Rows(0)(3)))
+    End Sub
+
+End Class
