@@ -913,6 +913,22 @@ Public Class GcMultiRow
         Return lbValid
     End Function
 
+    ''' <summary>現在行の確定していない追加（連結時の新しい行は空にして用意し直す）・変更を破棄する。破棄するものが無ければ False。</summary>
+    Friend Function CancelCurrentRow() As Boolean
+        If mGrid.CurrentCellAddress.Y < 0 Then Return False
+        Dim loItem As DataRowView = TryCast(mGrid.Rows(mGrid.CurrentCellAddress.Y).DataBoundItem, DataRowView)
+        If loItem Is Nothing OrElse Not (loItem.IsNew OrElse loItem.IsEdit) Then Return False
+        mReturning = True
+        Try
+            If IsPendingNewRow(mGrid.CurrentRow) Then CancelPendingNewRow() Else loItem.CancelEdit()
+            EnsurePendingNewRow()
+        Finally
+            mReturning = False
+        End Try
+        mGrid.Invalidate()
+        Return True
+    End Function
+
     ''' <summary>行の検証。取り消されたら False。</summary>
     Private Function ValidateRow(ByVal piRowIndex As Integer, ByVal piColumnIndex As Integer) As Boolean
         Dim loArgs As New CellCancelEventArgs(piRowIndex, CellIndexOf(piColumnIndex), CellName(piColumnIndex))
@@ -1038,6 +1054,12 @@ Friend Class MultiRowInnerGrid
                                                            ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
         If Not Owner.LeaveCurrentRow(rowIndex) Then Return False
         Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+    End Function
+
+    ''' <summary>Esc：セルの編集中でなければ、現在行の確定していない追加・変更を破棄する（画面は [Esc] で明細行の追加・変更を破棄すると案内する）</summary>
+    Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+        If keyData = Keys.Escape AndAlso Not Me.IsCurrentCellInEditMode AndAlso Owner.CancelCurrentRow() Then Return True
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
     ''' <summary>横スクロール位置を変え、Scroll を起こす（スクロールバーの操作と同じ経路）</summary>
