@@ -10,22 +10,12 @@ Public Class MasterImportTest
 
     Private Const TITLE As String = "各種マスタ取込"
 
-    ''' <summary>A fresh database holding the company, codes, colour and size one product record refers to.</summary>
+    ''' <summary>A fresh database (its code lists as shipped) holding the company, colour and size one product record refers to.</summary>
     Private Shared Sub PrepareDatabase()
         TestDb.Fresh()
         TestDb.Execute("INSERT INTO 企業情報マスタ (仕入企業ＧＬＮ, 仕入企業事業所ＧＬＮ, 商品カテゴリー) VALUES (?, ?, ?)", "4900000000001", "4900000000002", "1")
-        EnsureCode(6, "01", "春")
-        EnsureCode(17, "1", "衣料")
-        EnsureCode(19, "1", "外税")
         TestDb.Execute("INSERT INTO カラーマスタ (メーカーカラーコード, 標準カラーコード, カラー名称, カラー名称半角カナ) VALUES (?, ?, ?, ?)", "RED", "10", "赤", "ｱｶ")
         TestDb.Execute("INSERT INTO サイズマスタ (細分類コード, メーカーサイズコード, 共通サイズコード, サイズ名称, サイズ名称半角カナ) VALUES (?, ?, ?, ?, ?)", "12", "M", "12M01", "Ｍ", "M")
-    End Sub
-
-    ''' <summary>Adds a コードリスト entry (区分 0) unless the shipped rows hold it.</summary>
-    Private Shared Sub EnsureCode(ByVal piList As Integer, ByVal psCode As String, ByVal psName As String)
-        If TestDb.Query("SELECT * FROM コードリスト WHERE 区分 = 0 AND 番号 = ? AND コード = ?", piList, psCode).Rows.Count = 0 Then
-            TestDb.Execute("INSERT INTO コードリスト (区分, 番号, コード, 内容) VALUES (0, ?, ?, ?)", piList, psCode, psName)
-        End If
     End Sub
 
     ''' <summary>One product record of 80 items (style KT001, one JAN in RED / size 12-M at the current tax rate 10).</summary>

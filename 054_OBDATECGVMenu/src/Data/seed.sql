@@ -44,7 +44,8 @@ INSERT INTO [システム設定] ([区分名称], [コード_値], [内容]) VAL
 -- コードリスト: list names are the rows 区分 0, 番号 0 (コード = the list's 番号, 内容 = its 項目名称, as the
 -- combos look them up); the entries are 区分 0, 番号 = list. Numbers are the ones the program's SQL uses
 -- (6, 7, 16, 17, 19, 27, 30, 31, 33, 39, 42) and, for the other lists the code defines values of, their place
--- in the order of C_コード項目名称. Entries are the values the program's own constants define.
+-- in the order of C_コード項目名称. Entries are the values the program's own constants define; シーズンコード (6, two
+-- characters) and 商品カテゴリー (17, one digit), which no code names, get a short plain set that M40100's checks accept.
 INSERT INTO [コードリスト] ([区分], [番号], [コード], [内容]) VALUES
     (0, 0, '6', 'シーズンコード'),
     (0, 0, '7', 'プロパー・セール区分'),
@@ -61,6 +62,11 @@ INSERT INTO [コードリスト] ([区分], [番号], [コード], [内容]) VAL
     (0, 0, '41', '売上取引区分'),
     (0, 0, '42', '発注形態'),
     (0, 0, '44', '原価入力区分'),
+    (0, 6, '01', '春'),
+    (0, 6, '02', '夏'),
+    (0, 6, '03', '秋'),
+    (0, 6, '04', '冬'),
+    (0, 6, '05', '通年'),
     (0, 7, '0', 'プロパー商品'),
     (0, 7, '1', 'セール商品'),
     (0, 7, '2', 'マークダウン商品'),
@@ -74,6 +80,9 @@ INSERT INTO [コードリスト] ([区分], [番号], [コード], [内容]) VAL
     (0, 16, '01', '買取'),
     (0, 16, '02', '委託'),
     (0, 16, '03', '消化'),
+    (0, 17, '1', '衣料品'),
+    (0, 17, '2', '身の回り品'),
+    (0, 17, '3', '雑貨'),
     (0, 19, '1', '外税'),
     (0, 19, '2', '内税'),
     (0, 19, '3', '非課税'),
