@@ -5,7 +5,7 @@ Imports OBDATEC.FW.MVCCommon
 ''' </summary>
 ''' <remarks>
 ''' 今の一覧で選択された行を集約テーブルに移してから、抽出条件で検索した結果を一覧にする。
-''' 有効日は当日以前のものを対象とする。
+''' 有効日は当日以前のものを対象とする。店舗・品別の組（SQLArg）で検索した場合、商品ごとに１行とする。
 ''' </remarks>
 Public Class clsSearchBus
     Inherits clsBaseBus(Of clsMainModel)
@@ -42,6 +42,15 @@ Public Class clsSearchBus
             Else
                 loAdapter.Fill(loTbl, .Kataban, .JanFrom, lsJanTo, .Color, .Size, .Saibunrui, lsKijunbi, _
                                .DeptGln, .SQLArg, .SirKbn, .ZekKbn, .Zeiritu)
+                '複数店舗の場合、どの店舗にも有る商品を先頭店舗の行で１行ずつ一覧にする（店舗ごとの行は選択時に引く）
+                Dim loView As New dsDao.商品選択DataTable
+                For Each loRow As dsDao.商品選択Row In loTbl
+                    If loRow.百貨店店舗ＧＬＮ = .SQLArg(0).百貨店店舗ＧＬＮ AndAlso _
+                       loTbl.Select("商品コード_ＧＴＩＮ = '" & loRow.商品コード_ＧＴＩＮ & "'").Length = .SQLArg.Count Then
+                        loView.ImportRow(loRow)
+                    End If
+                Next
+                loTbl = loView
             End If
         End With
 

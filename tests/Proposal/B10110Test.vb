@@ -101,6 +101,73 @@ Public Class B10110Test
         Assert.Equal(0, TestDb.Query("SELECT 伝票番号 FROM 実績明細").Rows.Count)
     End Sub
 
+    ''' <summary>C10100 opened by 商品追加: searched, the first product ticked once, chosen.</summary>
+    Private Shared Sub PickFirstProduct(ByVal sender As Object, ByVal e As EventArgs)
+        For Each oForm As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If oForm.Modal AndAlso TypeOf oForm Is OBDATEC.GV.C10100.frmMain Then
+                DirectCast(oForm.Controls.Find("Btn_Search", True)(0), Button).PerformClick()
+                Dim oList As GrapeCity.Win.MultiRow.GcMultiRow = DirectCast(oForm.Controls.Find("Tbl_SyohinSelect", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
+                Assert.Equal(2, oList.Rows.Count)
+                oList.Rows(0).Cells("Mrc_Select").Value = True
+                DirectCast(oForm.Controls.Find("Btn_Decide", True)(0), Button).PerformClick()
+            End If
+        Next
+    End Sub
+
+    ''' <summary>From the screen: two stores shown, a product ticked once in the picker gives one line with a quantity
+    ''' cell and the store's own cost per store; 登録 writes one slip per store.</summary>
+    <Fact>
+    Public Sub ProductPickedOnceForTwoStoresIsOneLineAndOneSlipPerStore()
+        Seed()
+        TestDb.Execute("UPDATE 百貨店企業マスタ SET 百貨店企業コード = '01', 伝票形式 = '01'")
+        For i As Integer = 0 To TENPO.Length - 1
+            TestDb.Execute("INSERT INTO 百貨店情報マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 百貨店店舗コード, 百貨店店舗名) VALUES (?, ?, ?, ?)", DEPT, TENPO(i), "10" & i.ToString, "店" & i.ToString)
+            TestDb.Execute("INSERT INTO 品別番号マスタ (品別番号, 百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 売場名称) VALUES ('11', ?, ?, '婦人服')", DEPT, TENPO(i))
+            For Each sJan As String In {"4900000000011", "4900000000021"}
+                TestDb.Execute("INSERT INTO 商品マスタ_プロファイル (取引先型番, 商品コード_ＧＴＩＮ, 百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 有効日, 百貨店商品コード, 取引条件コード, 仕入区分, 店別原単価税抜) VALUES (?, ?, ?, ?, '11', ?, ?, 'J1', '01', ?)",
+                               "KT-" & sJan, sJan, DEPT, TENPO(i), Date.Today.AddDays(-1), "H" & sJan, 100 + i)
+            Next
+        Next
+        For Each sJan As String In {"4900000000011", "4900000000021"}
+            TestDb.Execute("INSERT INTO 商品マスタ_カタログ_単品 (取引先型番, 商品コード_ＧＴＩＮ, レシート商品名, 小売指示売単価税抜) VALUES (?, ?, '品', 300)", "KT-" & sJan, sJan)
+            TestDb.Execute("INSERT INTO 商品マスタ_カタログ_型番 (取引先型番, 税区分, 税率, 発注単位入数, 発注単位数) VALUES (?, '1', 10, 2, 1)", "KT-" & sJan)
+        Next
+
+        Using oForm As New B10110.frmMain
+            oForm.Show()
+            DirectCast(oForm.Controls.Find("Cmb_Dept", True)(0), ComboBox).SelectedValue = DEPT
+            DirectCast(oForm.Controls.Find("Uco_Tenpo", True)(0), OBDATEC.UserControll.Uco_TenpoList).SetAllItemChecked(True)
+            DirectCast(oForm.Controls.Find("Btn_TenpoAdd", True)(0), Button).PerformClick()
+            DirectCast(oForm.Controls.Find("Cmb_ZeiKbn", True)(0), ComboBox).SelectedValue = "1"
+            DirectCast(oForm.Controls.Find("Cmb_SiireKbn", True)(0), ComboBox).SelectedValue = "01"
+            DirectCast(oForm.Controls.Find("Cmb_Zeiritu", True)(0), ComboBox).Text = "10"
+            Using oErrors As New MessageBoxAnswerer(oForm.Text)
+                AddHandler Application.Idle, AddressOf PickFirstProduct
+                Try
+                    DirectCast(oForm.Controls.Find("Btn_AddItem", True)(0), Button).PerformClick()
+                Finally
+                    RemoveHandler Application.Idle, AddressOf PickFirstProduct
+                End Try
+                Assert.Empty(oErrors.Texts)
+            End Using
+
+            Dim oLines As GrapeCity.Win.MultiRow.GcMultiRow = DirectCast(oForm.Controls.Find("Tbl_Row", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
+            Assert.Equal(1, oLines.Rows.Count)
+            Dim oRow As DataRow = DirectCast(oLines.DataSource, DataTable).Rows(0)
+            Assert.Equal({"4900000000011", "100", "101"}, {CStr(oRow("JANコード")), CDec(oRow("原単価0")).ToString("0"), CDec(oRow("原単価1")).ToString("0")})
+            oLines.Rows(0).Cells("Mrc_NouhinSuryo0").Value = 3
+            oLines.Rows(0).Cells("Mrc_NouhinSuryo1").Value = 7
+            Using oAnswerer As New MessageBoxAnswerer(oForm.Text)
+                DirectCast(oForm.Controls.Find("Btn_Update", True)(0), Button).PerformClick()
+                Assert.Equal({"rQ1004：登録します。よろしいですか？", "rI1002：登録処理が終了しました。"}, oAnswerer.Texts.ToArray())
+            End Using
+        End Using
+        Dim oSlips As DataTable = TestDb.Query("SELECT H.納入先ＧＬＮ, M.百貨店商品コード, M.納品提案数量 FROM 実績ヘダー H INNER JOIN 実績明細 M ON H.伝票番号 = M.伝票番号 ORDER BY H.納入先ＧＬＮ")
+        Assert.Equal(TENPO, oSlips.AsEnumerable().Select(Function(r) CStr(r(0))).ToArray())
+        Assert.Equal({"H4900000000011", "H4900000000011"}, oSlips.AsEnumerable().Select(Function(r) CStr(r(1))).ToArray())
+        Assert.Equal({3D, 7D}, oSlips.AsEnumerable().Select(Function(r) CDec(r(2))).ToArray())
+    End Sub
+
     <Fact>
     Public Sub CheckBeforeRegisterPointsAtTheEmptyQuantity()
         ' Line 2 has no quantity for the second store: the screen moves to cell Mrc_NouhinSuryo1 of row 1.
