@@ -236,11 +236,13 @@ Public Class frmMain
         ' With more than one choice, nothing is preselected. A single choice stays selected.
         If DsDao.店頭在庫履歴_品別.Count > 1 Then
             Cmb_Hinbetsu.SelectedIndex = -1
+            Cmb_Hinbetsu.Text = String.Empty
         End If
 
         店頭在庫履歴_仕入TableAdapter1.Fill(DsDao.店頭在庫履歴_仕入, oFormModel)
         If DsDao.店頭在庫履歴_仕入.Count > 1 Then
             Cmb_Siirebun.SelectedIndex = -1
+            Cmb_Siirebun.Text = String.Empty
         End If
 
     End Sub

@@ -101,4 +101,31 @@ Public Class I50100Test
         End Using
     End Sub
 
+    ''' <summary>Two stores of different 品別番号 and 仕入区分 chosen: both boxes are left empty (Mono kept the first
+    ''' item's text after SelectedIndex = -1), so the search lists every store's stock.</summary>
+    <Fact>
+    Public Sub ChoosingStoresOfDifferentKindsLeavesTheBoxesEmptyAndListsEveryStore()
+        TestDb.Fresh()
+        TestDb.Execute("INSERT INTO 企業情報マスタ (仕入企業ＧＬＮ, 仕入企業事業所ＧＬＮ) VALUES ('4500000000001', '4500000000001')")
+        TestDb.Execute("INSERT INTO 百貨店企業マスタ (百貨店企業ＧＬＮ, 百貨店企業コード, 百貨店企業名) VALUES (?, '01', '百貨店')", DEPT)
+        TestDb.Execute("INSERT INTO 百貨店情報マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 百貨店店舗コード, 百貨店店舗略称名) VALUES (?, ?, '101', '本店'), (?, ?, '102', '支店')", DEPT, TEN1, DEPT, TEN2)
+        AddStock(TEN1, New Date(2026, 12, 1), "0101", "4912345000011", "AB-100", 5D, 5D)
+        AddStock(TEN2, New Date(2026, 12, 1), "0102", "4912345000011", "AB-100", 4D, 4D)
+        TestDb.Execute("UPDATE 店頭在庫履歴 SET 仕入区分 = '02' WHERE 在庫店舗ＧＬＮ = ?", TEN2)
+        Using oForm As New I50100.frmMain
+            oForm.Show()
+            DirectCast(oForm.Controls.Find("Cmb_Kouri", True)(0), ComboBox).SelectedValue = DEPT
+            Dim oTenpo = DirectCast(oForm.Controls.Find("Uco_TenpoList", True)(0), OBDATEC.UserControll.Uco_TenpoList)
+            oTenpo.Focus()
+            oTenpo.SetAllItemChecked(True)
+            oForm.Controls.Find("Txt_Kataban", True)(0).Focus()
+            Assert.Equal(String.Empty, oForm.Controls.Find("Cmb_Hinbetsu", True)(0).Text)
+            Assert.Equal(String.Empty, oForm.Controls.Find("Cmb_Siirebun", True)(0).Text)
+            DirectCast(oForm.Controls.Find("Btn_Search", True)(0), Button).PerformClick()
+
+            Dim oList = CType(DirectCast(oForm.Controls.Find("Mrs_ZaikoList", True)(0), GrapeCity.Win.MultiRow.GcMultiRow).DataSource, DataTable)
+            Assert.Equal({5D, 4D}, {CDec(oList.Compute("SUM([" & TEN1 & "])", "")), CDec(oList.Compute("SUM([" & TEN2 & "])", ""))})
+        End Using
+    End Sub
+
 End Class
