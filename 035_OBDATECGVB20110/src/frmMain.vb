@@ -74,7 +74,19 @@ Public Class frmMain
         Try
             Call WriteBtnPushLog(sender, False)
             Tbl_Meisai.EndEdit()
+            Tbl_Header2.EndEdit()
             If mMainModel Is Nothing OrElse mMainModel.MeisaiList Is Nothing Then Exit Sub
+            ' 摘要（発注メモ）はヘダーの入力値を登録する
+            mMainModel.Memo = Convert.ToString(Tbl_Header2(0, "Txt_Teikiyou2").Value)
+
+            ' 出荷数量の必須・1以上・受注数量以下チェック
+            Dim sCheck As String = OBDATEC.FW.CommonProc.clsMultirowUtil.CheckNullBindingSource(Tbl_Meisai)
+            If String.IsNullOrEmpty(sCheck) Then sCheck = OBDATEC.FW.CommonProc.clsMultirowUtil.CheckOverZeroBindingSource(Tbl_Meisai)
+            If String.IsNullOrEmpty(sCheck) Then sCheck = OBDATEC.FW.CommonProc.clsMultirowUtil.CheckBigSmallBindingSource(Tbl_Meisai)
+            If Not String.IsNullOrEmpty(sCheck) Then
+                MessageBox.Show(sCheck)
+                Exit Sub
+            End If
 
             If CsShowQuestionMessage("rQ1001：確定処理を実行します。よろしいですか？", String.Empty) = Windows.Forms.DialogResult.Cancel Then
                 Exit Sub

@@ -49,4 +49,41 @@ Public Class B20110Test
         Assert.StartsWith("rE1040", oModel.ModelMsg)
     End Sub
 
+    ''' <summary>Opens slip D0001 (status 3) in the form and types the text into the given grid cell.</summary>
+    Private Shared Function OpenAndType(ByVal psGrid As String, ByVal psCell As String, ByVal psText As String) As B20110.frmMain
+        Dim oForm As New B20110.frmMain(3) With {.MainModel = New B20110.clsMainModel With {.CompanyGln = SlipData.Dept, .DenpyouNo = "D0001"}}
+        oForm.Show()
+        Dim oGrid = DirectCast(oForm.Controls.Find(psGrid, True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
+        oGrid.CurrentCell = oGrid.Rows(0).Cells(psCell)
+        Assert.True(oGrid.BeginEdit(True))
+        oGrid.EditingControl.Text = psText
+        oGrid.EndEdit()
+        Return oForm
+    End Function
+
+    <Fact>
+    Public Sub AnEditedMemoIsSavedOnUpdateAndShownAgain()
+        SlipData.FreshWithCompany()
+        SlipData.AddSlip("D0001", 3, #2026/12/01#)
+        TestDb.Execute("UPDATE 実績ヘダー SET 発注メモ = '旧メモ'")
+        Using oForm = OpenAndType("Tbl_Header2", "Txt_Teikiyou2", "新メモ"), oAnswerer As New MessageBoxAnswerer("伝票明細", DialogResult.OK, DialogResult.OK)
+            DirectCast(oForm.Controls.Find("Btn_Update", True)(0), Button).PerformClick()
+            Assert.StartsWith("rI1001", oAnswerer.Texts.Last())
+            Assert.Equal("新メモ", TestDb.Query("SELECT 発注メモ FROM 実績ヘダー").Rows(0)(0))
+            Assert.Equal("新メモ", DirectCast(oForm.Controls.Find("Tbl_Header2", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)(0, "Txt_Teikiyou2").Value)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AShipmentAboveTheOrderedQuantityIsRefusedAndNothingSaved()
+        SlipData.FreshWithCompany()
+        SlipData.AddSlip("D0001", 3, #2026/12/01#)
+        Using oForm = OpenAndType("Tbl_Meisai", "Txt_Suryo2", "11"), oAnswerer As New MessageBoxAnswerer(String.Empty), oQuestion As New MessageBoxAnswerer("伝票明細", DialogResult.OK, DialogResult.OK)
+            DirectCast(oForm.Controls.Find("Btn_Update", True)(0), Button).PerformClick()
+            Assert.StartsWith("rE1504", oAnswerer.Texts.Single())
+            Assert.Empty(oQuestion.Texts)
+            Assert.True(IsDBNull(TestDb.Query("SELECT 出荷数量 FROM 実績明細 WHERE 伝票行番号 = 1").Rows(0)(0)))
+        End Using
+    End Sub
+
 End Class
