@@ -345,7 +345,31 @@ Public Class GcMultiRow
             Next
             EndEdit()
             CancelPendingNewRow()
+            ' 行ごとの設定（一覧・連動先・読み取り専用のセル）と非連結セルの値は、並べ替えた後も同じデータ行の行に残す
+            Dim loKept As New Dictionary(Of DataRow, Row)
+            Dim loValues As New Dictionary(Of Cell, Object)
+            For Each loGridRow As DataGridViewRow In mGrid.Rows
+                Dim loItem As DataRowView = TryCast(loGridRow.DataBoundItem, DataRowView)
+                If loItem Is Nothing OrElse loGridRow.Tag Is Nothing Then Continue For
+                loKept(loItem.Row) = DirectCast(loGridRow.Tag, Row)
+                For Each loCell As Cell In loKept(loItem.Row).Cells
+                    If Not loItem.Row.Table.Columns.Contains(loCell.DataField) Then loValues(loCell) = loKept(loItem.Row).GridRowCell(loCell).Value
+                Next
+            Next
             loView.Sort = String.Join(", ", loParts.ToArray())
+            mBuilding = True
+            Try
+                For Each loGridRow As DataGridViewRow In mGrid.Rows
+                    Dim loItem As DataRowView = TryCast(loGridRow.DataBoundItem, DataRowView)
+                    If loItem Is Nothing OrElse Not loKept.ContainsKey(loItem.Row) Then Continue For
+                    loKept(loItem.Row).Attach(loGridRow)
+                    For Each loCell As Cell In loKept(loItem.Row).Cells
+                        If loValues.ContainsKey(loCell) Then loKept(loItem.Row).GridRowCell(loCell).Value = loValues(loCell)
+                    Next
+                Next
+            Finally
+                mBuilding = False
+            End Try
             EnsurePendingNewRow()
             AttachAllRows()
         Else

@@ -1,0 +1,58 @@
+Imports GrapeCity.Win.MultiRow
+Imports Xunit
+
+''' <summary>
+''' 小売別商品修正 (M20110) on its form: a style's registered profiles listed with their lists and names after 選択,
+''' a store's 百貨店商品コード and 原価 changed, and 確定.
+''' </summary>
+<Collection("WinForms")>
+Public Class M20110EntryTest
+
+    Private Shared Function Find(Of T As Control)(ByVal poForm As Form, ByVal psName As String) As T
+        Return DirectCast(poForm.Controls.Find(psName, True)(0), T)
+    End Function
+
+    <Fact>
+    Public Sub ChosenStylesProfilesAreShownWithTheirListsAndAChangeIsSaved()
+        ProfileBusTest.PsSeed()
+        TestDb.Execute("INSERT INTO 百貨店企業マスタ (百貨店企業ＧＬＮ, 百貨店企業コード, 百貨店企業名) VALUES (?, '01', '丸越')", ProfileBusTest.DEPT)
+        TestDb.Execute("INSERT INTO 百貨店商品コードマスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 百貨店商品コード, 百貨店商品コード名称, 税区分) SELECT 百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 'H1', 'ブラウス', '1' FROM 品別番号マスタ UNION ALL SELECT 百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 'H2', 'シャツ', '1' FROM 品別番号マスタ")
+        TestDb.Execute("INSERT INTO 取引条件マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 取引条件, 取引条件名称, 仕入区分, 原価入力区分, 原価算出区分, 原価率) SELECT 百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 'T1', '買取', '01', '01', '1', 0 FROM 品別番号マスタ")
+        ProfileBusTest.PfRegister()
+        Using oForm As New OBDATEC.GV.M20110.frmMain
+            oForm.Show()
+            Find(Of ComboBox)(oForm, "Cmb_Depart").SelectedValue = ProfileBusTest.DEPT
+            Find(Of TextBox)(oForm, "Txt_Group").Text = "000001"
+            Find(Of Button)(oForm, "Btn_SearchCatalog").PerformClick()
+
+            ' 選択 clicked on the style's row
+            Dim oCatalog As GcMultiRow = Find(Of GcMultiRow)(oForm, "Tbl_Catalog")
+            oCatalog.CurrentCell = oCatalog.Rows(0).Cells("Mrb_Sentaku")
+            Dim oInner As DataGridView = oCatalog.Controls.OfType(Of DataGridView)().First()
+            GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(oInner, {New DataGridViewCellEventArgs(oInner.CurrentCell.ColumnIndex, 0)})
+
+            Dim oProfile As GcMultiRow = Find(Of GcMultiRow)(oForm, "Tbl_Profile")
+            Assert.Equal(2, oProfile.Rows.Count)
+            Dim oRow As Row = oProfile.Rows(0)
+            Assert.Equal("101", oRow.Cells("Mrl_TenpoCd").Value)
+            Assert.Equal(3, CType(CType(oRow.Cells("Mrc_Hsyohin"), ComboBoxCell).DataSource, DataTable).Rows.Count)
+            Assert.Equal("01 買取", oRow.Cells("Mrt_SirKbn").Value)
+            Assert.False(oRow.Cells("Mrt_Genka").ReadOnly)
+            oRow.Cells("Mrc_Hsyohin").Value = "H2"
+            oRow.Cells("Mrt_Genka").Value = 550
+
+            Using oAnswerer As New MessageBoxAnswerer(oForm.Text, DialogResult.OK, DialogResult.OK), oPlain As New MessageBoxAnswerer(String.Empty)
+                Find(Of Button)(oForm, "Btn_Decision").PerformClick()
+                Assert.Empty(oPlain.Texts)
+                Assert.Equal({"rQ1001：確定処理を実行します。よろしいですか？", "rI1005：確定処理が終了しました。"}, oAnswerer.Texts.ToArray())
+            End Using
+        End Using
+
+        Dim oRows As DataTable = TestDb.Query("SELECT 百貨店商品コード, 店別原単価税抜, 仕入区分 FROM 商品マスタ_プロファイル ORDER BY 百貨店店舗ＧＬＮ")
+        Assert.Equal(2, oRows.Rows.Count)
+        Assert.Equal({"H2", "H1"}, {oRows.Rows(0)(0), oRows.Rows(1)(0)})
+        Assert.Equal({550D, 600D}, {CDec(oRows.Rows(0)(1)), CDec(oRows.Rows(1)(1))})
+        Assert.Equal("01", oRows.Rows(0)(2))
+    End Sub
+
+End Class
