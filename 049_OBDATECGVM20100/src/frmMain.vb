@@ -117,6 +117,9 @@ Public Class frmMain
             oTrjkCmb.AddObserver(oGcRow.Cells("Mrt_SirKbn"))
             oTrjkCmb.AddObserver(oGcRow.Cells("Mrt_GenkaInputKbn"))
             oTrjkCmb.AddObserver(oGcRow.Cells("Mrt_Genka"))
+            '仕入区分・原価入力区分は取引条件が選ばれるまで空（品別番号の選ばれない行も確定で必須チェックに掛かる）
+            CType(oGcRow.Cells("Mrt_SirKbn"), Tcl_Txt_SirKbn).initObserver(oTrjkCmb)
+            CType(oGcRow.Cells("Mrt_GenkaInputKbn"), Tcl_Txt_GenkaInputKbn).initObserver(oTrjkCmb)
             '品別番号が一つだけの店舗は初期化で選ばれるので、連動先を登録してから初期化する
             oHinCmb.Init(Cmb_Depart.SelectedDeptGLN, oRow.店舗GLN)
         Next

@@ -69,4 +69,38 @@ Public Class M20100EntryTest
         Assert.Equal(600D, CDec(oRows.Rows(0)(3)))
     End Sub
 
+    <Fact>
+    Public Sub ARowWithoutItsHinbetsuIsRefusedAsRequired()
+        ProfileBusTest.PsSeed()
+        TestDb.Execute("INSERT INTO 百貨店企業マスタ (百貨店企業ＧＬＮ, 百貨店企業コード, 百貨店企業名) VALUES (?, '01', '丸越')", ProfileBusTest.DEPT)
+        ' store 101 has two 品別番号, so its row has none until one is chosen
+        TestDb.Execute("INSERT INTO 品別番号マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 売場名称) VALUES (?, ?, '12', '紳士服')", ProfileBusTest.DEPT, ProfileBusTest.TEN1)
+        Using oForm As New OBDATEC.GV.M20100.frmMain
+            oForm.Show()
+            Find(Of ComboBox)(oForm, "Cmb_Depart").SelectedValue = ProfileBusTest.DEPT
+            Find(Of TextBox)(oForm, "Txt_Group").Text = "000001"
+            Find(Of Button)(oForm, "Btn_Search").PerformClick()
+            Dim oCatalog As GcMultiRow = Find(Of GcMultiRow)(oForm, "Tbl_Catalog")
+            oCatalog.CurrentCell = oCatalog.Rows(0).Cells("Mrt_Check")
+            Dim oInner As DataGridView = oCatalog.Controls.OfType(Of DataGridView)().First()
+            GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(oInner, {New DataGridViewCellEventArgs(oInner.CurrentCell.ColumnIndex, 0)})
+            AddHandler Application.Idle, AddressOf ChooseAllStores
+            Try
+                Find(Of Button)(oForm, "Btn_TenpoSelect").PerformClick()
+            Finally
+                RemoveHandler Application.Idle, AddressOf ChooseAllStores
+            End Try
+            For Each oRow As Row In Find(Of GcMultiRow)(oForm, "Tbl_Profile").Rows
+                oRow.Cells("Mrt_Yukobi").Value = "2026/04/01"
+            Next
+
+            Using oAnswerer As New MessageBoxAnswerer(oForm.Text), oPlain As New MessageBoxAnswerer(String.Empty)
+                Find(Of Button)(oForm, "Btn_Decision").PerformClick()
+                Assert.Empty(oAnswerer.Texts)
+                Assert.StartsWith("rE1016：", Assert.Single(oPlain.Texts))
+            End Using
+        End Using
+        Assert.Equal(0, TestDb.Query("SELECT 取引先型番 FROM 商品マスタ_プロファイル").Rows.Count)
+    End Sub
+
 End Class
