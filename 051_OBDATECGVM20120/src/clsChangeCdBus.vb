@@ -1,4 +1,5 @@
 Imports OBDATEC.FW.MVCCommon
+Imports OBDATEC.FW.CommonProc
 
 ''' <summary>
 ''' 小売別商品確認 コード変換
@@ -39,14 +40,33 @@ Public Class clsChangeCdBus
             loDs = New dsDao
         Next
 
+        '変換後の取引条件（店舗ごとに原価条件が違う）
+        Dim loTrjkTa As New OBDATEC.UserControll.dsDaoTableAdapters.取引条件マスタTableAdapter
+        Dim loTrjk As New Dictionary(Of String, OBDATEC.UserControll.dsDao.取引条件マスタDataTable)
+        For Each loRow As dsDao.プロファイル確認Row In loTarget
+            If loTrjk.ContainsKey(loRow.百貨店店舗ＧＬＮ) Then Continue For
+            loTrjk(loRow.百貨店店舗ＧＬＮ) = New OBDATEC.UserControll.dsDao.取引条件マスタDataTable
+            loTrjkTa.FillByDeptTenHin(loTrjk(loRow.百貨店店舗ＧＬＮ), loRow.百貨店企業ＧＬＮ, loRow.百貨店店舗ＧＬＮ, moModel.AfHinbetsu)
+        Next
+
         ChangedCount = 0
         loTa.Connection.Open()
         Try
             loTa.Transaction = loTa.Connection.BeginTransaction
             Try
                 For Each loRow As dsDao.プロファイル確認Row In loTarget
+                    '新しい取引条件の原価入力区分・原価算出区分・原価率（率なら原価は売価から算出）
+                    Dim loTerms As OBDATEC.UserControll.dsDao.取引条件マスタDataTable = loTrjk(loRow.百貨店店舗ＧＬＮ)
+                    Dim ldGenka As Decimal = 0D
+                    moModel.GenkaInputKbn = loTerms.GetAttr(moModel.AfTrjk, "原価入力区分")
+                    moModel.GenkaCalKbn = loTerms.GetAttr(moModel.AfTrjk, "原価算出区分")
+                    Decimal.TryParse(loTerms.GetAttr(moModel.AfTrjk, "原価率"), moModel.Genkaritsu)
+                    If moModel.GenkaInputKbn = "02" AndAlso Not loRow.IsJAN売価Null Then
+                        clsCommonUtil.C_CostPriceCalc(moModel.GenkaCalKbn, loRow.JAN売価, moModel.Genkaritsu, ldGenka)
+                    End If
                     ChangedCount += loTa.InsertChangeCd(loRow, moModel.AfYukobiDt, moModel.AfHinbetsu, moModel.AfHSyohin, moModel.AfTrjk, _
-                                                        moModel.GenkaInputKbn, moModel.GenkaCalKbn, moModel.Genkaritsu)
+                                                        moModel.GenkaInputKbn, moModel.GenkaCalKbn, moModel.Genkaritsu, _
+                                                        loTerms.GetAttr(moModel.AfTrjk, "仕入区分"), ldGenka)
                 Next
                 loTa.Transaction.Commit()
             Catch

@@ -81,4 +81,31 @@ Public Class M20120Test
         Assert.Equal("H2", oRows.Rows(0)(0))
     End Sub
 
+    <Fact>
+    Public Sub ACodeChangeOnTheFormWritesTheNewTermsOfEachStore()
+        ProfileBusTest.PsSeed()
+        ProfileBusTest.PfRegister()
+        TestDb.Execute("INSERT INTO 百貨店企業マスタ (百貨店企業ＧＬＮ, 百貨店企業コード, 百貨店企業名) VALUES (?, '01', '丸越')", ProfileBusTest.DEPT)
+        TestDb.Execute("INSERT INTO 取引条件マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 取引条件, 取引条件名称, 仕入区分, 原価入力区分, 原価算出区分, 原価率) VALUES (?, ?, '11', 'T2', '買取', '01', '01', '1', NULL), (?, ?, '11', 'T2', '委託', '02', '02', '2', 55)",
+                       ProfileBusTest.DEPT, ProfileBusTest.TEN1, ProfileBusTest.DEPT, ProfileBusTest.TEN2)
+        Using oForm As New M20120.frmMain
+            oForm.Show()
+            DirectCast(oForm.Controls.Find("Cmb_CompanyCd", True)(0), ComboBox).SelectedValue = ProfileBusTest.DEPT
+            DirectCast(oForm.Controls.Find("Tenpo", True)(0), OBDATEC.UserControll.Uco_TenpoList).SetAllItemChecked(True)
+            For Each oInput In {"Cmb_BHinbetsu 11", "Cmb_BHSyohin H1", "Cmb_BTrjk T1", "Txt_AYukobi 2026/06/01", "Cmb_AHinbetsu 11", "Cmb_AHSyohin H1", "Cmb_ATrjk T2"}
+                oForm.Controls.Find(oInput.Split(" "c)(0), True)(0).Text = oInput.Split(" "c)(1)
+            Next
+            Using oAnswerer As New MessageBoxAnswerer(oForm.Text, DialogResult.OK, DialogResult.OK, DialogResult.OK)
+                DirectCast(oForm.Controls.Find("Btn_ChangeCd", True)(0), Button).PerformClick()
+                Assert.Equal({"rQ1001：確定処理を実行します。よろしいですか？", "rI1005：確定処理が終了しました。（2件）"}, oAnswerer.Texts.Take(2).ToArray())
+            End Using
+        End Using
+
+        ' 101's T2 buys at the entered cost, 102's T2 is consignment at 55 % of the 1000 price
+        Dim oRows As DataTable = TestDb.Query("SELECT 取引条件コード, 仕入区分, 原価率, 店別原単価税抜 FROM 商品マスタ_プロファイル WHERE 有効日 = ? ORDER BY 百貨店店舗ＧＬＮ", New Date(2026, 6, 1))
+        Assert.Equal(2, oRows.Rows.Count)
+        Assert.Equal({"T2", "01", DBNull.Value, 600D}, {oRows.Rows(0)(0), oRows.Rows(0)(1), oRows.Rows(0)(2), CDec(oRows.Rows(0)(3))})
+        Assert.Equal({"T2", "02", 55D, 550D}, {oRows.Rows(1)(0), oRows.Rows(1)(1), CDec(oRows.Rows(1)(2)), CDec(oRows.Rows(1)(3))})
+    End Sub
+
 End Class

@@ -12,7 +12,7 @@ Public Class ProfileBusTest
 
     Friend Const DEPT As String = "4900000000001"
     Friend Const TEN1 As String = "4900000000101"
-    Private Const TEN2 As String = "4900000000102"
+    Friend Const TEN2 As String = "4900000000102"
     Friend Const KATA As String = "K-100"
     Private Const JAN As String = "4912345678904"
 

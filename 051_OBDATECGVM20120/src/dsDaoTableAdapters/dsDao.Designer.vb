@@ -119,18 +119,21 @@ Namespace dsDaoTableAdapters
         ''' 変換後のコードと有効日の行を、元の行から作る（同じキーの行が既にあれば作らない）。作った件数を返す
         ''' </summary>
         Public Function InsertChangeCd(ByVal poRow As dsDao.プロファイル確認Row, ByVal p有効日 As Date, ByVal p品別番号 As String, ByVal p百貨店商品コード As String, _
-                                       ByVal p取引条件コード As String, ByVal p原価入力区分 As String, ByVal p原価算出区分 As String, ByVal p原価率 As Decimal) As Integer
+                                       ByVal p取引条件コード As String, ByVal p原価入力区分 As String, ByVal p原価算出区分 As String, ByVal p原価率 As Decimal, _
+                                       ByVal p仕入区分 As String, ByVal p原価 As Decimal) As Integer
             Dim loCmd As New Global.System.Data.OleDb.OleDbCommand("", Me.Connection, Me._transaction)
             loCmd.CommandText = "INSERT INTO 商品マスタ_プロファイル (取引先型番, 商品コード_ＧＴＩＮ, 百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 有効日, 百貨店商品コード, 百貨店補助コード," & _
                 " 取引条件コード, 仕入区分, 仕入企業事業所ＧＬＮ, 仕入企業事業所コード, 店別原単価税抜, 店別原単価税込, 原価率, 原価算出区分, 店別ＧＴＩＮ別計画数, 発注区分, リードタイム, 基準在庫," & _
                 " 初回作成日, 最終更新日, 送信ステータス)" & _
-                " SELECT 取引先型番, 商品コード_ＧＴＩＮ, 百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, ?, ?, ?, 百貨店補助コード, ?, 仕入区分, 仕入企業事業所ＧＬＮ, 仕入企業事業所コード," & _
-                " 店別原単価税抜, 店別原単価税込, IIf(? = '02', ?, 原価率), IIf(? = '', 原価算出区分, ?), 店別ＧＴＩＮ別計画数, 発注区分, リードタイム, 基準在庫, ?, ?, 1" & _
+                " SELECT 取引先型番, 商品コード_ＧＴＩＮ, 百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, ?, ?, ?, 百貨店補助コード, ?, IIf(? = '', 仕入区分, ?), 仕入企業事業所ＧＬＮ, 仕入企業事業所コード," & _
+                " IIf(? = '02' AND NOT IsNull(店別原単価税抜), ?, 店別原単価税抜), IIf(? = '02' AND NOT IsNull(店別原単価税込), ?, 店別原単価税込)," & _
+                " IIf(? = '', 原価率, IIf(? = '02', ?, Null)), IIf(? = '', 原価算出区分, ?), 店別ＧＴＩＮ別計画数, 発注区分, リードタイム, 基準在庫, ?, ?, 1" & _
                 " FROM 商品マスタ_プロファイル AS S" & _
                 " WHERE S.取引先型番 = ? AND S.商品コード_ＧＴＩＮ = ? AND S.百貨店企業ＧＬＮ = ? AND S.百貨店店舗ＧＬＮ = ? AND S.品別番号 = ? AND S.有効日 = ?" & _
                 " AND NOT EXISTS (SELECT N.取引先型番 FROM 商品マスタ_プロファイル AS N WHERE N.取引先型番 = S.取引先型番 AND N.商品コード_ＧＴＩＮ = S.商品コード_ＧＴＩＮ" & _
                 " AND N.百貨店企業ＧＬＮ = S.百貨店企業ＧＬＮ AND N.百貨店店舗ＧＬＮ = S.百貨店店舗ＧＬＮ AND N.品別番号 = ? AND N.有効日 = ?)"
-            For Each loValue As Object In New Object() {p品別番号, p有効日, p百貨店商品コード, p取引条件コード, p原価入力区分, p原価率, p原価算出区分, p原価算出区分, Now, Now, _
+            For Each loValue As Object In New Object() {p品別番号, p有効日, p百貨店商品コード, p取引条件コード, p仕入区分, p仕入区分, p原価入力区分, p原価, p原価入力区分, p原価, _
+                                                        p原価入力区分, p原価入力区分, p原価率, p原価算出区分, p原価算出区分, Now, Now, _
                                                         poRow.取引先型番, poRow.商品コード_ＧＴＩＮ, poRow.百貨店企業ＧＬＮ, poRow.百貨店店舗ＧＬＮ, poRow.品別番号, poRow.有効日, p品別番号, p有効日}
                 loCmd.Parameters.AddWithValue("p" & loCmd.Parameters.Count, If(loValue, Global.System.DBNull.Value))
             Next
