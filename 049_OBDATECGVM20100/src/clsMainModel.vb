@@ -15,6 +15,14 @@ Public Class clsMainModel
     Public Property TKatabanCd As String = String.Empty
     ''' <summary>メーカーブランド</summary>
     Public Property Mbrand As String = String.Empty
+    ''' <summary>メーカーカラーコード</summary>
+    Public Property ColorCd As String = String.Empty
+    ''' <summary>メーカーサイズコード</summary>
+    Public Property SizeCd As String = String.Empty
+    ''' <summary>サイズの細分類コード</summary>
+    Public Property SaibunruiCd As String = String.Empty
+    ''' <summary>売価</summary>
+    Public Property Baika As String = String.Empty
     ''' <summary>百貨店企業ＧＬＮ</summary>
     Public Property DepartCd As String = String.Empty
     ''' <summary>小売の品別番号の名称（エラー表示用）</summary>

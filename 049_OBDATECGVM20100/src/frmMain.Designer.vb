@@ -33,6 +33,13 @@ Partial Class frmMain
         Me.Lbl_MBrand = New System.Windows.Forms.Label
         Me.Txt_MBrand = New System.Windows.Forms.TextBox
         Me.Btn_Search = New System.Windows.Forms.Button
+        Me.Lbl_Color = New System.Windows.Forms.Label
+        Me.Cmb_Color = New OBDATEC.UserControll.Cmb_Color
+        Me.Lbl_Size = New System.Windows.Forms.Label
+        Me.Cmb_Size = New OBDATEC.UserControll.Cmb_Size
+        Me.Lbl_Baika = New System.Windows.Forms.Label
+        Me.Txt_Baika = New System.Windows.Forms.TextBox
+        Me.Tbl_InputAll = New GrapeCity.Win.MultiRow.GcMultiRow
         Me.Tbl_Catalog = New GrapeCity.Win.MultiRow.GcMultiRow
         Me.Btn_TenpoSelect = New System.Windows.Forms.Button
         Me.Tbl_Profile = New GrapeCity.Win.MultiRow.GcMultiRow
@@ -54,9 +61,15 @@ Partial Class frmMain
         Me.Gbx_Search.Controls.Add(Me.Lbl_MBrand)
         Me.Gbx_Search.Controls.Add(Me.Txt_MBrand)
         Me.Gbx_Search.Controls.Add(Me.Btn_Search)
+        Me.Gbx_Search.Controls.Add(Me.Lbl_Color)
+        Me.Gbx_Search.Controls.Add(Me.Cmb_Color)
+        Me.Gbx_Search.Controls.Add(Me.Lbl_Size)
+        Me.Gbx_Search.Controls.Add(Me.Cmb_Size)
+        Me.Gbx_Search.Controls.Add(Me.Lbl_Baika)
+        Me.Gbx_Search.Controls.Add(Me.Txt_Baika)
         Me.Gbx_Search.Location = New System.Drawing.Point(8, 8)
         Me.Gbx_Search.Name = "Gbx_Search"
-        Me.Gbx_Search.Size = New System.Drawing.Size(984, 52)
+        Me.Gbx_Search.Size = New System.Drawing.Size(984, 76)
         Me.Gbx_Search.TabIndex = 0
         Me.Gbx_Search.TabStop = False
         Me.Gbx_Search.Text = "■登録商品検索条件"
@@ -145,14 +158,56 @@ Partial Class frmMain
         Me.Btn_Search.Location = New System.Drawing.Point(900, 17)
         Me.Btn_Search.Name = "Btn_Search"
         Me.Btn_Search.Size = New System.Drawing.Size(75, 23)
-        Me.Btn_Search.TabIndex = 7
+        Me.Btn_Search.TabIndex = 10
         Me.Btn_Search.Text = "検索"
+        '
+        'Lbl_Color
+        '
+        Me.Lbl_Color.Location = New System.Drawing.Point(8, 49)
+        Me.Lbl_Color.Name = "Lbl_Color"
+        Me.Lbl_Color.Size = New System.Drawing.Size(36, 18)
+        Me.Lbl_Color.Text = "カラー"
+        '
+        'Cmb_Color
+        '
+        Me.Cmb_Color.Location = New System.Drawing.Point(46, 46)
+        Me.Cmb_Color.Name = "Cmb_Color"
+        Me.Cmb_Color.Size = New System.Drawing.Size(140, 20)
+        Me.Cmb_Color.TabIndex = 7
+        '
+        'Lbl_Size
+        '
+        Me.Lbl_Size.Location = New System.Drawing.Point(196, 49)
+        Me.Lbl_Size.Name = "Lbl_Size"
+        Me.Lbl_Size.Size = New System.Drawing.Size(52, 18)
+        Me.Lbl_Size.Text = "サイズ"
+        '
+        'Cmb_Size
+        '
+        Me.Cmb_Size.Location = New System.Drawing.Point(250, 46)
+        Me.Cmb_Size.Name = "Cmb_Size"
+        Me.Cmb_Size.Size = New System.Drawing.Size(106, 20)
+        Me.Cmb_Size.TabIndex = 8
+        '
+        'Lbl_Baika
+        '
+        Me.Lbl_Baika.Location = New System.Drawing.Point(366, 49)
+        Me.Lbl_Baika.Name = "Lbl_Baika"
+        Me.Lbl_Baika.Size = New System.Drawing.Size(36, 18)
+        Me.Lbl_Baika.Text = "売価"
+        '
+        'Txt_Baika
+        '
+        Me.Txt_Baika.Location = New System.Drawing.Point(404, 46)
+        Me.Txt_Baika.Name = "Txt_Baika"
+        Me.Txt_Baika.Size = New System.Drawing.Size(110, 19)
+        Me.Txt_Baika.TabIndex = 9
         '
         'Tbl_Catalog
         '
-        Me.Tbl_Catalog.Location = New System.Drawing.Point(8, 66)
+        Me.Tbl_Catalog.Location = New System.Drawing.Point(8, 90)
         Me.Tbl_Catalog.Name = "Tbl_Catalog"
-        Me.Tbl_Catalog.Size = New System.Drawing.Size(984, 200)
+        Me.Tbl_Catalog.Size = New System.Drawing.Size(984, 176)
         Me.Tbl_Catalog.TabIndex = 8
         Me.Tbl_Catalog.Template = New Mrt_DispKataJAN
         Me.Tbl_Catalog.AllowUserToAddRows = False
@@ -165,11 +220,21 @@ Partial Class frmMain
         Me.Btn_TenpoSelect.TabIndex = 9
         Me.Btn_TenpoSelect.Text = "店舗選択"
         '
+        'Tbl_InputAll
+        '
+        Me.Tbl_InputAll.Location = New System.Drawing.Point(8, 300)
+        Me.Tbl_InputAll.Name = "Tbl_InputAll"
+        Me.Tbl_InputAll.Size = New System.Drawing.Size(984, 46)
+        Me.Tbl_InputAll.ScrollBars = System.Windows.Forms.ScrollBars.None
+        Me.Tbl_InputAll.Template = New Mrt_InputAll
+        Me.Tbl_InputAll.AllowUserToAddRows = False
+        Me.Tbl_InputAll.TabIndex = 10
+        '
         'Tbl_Profile
         '
-        Me.Tbl_Profile.Location = New System.Drawing.Point(8, 300)
+        Me.Tbl_Profile.Location = New System.Drawing.Point(8, 348)
         Me.Tbl_Profile.Name = "Tbl_Profile"
-        Me.Tbl_Profile.Size = New System.Drawing.Size(984, 270)
+        Me.Tbl_Profile.Size = New System.Drawing.Size(984, 222)
         Me.Tbl_Profile.TabIndex = 10
         Me.Tbl_Profile.Template = New Mrt_InputProfile
         Me.Tbl_Profile.AllowUserToAddRows = False
@@ -191,6 +256,7 @@ Partial Class frmMain
         Me.Controls.Add(Me.Gbx_Search)
         Me.Controls.Add(Me.Tbl_Catalog)
         Me.Controls.Add(Me.Btn_TenpoSelect)
+        Me.Controls.Add(Me.Tbl_InputAll)
         Me.Controls.Add(Me.Tbl_Profile)
         Me.Controls.Add(Me.Btn_Decision)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
@@ -216,6 +282,13 @@ Partial Class frmMain
     Friend WithEvents Lbl_MBrand As System.Windows.Forms.Label
     Friend WithEvents Txt_MBrand As System.Windows.Forms.TextBox
     Friend WithEvents Btn_Search As System.Windows.Forms.Button
+    Friend WithEvents Lbl_Color As System.Windows.Forms.Label
+    Friend WithEvents Cmb_Color As OBDATEC.UserControll.Cmb_Color
+    Friend WithEvents Lbl_Size As System.Windows.Forms.Label
+    Friend WithEvents Cmb_Size As OBDATEC.UserControll.Cmb_Size
+    Friend WithEvents Lbl_Baika As System.Windows.Forms.Label
+    Friend WithEvents Txt_Baika As System.Windows.Forms.TextBox
+    Friend WithEvents Tbl_InputAll As GrapeCity.Win.MultiRow.GcMultiRow
     Friend WithEvents Tbl_Catalog As GrapeCity.Win.MultiRow.GcMultiRow
     Friend WithEvents Btn_TenpoSelect As System.Windows.Forms.Button
     Friend WithEvents Tbl_Profile As GrapeCity.Win.MultiRow.GcMultiRow

@@ -22,6 +22,7 @@ Public Class frmMain
     Private Sub frmMain_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         Try
             AddHandler Tbl_Profile.CellValueChanged, New EventHandler(Of GCM.CellEventArgs)(AddressOf OBDATEC.FW.Observers.clsTclCmbSubject.CsCellValueChanged)
+            AddHandler Tbl_InputAll.CellValueChanged, New EventHandler(Of GCM.CellEventArgs)(AddressOf OBDATEC.FW.Observers.clsTclCmbSubject.CsCellValueChanged)
         Catch ex As Exception
             CsShowExceptionMessage(ex)
         End Try
@@ -120,6 +121,59 @@ Public Class frmMain
             '品別番号が一つだけの店舗は初期化で選ばれるので、連動先を登録してから初期化する
             oHinCmb.Init(Cmb_Depart.SelectedDeptGLN, oRow.店舗GLN)
         Next
+
+        '一括入力行：見出しに小売の項目名を出し、選んだ店舗に共通の品別番号から同じように連動させる
+        Tbl_InputAll.Template = New Mrt_InputAll
+        With New clsChangeGridByDept(Tbl_InputAll)
+            .HinCellNm = "Mhl_Hinbetsu"
+            .TrjkCellNm = "Mhl_Trjk"
+            .HsyoCellNm = "Mhl_Hsyohin"
+            .HsyoSubHeadCellNm = "Mhl_HsyohinSub"
+            .HsyoSubRowCellNm = "Mhc_HsyohinSub"
+            .ChangeControl(Cmb_Depart.SelectedDeptGLN, CType(Cmb_Depart, ComboBox).DataSource)
+        End With
+        Tbl_InputAll.Rows.Add()
+        With Tbl_InputAll.Rows(0)
+            CType(.Cells("Mhc_Hinbetsu"), Tcl_Cmb_Hinbetsu).AddObserver(.Cells("Mhc_Hsyohin"))
+            CType(.Cells("Mhc_Hinbetsu"), Tcl_Cmb_Hinbetsu).AddObserver(.Cells("Mhc_Trjk"))
+            CType(.Cells("Mhc_Trjk"), Tcl_Cmb_Trjk).AddObserver(.Cells("Mht_SirKbn"))
+            CType(.Cells("Mhc_Trjk"), Tcl_Cmb_Trjk).AddObserver(.Cells("Mht_GenkaInputKbn"))
+            CType(.Cells("Mhc_Trjk"), Tcl_Cmb_Trjk).AddObserver(.Cells("Mht_Genka"))
+            CType(.Cells("Mhc_Hinbetsu"), Tcl_Cmb_Hinbetsu).Init(Cmb_Depart.SelectedDeptGLN, String.Join(",", poProfile.Select(Function(r) r.店舗GLN).Distinct()))
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' 一括入力行のボタン・見出しの選択
+    ''' </summary>
+    ''' <remarks>一括入力：一括入力行の値を各入力行の空いているセルへ写す（コンボは行の一覧にある値だけ。連動先も埋まる）。
+    ''' 見出しの選択：全行の選択を切り替える</remarks>
+    Private Sub Tbl_InputAll_CellContentClick(ByVal sender As Object, ByVal e As GCM.CellEventArgs) Handles Tbl_InputAll.CellContentClick
+        Dim oAllCell As GCM.Cell = Nothing
+        Dim oCell As Object = Nothing
+        Try
+            If e.CellName = "Mhl_Sentaku" Then
+                oAllCell = Tbl_InputAll.ColumnHeaders(0).Cells(e.CellName)
+                oAllCell.Value = Not CBool(oAllCell.Value)
+                For Each oGcRow As GCM.Row In Tbl_Profile.Rows
+                    oGcRow.Cells("Mrc_Select").Value = oAllCell.Value
+                Next
+            End If
+            If e.CellName <> "Btn_SetAll" Then Exit Sub
+            WriteBtnPushLog("一括入力", e.RowIndex)
+
+            For Each oGcRow As GCM.Row In Tbl_Profile.Rows
+                For Each sCellNm As String In New String() {"Mht_Yukobi", "Mhc_Hinbetsu", "Mhc_Hsyohin", "Mhc_Trjk", "Mhc_HsyohinSub", "Mht_Genka"}
+                    oAllCell = Tbl_InputAll.Rows(0).Cells(sCellNm)
+                    oCell = oGcRow.Cells(sCellNm.Replace("Mh", "Mr"))
+                    If Convert.ToString(oAllCell.Value) = String.Empty OrElse Convert.ToString(oCell.Value) <> String.Empty Then Continue For
+                    If TypeOf oCell Is GCM.ComboBoxCell AndAlso oCell.IsInValueMember(oAllCell.Value.ToString) = False Then Continue For
+                    oCell.Value = oAllCell.Value
+                Next
+            Next
+        Catch ex As Exception
+            CsShowExceptionMessage(ex)
+        End Try
     End Sub
 
     ''' <summary>
@@ -138,7 +192,7 @@ Public Class frmMain
                 Exit Sub
             End If
             oProfile = oModel.Profile
-            If oProfile Is Nothing OrElse oProfile.Rows.Count = 0 Then
+            If oProfile Is Nothing OrElse Not oProfile.Any(Function(r) r.選択) Then
                 MessageBox.Show("rC1505：店舗を選択してください。")
                 Exit Sub
             End If
@@ -148,7 +202,14 @@ Public Class frmMain
             Tcl_Lbl_CodeList.CsSetCd(Tbl_Profile, oProfile.原価入力区分Column, "Mrt_GenkaInputKbn")
             Tcl_Cmb_Trjk.CsSetSansyutu(Tbl_Profile, oProfile.原価算出区分Column, "Mrc_Trjk")
 
-            sErr = clsMultirowUtil.CheckNullBindingSource(Tbl_Profile)
+            '選択した行だけを調べて登録する
+            oModel.Profile = New dsSyohinMstDao.プロファイル情報DataTable
+            For Each oRow As dsSyohinMstDao.プロファイル情報Row In oProfile
+                If oRow.選択 Then oModel.Profile.Rows.Add(oRow.ItemArray)
+            Next
+            Dim oCheck As New clsDtCheck
+            oCheck.CsCheckRowIsNull(oModel.Profile)
+            sErr = oCheck.ErrMsg
             If sErr <> String.Empty Then
                 MessageBox.Show(sErr)
                 Exit Sub
@@ -181,6 +242,10 @@ Public Class frmMain
         PfSetModelData.FKatabanCd = Txt_FKataban.Text
         PfSetModelData.TKatabanCd = Txt_TKataban.Text
         PfSetModelData.Mbrand = Txt_MBrand.Text
+        PfSetModelData.ColorCd = Convert.ToString(Cmb_Color.SelectedValue)
+        PfSetModelData.SizeCd = Cmb_Size.SelectedMkCode
+        PfSetModelData.SaibunruiCd = Cmb_Size.SelectedSaibunruiCd
+        PfSetModelData.Baika = Txt_Baika.Text
         PfSetModelData.DepartCd = Cmb_Depart.SelectedDeptGLN
         oDeptInfo.LoadDeptInfo()
         PfSetModelData.HinN = oDeptInfo.GetHinbetsu(PfSetModelData.DepartCd)

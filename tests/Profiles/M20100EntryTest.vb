@@ -54,6 +54,7 @@ Public Class M20100EntryTest
                 oRow.Cells("Mrt_Yukobi").Value = "2026/04/01"
                 oRow.Cells("Mrc_Trjk").Value = "T1"
                 oRow.Cells("Mrt_Genka").Value = 600
+                oRow.Cells("Mrc_Select").Value = True
             Next
 
             Using oAnswerer As New MessageBoxAnswerer(oForm.Text, DialogResult.OK, DialogResult.OK), oPlain As New MessageBoxAnswerer(String.Empty)
@@ -67,6 +68,68 @@ Public Class M20100EntryTest
         Assert.Equal(2, oRows.Rows.Count)
         Assert.Equal({"A01", "T1", "01"}, {oRows.Rows(1)(0), oRows.Rows(1)(1), oRows.Rows(1)(2)})
         Assert.Equal(600D, CDec(oRows.Rows(0)(3)))
+    End Sub
+
+    ''' <summary>
+    ''' Three stores with two 品別番号, 百貨店商品コード and 取引条件 each: one 一括入力 fills every row, the header box
+    ''' ticks every row, and 確定 registers only the rows still ticked.
+    ''' </summary>
+    <Fact>
+    Public Sub BulkInputFillsEveryStoreAndOnlyTickedRowsAreRegistered()
+        Const TEN3 As String = "4900000000103"
+        ProfileBusTest.PsSeed()
+        TestDb.Execute("INSERT INTO 百貨店企業マスタ (百貨店企業ＧＬＮ, 百貨店企業コード, 百貨店企業名) VALUES (?, '01', '丸越')", ProfileBusTest.DEPT)
+        TestDb.Execute("INSERT INTO 百貨店情報マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 百貨店店舗コード, 百貨店店舗名) VALUES (?, ?, '103', '別館')", ProfileBusTest.DEPT, TEN3)
+        TestDb.Execute("INSERT INTO 品別番号マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 売場名称) VALUES (?, ?, '11', '婦人服')", ProfileBusTest.DEPT, TEN3)
+        TestDb.Execute("INSERT INTO 品別番号マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 売場名称) SELECT 百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, '12', '紳士服' FROM 品別番号マスタ")
+        TestDb.Execute("INSERT INTO 百貨店商品コードマスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 百貨店商品コード, 百貨店商品コード名称, 税区分) SELECT 百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, C, 'シャツ', '1' FROM 品別番号マスタ, (SELECT 'A01' AS C UNION SELECT 'A02')")
+        TestDb.Execute("INSERT INTO 取引条件マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 取引条件, 取引条件名称, 仕入区分, 原価入力区分, 原価算出区分, 原価率) SELECT 百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, C, '買取', '01', '01', '1', 0 FROM 品別番号マスタ, (SELECT 'T1' AS C UNION SELECT 'T2')")
+        Using oForm As New OBDATEC.GV.M20100.frmMain
+            oForm.Show()
+            Find(Of ComboBox)(oForm, "Cmb_Depart").SelectedValue = ProfileBusTest.DEPT
+            Find(Of TextBox)(oForm, "Txt_Group").Text = "000001"
+            Find(Of Button)(oForm, "Btn_Search").PerformClick()
+            Dim oCatalog As GcMultiRow = Find(Of GcMultiRow)(oForm, "Tbl_Catalog")
+            oCatalog.CurrentCell = oCatalog.Rows(0).Cells("Mrt_Check")
+            Dim oInner As DataGridView = oCatalog.Controls.OfType(Of DataGridView)().First()
+            GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(oInner, {New DataGridViewCellEventArgs(oInner.CurrentCell.ColumnIndex, 0)})
+            AddHandler Application.Idle, AddressOf ChooseAllStores
+            Try
+                Find(Of Button)(oForm, "Btn_TenpoSelect").PerformClick()
+            Finally
+                RemoveHandler Application.Idle, AddressOf ChooseAllStores
+            End Try
+
+            ' the 一括入力 row above the store rows, its combos linked as a store row's are
+            Dim oInputAll As GcMultiRow = Find(Of GcMultiRow)(oForm, "Tbl_InputAll")
+            With oInputAll.Rows(0)
+                .Cells("Mht_Yukobi").Value = "2026/04/01"
+                .Cells("Mhc_Hinbetsu").Value = "12"
+                .Cells("Mhc_Hsyohin").Value = "A02"
+                .Cells("Mhc_Trjk").Value = "T2"
+                .Cells("Mht_Genka").Value = 700
+            End With
+            oInner = oInputAll.Controls.OfType(Of DataGridView)().First()
+            GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(oInner, {New DataGridViewCellEventArgs(oInner.Columns("Btn_SetAll").Index, 0)})
+            GetType(DataGridView).GetMethod("OnColumnHeaderMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(oInner, {New DataGridViewCellMouseEventArgs(oInner.Columns("Btn_SetAll").Index, -1, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
+
+            Dim oProfile As GcMultiRow = Find(Of GcMultiRow)(oForm, "Tbl_Profile")
+            Assert.Equal(3, oProfile.Rows.Count)
+            For Each oRow As Row In oProfile.Rows
+                Assert.Equal({"2026/04/01", "12", "A02", "T2", "700", "True"}, {"Mrt_Yukobi", "Mrc_Hinbetsu", "Mrc_Hsyohin", "Mrc_Trjk", "Mrt_Genka", "Mrc_Select"}.Select(Function(c) Convert.ToString(oRow.Cells(c).Value)).ToArray())
+            Next
+            oProfile.Rows(1).Cells("Mrc_Select").Value = False
+
+            Using oAnswerer As New MessageBoxAnswerer(oForm.Text, DialogResult.OK, DialogResult.OK), oPlain As New MessageBoxAnswerer(String.Empty)
+                Find(Of Button)(oForm, "Btn_Decision").PerformClick()
+                Assert.Empty(oPlain.Texts)
+                Assert.Equal("rI1005：確定処理が終了しました。", oAnswerer.Texts.Last())
+            End Using
+        End Using
+
+        Dim oRows As DataTable = TestDb.Query("SELECT 百貨店店舗ＧＬＮ, 品別番号, 百貨店商品コード, 取引条件コード, 店別原単価税抜 FROM 商品マスタ_プロファイル ORDER BY 百貨店店舗ＧＬＮ")
+        Assert.Equal({ProfileBusTest.TEN1, TEN3}, oRows.Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString).ToArray())
+        Assert.Equal({"12", "A02", "T2", "700"}, {CStr(oRows.Rows(1)(1)), CStr(oRows.Rows(1)(2)), CStr(oRows.Rows(1)(3)), CDec(oRows.Rows(1)(4)).ToString("0")})
     End Sub
 
 End Class
