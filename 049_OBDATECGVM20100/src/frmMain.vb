@@ -107,6 +107,10 @@ Public Class frmMain
         Dim oTrjkCmb As Tcl_Cmb_Trjk = Nothing
         Dim oRow As dsSyohinMstDao.プロファイル情報Row = Nothing
 
+        With New clsChangeGridByDept(Tbl_Profile)
+            .HsyoSubRowCellNm = "Mrc_HsyohinSub"
+            .ChangeControl(Cmb_Depart.SelectedDeptGLN, CType(Cmb_Depart, ComboBox).DataSource)
+        End With
         Tbl_Profile.DataSource = poProfile
         For Each oGcRow As GCM.Row In Tbl_Profile.Rows
             If oGcRow.IsNewRow Then Continue For
