@@ -112,30 +112,41 @@ Public Class frmMain
     End Function
 
     ''' <summary>1ページ分を印刷する（見出しと、入るだけの明細行）</summary>
+    ''' <remarks>
+    ''' 文字は伝票印刷（B20130）の PutStr で置く（桁 2.535mm・行 4.22mm の点に書く。Mono の印刷面は
+    ''' 枠に書いた文字を出さないが、点に書いた文字は出す）。上下の余白（1/100 インチ）は行に直す。
+    ''' 列の幅の計（7.6 インチ）は左右の余白の内に入らないので、伝票と同じ左端（2 桁目）から置く
+    ''' </remarks>
     Private Sub PsPrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs)
-        Using oFont As New Font("IPAGothic", 9)
-            Dim sngLine As Single = oFont.GetHeight(e.Graphics) + 4
-            Dim sngY As Single = e.MarginBounds.Top
-            e.Graphics.DrawString(Me.Text & "　" & mData.百貨店企業ＧＬＮ, oFont, Brushes.Black, e.MarginBounds.Left, sngY)
-            sngY += sngLine * 2
-            PsPrintLine(e, oFont, sngY, Function(i) mPrintCols(i))
+        Const sngLine As Single = 1.25F
+        Dim oPrinter As New OBDATEC.GV.B20130.clsDenpyoPrinter()
+        e.Graphics.PageUnit = GraphicsUnit.Millimeter
+        Dim sngY As Single = e.MarginBounds.Top * 0.254F / 4.22F + 1
+        Dim sngBottom As Single = e.MarginBounds.Bottom * 0.254F / 4.22F + 1
+        oPrinter.PutStr(e.Graphics, 2, sngY, Me.Text & "　" & mData.百貨店企業ＧＬＮ, 1, 0, 9)
+        sngY += sngLine * 2
+        PsPrintLine(e, oPrinter, sngY, Function(i) mPrintCols(i))
+        sngY += sngLine
+        While mintPrintRow < mdtMeisai.Rows.Count AndAlso sngY + sngLine <= sngBottom
+            Dim oRow As DataRow = mdtMeisai.Rows(mintPrintRow)
+            PsPrintLine(e, oPrinter, sngY, Function(i) oRow(mPrintCols(i)).ToString)
             sngY += sngLine
-            While mintPrintRow < mdtMeisai.Rows.Count AndAlso sngY + sngLine <= e.MarginBounds.Bottom
-                Dim oRow As DataRow = mdtMeisai.Rows(mintPrintRow)
-                PsPrintLine(e, oFont, sngY, Function(i) oRow(mPrintCols(i)).ToString)
-                sngY += sngLine
-                mintPrintRow += 1
-            End While
-            e.HasMorePages = (mintPrintRow < mdtMeisai.Rows.Count)
-        End Using
+            mintPrintRow += 1
+        End While
+        e.HasMorePages = (mintPrintRow < mdtMeisai.Rows.Count)
     End Sub
 
-    ''' <summary>1行を列の幅で印刷する</summary>
-    Private Sub PsPrintLine(ByVal e As PrintPageEventArgs, ByVal oFont As Font, ByVal sngY As Single, ByVal oText As Func(Of Integer, String))
-        Dim sngX As Single = e.MarginBounds.Left
+    ''' <summary>1行を列の幅で印刷する（列に入らない文字は印刷しない。9pt の半角は 1.5875mm、全角はその 2 倍）</summary>
+    Private Sub PsPrintLine(ByVal e As PrintPageEventArgs, ByVal oPrinter As OBDATEC.GV.B20130.clsDenpyoPrinter, ByVal sngY As Single, ByVal oText As Func(Of Integer, String))
+        Dim sngX As Single = 2
+        Dim oSjis As System.Text.Encoding = System.Text.Encoding.GetEncoding("Shift_JIS")
         For intIdx As Integer = 0 To mPrintCols.Length - 1
-            e.Graphics.DrawString(oText(intIdx), oFont, Brushes.Black, New RectangleF(sngX, sngY, mPrintWidths(intIdx), oFont.GetHeight(e.Graphics) + 2))
-            sngX += mPrintWidths(intIdx)
+            Dim strText As String = oText(intIdx)
+            While oSjis.GetByteCount(strText) > Math.Floor(mPrintWidths(intIdx) * 0.254 / 1.5875)
+                strText = strText.Substring(0, strText.Length - 1)
+            End While
+            oPrinter.PutStr(e.Graphics, sngX, sngY, strText, 1, 0, 9)
+            sngX += mPrintWidths(intIdx) * 0.254F / 2.535F
         Next
     End Sub
 #End Region

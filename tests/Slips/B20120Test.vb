@@ -1,3 +1,7 @@
+Imports System.Drawing.Printing
+Imports System.IO
+Imports System.Reflection
+Imports System.Text.RegularExpressions
 Imports Xunit
 Imports OBDATEC.FW.SystemInfo
 
@@ -25,6 +29,35 @@ Public Class B20120Test
             Assert.Equal(1000D, CDec(dt.Rows(0)("原価金額")))
             frm.Close()
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' The page drawn on the print surface Mono makes for a print job (a PostScript A4 page, where runs of Latin
+    ''' letters stay strings): each line's slip number and cost amount is on it, not only the title.
+    ''' </summary>
+    <Fact>
+    Public Sub ThePrintedPageHoldsEveryLine()
+        SlipData.FreshWithCompany()
+        SlipData.AddSlip("D0001", 3, #2026/12/01#)
+        SlipData.AddSlip("D0002", 3, #2026/12/02#)
+        Dim data As New clsSystemStructure.仕入伝票_出荷明細発行 With {.百貨店企業ＧＬＮ = SlipData.Dept, .仕入企業ＧＬＮ = SlipData.Shiire, .伝票番号 = {"D0001", "D0002"}, .送信ステータス = 3}
+        Dim strPs As String = Path.Combine(Path.GetTempPath(), "B20120Test.ps")
+        Using frm As New OBDATEC.GV.B20150.frmMain(data)
+            frm.Show()
+            Application.DoEvents()
+            Dim oSurface As Object() = {strPs, 595, 842, 300.0, 300.0, IntPtr.Zero}
+            GetType(Graphics).Assembly.GetType("System.Drawing.Printing.PrintingServicesUnix").GetMethod("GdipGetPostScriptGraphicsContext", BindingFlags.Static Or BindingFlags.NonPublic).Invoke(Nothing, oSurface)
+            Using g As Graphics = Graphics.FromHdc(CType(oSurface(5), IntPtr))
+                Dim oPage As MethodInfo = GetType(OBDATEC.GV.B20120.frmMain).GetMethod("PsPrintPage", BindingFlags.Instance Or BindingFlags.NonPublic)
+                oPage.Invoke(frm, {frm, New PrintPageEventArgs(g, New Rectangle(100, 100, 627, 969), New Rectangle(0, 0, 827, 1169), Nothing)})
+            End Using
+            frm.Close()
+        End Using
+        Dim strPage As String = File.ReadAllText(strPs)
+        File.Delete(strPs)
+        For Each strValue As String In {"(D0001)", "(D0002)", "(1000)", "(500)"}
+            Assert.Equal(2, Regex.Matches(strPage, Regex.Escape(strValue)).Count)
+        Next
     End Sub
 
 End Class
