@@ -60,4 +60,36 @@ Public Class B20120Test
         Next
     End Sub
 
+    ''' <summary>
+    ''' 閉じる closes B20140 after 印刷, as it opens from B20100 (modal). The steps run one per timer tick, the timer
+    ''' stopped while a step runs (the print question's own loop would tick it too); a third tick gives up.
+    ''' </summary>
+    <Fact>
+    Public Sub CloseClosesTheStatementAfterPrinting()
+        SlipData.FreshWithCompany()
+        SlipData.AddSlip("D0001", 3, #2026/12/01#)
+        Dim data As New clsSystemStructure.仕入伝票_出荷明細発行 With {.百貨店企業ＧＬＮ = SlipData.Dept, .仕入企業ＧＬＮ = SlipData.Shiire, .伝票番号 = {"D0001"}, .送信ステータス = 3}
+        Using oAsk As New MessageBoxAnswerer("検品納入明細書発行", DialogResult.OK)
+            Using frm As New OBDATEC.GV.B20140.frmMain(data), oTimer As New Timer With {.Interval = 100}
+                Dim intStep As Integer = 0
+                AddHandler oTimer.Tick, Sub(sender, e)
+                                            oTimer.Stop()
+                                            intStep += 1
+                                            If intStep = 1 Then
+                                                DirectCast(frm.Controls.Find("Btn_Print", True)(0), Button).PerformClick()
+                                            ElseIf intStep = 2 Then
+                                                DirectCast(frm.Controls.Find("Btn_Close", True)(0), Button).PerformClick()
+                                            Else
+                                                frm.DialogResult = DialogResult.Abort
+                                            End If
+                                            oTimer.Start()
+                                        End Sub
+                oTimer.Start()
+                Assert.Equal(DialogResult.Cancel, frm.ShowDialog())
+                ' Where no printer is installed, the print's error follows the question.
+                Assert.StartsWith("rQ1003", oAsk.Texts(0))
+            End Using
+        End Using
+    End Sub
+
 End Class
