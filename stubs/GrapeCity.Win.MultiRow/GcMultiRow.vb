@@ -696,8 +696,17 @@ Public Class GcMultiRow
             mPendingNew = poPending
             Return
         End If
+        Dim ptRow As Point = mGrid.CurrentCellAddress
         Dim loCommit As Action = Sub()
-                                     If poPending.IsNew Then poPending.EndEdit()
+                                     ' 確定できずに直すため残した行（RaiseCommitError）は確定し直さない
+                                     If poPending.IsNew AndAlso (mPendingNew Is Nothing OrElse mPendingNew.Row IsNot poPending.Row) Then
+                                         Try
+                                             poPending.EndEdit()
+                                         Catch ex As DataException
+                                             RaiseCommitError(ex, ptRow)
+                                             Return
+                                         End Try
+                                     End If
                                      ResyncRows()
                                      EnsurePendingNewRow()
                                  End Sub
@@ -929,6 +938,27 @@ Public Class GcMultiRow
         Return True
     End Function
 
+    ''' <summary>
+    ''' 行をデータに確定できなかったとき（一意制約など）：行を直せるよう（新しい行はそのまま）そのセルに戻し、グリッドのデータエラーとして
+    ''' DataError で知らせる。処理する画面が無ければメッセージを出す。
+    ''' </summary>
+    Friend Sub RaiseCommitError(ByVal poError As Exception, ByVal ptCell As Point)
+        If ptCell.Y < 0 OrElse ptCell.Y >= mGrid.Rows.Count Then Return
+        Dim loItem As DataRowView = TryCast(mGrid.Rows(ptCell.Y).DataBoundItem, DataRowView)
+        If loItem IsNot Nothing AndAlso loItem.IsNew Then mPendingNew = loItem
+        mReturning = True
+        Try
+            If mGrid.CurrentCellAddress <> ptCell Then mGrid.CurrentCell = mGrid.Rows(ptCell.Y).Cells(Math.Max(0, ptCell.X))
+        Finally
+            mReturning = False
+        End Try
+        If DataErrorEvent Is Nothing Then
+            MessageBox.Show(Me.FindForm(), poError.Message, If(Me.FindForm() Is Nothing, String.Empty, Me.FindForm().Text), MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Else
+            RaiseEvent DataError(Me, New DataErrorEventArgs(poError, ptCell.Y, CellIndexOf(ptCell.X), CellName(ptCell.X)))
+        End If
+    End Sub
+
     ''' <summary>行の検証。取り消されたら False。</summary>
     Private Function ValidateRow(ByVal piRowIndex As Integer, ByVal piColumnIndex As Integer) As Boolean
         Dim loArgs As New CellCancelEventArgs(piRowIndex, CellIndexOf(piColumnIndex), CellName(piColumnIndex))
@@ -952,7 +982,7 @@ Public Class GcMultiRow
             If loLeftNew Is Nothing OrElse LeavePendingNewRow(loLeftNew.Row) Then
                 Dim lbValid As Boolean = ValidateRow(mCurrentRowIndex, mCurrentColumnIndex)
                 EndPendingNewRow(loLeftNew, lbValid, True)
-                If Not lbValid Then e.Cancel = True
+                If Not lbValid OrElse (loLeftNew IsNot Nothing AndAlso loLeftNew.IsNew) Then e.Cancel = True
             End If
         End If
         MyBase.OnValidating(e)
@@ -1052,8 +1082,21 @@ Friend Class MultiRowInnerGrid
     ''' <summary>別の行へ移る前に、離れる行を GcMultiRow に検証させる（取り消されたら移らない）</summary>
     Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean, _
                                                            ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
+        ' 現在セルの行がもう無い（データから除かれた）ときは、その行を離れる処理をせずに現在セルを外す（Mono は消えた行を読みに行く）
+        If Me.CurrentCell IsNot Nothing AndAlso Me.CurrentCellAddress.Y >= Me.Rows.Count Then
+            Dim liFlags As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+            GetType(DataGridView).GetField("currentCell", liFlags).SetValue(Me, Nothing)
+            GetType(DataGridView).GetField("currentCellAddress", liFlags).SetValue(Me, New Point(-1, -1))
+        End If
         If Not Owner.LeaveCurrentRow(rowIndex) Then Return False
-        Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+        Dim ptLeft As Point = Me.CurrentCellAddress
+        Try
+            Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+        Catch ex As DataException
+            ' 離れる行をデータに確定できなかった（一意制約など）：移らずに知らせる
+            Owner.RaiseCommitError(ex, ptLeft)
+            Return False
+        End Try
     End Function
 
     ''' <summary>Esc：セルの編集中でなければ、現在行の確定していない追加・変更を破棄する（画面は [Esc] で明細行の追加・変更を破棄すると案内する）</summary>

@@ -71,4 +71,34 @@ Public Class S20130Test
         Assert.Equal(2, oBus.Model.MisedashiList.Count)
     End Sub
 
+    <Fact>
+    Public Sub ConfirmedDeleteOnTheScreenRebindsTheShorterListWithItsEntryRow()
+        TestDb.Fresh()
+        TestDb.Execute("INSERT INTO 企業情報マスタ (仕入企業ＧＬＮ, 仕入企業事業所ＧＬＮ, 仕入企業事業所コード) VALUES ('4900000009991', '4900000009992', '01')")
+        TestDb.Execute("INSERT INTO 百貨店企業マスタ (百貨店企業ＧＬＮ, 百貨店企業コード, 百貨店企業名, 店出場所コード桁数) VALUES (?, '01', '丸越', 2)", DEPT)
+        TestDb.Execute("INSERT INTO 百貨店情報マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 百貨店店舗コード, 百貨店店舗名) VALUES (?, ?, '01', '本店')", DEPT, TENPO)
+        TestDb.Execute("INSERT INTO 店出場所マスタ VALUES (?, ?, '01', '正面'), (?, ?, '02', '催事'), (?, ?, '03', '地下')", DEPT, TENPO, DEPT, TENPO, DEPT, TENPO)
+        Using oForm As New S20130.frmMain, oAnswerer As New MessageBoxAnswerer("店出場所登録"), oPlain As New MessageBoxAnswerer(String.Empty)
+            oForm.Show()
+            DirectCast(oForm.Controls.Find("Cmb_Dept", True)(0), ComboBox).SelectedValue = DEPT
+            DirectCast(oForm.Controls.Find("Cmb_Tenpo", True)(0), ComboBox).SelectedValue = TENPO
+            DirectCast(oForm.Controls.Find("Btn_Search", True)(0), Button).PerformClick()
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = DirectCast(oForm.Controls.Find("Tbl_Misedashi", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
+            Assert.Equal(4, oGrid.Rows.Count)
+
+            ' 01 renamed, 03 ticked (the current cell left on it) and deleted, then 確定
+            oGrid.Rows(0).Cells("Mrt_MisedashiNm").Value = "正面入口"
+            oGrid.CurrentCell = oGrid.Rows(2).Cells("Mrc_Sentaku")
+            oGrid.Rows(2).Cells("Mrc_Sentaku").Value = True
+            DirectCast(oForm.Controls.Find("Btn_Delete", True)(0), Button).PerformClick()
+            DirectCast(oForm.Controls.Find("Btn_Decide", True)(0), Button).PerformClick()
+            Application.DoEvents()
+            Assert.Equal({"rQ1001：確定処理を実行します。よろしいですか？"}, oAnswerer.Texts.ToArray())
+            Assert.Equal({"rI1005：確定処理が終了しました。"}, oPlain.Texts.ToArray())
+            Assert.Equal(3, oGrid.Rows.Count)
+            Assert.True(oGrid.Rows(2).IsNewRow)
+        End Using
+        Assert.Equal("01 正面入口|02 催事", String.Join("|", TestDb.Query("SELECT 店出場所コード, 店出場所名称 FROM 店出場所マスタ ORDER BY 店出場所コード").Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1))))
+    End Sub
+
 End Class
