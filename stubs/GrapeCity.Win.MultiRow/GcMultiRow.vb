@@ -1083,7 +1083,7 @@ Friend Class MultiRowInnerGrid
     Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean, _
                                                            ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
         ' 現在セルの行がもう無い（データから除かれた）ときは、その行を離れる処理をせずに現在セルを外す（Mono は消えた行を読みに行く）
-        If Me.CurrentCell IsNot Nothing AndAlso Me.CurrentCellAddress.Y >= Me.Rows.Count Then
+        If Me.CurrentCell IsNot Nothing AndAlso (Me.CurrentCell.ColumnIndex < 0 OrElse Me.CurrentCell.RowIndex >= Me.Rows.Count) Then
             Dim liFlags As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
             GetType(DataGridView).GetField("currentCell", liFlags).SetValue(Me, Nothing)
             GetType(DataGridView).GetField("currentCellAddress", liFlags).SetValue(Me, New Point(-1, -1))
