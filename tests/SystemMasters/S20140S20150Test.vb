@@ -105,4 +105,37 @@ Public Class S20140S20150Test
         Assert.Equal("03", oJRows.Rows(1)("取引条件"))
     End Sub
 
+    <Fact>
+    Public Sub DuplicateCodeInTheNewRowIsRefusedOnTheScreen()
+        TestDb.Fresh()
+        TestDb.Execute("INSERT INTO 企業情報マスタ (仕入企業ＧＬＮ, 仕入企業事業所ＧＬＮ, 仕入企業事業所コード) VALUES ('4900000009991', '4900000009992', '01')")
+        TestDb.Execute("INSERT INTO 百貨店企業マスタ (百貨店企業ＧＬＮ, 百貨店企業コード, 百貨店企業名) VALUES (?, '01', '丸越')", DEPT)
+        TestDb.Execute("INSERT INTO 百貨店情報マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 百貨店店舗コード, 百貨店店舗名) VALUES (?, ?, '01', '本店')", DEPT, TENPO)
+        TestDb.Execute("INSERT INTO 品別番号マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 売場名称) VALUES (?, ?, ?, '婦人')", DEPT, TENPO, HIN)
+        TestDb.Execute("INSERT INTO 百貨店商品コードマスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 百貨店商品コード, 百貨店商品コード名称, 税区分) VALUES (?, ?, ?, '100001', 'ブラウス', '1')", DEPT, TENPO, HIN)
+        Using oForm As New S20140.frmMain, oAnswerer As New MessageBoxAnswerer("百貨店商品コード登録")
+            oForm.Show()
+            DirectCast(oForm.Controls.Find("Cmb_Dept", True)(0), ComboBox).SelectedValue = DEPT
+            DirectCast(oForm.Controls.Find("Cmb_Tenpo", True)(0), ComboBox).SelectedValue = TENPO
+            DirectCast(oForm.Controls.Find("Cmb_Hinbetsu", True)(0), ComboBox).SelectedValue = HIN
+            DirectCast(oForm.Controls.Find("Btn_Search", True)(0), Button).PerformClick()
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = DirectCast(oForm.Controls.Find("Tbl_HSyohin", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
+            Assert.True(oGrid.Rows(1).IsNewRow)
+
+            ' the listed code typed into the new row, then 確定, then a click on the listed row
+            oGrid.CurrentCell = oGrid.Rows(1).Cells("Mrt_ShohinCd")
+            oGrid.BeginEdit(True)
+            oGrid.EditingControl.Text = "100001"
+            oGrid.EndEdit()
+            DirectCast(oForm.Controls.Find("Btn_Decide", True)(0), Button).PerformClick()
+            oGrid.CurrentCell = oGrid.Rows(0).Cells("Mrt_ShohinCdNm")
+            Application.DoEvents()
+
+            Assert.Equal(2, oAnswerer.Texts.Count)
+            Assert.All(oAnswerer.Texts, Sub(t) Assert.StartsWith("rE1046", t))
+            Assert.Equal(1, oGrid.CurrentCell.RowIndex)
+            Assert.Equal(1, DirectCast(oGrid.DataSource, DataTable).Rows.Count)
+        End Using
+    End Sub
+
 End Class
