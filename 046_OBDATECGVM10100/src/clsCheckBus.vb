@@ -18,6 +18,10 @@ Public Class clsCheckBus
     Private Const CTRL_税区分 As String = "Cmb_ZeiKbn"
     Private Const CTRL_売価 As String = "Txt_Baika"
     Private Const CTRL_入数 As String = "Txt_Irisu"
+    Private Const CTRL_有効日 As String = "Txt_Yukobi"
+    Private Const CTRL_展開予定開始日 As String = "Txt_TYKaisibi"
+    Private Const CTRL_展開予定終了日 As String = "Txt_TYSyuryobi"
+    Private Const CTRL_削除予定日 As String = "Txt_DelYoteibi"
     Private Const CTRL_JANメーカー As String = "Cmb_JanMakerCd"
     Private Const CTRL_JAN明細 As String = "Tbl_JanInput"
 #End Region
@@ -55,6 +59,11 @@ Public Class clsCheckBus
             moModel.SetErrObj(CTRL_入数, "rE1011：数値以外が指定されています。")
             Return False
         End If
+        '日付
+        If Not PfIsDateOrEmpty(moModel.Yukobi, CTRL_有効日) Then Return False
+        If Not PfIsDateOrEmpty(moModel.TYKaisibi, CTRL_展開予定開始日) Then Return False
+        If Not PfIsDateOrEmpty(moModel.TYSyuryobi, CTRL_展開予定終了日) Then Return False
+        If Not PfIsDateOrEmpty(moModel.DelYoteibi, CTRL_削除予定日) Then Return False
         '登録済みの型番
         If clsComProc.pfExsistKataban(moModel.KatabanCd) Then
             moModel.SetErrObj(CTRL_型番, "rE1046：既にデータが存在します。このデータは登録できません。" & vbCrLf & "【型番】" & moModel.KatabanCd)
@@ -105,6 +114,15 @@ Public Class clsCheckBus
         If Not String.IsNullOrEmpty(If(psValue, String.Empty).Trim) Then Return False
         moModel.SetErrObj(psCtrl, "rE1016：必須入力項目に入力されていません。")
         Return True
+    End Function
+
+    ''' <summary>
+    ''' 空か日付であるか（日付でなければエラーを設定する）
+    ''' </summary>
+    Private Function PfIsDateOrEmpty(ByVal psValue As String, ByVal psCtrl As String) As Boolean
+        If String.IsNullOrEmpty(psValue) OrElse IsDate(psValue) Then Return True
+        moModel.SetErrObj(psCtrl, "rE1006：日付として適当でありません。")
+        Return False
     End Function
 
 End Class

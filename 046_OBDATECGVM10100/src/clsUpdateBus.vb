@@ -46,6 +46,29 @@ Public Class clsUpdateBus
         End If
         If Not String.IsNullOrEmpty(moModel.Irisu) Then oKata.発注単位入数 = CInt(moModel.Irisu)
         If Not String.IsNullOrEmpty(moModel.MBrand) Then oKata.メーカーブランド = moModel.MBrand
+        PsSetValue(oKata, oKataTbl.有効日Column, moModel.Yukobi)
+        PsSetValue(oKata, oKataTbl.削除予定日Column, moModel.DelYoteibi)
+        PsSetValue(oKata, oKataTbl.展開予定開始日Column, moModel.TYKaisibi)
+        PsSetValue(oKata, oKataTbl.展開予定終了日Column, moModel.TYSyuryobi)
+        PsSetValue(oKata, oKataTbl.シーズンコードColumn, moModel.SeasonCd)
+        PsSetValue(oKata, oKataTbl.取引先型番補助Column, moModel.KatabanHojoCd)
+        PsSetValue(oKata, oKataTbl.商品標準分類コードColumn, moModel.SyohinBunruiCd)
+        '型番オプション
+        PsSetValue(oKata, oKataTbl.取引先型番名称Column, moModel.KatabanN)
+        PsSetValue(oKata, oKataTbl.商品名称半角カナColumn, moModel.SyohinNHalf)
+        PsSetValue(oKata, oKataTbl.製造元企業ＧＬＮColumn, moModel.SeizoumotoGLN)
+        PsSetValue(oKata, oKataTbl.商品管理区分Column, moModel.SyohinKanrikbn)
+        PsSetValue(oKata, oKataTbl.プロパー_セール区分Column, moModel.ProSalekbn)
+        PsSetValue(oKata, oKataTbl.素材１Column, moModel.Sozai1)
+        PsSetValue(oKata, oKataTbl.素材２Column, moModel.Sozai2)
+        PsSetValue(oKata, oKataTbl.原産国Column, moModel.Gensankoku)
+        For i As Integer = 0 To 19
+            PsSetValue(oKata, oKataTbl.Columns(oKataTbl.商品属性_スタイル_００Column.Ordinal + i), CStr(CallByName(moModel, "SyohinStyle" & i.ToString("00"), CallType.Get)))
+        Next
+        PsSetValue(oKata, oKataTbl.発注単位数Column, moModel.HattyuTanisu)
+        PsSetValue(oKata, oKataTbl.最小発注単位Column, moModel.SaisyoHattyuTani)
+        PsSetValue(oKata, oKataTbl.納入形態Column, moModel.NonyuKeitai)
+        PsSetValue(oKata, oKataTbl.展開年度Column, moModel.Tebkainendo)
         oKata.初回作成日 = dtNow
         oKata.最終更新日 = dtNow
         oKataTbl.Add商品マスタ_カタログ_型番Row(oKata)
@@ -57,7 +80,7 @@ Public Class clsUpdateBus
             oJan.取引先型番 = moModel.KatabanCd
             oJan.商品コード_ＧＴＩＮ = oRow.商品コード_ＧＴＩＮ
             oJan.レシート商品名 = oRow.レシート商品名
-            For Each strCol As String In {"メーカーカラーコード", "標準カラーコード", "カラー名称", "カラー名称半角カナ", "共通サイズコード", "メーカーサイズコード", "サイズ名称", "サイズ名称半角カナ"}
+            For Each strCol As String In {"メーカーカラーコード", "標準カラーコード", "カラー名称", "カラー名称半角カナ", "共通サイズコード", "メーカーサイズコード", "サイズ名称", "サイズ名称半角カナ"}.Concat(dsSyohinMstDao.JAN情報DataTable.JANオプション列)
                 If Not String.IsNullOrEmpty(oRow(strCol).ToString) Then oJan(strCol) = oRow(strCol)
             Next
             If blnTaxIn Then
@@ -73,6 +96,13 @@ Public Class clsUpdateBus
         oJanTA.SetUpdateTarget(oJanTbl)
         oUpdater.CsAddUpsertList(oJanTA, AddressOf oJanTA.GetUpdateSQL, AddressOf oJanTA.GetInsertSQL)
         oUpdater.CsExecuteUpdate()
+    End Sub
+
+    ''' <summary>
+    ''' 列に値を設定する（空は NULL のまま）
+    ''' </summary>
+    Private Sub PsSetValue(ByVal poRow As DataRow, ByVal poCol As DataColumn, ByVal psValue As String)
+        If Not String.IsNullOrEmpty(psValue) Then poRow(poCol) = psValue
     End Sub
 
 End Class

@@ -139,6 +139,12 @@ Partial Public Class dsSyohinMstDao
     Partial Public Class JAN情報DataTable
         Inherits Global.System.Data.TypedTableBase(Of JAN情報Row)
 
+        ''' <summary>JANオプション（JANオプション画面で入力する。商品マスタ_カタログ_単品の同名の列に登録する）</summary>
+        Public Shared ReadOnly JANオプション列() As String = {"レシート商品名半角カナ", "商品単品名称", "商品単品名称半角カナ", _
+            "商品属性_単品_００", "商品属性_単品_０１", "商品属性_単品_０２", "商品属性_単品_０３", "商品属性_単品_０４", "商品属性_単品_０５", "商品属性_単品_０６", _
+            "商品属性_単品_０７", "商品属性_単品_０８", "商品属性_単品_０９", "商品属性_単品_１０", "商品属性_単品_１１", "商品属性_単品_１２", "商品属性_単品_１３", _
+            "商品属性_単品_１４", "商品属性_単品_１５", "商品属性_単品_１６", "商品属性_単品_１７", "商品属性_単品_１８", "商品属性_単品_１９"}
+
         Private columnJANメーカーコード As Global.System.Data.DataColumn
 
         Private columnJANアイテムコード As Global.System.Data.DataColumn
@@ -395,6 +401,9 @@ Partial Public Class dsSyohinMstDao
             MyBase.Columns.Add(Me.columnサイズ名称半角カナ)
             Me.columnJAN売価 = New Global.System.Data.DataColumn("JAN売価", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnJAN売価)
+            For Each strCol As String In JANオプション列
+                MyBase.Columns.Add(strCol, GetType(String))
+            Next
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -37,6 +37,21 @@ Partial Class frmMain
         Me.Txt_MBrand = New System.Windows.Forms.TextBox()
         Me.Lbl_JanMakerCd = New System.Windows.Forms.Label()
         Me.Cmb_JanMakerCd = New System.Windows.Forms.ComboBox()
+        Me.Lbl_Yukobi = New System.Windows.Forms.Label()
+        Me.Txt_Yukobi = New OBDATEC.UserControll.Txt_Date()
+        Me.Lbl_DelYoteibi = New System.Windows.Forms.Label()
+        Me.Txt_DelYoteibi = New OBDATEC.UserControll.Txt_Date()
+        Me.Lbl_TYKaisibi = New System.Windows.Forms.Label()
+        Me.Txt_TYKaisibi = New OBDATEC.UserControll.Txt_Date()
+        Me.Lbl_TYSyuryobi = New System.Windows.Forms.Label()
+        Me.Txt_TYSyuryobi = New OBDATEC.UserControll.Txt_Date()
+        Me.Lbl_SeasonCd = New System.Windows.Forms.Label()
+        Me.Cmb_SeasonCd = New OBDATEC.UserControll.Cmb_Season()
+        Me.Lbl_KatabanHojoCd = New System.Windows.Forms.Label()
+        Me.Txt_KatabanHojoCd = New System.Windows.Forms.TextBox()
+        Me.Lbl_SyohinBunruiCd = New System.Windows.Forms.Label()
+        Me.Txt_SyohinBunruiCd = New System.Windows.Forms.TextBox()
+        Me.Btn_KatabanOp = New System.Windows.Forms.Button()
         Me.Btn_GroupSelect = New System.Windows.Forms.Button()
         Me.Btn_Decision = New System.Windows.Forms.Button()
         Me.Tbl_JanInput = New GrapeCity.Win.MultiRow.GcMultiRow()
@@ -160,6 +175,113 @@ Partial Class frmMain
         Me.Cmb_JanMakerCd.TabIndex = 7
         Me.Cmb_JanMakerCd.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         '
+        'Lbl_Yukobi
+        '
+        Me.Lbl_Yukobi.Location = New System.Drawing.Point(480, 18)
+        Me.Lbl_Yukobi.Name = "Lbl_Yukobi"
+        Me.Lbl_Yukobi.Size = New System.Drawing.Size(130, 20)
+        Me.Lbl_Yukobi.Text = "有効日"
+        '
+        'Txt_Yukobi
+        '
+        Me.Txt_Yukobi.Location = New System.Drawing.Point(620, 15)
+        Me.Txt_Yukobi.Name = "Txt_Yukobi"
+        Me.Txt_Yukobi.Size = New System.Drawing.Size(80, 20)
+        Me.Txt_Yukobi.TabIndex = 8
+        '
+        'Lbl_DelYoteibi
+        '
+        Me.Lbl_DelYoteibi.Location = New System.Drawing.Point(480, 44)
+        Me.Lbl_DelYoteibi.Name = "Lbl_DelYoteibi"
+        Me.Lbl_DelYoteibi.Size = New System.Drawing.Size(130, 20)
+        Me.Lbl_DelYoteibi.Text = "削除予定日"
+        '
+        'Txt_DelYoteibi
+        '
+        Me.Txt_DelYoteibi.Location = New System.Drawing.Point(620, 41)
+        Me.Txt_DelYoteibi.Name = "Txt_DelYoteibi"
+        Me.Txt_DelYoteibi.Size = New System.Drawing.Size(80, 20)
+        Me.Txt_DelYoteibi.TabIndex = 9
+        '
+        'Lbl_TYKaisibi
+        '
+        Me.Lbl_TYKaisibi.Location = New System.Drawing.Point(480, 70)
+        Me.Lbl_TYKaisibi.Name = "Lbl_TYKaisibi"
+        Me.Lbl_TYKaisibi.Size = New System.Drawing.Size(130, 20)
+        Me.Lbl_TYKaisibi.Text = "展開予定開始日"
+        '
+        'Txt_TYKaisibi
+        '
+        Me.Txt_TYKaisibi.Location = New System.Drawing.Point(620, 67)
+        Me.Txt_TYKaisibi.Name = "Txt_TYKaisibi"
+        Me.Txt_TYKaisibi.Size = New System.Drawing.Size(80, 20)
+        Me.Txt_TYKaisibi.TabIndex = 10
+        '
+        'Lbl_TYSyuryobi
+        '
+        Me.Lbl_TYSyuryobi.Location = New System.Drawing.Point(480, 96)
+        Me.Lbl_TYSyuryobi.Name = "Lbl_TYSyuryobi"
+        Me.Lbl_TYSyuryobi.Size = New System.Drawing.Size(130, 20)
+        Me.Lbl_TYSyuryobi.Text = "展開予定終了日"
+        '
+        'Txt_TYSyuryobi
+        '
+        Me.Txt_TYSyuryobi.Location = New System.Drawing.Point(620, 93)
+        Me.Txt_TYSyuryobi.Name = "Txt_TYSyuryobi"
+        Me.Txt_TYSyuryobi.Size = New System.Drawing.Size(80, 20)
+        Me.Txt_TYSyuryobi.TabIndex = 11
+        '
+        'Lbl_SeasonCd
+        '
+        Me.Lbl_SeasonCd.Location = New System.Drawing.Point(480, 122)
+        Me.Lbl_SeasonCd.Name = "Lbl_SeasonCd"
+        Me.Lbl_SeasonCd.Size = New System.Drawing.Size(130, 20)
+        Me.Lbl_SeasonCd.Text = "シーズン"
+        '
+        'Cmb_SeasonCd
+        '
+        Me.Cmb_SeasonCd.Location = New System.Drawing.Point(620, 119)
+        Me.Cmb_SeasonCd.Name = "Cmb_SeasonCd"
+        Me.Cmb_SeasonCd.Size = New System.Drawing.Size(120, 20)
+        Me.Cmb_SeasonCd.TabIndex = 12
+        '
+        'Lbl_KatabanHojoCd
+        '
+        Me.Lbl_KatabanHojoCd.Location = New System.Drawing.Point(480, 148)
+        Me.Lbl_KatabanHojoCd.Name = "Lbl_KatabanHojoCd"
+        Me.Lbl_KatabanHojoCd.Size = New System.Drawing.Size(130, 20)
+        Me.Lbl_KatabanHojoCd.Text = "型番補助"
+        '
+        'Txt_KatabanHojoCd
+        '
+        Me.Txt_KatabanHojoCd.Location = New System.Drawing.Point(620, 145)
+        Me.Txt_KatabanHojoCd.Name = "Txt_KatabanHojoCd"
+        Me.Txt_KatabanHojoCd.Size = New System.Drawing.Size(100, 20)
+        Me.Txt_KatabanHojoCd.TabIndex = 13
+        '
+        'Lbl_SyohinBunruiCd
+        '
+        Me.Lbl_SyohinBunruiCd.Location = New System.Drawing.Point(480, 174)
+        Me.Lbl_SyohinBunruiCd.Name = "Lbl_SyohinBunruiCd"
+        Me.Lbl_SyohinBunruiCd.Size = New System.Drawing.Size(130, 20)
+        Me.Lbl_SyohinBunruiCd.Text = "商品標準分類"
+        '
+        'Txt_SyohinBunruiCd
+        '
+        Me.Txt_SyohinBunruiCd.Location = New System.Drawing.Point(620, 171)
+        Me.Txt_SyohinBunruiCd.Name = "Txt_SyohinBunruiCd"
+        Me.Txt_SyohinBunruiCd.Size = New System.Drawing.Size(70, 20)
+        Me.Txt_SyohinBunruiCd.TabIndex = 14
+        '
+        'Btn_KatabanOp
+        '
+        Me.Btn_KatabanOp.Location = New System.Drawing.Point(620, 196)
+        Me.Btn_KatabanOp.Name = "Btn_KatabanOp"
+        Me.Btn_KatabanOp.Size = New System.Drawing.Size(110, 22)
+        Me.Btn_KatabanOp.TabIndex = 15
+        Me.Btn_KatabanOp.Text = "型番オプション"
+        Me.Btn_KatabanOp.UseVisualStyleBackColor = True
+        '
         'Btn_GroupSelect
         '
         Me.Btn_GroupSelect.Location = New System.Drawing.Point(226, 14)
@@ -207,6 +329,21 @@ Partial Class frmMain
         Me.Controls.Add(Me.Txt_MBrand)
         Me.Controls.Add(Me.Lbl_JanMakerCd)
         Me.Controls.Add(Me.Cmb_JanMakerCd)
+        Me.Controls.Add(Me.Lbl_Yukobi)
+        Me.Controls.Add(Me.Txt_Yukobi)
+        Me.Controls.Add(Me.Lbl_DelYoteibi)
+        Me.Controls.Add(Me.Txt_DelYoteibi)
+        Me.Controls.Add(Me.Lbl_TYKaisibi)
+        Me.Controls.Add(Me.Txt_TYKaisibi)
+        Me.Controls.Add(Me.Lbl_TYSyuryobi)
+        Me.Controls.Add(Me.Txt_TYSyuryobi)
+        Me.Controls.Add(Me.Lbl_SeasonCd)
+        Me.Controls.Add(Me.Cmb_SeasonCd)
+        Me.Controls.Add(Me.Lbl_KatabanHojoCd)
+        Me.Controls.Add(Me.Txt_KatabanHojoCd)
+        Me.Controls.Add(Me.Lbl_SyohinBunruiCd)
+        Me.Controls.Add(Me.Txt_SyohinBunruiCd)
+        Me.Controls.Add(Me.Btn_KatabanOp)
         Me.Controls.Add(Me.Btn_GroupSelect)
         Me.Controls.Add(Me.Tbl_JanInput)
         Me.Controls.Add(Me.Btn_Decision)
@@ -238,4 +375,19 @@ Partial Class frmMain
     Friend WithEvents Txt_MBrand As System.Windows.Forms.TextBox
     Friend WithEvents Lbl_JanMakerCd As System.Windows.Forms.Label
     Friend WithEvents Cmb_JanMakerCd As System.Windows.Forms.ComboBox
+    Friend WithEvents Lbl_Yukobi As System.Windows.Forms.Label
+    Friend WithEvents Txt_Yukobi As OBDATEC.UserControll.Txt_Date
+    Friend WithEvents Lbl_DelYoteibi As System.Windows.Forms.Label
+    Friend WithEvents Txt_DelYoteibi As OBDATEC.UserControll.Txt_Date
+    Friend WithEvents Lbl_TYKaisibi As System.Windows.Forms.Label
+    Friend WithEvents Txt_TYKaisibi As OBDATEC.UserControll.Txt_Date
+    Friend WithEvents Lbl_TYSyuryobi As System.Windows.Forms.Label
+    Friend WithEvents Txt_TYSyuryobi As OBDATEC.UserControll.Txt_Date
+    Friend WithEvents Lbl_SeasonCd As System.Windows.Forms.Label
+    Friend WithEvents Cmb_SeasonCd As OBDATEC.UserControll.Cmb_Season
+    Friend WithEvents Lbl_KatabanHojoCd As System.Windows.Forms.Label
+    Friend WithEvents Txt_KatabanHojoCd As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_SyohinBunruiCd As System.Windows.Forms.Label
+    Friend WithEvents Txt_SyohinBunruiCd As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_KatabanOp As System.Windows.Forms.Button
 End Class

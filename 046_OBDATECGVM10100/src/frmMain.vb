@@ -12,7 +12,11 @@ Public Class frmMain
     Private Const C_カラー As String = "Mrc_MColor"                 'カラー列
     Private Const C_サイズ As String = "Mrc_MSize"                  'サイズ列
     Private Const C_JANメーカーコード As String = "Mrt_JANMakerCd"  'JANメーカーコード列
+    Private Const C_JANオプション As String = "Btn_JANOp"          'JANオプションボタン列
 #End Region
+
+    '型番オプション（商品修正の型番オプション画面が入力する）
+    Private moKataOpModel As New OBDATEC.GV.M10120.clsMainModel
 
 #Region "イベント"
     ''' <summary>
@@ -78,6 +82,52 @@ Public Class frmMain
     End Sub
 
     ''' <summary>
+    ''' 型番オプション（商品修正の型番オプション画面）
+    ''' </summary>
+    Private Sub Btn_KatabanOp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn_KatabanOp.Click
+        Try
+            Me.WriteBtnPushLog(sender, False)
+            Using ofrmKataOp As New OBDATEC.GV.M10120.frmKataOp
+                ofrmKataOp.Model = moKataOpModel
+                ofrmKataOp.ShowDialog()
+            End Using
+        Catch ex As Exception
+            Me.CsShowExceptionMessage(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' JAN 行の JANオプション（商品修正の JANオプション画面で、行のオプション項目を入力する）
+    ''' </summary>
+    Private Sub Tbl_JanInput_CellContentClick(ByVal sender As Object, ByVal e As GrapeCity.Win.MultiRow.CellEventArgs) Handles Tbl_JanInput.CellContentClick
+        Try
+            If e.Scope <> GrapeCity.Win.MultiRow.CellScope.Row OrElse e.CellName <> C_JANオプション Then Return
+            Me.Tbl_JanInput.EndEdit()
+            Dim oView As DataRowView = TryCast(Me.Tbl_JanInput.Rows(e.RowIndex).DataBoundItem, DataRowView)
+            If oView Is Nothing Then Return
+            Me.WriteBtnPushLog(C_JANオプション, e.RowIndex)
+
+            Dim oModel As New OBDATEC.GV.M10120.clsMainModel
+            oModel.JANList = New OBDATEC.GV.M10120.dsSyohinMstDao.商品マスタ_カタログ_単品DataTable
+            Dim oOpRow As DataRow = oModel.JANList.New商品マスタ_カタログ_単品Row
+            oOpRow("商品コード_ＧＴＩＮ") = clsComProc.pfCreateJAN(Me.Cmb_JanMakerCd.Text, oView.Row("JANアイテムコード").ToString)
+            For Each strCol As String In dsSyohinMstDao.JAN情報DataTable.JANオプション列
+                oOpRow(strCol) = oView.Row(strCol)
+            Next
+            Using ofrmJANOp As New OBDATEC.GV.M10120.frmJANOp
+                ofrmJANOp.PsAcceptRow(oOpRow)
+                ofrmJANOp.PsViewModelData(oModel)
+                ofrmJANOp.ShowDialog()
+            End Using
+            For Each strCol As String In dsSyohinMstDao.JAN情報DataTable.JANオプション列
+                oView.Row(strCol) = oOpRow(strCol)
+            Next
+        Catch ex As Exception
+            Me.CsShowExceptionMessage(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' 登録
     ''' </summary>
     Private Sub Btn_Decision_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn_Decision.Click
@@ -119,6 +169,12 @@ Public Class frmMain
         OBDATEC.UserControll.Tcl_Cmb_MSize.CsSetName(Me.Tbl_JanInput, oTbl.サイズ名称Column, C_サイズ)
         OBDATEC.UserControll.Tcl_Cmb_MSize.CsSetHalfName(Me.Tbl_JanInput, oTbl.サイズ名称半角カナColumn, C_サイズ)
 
+        '型番オプション（商品修正のモデルと同じ名前の項目。画面の項目は下で設定する）
+        For Each oProp As Reflection.PropertyInfo In GetType(OBDATEC.GV.M10120.clsMainModel).GetProperties(Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.DeclaredOnly)
+            Dim oTo As Reflection.PropertyInfo = GetType(clsMainModel).GetProperty(oProp.Name)
+            If oTo IsNot Nothing AndAlso oTo.PropertyType Is oProp.PropertyType Then oTo.SetValue(oModel, oProp.GetValue(moKataOpModel, Nothing), Nothing)
+        Next
+
         oModel.GroupCd = Me.Txt_Group.Text.Trim
         oModel.KatabanCd = Me.Txt_KatabanCd.Text.Trim
         oModel.SyohinN = Me.Txt_SyohinN.Text.Trim
@@ -131,8 +187,23 @@ Public Class frmMain
         oModel.Irisu = Me.Txt_Irisu.Text.Trim
         oModel.MBrand = Me.Txt_MBrand.Text.Trim
         oModel.JanMBrand = Me.Cmb_JanMakerCd.Text
+        oModel.Yukobi = PfGetDate(Me.Txt_Yukobi)
+        oModel.DelYoteibi = PfGetDate(Me.Txt_DelYoteibi)
+        oModel.TYKaisibi = PfGetDate(Me.Txt_TYKaisibi)
+        oModel.TYSyuryobi = PfGetDate(Me.Txt_TYSyuryobi)
+        oModel.SeasonCd = If(Me.Cmb_SeasonCd.SelectedIndex >= 0, Me.Cmb_SeasonCd.SelectedValue.ToString, String.Empty)
+        oModel.KatabanHojoCd = Me.Txt_KatabanHojoCd.Text.Trim
+        oModel.SyohinBunruiCd = Me.Txt_SyohinBunruiCd.Text.Trim
         oModel.SyohinList = oTbl
         Return oModel
+    End Function
+
+    ''' <summary>
+    ''' 日付の入力（空のマスクは空）
+    ''' </summary>
+    Private Function PfGetDate(ByVal poTxt As OBDATEC.UserControll.Txt_Date) As String
+        If String.IsNullOrEmpty(poTxt.Text.Replace("/", "").Trim) Then Return String.Empty
+        Return poTxt.Text.Trim
     End Function
 
     ''' <summary>
@@ -146,6 +217,11 @@ Public Class frmMain
         Me.Txt_Irisu.Text = String.Empty
         Me.Txt_MBrand.Text = String.Empty
         If Me.Cmb_ZeiKbn.Items.Count > 0 Then Me.Cmb_ZeiKbn.SelectedIndex = 0
+        For Each oTxt As Control In {Me.Txt_Yukobi, Me.Txt_DelYoteibi, Me.Txt_TYKaisibi, Me.Txt_TYSyuryobi, Me.Txt_KatabanHojoCd, Me.Txt_SyohinBunruiCd}
+            oTxt.Text = String.Empty
+        Next
+        If Me.Cmb_SeasonCd.Items.Count > 0 Then Me.Cmb_SeasonCd.SelectedIndex = 0
+        moKataOpModel = New OBDATEC.GV.M10120.clsMainModel
 
         Dim oTbl As New dsSyohinMstDao.JAN情報DataTable
         oTbl.JANメーカーコードColumn.DefaultValue = Me.Cmb_JanMakerCd.Text

@@ -6,7 +6,7 @@ Imports M10120 = OBDATEC.GV.M10120
 ''' <summary>
 ''' 商品登録 (M10100) on a fresh database: the check bus (JAN code with its check digit, duplicate JAN in the
 ''' rows and in the database, style already registered), then a product registered, listed (M10110),
-''' edited (M10120) and deleted, each read back.
+''' edited (M10120) and deleted, each read back; a product entered on the form with 有効日, シーズン and its options.
 ''' </summary>
 <Collection("WinForms")>
 Public Class ProductRegisterTest
@@ -59,6 +59,74 @@ Public Class ProductRegisterTest
         Assert.StartsWith("rE1046", Check(NewModel("K1", "00002")))
         TestDb.Execute("INSERT INTO 商品マスタ_カタログ_型番 (取引先型番) VALUES (?)", "K1")
         Assert.StartsWith("rE1046", Check(NewModel("K1", "00003")))
+    End Sub
+
+    ''' <summary>M10120's option dialogs as M10100 opens them: 素材1 and 原産国, or 単品名称 and 属性００, entered and confirmed.</summary>
+    Private Shared Sub EnterOptions(ByVal sender As Object, ByVal e As EventArgs)
+        For Each oForm As Form In Application.OpenForms.Cast(Of Form).ToList()
+            Dim oValues As String(,) = Nothing
+            If Not oForm.Modal Then Continue For
+            If TypeOf oForm Is M10120.frmKataOp Then oValues = {{"Txt_Sozai1", "0123456789"}, {"Txt_Gensankoku", "JP"}}
+            If TypeOf oForm Is M10120.frmJANOp Then oValues = {{"Txt_SyohinTanpinN", "赤シャツ"}, {"Txt_SyohinTanpin00", "A0001"}}
+            If oValues Is Nothing Then Continue For
+            For i As Integer = 0 To oValues.GetLength(0) - 1
+                oForm.Controls.Find(oValues(i, 0), True)(0).Text = oValues(i, 1)
+            Next
+            DirectCast(oForm.Controls.Find("Btn_Decision", True)(0), Button).PerformClick()
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub FormRegistersTheDatesSeasonAndOptions()
+        TestDb.Fresh()
+        TestDb.Execute("INSERT INTO 企業情報マスタ (仕入企業ＧＬＮ, 仕入企業事業所ＧＬＮ, 仕入企業事業所コード) VALUES ('4900000009991', '4900000009992', '01')")
+        TestDb.Execute("INSERT INTO コードリスト (区分, 番号, コード, 内容) VALUES (0, 6, 'SS', '春夏')")
+        TestDb.Execute("INSERT INTO ＪＡＮメーカーコードマスタ (ＪＡＮメーカーコード) VALUES ('4912345')")
+        TestDb.Execute("INSERT INTO カラーマスタ (メーカーカラーコード, カラー名称) VALUES ('RED', '赤')")
+        TestDb.Execute("INSERT INTO サイズマスタ (細分類コード, メーカーサイズコード, 共通サイズコード, サイズ名称) VALUES ('01', 'M', '0100001', 'エム')")
+        Using oForm As New M10100.frmMain
+            oForm.Show()
+            For Each oInput As String() In {({"Txt_Group", "000001"}), ({"Txt_KatabanCd", "K1"}), ({"Txt_SyohinN", "シャツ"}), ({"Txt_Baika", "1000"}), ({"Txt_Yukobi", "2026/04/01"})}
+                oForm.Controls.Find(oInput(0), True)(0).Text = oInput(1)
+            Next
+            DirectCast(oForm.Controls.Find("Cmb_ZeiKbn", True)(0), ComboBox).SelectedValue = "1"
+            DirectCast(oForm.Controls.Find("Cmb_SeasonCd", True)(0), ComboBox).SelectedValue = "SS"
+            DirectCast(oForm.Controls.Find("Cmb_JanMakerCd", True)(0), ComboBox).SelectedIndex = 0
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = DirectCast(oForm.Controls.Find("Tbl_JanInput", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
+            Dim oJans As M10100.dsSyohinMstDao.JAN情報DataTable = DirectCast(oGrid.DataSource, M10100.dsSyohinMstDao.JAN情報DataTable)
+            Dim oRow As M10100.dsSyohinMstDao.JAN情報Row = oJans.NewJAN情報Row
+            oRow.JANアイテムコード = "00001"
+            oRow.レシート商品名 = "ｼｬﾂ"
+            oRow.メーカーカラーコード = "RED"
+            oRow.細分類メーカーサイズコード = "01M"
+            oRow.JAN売価 = 1000
+            oJans.AddJAN情報Row(oRow)
+
+            ' 型番オプション, then the JAN row's JANオプション button (Mono's grid raises the click in OnCellContentClick).
+            AddHandler Application.Idle, AddressOf EnterOptions
+            Try
+                DirectCast(oForm.Controls.Find("Btn_KatabanOp", True)(0), Button).PerformClick()
+                Dim oInner As DataGridView = oGrid.Controls.OfType(Of DataGridView)().First()
+                GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(oInner, {New DataGridViewCellEventArgs(oInner.Columns("Btn_JANOp").Index, 0)})
+            Finally
+                RemoveHandler Application.Idle, AddressOf EnterOptions
+            End Try
+            Using oAnswerer As New MessageBoxAnswerer(oForm.Text, DialogResult.OK, DialogResult.OK)
+                DirectCast(oForm.Controls.Find("Btn_Decision", True)(0), Button).PerformClick()
+                Assert.Equal({"rQ1001：確定処理を実行します。よろしいですか？", "rI1005：確定処理が終了しました。"}, oAnswerer.Texts.ToArray())
+            End Using
+        End Using
+
+        Dim oKata As DataRow = TestDb.Query("SELECT 有効日, シーズンコード, 素材１, 原産国 FROM 商品マスタ_カタログ_型番 WHERE 取引先型番 = 'K1'").Rows(0)
+        Assert.Equal(#4/1/2026#, CDate(oKata(0)))
+        Assert.Equal({"SS", "0123456789", "JP"}, {oKata(1), oKata(2), oKata(3)})
+        Dim oJan As DataRow = TestDb.Query("SELECT 商品単品名称, 商品属性_単品_００ FROM 商品マスタ_カタログ_単品 WHERE 商品コード_ＧＴＩＮ = '4912345000019'").Rows(0)
+        Assert.Equal({"赤シャツ", "A0001"}, {oJan(0), oJan(1)})
+        ' As M10120 loads them.
+        Dim oSearch As New M10120.clsSearchBus(New M10120.clsMainModel With {.Kataban = "K1"})
+        oSearch.CsActionBus()
+        Assert.Equal("0123456789", oSearch.Model.KataTbl.Rows(0)("素材１"))
+        Assert.Equal("赤シャツ", oSearch.Model.JANList(0).商品単品名称)
     End Sub
 
     <Fact>
