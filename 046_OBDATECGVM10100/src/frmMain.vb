@@ -103,16 +103,18 @@ Public Class frmMain
         Try
             If e.Scope <> GrapeCity.Win.MultiRow.CellScope.Row OrElse e.CellName <> C_JANオプション Then Return
             Me.Tbl_JanInput.EndEdit()
-            Dim oView As DataRowView = TryCast(Me.Tbl_JanInput.Rows(e.RowIndex).DataBoundItem, DataRowView)
-            If oView Is Nothing Then Return
+            '入力中の新しい行も（DataBoundItem は確定した行だけ）
+            Dim oViews As DataView = CType(Me.Tbl_JanInput.DataSource, DataTable).DefaultView
+            If e.RowIndex >= oViews.Count Then Return
+            Dim oView As DataRowView = oViews(e.RowIndex)
             Me.WriteBtnPushLog(C_JANオプション, e.RowIndex)
 
             Dim oModel As New OBDATEC.GV.M10120.clsMainModel
             oModel.JANList = New OBDATEC.GV.M10120.dsSyohinMstDao.商品マスタ_カタログ_単品DataTable
             Dim oOpRow As DataRow = oModel.JANList.New商品マスタ_カタログ_単品Row
-            oOpRow("商品コード_ＧＴＩＮ") = clsComProc.pfCreateJAN(Me.Cmb_JanMakerCd.Text, oView.Row("JANアイテムコード").ToString)
+            oOpRow("商品コード_ＧＴＩＮ") = clsComProc.pfCreateJAN(Me.Cmb_JanMakerCd.Text, oView("JANアイテムコード").ToString)
             For Each strCol As String In dsSyohinMstDao.JAN情報DataTable.JANオプション列
-                oOpRow(strCol) = oView.Row(strCol)
+                oOpRow(strCol) = oView(strCol)
             Next
             Using ofrmJANOp As New OBDATEC.GV.M10120.frmJANOp
                 ofrmJANOp.PsAcceptRow(oOpRow)
@@ -120,7 +122,7 @@ Public Class frmMain
                 ofrmJANOp.ShowDialog()
             End Using
             For Each strCol As String In dsSyohinMstDao.JAN情報DataTable.JANオプション列
-                oView.Row(strCol) = oOpRow(strCol)
+                oView(strCol) = oOpRow(strCol)
             Next
         Catch ex As Exception
             Me.CsShowExceptionMessage(ex)

@@ -93,14 +93,12 @@ Public Class ProductRegisterTest
             DirectCast(oForm.Controls.Find("Cmb_SeasonCd", True)(0), ComboBox).SelectedValue = "SS"
             DirectCast(oForm.Controls.Find("Cmb_JanMakerCd", True)(0), ComboBox).SelectedIndex = 0
             Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = DirectCast(oForm.Controls.Find("Tbl_JanInput", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
-            Dim oJans As M10100.dsSyohinMstDao.JAN情報DataTable = DirectCast(oGrid.DataSource, M10100.dsSyohinMstDao.JAN情報DataTable)
-            Dim oRow As M10100.dsSyohinMstDao.JAN情報Row = oJans.NewJAN情報Row
-            oRow.JANアイテムコード = "00001"
-            oRow.レシート商品名 = "ｼｬﾂ"
-            oRow.メーカーカラーコード = "RED"
-            oRow.細分類メーカーサイズコード = "01M"
-            oRow.JAN売価 = 1000
-            oJans.AddJAN情報Row(oRow)
+            ' The JAN row entered in the grid's new row, which is still being added when its JANオプション is pressed.
+            oGrid.Focus()
+            oGrid.CurrentCell = oGrid.Rows(0).Cells("Mrt_ItemCd")
+            For Each oCell As Object() In {({"Mrt_ItemCd", "00001"}), ({"Mrt_ReceiptName", "ｼｬﾂ"}), ({"Mrc_MColor", "RED"}), ({"Mrc_MSize", "01M"}), ({"Mrt_JANPrice", 1000})}
+                oGrid.Rows(0).Cells(CStr(oCell(0))).Value = oCell(1)
+            Next
 
             ' 型番オプション, then the JAN row's JANオプション button (Mono's grid raises the click in OnCellContentClick).
             AddHandler Application.Idle, AddressOf EnterOptions
@@ -112,7 +110,9 @@ Public Class ProductRegisterTest
                 RemoveHandler Application.Idle, AddressOf EnterOptions
             End Try
             Using oAnswerer As New MessageBoxAnswerer(oForm.Text, DialogResult.OK, DialogResult.OK)
-                DirectCast(oForm.Controls.Find("Btn_Decision", True)(0), Button).PerformClick()
+                Dim oDecision As Button = DirectCast(oForm.Controls.Find("Btn_Decision", True)(0), Button)
+                oDecision.Focus() ' as clicked: the grid left adds its new row
+                oDecision.PerformClick()
                 Assert.Equal({"rQ1001：確定処理を実行します。よろしいですか？", "rI1005：確定処理が終了しました。"}, oAnswerer.Texts.ToArray())
             End Using
         End Using
