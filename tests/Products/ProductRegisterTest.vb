@@ -54,6 +54,9 @@ Public Class ProductRegisterTest
         Assert.StartsWith("rE1046", Check(NewModel("K1", "00001", "00001")))
         Dim oNoJan As M10100.clsMainModel = NewModel("K1")
         Assert.StartsWith("rE1016", Check(oNoJan))
+        Dim oBadDate As M10100.clsMainModel = NewModel("K1", "00001")
+        oBadDate.TYSyuryobi = "2026/13/01"
+        Assert.StartsWith("rE1006", Check(oBadDate))
 
         TestDb.Execute("INSERT INTO 商品マスタ_カタログ_単品 (取引先型番, 商品コード_ＧＴＩＮ) VALUES (?, ?)", "K9", "4912345000026")
         Assert.StartsWith("rE1046", Check(NewModel("K1", "00002")))
