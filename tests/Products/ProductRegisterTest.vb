@@ -6,7 +6,7 @@ Imports M10120 = OBDATEC.GV.M10120
 ''' <summary>
 ''' 商品登録 (M10100) on a fresh database: the check bus (JAN code with its check digit, duplicate JAN in the
 ''' rows and in the database, style already registered), then a product registered, listed (M10110),
-''' edited (M10120) and deleted, each read back.
+''' edited (M10120) and deleted, each read back; a product entered on the form with 有効日, シーズン and its options.
 ''' </summary>
 <Collection("WinForms")>
 Public Class ProductRegisterTest
@@ -54,11 +54,82 @@ Public Class ProductRegisterTest
         Assert.StartsWith("rE1046", Check(NewModel("K1", "00001", "00001")))
         Dim oNoJan As M10100.clsMainModel = NewModel("K1")
         Assert.StartsWith("rE1016", Check(oNoJan))
+        Dim oBadDate As M10100.clsMainModel = NewModel("K1", "00001")
+        oBadDate.TYSyuryobi = "2026/13/01"
+        Assert.StartsWith("rE1006", Check(oBadDate))
 
         TestDb.Execute("INSERT INTO 商品マスタ_カタログ_単品 (取引先型番, 商品コード_ＧＴＩＮ) VALUES (?, ?)", "K9", "4912345000026")
         Assert.StartsWith("rE1046", Check(NewModel("K1", "00002")))
         TestDb.Execute("INSERT INTO 商品マスタ_カタログ_型番 (取引先型番) VALUES (?)", "K1")
         Assert.StartsWith("rE1046", Check(NewModel("K1", "00003")))
+    End Sub
+
+    ''' <summary>M10120's option dialogs as M10100 opens them: 素材1 and 原産国, or 単品名称 and 属性００, entered and confirmed.</summary>
+    Private Shared Sub EnterOptions(ByVal sender As Object, ByVal e As EventArgs)
+        For Each oForm As Form In Application.OpenForms.Cast(Of Form).ToList()
+            Dim oValues As String(,) = Nothing
+            If Not oForm.Modal Then Continue For
+            If TypeOf oForm Is M10120.frmKataOp Then oValues = {{"Txt_Sozai1", "0123456789"}, {"Txt_Gensankoku", "JP"}}
+            If TypeOf oForm Is M10120.frmJANOp Then oValues = {{"Txt_SyohinTanpinN", "赤シャツ"}, {"Txt_SyohinTanpin00", "A0001"}}
+            If oValues Is Nothing Then Continue For
+            For i As Integer = 0 To oValues.GetLength(0) - 1
+                oForm.Controls.Find(oValues(i, 0), True)(0).Text = oValues(i, 1)
+            Next
+            DirectCast(oForm.Controls.Find("Btn_Decision", True)(0), Button).PerformClick()
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub FormRegistersTheDatesSeasonAndOptions()
+        TestDb.Fresh()
+        TestDb.Execute("INSERT INTO 企業情報マスタ (仕入企業ＧＬＮ, 仕入企業事業所ＧＬＮ, 仕入企業事業所コード) VALUES ('4900000009991', '4900000009992', '01')")
+        TestDb.Execute("INSERT INTO コードリスト (区分, 番号, コード, 内容) VALUES (0, 6, 'SS', '春夏')")
+        TestDb.Execute("INSERT INTO ＪＡＮメーカーコードマスタ (ＪＡＮメーカーコード) VALUES ('4912345')")
+        TestDb.Execute("INSERT INTO カラーマスタ (メーカーカラーコード, カラー名称) VALUES ('RED', '赤')")
+        TestDb.Execute("INSERT INTO サイズマスタ (細分類コード, メーカーサイズコード, 共通サイズコード, サイズ名称) VALUES ('01', 'M', '0100001', 'エム')")
+        Using oForm As New M10100.frmMain
+            oForm.Show()
+            For Each oInput As String() In {({"Txt_Group", "000001"}), ({"Txt_KatabanCd", "K1"}), ({"Txt_SyohinN", "シャツ"}), ({"Txt_Baika", "1000"}), ({"Txt_Yukobi", "2026/04/01"})}
+                oForm.Controls.Find(oInput(0), True)(0).Text = oInput(1)
+            Next
+            DirectCast(oForm.Controls.Find("Cmb_ZeiKbn", True)(0), ComboBox).SelectedValue = "1"
+            DirectCast(oForm.Controls.Find("Cmb_SeasonCd", True)(0), ComboBox).SelectedValue = "SS"
+            DirectCast(oForm.Controls.Find("Cmb_JanMakerCd", True)(0), ComboBox).SelectedIndex = 0
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = DirectCast(oForm.Controls.Find("Tbl_JanInput", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
+            ' The JAN row entered in the grid's new row, which is still being added when its JANオプション is pressed.
+            oGrid.Focus()
+            oGrid.CurrentCell = oGrid.Rows(0).Cells("Mrt_ItemCd")
+            For Each oCell As Object() In {({"Mrt_ItemCd", "00001"}), ({"Mrt_ReceiptName", "ｼｬﾂ"}), ({"Mrc_MColor", "RED"}), ({"Mrc_MSize", "01M"}), ({"Mrt_JANPrice", 1000})}
+                oGrid.Rows(0).Cells(CStr(oCell(0))).Value = oCell(1)
+            Next
+
+            ' 型番オプション, then the JAN row's JANオプション button (Mono's grid raises the click in OnCellContentClick).
+            AddHandler Application.Idle, AddressOf EnterOptions
+            Try
+                DirectCast(oForm.Controls.Find("Btn_KatabanOp", True)(0), Button).PerformClick()
+                Dim oInner As DataGridView = oGrid.Controls.OfType(Of DataGridView)().First()
+                GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(oInner, {New DataGridViewCellEventArgs(oInner.Columns("Btn_JANOp").Index, 0)})
+            Finally
+                RemoveHandler Application.Idle, AddressOf EnterOptions
+            End Try
+            Using oAnswerer As New MessageBoxAnswerer(oForm.Text, DialogResult.OK, DialogResult.OK)
+                Dim oDecision As Button = DirectCast(oForm.Controls.Find("Btn_Decision", True)(0), Button)
+                oDecision.Focus() ' as clicked: the grid left adds its new row
+                oDecision.PerformClick()
+                Assert.Equal({"rQ1001：確定処理を実行します。よろしいですか？", "rI1005：確定処理が終了しました。"}, oAnswerer.Texts.ToArray())
+            End Using
+        End Using
+
+        Dim oKata As DataRow = TestDb.Query("SELECT 有効日, シーズンコード, 素材１, 原産国 FROM 商品マスタ_カタログ_型番 WHERE 取引先型番 = 'K1'").Rows(0)
+        Assert.Equal(#4/1/2026#, CDate(oKata(0)))
+        Assert.Equal({"SS", "0123456789", "JP"}, {oKata(1), oKata(2), oKata(3)})
+        Dim oJan As DataRow = TestDb.Query("SELECT 商品単品名称, 商品属性_単品_００ FROM 商品マスタ_カタログ_単品 WHERE 商品コード_ＧＴＩＮ = '4912345000019'").Rows(0)
+        Assert.Equal({"赤シャツ", "A0001"}, {oJan(0), oJan(1)})
+        ' As M10120 loads them.
+        Dim oSearch As New M10120.clsSearchBus(New M10120.clsMainModel With {.Kataban = "K1"})
+        oSearch.CsActionBus()
+        Assert.Equal("0123456789", oSearch.Model.KataTbl.Rows(0)("素材１"))
+        Assert.Equal("赤シャツ", oSearch.Model.JANList(0).商品単品名称)
     End Sub
 
     <Fact>
