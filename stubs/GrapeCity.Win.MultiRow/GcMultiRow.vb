@@ -37,6 +37,8 @@ Public Class GcMultiRow
     Private mAllowUserToAddRows As Boolean = True
     ''' <summary>連結時の新しい行（DataView.AddNew の追加途中の行）</summary>
     Private mPendingNew As DataRowView
+    ''' <summary>新しい行を今は用意しない（用意している途中、行の削除の通知の中）</summary>
+    Private mAddingNew As Boolean
     ''' <summary>変更を見ている DataView</summary>
     Private mWatchedView As DataView
 
@@ -628,8 +630,14 @@ Public Class GcMultiRow
         If Not mAllowUserToAddRows OrElse mTemplate Is Nothing Then Return
         Dim loView As DataView = BoundView()
         If loView Is Nothing OrElse Not loView.AllowNew Then Return
-        If mPendingNew IsNot Nothing AndAlso mPendingNew.IsNew AndAlso mPendingNew.DataView Is loView Then Return
-        mPendingNew = loView.AddNew()
+        If mAddingNew OrElse (mPendingNew IsNot Nothing AndAlso mPendingNew.IsNew AndAlso mPendingNew.DataView Is loView) Then Return
+        ' 行追加の通知（RowsAdded）の中で AllowUserToAddRows が設定されても、新しい行は一つ
+        mAddingNew = True
+        Try
+            mPendingNew = loView.AddNew()
+        Finally
+            mAddingNew = False
+        End Try
         AttachAllRows()
     End Sub
 
@@ -895,6 +903,8 @@ Public Class GcMultiRow
     Friend Function LeaveCurrentRow(ByVal piNewRow As Integer) As Boolean
         Dim liOldRow As Integer = mGrid.CurrentCellAddress.Y
         If mBuilding OrElse mReturning OrElse mValidatingRow OrElse piNewRow < 0 OrElse liOldRow < 0 OrElse liOldRow = piNewRow Then Return True
+        ' データから消えた行を取り除く途中（DataGridView が現在セルを隣の行へ移す）：取り除く行は検証しない
+        If BoundView() IsNot Nothing AndAlso mGrid.Rows.Count > BoundView().Count Then Return True
         If mGrid.IsCurrentCellInEditMode AndAlso Not mGrid.EndEdit() Then Return False
         Dim loLeftNew As DataRowView = If(IsPendingNewRow(mGrid.Rows(liOldRow)), mPendingNew, Nothing)
         If loLeftNew IsNot Nothing AndAlso IsEmptyRow(loLeftNew.Row) Then
@@ -927,6 +937,42 @@ Public Class GcMultiRow
         End Try
         mGrid.Invalidate()
         Return True
+    End Function
+
+    ''' <summary>
+    ''' Tab：行の最後のセル（後ろに Tab で止まるセルが無い）からは次の行の最初のセルへ移る。入力のある新しい行は確定して
+    ''' 次の新しい行へ移る（行の検証は一度）。移さなかったら（入力の無い新しい行・最後の行）False。
+    ''' </summary>
+    Friend Function TabToNextRow() As Boolean
+        Dim liRow As Integer = mGrid.CurrentCellAddress.Y
+        If liRow < 0 OrElse TabColumnAfter(liRow, mGrid.CurrentCellAddress.X) >= 0 Then Return False
+        If mGrid.IsCurrentCellInEditMode AndAlso Not mGrid.EndEdit() Then Return True
+        If IsPendingNewRow(mGrid.Rows(liRow)) Then
+            Dim loLeftNew As DataRowView = mPendingNew
+            If Not LeavePendingNewRow(loLeftNew.Row) Then Return False
+            Dim lbValid As Boolean = ValidateRow(liRow, mGrid.CurrentCellAddress.X)
+            EndPendingNewRow(loLeftNew, lbValid, True)
+            If Not lbValid OrElse liRow + 1 >= mGrid.Rows.Count Then Return True
+            mReturning = True
+        End If
+        If liRow + 1 >= mGrid.Rows.Count Then Return False
+        Try
+            mGrid.CurrentCell = mGrid.Rows(liRow + 1).Cells(Math.Max(0, TabColumnAfter(liRow + 1, -1)))
+        Finally
+            mReturning = False
+        End Try
+        mCurrentRowIndex = mGrid.CurrentCellAddress.Y
+        mCurrentColumnIndex = mGrid.CurrentCellAddress.X
+        Return True
+    End Function
+
+    ''' <summary>行の中で列 piColumnIndex より後の、Tab で止まる（見えて、選べて、TabStop の）セルの列（無ければ -1）</summary>
+    Private Function TabColumnAfter(ByVal piRowIndex As Integer, ByVal piColumnIndex As Integer) As Integer
+        For liColumn As Integer = piColumnIndex + 1 To mGrid.Columns.Count - 1
+            Dim loCell As Cell = CellOf(piRowIndex, liColumn)
+            If mGrid.Columns(liColumn).Visible AndAlso loCell IsNot Nothing AndAlso loCell.Visible AndAlso loCell.Selectable AndAlso loCell.TabStop Then Return liColumn
+        Next
+        Return -1
     End Function
 
     ''' <summary>行の検証。取り消されたら False。</summary>
@@ -979,7 +1025,14 @@ Public Class GcMultiRow
 
     Private Sub mGrid_RowsRemoved(ByVal sender As Object, ByVal e As DataGridViewRowsRemovedEventArgs) Handles mGrid.RowsRemoved
         If mBuilding Then Return
-        RaiseEvent RowsRemoved(Me, New RowsRemovedEventArgs(e.RowIndex, e.RowCount))
+        ' 行の削除（データの変更）の通知の中では新しい行を用意せず、グリッドの処理が終わってから用意する
+        mAddingNew = True
+        Try
+            RaiseEvent RowsRemoved(Me, New RowsRemovedEventArgs(e.RowIndex, e.RowCount))
+        Finally
+            mAddingNew = False
+        End Try
+        RunLater(AddressOf EnsurePendingNewRow)
     End Sub
 
     Private Sub mGrid_DataError(ByVal sender As Object, ByVal e As DataGridViewDataErrorEventArgs) Handles mGrid.DataError
@@ -1060,6 +1113,12 @@ Friend Class MultiRowInnerGrid
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
         If keyData = Keys.Escape AndAlso Not Me.IsCurrentCellInEditMode AndAlso Owner.CancelCurrentRow() Then Return True
         Return MyBase.ProcessCmdKey(msg, keyData)
+    End Function
+
+    ''' <summary>Tab：行の最後のセルからは次の行へ（GcMultiRow が移す）</summary>
+    Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
+        If keyData = Keys.Tab AndAlso Owner.TabToNextRow() Then Return True
+        Return MyBase.ProcessDialogKey(keyData)
     End Function
 
     ''' <summary>横スクロール位置を変え、Scroll を起こす（スクロールバーの操作と同じ経路）</summary>

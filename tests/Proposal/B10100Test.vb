@@ -127,12 +127,159 @@ Public Class B10100Test
         Assert.Equal({"A1"}, Lines("7700001").AsEnumerable().Select(Function(r) CStr(r("百貨店商品コード"))).ToArray())
     End Sub
 
-    <Fact>
-    Public Sub ScreenOpenedForUpdateShowsTheLinesAndSavesAnEditedQuantity()
+    ''' <summary>
+    ''' Seed, and the store 101 with 品別 11 whose line cells list 百貨店商品コード A1/A2 and 取引条件 J1 (仕入区分 14, 原単価入力),
+    ''' the codes NewModel's lines carry.
+    ''' </summary>
+    Private Shared Sub SeedStore()
         Seed()
+        TestDb.Execute("UPDATE 百貨店企業マスタ SET 伝票形式 = '01'")
         TestDb.Execute("INSERT INTO 百貨店情報マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 百貨店店舗コード, 百貨店店舗名) VALUES (?, '4900000000101', '101', '本店')", DEPT)
         TestDb.Execute("INSERT INTO 品別番号マスタ (品別番号, 百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 売場名称) VALUES ('11', ?, '4900000000101', '婦人服')", DEPT)
         TestDb.Execute("INSERT INTO コードリスト (番号, 区分, コード, 内容) VALUES (16, 0, '14', '買取'), (42, 0, '1', '通常')")
+        TestDb.Execute("INSERT INTO 百貨店商品コードマスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 百貨店商品コード, 百貨店商品コード名称, 税区分) VALUES (?, '4900000000101', '11', 'A1', 'ブラウス', '1'), (?, '4900000000101', '11', 'A2', 'スカート', '1')", DEPT, DEPT)
+        TestDb.Execute("INSERT INTO 取引条件マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 取引条件, 取引条件名称, 仕入区分, 原価入力区分, 原価算出区分, 原価率) VALUES (?, '4900000000101', '11', 'J1', '買取', '14', '01', '1', 0)", DEPT)
+    End Sub
+
+    Private Shared Function Find(Of T As Control)(ByVal poForm As Form, ByVal psName As String) As T
+        Return DirectCast(poForm.Controls.Find(psName, True)(0), T)
+    End Function
+
+    ''' <summary>A new slip's screen (単品 "J" or ダラー "D") with the header chosen as a user chooses it.</summary>
+    Private Shared Function NewSlipScreen(ByVal psDTKbn As String) As B10100.frmMain
+        Dim oForm As New B10100.frmMain(psDTKbn, B10100.emSysInputMode.Regist)
+        oForm.Show()
+        Find(Of ComboBox)(oForm, "Cmb_Company").SelectedValue = DEPT
+        Find(Of ComboBox)(oForm, "Cmb_Tenpo").SelectedValue = "4900000000101"
+        Find(Of ComboBox)(oForm, "Cmb_Hinbetsu").SelectedValue = "11"
+        Find(Of ComboBox)(oForm, "Cmb_Zeiritu").SelectedItem = "10"
+        Find(Of ComboBox)(oForm, "Cmb_Zeikbun").SelectedValue = "1"
+        Find(Of ComboBox)(oForm, "Cmb_Siirebun").SelectedValue = "14"
+        Return oForm
+    End Function
+
+    ''' <summary>C10100 opened by 商品追加: searched, every product ticked, 選択.</summary>
+    Private Shared Sub PickAllProducts(ByVal sender As Object, ByVal e As EventArgs)
+        For Each oForm As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If oForm.Modal AndAlso TypeOf oForm Is OBDATEC.GV.C10100.frmMain Then
+                RemoveHandler Application.Idle, AddressOf PickAllProducts
+                Find(Of Button)(oForm, "Btn_Search").PerformClick()
+                For Each oRow As DataRow In DirectCast(Find(Of GrapeCity.Win.MultiRow.GcMultiRow)(oForm, "Tbl_SyohinSelect").DataSource, DataTable).Rows
+                    oRow("選択") = True
+                Next
+                Find(Of Button)(oForm, "Btn_Decide").PerformClick()
+            End If
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub TanpinLineDeletedBeforeSavingGoesWithoutAnError()
+        SeedStore()
+        For i As Integer = 1 To 3
+            TestDb.Execute("INSERT INTO 商品マスタ_プロファイル (取引先型番, 商品コード_ＧＴＩＮ, 百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 有効日, 百貨店商品コード, 取引条件コード, 仕入区分, 店別原単価税抜, 店別原単価税込) VALUES ('KT1', ?, ?, '4900000000101', '11', ?, 'A1', 'J1', '14', 100, 110)",
+                           "490000000001" & i, DEPT, Date.Today.AddDays(-1))
+            TestDb.Execute("INSERT INTO 商品マスタ_カタログ_単品 (取引先型番, 商品コード_ＧＴＩＮ, レシート商品名, メーカーカラーコード, 共通サイズコード, メーカーサイズコード, 小売指示売単価税抜, 小売指示売単価税込) VALUES ('KT1', ?, '品', 'RED', '0101', 'S', 300, 330)", "490000000001" & i)
+        Next
+        TestDb.Execute("INSERT INTO 商品マスタ_カタログ_型番 (取引先型番, 税区分, 税率, 発注単位入数, 発注単位数) VALUES ('KT1', '1', 10, 1, 1)")
+        Using oForm As B10100.frmMain = NewSlipScreen("J"), oAnswerer As New MessageBoxAnswerer(oForm.Text)
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = Find(Of GrapeCity.Win.MultiRow.GcMultiRow)(oForm, "MlcR_Denpyou")
+            AddHandler Application.Idle, AddressOf PickAllProducts
+            Find(Of Button)(oForm, "Btn_AddItems").PerformClick()
+            Assert.Equal(3, oGrid.Rows.Count)
+
+            ' Line 2 ticked with the mouse (it becomes the current line), then 削除: the line goes unvalidated.
+            oGrid.Focus()
+            oGrid.CurrentCell = oGrid.Rows(1).Cells("Chb_Check")
+            oGrid.Rows(1).Cells("Chb_Check").Value = True
+            Find(Of Button)(oForm, "Btn_Delete").PerformClick()
+            Application.DoEvents()
+
+            Assert.Empty(oAnswerer.Texts)
+            Assert.Equal({"4900000000011", "4900000000013"}, DirectCast(oGrid.DataSource, B10100.dsDao.提案入力DataTable).Select(Function(r) r.ＪＡＮ).ToArray())
+            Assert.Equal(2, oGrid.Rows.Count)
+        End Using
+    End Sub
+
+    ''' <summary>Tab as the message loop hands it to the focused grid.</summary>
+    Private Shared Sub PressTab(ByVal poGrid As GrapeCity.Win.MultiRow.GcMultiRow)
+        Dim oFocused As Control = poGrid.Controls(0)
+        Dim oMsg As Message = Message.Create(oFocused.Handle, &H100, New IntPtr(Keys.Tab), IntPtr.Zero)
+        oFocused.PreProcessMessage(oMsg)
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub DollarSlipRegistersAndLeavesTheScreenEmpty()
+        SeedStore()
+        Using oForm As B10100.frmMain = NewSlipScreen("D"), oAnswerer As New MessageBoxAnswerer(oForm.Text)
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = Find(Of GrapeCity.Win.MultiRow.GcMultiRow)(oForm, "MlcR_Denpyou")
+            oGrid.Focus()
+            ' Two lines typed into the entry line; Tab from a line's last cell (売単価) takes it and opens the next line.
+            For i As Integer = 0 To 1
+                Assert.True(oGrid.Rows(i).IsNewRow)
+                oGrid.CurrentCell = oGrid.Rows(i).Cells("Tcl_Cmb_HSyohin")
+                oGrid.Rows(i).Cells("Tcl_Cmb_HSyohin").Value = "A" & (i + 1)
+                oGrid.Rows(i).Cells("Tcl_Cmb_Trjk").Value = "J1"
+                oGrid.Rows(i).Cells("txtKataban").Value = "KT-" & i
+                oGrid.Rows(i).Cells("Txt_MlcR_Suryo").Value = 2 + i
+                oGrid.Rows(i).Cells("Txt_MlcR_Gentanka").Value = 100
+                oGrid.Rows(i).Cells("Txt_MlcR_Baitanka").Value = 250
+                oGrid.CurrentCell = oGrid.Rows(i).Cells("Txt_MlcR_Baitanka")
+                PressTab(oGrid)
+                Assert.Equal(i + 1, oGrid.CurrentCell.RowIndex)
+            Next
+            Assert.Equal("500", Find(Of TextBox)(oForm, "Txt_genkaTotal").Text)
+
+            Find(Of Button)(oForm, "Btn_Touroku").PerformClick()
+            Application.DoEvents()
+
+            Assert.Equal({"rQ1004：登録します。よろしいですか？", "rI1002：登録処理が終了しました。"}, oAnswerer.Texts.ToArray())
+            Assert.Equal(1, oGrid.Rows.Count)
+            Assert.True(oGrid.Rows(0).IsNewRow)
+            For Each sTotal As String In {"Txt_SuryoTotal", "Txt_genkaTotal", "Txt_TeianTotal", "Txt_Yakujou"}
+                Assert.Equal("", Find(Of TextBox)(oForm, sTotal).Text)
+            Next
+        End Using
+        Assert.Equal({2D, 3D}, TestDb.Query("SELECT 納品提案数量 FROM 実績明細 ORDER BY 伝票行番号").AsEnumerable().Select(Function(r) CDec(r(0))).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub DollarSlipReopenedTakesAChangedQuantityAndADeletedLine()
+        SeedStore()
+        Dim oModel As B10100.ClsMainModel = NewModel(B10100.emSysInputMode.Regist, {"A1", 2D, 100D, 250D}, {"A2", 3D, 100D, 250D})
+        oModel.DTKbn = "D"
+        oModel.hachuTani = "1"
+        oModel.hachuTaniIrisu = "1"
+        oModel.NouhinTeianNo = "7700001"
+        Save(oModel)
+
+        ' As B20100 opens a status-1 ダラー slip.
+        Using oForm As New B10100.frmMain("D", B10100.emSysInputMode.Update), oAnswerer As New MessageBoxAnswerer(oForm.Text)
+            oForm.MainModel = New B10100.ClsMainModel With {.CompanyGln = DEPT, .NouhinTeianNo = "7700001", .Status = 1, .DTKbn = "D", .ZeikuKbn = "1", .Zeirtisu = "10"}
+            oForm.Show()
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = Find(Of GrapeCity.Win.MultiRow.GcMultiRow)(oForm, "MlcR_Denpyou")
+            Assert.Equal({False, False, True}, oGrid.Rows.Select(Function(r) r.IsNewRow).ToArray())
+
+            oGrid.Focus()
+            oGrid.CurrentCell = oGrid.Rows(0).Cells("Txt_MlcR_Suryo")
+            oGrid.BeginEdit(True)
+            oGrid.EditingControl.Text = "9"
+            oGrid.CurrentCell = oGrid.Rows(1).Cells("Chb_Check")
+            oGrid.Rows(1).Cells("Chb_Check").Value = True
+            Find(Of Button)(oForm, "Btn_Delete").PerformClick()
+            Assert.Equal("9", Find(Of TextBox)(oForm, "Txt_SuryoTotal").Text)
+
+            Find(Of Button)(oForm, "Btn_Touroku").PerformClick()
+            Assert.Equal({"rQ1005：更新します。よろしいですか？", "rI1004：更新処理が終了しました。"}, oAnswerer.Texts.ToArray())
+        End Using
+        Dim oLines As DataTable = Lines("7700001")
+        Assert.Equal(1, oLines.Rows.Count)
+        Assert.Equal({"A1", "9"}, {CStr(oLines.Rows(0)("百貨店商品コード")), CDec(oLines.Rows(0)("納品提案数量")).ToString()})
+    End Sub
+
+    <Fact>
+    Public Sub ScreenOpenedForUpdateShowsTheLinesAndSavesAnEditedQuantity()
+        SeedStore()
         Dim oModel As B10100.ClsMainModel = NewModel(B10100.emSysInputMode.Regist, {"A1", 2D, 100D, 250D}, {"A2", 3D, 50D, 120D})
         oModel.NouhinTeianNo = "7700001"
         Save(oModel)
