@@ -22,6 +22,26 @@ Public Class M20100EntryTest
         Next
     End Sub
 
+    ''' <summary>The form shown, the retailer's style of group 000001 searched and ticked, and every store chosen in C10110.</summary>
+    Private Shared Sub ShowWithAllStores(ByVal poForm As Form)
+        poForm.Show()
+        Find(Of ComboBox)(poForm, "Cmb_Depart").SelectedValue = ProfileBusTest.DEPT
+        Find(Of TextBox)(poForm, "Txt_Group").Text = "000001"
+        Find(Of Button)(poForm, "Btn_Search").PerformClick()
+
+        ' 対象 ticked with a click on the box (Mono's grid toggles the cell in OnCellContentClick)
+        Dim oCatalog As GcMultiRow = Find(Of GcMultiRow)(poForm, "Tbl_Catalog")
+        oCatalog.CurrentCell = oCatalog.Rows(0).Cells("Mrt_Check")
+        Dim oInner As DataGridView = oCatalog.Controls.OfType(Of DataGridView)().First()
+        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(oInner, {New DataGridViewCellEventArgs(oInner.CurrentCell.ColumnIndex, 0)})
+        AddHandler Application.Idle, AddressOf ChooseAllStores
+        Try
+            Find(Of Button)(poForm, "Btn_TenpoSelect").PerformClick()
+        Finally
+            RemoveHandler Application.Idle, AddressOf ChooseAllStores
+        End Try
+    End Sub
+
     <Fact>
     Public Sub TickedStyleIsRegisteredForTheChosenStores()
         ProfileBusTest.PsSeed()
@@ -29,23 +49,7 @@ Public Class M20100EntryTest
         TestDb.Execute("INSERT INTO 百貨店商品コードマスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 百貨店商品コード, 百貨店商品コード名称, 税区分) SELECT 百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 'A01', 'ブラウス', '1' FROM 品別番号マスタ")
         TestDb.Execute("INSERT INTO 取引条件マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 取引条件, 取引条件名称, 仕入区分, 原価入力区分, 原価算出区分, 原価率) SELECT 百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 'T1', '買取', '01', '01', '1', 0 FROM 品別番号マスタ")
         Using oForm As New OBDATEC.GV.M20100.frmMain
-            oForm.Show()
-            Find(Of ComboBox)(oForm, "Cmb_Depart").SelectedValue = ProfileBusTest.DEPT
-            Find(Of TextBox)(oForm, "Txt_Group").Text = "000001"
-            Find(Of Button)(oForm, "Btn_Search").PerformClick()
-
-            ' 対象 ticked with a click on the box (Mono's grid toggles the cell in OnCellContentClick)
-            Dim oCatalog As GcMultiRow = Find(Of GcMultiRow)(oForm, "Tbl_Catalog")
-            oCatalog.CurrentCell = oCatalog.Rows(0).Cells("Mrt_Check")
-            Dim oInner As DataGridView = oCatalog.Controls.OfType(Of DataGridView)().First()
-            GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(oInner, {New DataGridViewCellEventArgs(oInner.CurrentCell.ColumnIndex, 0)})
-            Dim oTenpoSelect As Button = Find(Of Button)(oForm, "Btn_TenpoSelect")
-            AddHandler Application.Idle, AddressOf ChooseAllStores
-            Try
-                oTenpoSelect.PerformClick()
-            Finally
-                RemoveHandler Application.Idle, AddressOf ChooseAllStores
-            End Try
+            ShowWithAllStores(oForm)
 
             Dim oProfile As GcMultiRow = Find(Of GcMultiRow)(oForm, "Tbl_Profile")
             Assert.Equal(2, oProfile.Rows.Count)
@@ -85,20 +89,7 @@ Public Class M20100EntryTest
         TestDb.Execute("INSERT INTO 百貨店商品コードマスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 百貨店商品コード, 百貨店商品コード名称, 税区分) SELECT 百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, C, 'シャツ', '1' FROM 品別番号マスタ, (SELECT 'A01' AS C UNION SELECT 'A02')")
         TestDb.Execute("INSERT INTO 取引条件マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 取引条件, 取引条件名称, 仕入区分, 原価入力区分, 原価算出区分, 原価率) SELECT 百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, C, '買取', '01', '01', '1', 0 FROM 品別番号マスタ, (SELECT 'T1' AS C UNION SELECT 'T2')")
         Using oForm As New OBDATEC.GV.M20100.frmMain
-            oForm.Show()
-            Find(Of ComboBox)(oForm, "Cmb_Depart").SelectedValue = ProfileBusTest.DEPT
-            Find(Of TextBox)(oForm, "Txt_Group").Text = "000001"
-            Find(Of Button)(oForm, "Btn_Search").PerformClick()
-            Dim oCatalog As GcMultiRow = Find(Of GcMultiRow)(oForm, "Tbl_Catalog")
-            oCatalog.CurrentCell = oCatalog.Rows(0).Cells("Mrt_Check")
-            Dim oInner As DataGridView = oCatalog.Controls.OfType(Of DataGridView)().First()
-            GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(oInner, {New DataGridViewCellEventArgs(oInner.CurrentCell.ColumnIndex, 0)})
-            AddHandler Application.Idle, AddressOf ChooseAllStores
-            Try
-                Find(Of Button)(oForm, "Btn_TenpoSelect").PerformClick()
-            Finally
-                RemoveHandler Application.Idle, AddressOf ChooseAllStores
-            End Try
+            ShowWithAllStores(oForm)
 
             ' the 一括入力 row above the store rows, its combos linked as a store row's are
             Dim oInputAll As GcMultiRow = Find(Of GcMultiRow)(oForm, "Tbl_InputAll")
@@ -109,7 +100,7 @@ Public Class M20100EntryTest
                 .Cells("Mhc_Trjk").Value = "T2"
                 .Cells("Mht_Genka").Value = 700
             End With
-            oInner = oInputAll.Controls.OfType(Of DataGridView)().First()
+            Dim oInner As DataGridView = oInputAll.Controls.OfType(Of DataGridView)().First()
             GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(oInner, {New DataGridViewCellEventArgs(oInner.Columns("Btn_SetAll").Index, 0)})
             GetType(DataGridView).GetMethod("OnColumnHeaderMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(oInner, {New DataGridViewCellMouseEventArgs(oInner.Columns("Btn_SetAll").Index, -1, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
 
@@ -140,20 +131,7 @@ Public Class M20100EntryTest
         ' store 101 has two 品別番号, so its row has none until one is chosen
         TestDb.Execute("INSERT INTO 品別番号マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 売場名称) VALUES (?, ?, '12', '紳士服')", ProfileBusTest.DEPT, ProfileBusTest.TEN1)
         Using oForm As New OBDATEC.GV.M20100.frmMain
-            oForm.Show()
-            Find(Of ComboBox)(oForm, "Cmb_Depart").SelectedValue = ProfileBusTest.DEPT
-            Find(Of TextBox)(oForm, "Txt_Group").Text = "000001"
-            Find(Of Button)(oForm, "Btn_Search").PerformClick()
-            Dim oCatalog As GcMultiRow = Find(Of GcMultiRow)(oForm, "Tbl_Catalog")
-            oCatalog.CurrentCell = oCatalog.Rows(0).Cells("Mrt_Check")
-            Dim oInner As DataGridView = oCatalog.Controls.OfType(Of DataGridView)().First()
-            GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(oInner, {New DataGridViewCellEventArgs(oInner.CurrentCell.ColumnIndex, 0)})
-            AddHandler Application.Idle, AddressOf ChooseAllStores
-            Try
-                Find(Of Button)(oForm, "Btn_TenpoSelect").PerformClick()
-            Finally
-                RemoveHandler Application.Idle, AddressOf ChooseAllStores
-            End Try
+            ShowWithAllStores(oForm)
             For Each oRow As Row In Find(Of GcMultiRow)(oForm, "Tbl_Profile").Rows
                 oRow.Cells("Mrt_Yukobi").Value = "2026/04/01"
                 oRow.Cells("Mrc_Select").Value = True
