@@ -338,7 +338,7 @@ Public Class GcMultiRow
     ''' <summary>連結時はデータの並び（DataView.Sort）、非連結時はグリッドの列で並べ替える</summary>
     Public Sub Sort(ByVal sortItems() As SortItem)
         If sortItems Is Nothing OrElse sortItems.Length = 0 OrElse mTemplate Is Nothing Then Return
-        Dim loView As DataView = TryCast(If(mDataSource Is Nothing, Nothing, ListBindingHelper.GetList(mDataSource, mGrid.DataMember)), DataView)
+        Dim loView As DataView = BoundView()
         If loView IsNot Nothing Then
             Dim loParts As New List(Of String)
             For Each loItem As SortItem In sortItems
@@ -644,7 +644,7 @@ Public Class GcMultiRow
     ' 入力の無いまま離れた行はデータに残さない。
 
     ''' <summary>連結している DataView（DataTable 連結時はその DefaultView）</summary>
-    Private Function BoundView() As DataView
+    Friend Function BoundView() As DataView
         If mDataSource Is Nothing Then Return Nothing
         Return TryCast(ListBindingHelper.GetList(mDataSource, mGrid.DataMember), DataView)
     End Function
@@ -937,7 +937,8 @@ Public Class GcMultiRow
         Dim liOldRow As Integer = mGrid.CurrentCellAddress.Y
         If mBuilding OrElse mReturning OrElse mValidatingRow OrElse piNewRow < 0 OrElse liOldRow < 0 OrElse liOldRow = piNewRow Then Return True
         ' データから消えた行を取り除く途中（DataGridView が現在セルを隣の行へ移す）：取り除く行は検証しない
-        If BoundView() IsNot Nothing AndAlso mGrid.Rows.Count > BoundView().Count Then Return True
+        Dim loView As DataView = BoundView()
+        If loView IsNot Nothing AndAlso mGrid.Rows.Count > loView.Count Then Return True
         If mGrid.IsCurrentCellInEditMode AndAlso Not mGrid.EndEdit() Then Return False
         Dim loLeftNew As DataRowView = If(IsPendingNewRow(mGrid.Rows(liOldRow)), mPendingNew, Nothing)
         If loLeftNew IsNot Nothing AndAlso IsEmptyRow(loLeftNew.Row) Then

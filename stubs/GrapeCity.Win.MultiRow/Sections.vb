@@ -193,8 +193,7 @@ Public Class Row
             Return loView(poCell.DataField)
         End If
         ' データ行の無い行（新しい行、データから消えた行）の連結セルは、その列の既定値（無ければ DBNull）
-        Dim loList As DataView = If(loView Is Nothing AndAlso poCell.DataField <> String.Empty AndAlso mGrid.DataSource IsNot Nothing, _
-            TryCast(ListBindingHelper.GetList(mGrid.DataSource, mGrid.DataMember), DataView), Nothing)
+        Dim loList As DataView = If(loView Is Nothing AndAlso poCell.DataField <> String.Empty, mGrid.BoundView(), Nothing)
         If loList IsNot Nothing AndAlso loList.Table.Columns.Contains(poCell.DataField) Then Return loList.Table.Columns(poCell.DataField).DefaultValue
         Dim loValue As Object = loGridCell.Value
         If loValue Is Nothing AndAlso Not Me.IsNewRow Then Return poCell.TemplateValue
