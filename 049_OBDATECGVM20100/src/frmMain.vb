@@ -117,11 +117,7 @@ Public Class frmMain
             oRow = CType(CType(oGcRow.DataBoundItem, DataRowView).Row, dsSyohinMstDao.プロファイル情報Row)
             oHinCmb = CType(oGcRow.Cells("Mrc_Hinbetsu"), Tcl_Cmb_Hinbetsu)
             oTrjkCmb = CType(oGcRow.Cells("Mrc_Trjk"), Tcl_Cmb_Trjk)
-            oHinCmb.AddObserver(oGcRow.Cells("Mrc_Hsyohin"))
-            oHinCmb.AddObserver(oGcRow.Cells("Mrc_Trjk"))
-            oTrjkCmb.AddObserver(oGcRow.Cells("Mrt_SirKbn"))
-            oTrjkCmb.AddObserver(oGcRow.Cells("Mrt_GenkaInputKbn"))
-            oTrjkCmb.AddObserver(oGcRow.Cells("Mrt_Genka"))
+            PsLinkCells(oGcRow, "Mrc", "Mrt")
             '仕入区分・原価入力区分は取引条件が選ばれるまで空（品別番号の選ばれない行も確定で必須チェックに掛かる）
             CType(oGcRow.Cells("Mrt_SirKbn"), Tcl_Txt_SirKbn).initObserver(oTrjkCmb)
             CType(oGcRow.Cells("Mrt_GenkaInputKbn"), Tcl_Txt_GenkaInputKbn).initObserver(oTrjkCmb)
@@ -140,14 +136,23 @@ Public Class frmMain
             .ChangeControl(Cmb_Depart.SelectedDeptGLN, CType(Cmb_Depart, ComboBox).DataSource)
         End With
         Tbl_InputAll.Rows.Add()
-        With Tbl_InputAll.Rows(0)
-            CType(.Cells("Mhc_Hinbetsu"), Tcl_Cmb_Hinbetsu).AddObserver(.Cells("Mhc_Hsyohin"))
-            CType(.Cells("Mhc_Hinbetsu"), Tcl_Cmb_Hinbetsu).AddObserver(.Cells("Mhc_Trjk"))
-            CType(.Cells("Mhc_Trjk"), Tcl_Cmb_Trjk).AddObserver(.Cells("Mht_SirKbn"))
-            CType(.Cells("Mhc_Trjk"), Tcl_Cmb_Trjk).AddObserver(.Cells("Mht_GenkaInputKbn"))
-            CType(.Cells("Mhc_Trjk"), Tcl_Cmb_Trjk).AddObserver(.Cells("Mht_Genka"))
-            CType(.Cells("Mhc_Hinbetsu"), Tcl_Cmb_Hinbetsu).Init(Cmb_Depart.SelectedDeptGLN, String.Join(",", poProfile.Select(Function(r) r.店舗GLN).Distinct()))
-        End With
+        PsLinkCells(Tbl_InputAll.Rows(0), "Mhc", "Mht")
+        CType(Tbl_InputAll.Rows(0).Cells("Mhc_Hinbetsu"), Tcl_Cmb_Hinbetsu).Init(Cmb_Depart.SelectedDeptGLN, String.Join(",", poProfile.Select(Function(r) r.店舗GLN).Distinct()))
+    End Sub
+
+    ''' <summary>
+    ''' 行の品別番号から百貨店商品コード・取引条件へ、取引条件から仕入区分・原価入力区分・原価へ連動させる
+    ''' </summary>
+    ''' <param name="psCmb">コンボのセル名の頭（入力行 Mrc、一括入力行 Mhc）</param>
+    ''' <param name="psTxt">テキストのセル名の頭（入力行 Mrt、一括入力行 Mht）</param>
+    Private Sub PsLinkCells(ByVal poGcRow As GCM.Row, ByVal psCmb As String, ByVal psTxt As String)
+        Dim oHinCmb As Tcl_Cmb_Hinbetsu = CType(poGcRow.Cells(psCmb & "_Hinbetsu"), Tcl_Cmb_Hinbetsu)
+        Dim oTrjkCmb As Tcl_Cmb_Trjk = CType(poGcRow.Cells(psCmb & "_Trjk"), Tcl_Cmb_Trjk)
+        oHinCmb.AddObserver(poGcRow.Cells(psCmb & "_Hsyohin"))
+        oHinCmb.AddObserver(poGcRow.Cells(psCmb & "_Trjk"))
+        For Each sCellNm As String In New String() {"_SirKbn", "_GenkaInputKbn", "_Genka"}
+            oTrjkCmb.AddObserver(poGcRow.Cells(psTxt & sCellNm))
+        Next
     End Sub
 
     ''' <summary>
