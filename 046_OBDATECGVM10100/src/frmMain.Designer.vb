@@ -72,6 +72,7 @@ Partial Class frmMain
         'Txt_Group
         '
         Me.Txt_Group.Location = New System.Drawing.Point(150, 15)
+        Me.Txt_Group.MaxLength = 6
         Me.Txt_Group.Name = "Txt_Group"
         Me.Txt_Group.Size = New System.Drawing.Size(70, 20)
         Me.Txt_Group.TabIndex = 0

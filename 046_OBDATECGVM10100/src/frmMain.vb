@@ -82,6 +82,13 @@ Public Class frmMain
     End Sub
 
     ''' <summary>
+    ''' グループ：6 桁に満たないコードは前を 0 で埋める（商品修正と同じ）
+    ''' </summary>
+    Private Sub Txt_Group_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_Group.Leave
+        If Me.Txt_Group.Text.Trim <> String.Empty Then Me.Txt_Group.Text = Me.Txt_Group.Text.Trim.PadLeft(6, "0"c)
+    End Sub
+
+    ''' <summary>
     ''' 型番オプション（商品修正の型番オプション画面）
     ''' </summary>
     Private Sub Btn_KatabanOp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn_KatabanOp.Click
