@@ -14,6 +14,9 @@ Public Class frmBase
     ''' <summary>ボタン押下ログのログ種別</summary>
     Private Const LOG_KIND_BTN As String = "画面操作"
 
+    ''' <summary>閉じるメッセージ</summary>
+    Private Const WM_CLOSE As Integer = &H10
+
     ''' <summary>ロード時に企業情報マスタの登録を確認するか（登録前に使う画面は False にする）</summary>
     Protected mIsCheckKigyoMst As Boolean = True
 
@@ -59,6 +62,22 @@ Public Class frmBase
         Catch ex As Exception
             CsShowExceptionMessage(ex)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' 閉じるメッセージ（Close）の処理
+    ''' 概要：モーダルで開いた画面は Windows と同じく DialogResult（未設定なら Cancel）で閉じ、呼出元を有効に戻す
+    ''' </summary>
+    ''' <remarks>
+    ''' Mono の Form.WmClose は Form.ActiveForm が別のモーダル画面なら閉じずに戻る。X の ActiveForm は
+    ''' _NET_ACTIVE_WINDOW か、ウィンドウマネージャがなければ X の入力フォーカスの窓で、ダイアログを開いても呼出元に残りうる
+    ''' </remarks>
+    Protected Overrides Sub WndProc(ByRef m As Message)
+        If m.Msg = WM_CLOSE AndAlso Me.Modal AndAlso Me.Enabled Then
+            Me.DialogResult = If(Me.DialogResult = DialogResult.None, DialogResult.Cancel, Me.DialogResult)
+            Exit Sub
+        End If
+        MyBase.WndProc(m)
     End Sub
 
     ''' <summary>

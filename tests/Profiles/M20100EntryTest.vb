@@ -22,9 +22,9 @@ Public Class M20100EntryTest
         Next
     End Sub
 
-    ''' <summary>The form shown, the retailer's style of group 000001 searched and ticked, and every store chosen in C10110.</summary>
+    ''' <summary>The form shown (unless it already is), the retailer's style of group 000001 searched and ticked, and every store chosen in C10110.</summary>
     Private Shared Sub ShowWithAllStores(ByVal poForm As Form)
-        poForm.Show()
+        If Not poForm.Visible Then poForm.Show()
         Find(Of ComboBox)(poForm, "Cmb_Depart").SelectedValue = ProfileBusTest.DEPT
         Find(Of TextBox)(poForm, "Txt_Group").Text = "000001"
         Find(Of Button)(poForm, "Btn_Search").PerformClick()
@@ -144,6 +144,38 @@ Public Class M20100EntryTest
             End Using
         End Using
         Assert.Equal(0, TestDb.Query("SELECT 取引先型番 FROM 商品マスタ_プロファイル").Rows.Count)
+    End Sub
+
+    Private Declare Function XSetInputFocus Lib "libX11" (ByVal pDisplay As IntPtr, ByVal pWindow As IntPtr, ByVal piRevertTo As Integer, ByVal pTime As IntPtr) As Integer
+
+    ''' <summary>
+    ''' M20100 opened modal as the menu opens it, with the display's keyboard focus put on it (xdotool windowfocus, or
+    ''' a click to focus), which X keeps there without a window manager when 店舗選択 opens above it: 確定 (Close, then
+    ''' Dispose inside its own modal loop) closes 店舗選択, hands back the stores and leaves M20100 usable.
+    ''' </summary>
+    <Fact>
+    Public Sub StoresComeBackWhileTheKeyboardFocusStaysOnTheOpeningScreen()
+        ProfileBusTest.PsSeed()
+        TestDb.Execute("INSERT INTO 百貨店企業マスタ (百貨店企業ＧＬＮ, 百貨店企業コード, 百貨店企業名) VALUES (?, '01', '丸越')", ProfileBusTest.DEPT)
+        Using oForm As New OBDATEC.GV.M20100.frmMain
+            Dim iRows As Integer = -1
+            Dim bEnabled As Boolean = False
+            Dim oFirstIdle As EventHandler = Nothing
+            oFirstIdle = Sub()
+                         RemoveHandler Application.Idle, oFirstIdle
+                         ' on Mono's own connection to the display (RevertToPointerRoot once the form is gone)
+                         Dim oX11 As Type = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUIX11")
+                         XSetInputFocus(CType(oX11.GetField("DisplayHandle", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing), IntPtr), oForm.Handle, 1, IntPtr.Zero)
+                         ShowWithAllStores(oForm)
+                         iRows = Find(Of GcMultiRow)(oForm, "Tbl_Profile").Rows.Count
+                         bEnabled = oForm.Enabled
+                         oForm.DialogResult = DialogResult.Cancel
+                     End Sub
+            AddHandler Application.Idle, oFirstIdle
+            oForm.ShowDialog()
+            Assert.Equal(2, iRows)
+            Assert.True(bEnabled)
+        End Using
     End Sub
 
 End Class
