@@ -719,30 +719,25 @@ Public Class GcMultiRow
     End Function
 
     ''' <summary>
-    ''' 入力のある新しい行の検証の後：取り消されたら新しい行のまま（入力は残す）にし、通ったらデータに加えて次の新しい行を
-    ''' 用意する（pbNow でなければグリッドの処理が終わってから）。
+    ''' 入力のある新しい行の検証の後：取り消されたら新しい行のまま（入力は残す）にし、通ったらすぐデータに加えて次の新しい行を
+    ''' 用意する（連結の並べ替えで行が動いても、グリッドが移る前に行を合わせておく）。
     ''' </summary>
-    Private Sub EndPendingNewRow(ByVal poPending As DataRowView, ByVal pbValid As Boolean, ByVal pbNow As Boolean)
+    Private Sub EndPendingNewRow(ByVal poPending As DataRowView, ByVal pbValid As Boolean)
         If poPending Is Nothing Then Return
         If Not pbValid AndAlso poPending.IsNew Then
             mPendingNew = poPending
             Return
         End If
-        Dim ptRow As Point = mGrid.CurrentCellAddress
-        Dim loCommit As Action = Sub()
-                                     ' 確定できずに直すため残した行（RaiseCommitError）は確定し直さない
-                                     If poPending.IsNew AndAlso (mPendingNew Is Nothing OrElse mPendingNew.Row IsNot poPending.Row) Then
-                                         Try
-                                             poPending.EndEdit()
-                                         Catch ex As DataException
-                                             RaiseCommitError(ex, ptRow)
-                                             Return
-                                         End Try
-                                     End If
-                                     ResyncRows()
-                                     EnsurePendingNewRow()
-                                 End Sub
-        If pbNow Then loCommit() Else RunLater(loCommit)
+        If poPending.IsNew Then
+            Try
+                poPending.EndEdit()
+            Catch ex As DataException
+                RaiseCommitError(ex, mGrid.CurrentCellAddress)
+                Return
+            End Try
+        End If
+        ResyncRows()
+        EnsurePendingNewRow()
     End Sub
 
     ''' <summary>グリッドの行数がデータと合わなくなったとき（Mono の連結は追加の確定で行を余分に足す）、連結し直して現在セルを戻す</summary>
@@ -930,8 +925,8 @@ Public Class GcMultiRow
     End Sub
 
     ''' <summary>
-    ''' 別の行へ移る前（DataGridView は移るときに連結の位置を動かし、追加途中の行を確定する）：編集を確定し、離れる行を
-    ''' 検証する（RowValidating / RowValidated）。取り消されたら False（移らない）。入力の無い新しい行は取り消して用意し直す。
+    ''' 別の行へ移る前：編集を確定し、離れる行を検証する（RowValidating / RowValidated）。取り消されたら（確定できなかったら）
+    ''' False（移らない）。入力のある新しい行はデータに加え、入力の無い新しい行は取り消して用意し直す。
     ''' </summary>
     Friend Function LeaveCurrentRow(ByVal piNewRow As Integer) As Boolean
         Dim liOldRow As Integer = mGrid.CurrentCellAddress.Y
@@ -953,8 +948,8 @@ Public Class GcMultiRow
         End If
         If loLeftNew IsNot Nothing Then LeavePendingNewRow(loLeftNew.Row)
         Dim lbValid As Boolean = ValidateRow(liOldRow, mGrid.CurrentCellAddress.X)
-        EndPendingNewRow(loLeftNew, lbValid, False)
-        Return lbValid
+        EndPendingNewRow(loLeftNew, lbValid)
+        Return lbValid AndAlso (loLeftNew Is Nothing OrElse Not loLeftNew.IsNew)
     End Function
 
     ''' <summary>現在行の確定していない追加（連結時の新しい行は空にして用意し直す）・変更を破棄する。破棄するものが無ければ False。</summary>
@@ -1006,7 +1001,7 @@ Public Class GcMultiRow
             Dim loLeftNew As DataRowView = mPendingNew
             If Not LeavePendingNewRow(loLeftNew.Row) Then Return False
             Dim lbValid As Boolean = ValidateRow(liRow, mGrid.CurrentCellAddress.X)
-            EndPendingNewRow(loLeftNew, lbValid, True)
+            EndPendingNewRow(loLeftNew, lbValid)
             If Not lbValid OrElse liRow + 1 >= mGrid.Rows.Count Then Return True
             mReturning = True
         End If
@@ -1052,7 +1047,7 @@ Public Class GcMultiRow
             Dim loLeftNew As DataRowView = If(IsPendingNewRow(mGrid.Rows(mCurrentRowIndex)), mPendingNew, Nothing)
             If loLeftNew Is Nothing OrElse LeavePendingNewRow(loLeftNew.Row) Then
                 Dim lbValid As Boolean = ValidateRow(mCurrentRowIndex, mCurrentColumnIndex)
-                EndPendingNewRow(loLeftNew, lbValid, True)
+                EndPendingNewRow(loLeftNew, lbValid)
                 If Not lbValid OrElse (loLeftNew IsNot Nothing AndAlso loLeftNew.IsNew) Then e.Cancel = True
             End If
         End If
@@ -1166,7 +1161,12 @@ Friend Class MultiRowInnerGrid
             GetType(DataGridView).GetField("currentCell", liFlags).SetValue(Me, Nothing)
             GetType(DataGridView).GetField("currentCellAddress", liFlags).SetValue(Me, New Point(-1, -1))
         End If
+        ' 離れる新しい行は LeaveCurrentRow がデータに加える：連結の並べ替えで行が動いたら、移る先は同じデータ行の今の行
+        Dim loTarget As DataRowView = If(rowIndex >= 0 AndAlso rowIndex < Me.Rows.Count, TryCast(Me.Rows(rowIndex).DataBoundItem, DataRowView), Nothing)
         If Not Owner.LeaveCurrentRow(rowIndex) Then Return False
+        For Each loRow As DataGridViewRow In Me.Rows
+            If loTarget IsNot Nothing AndAlso TypeOf loRow.DataBoundItem Is DataRowView AndAlso DirectCast(loRow.DataBoundItem, DataRowView).Row Is loTarget.Row Then rowIndex = loRow.Index
+        Next
         Dim ptLeft As Point = Me.CurrentCellAddress
         Try
             Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)

@@ -88,13 +88,15 @@ Public Class Row
         Attach(poGridRow)
     End Sub
 
-    ''' <summary>DataGridView の行に付ける（連結し直したときは新しい行に付け替える）。セルの読み取り専用を行に写す。</summary>
+    ''' <summary>DataGridView の行に付ける（連結し直したときは新しい行に付け替える）。セルの読み取り専用と隠した行を行に写す。</summary>
     Friend Sub Attach(ByVal poGridRow As DataGridViewRow)
+        Dim lbHidden As Boolean = mGridRow IsNot Nothing AndAlso Not mGridRow.Visible
         mGridRow = poGridRow
         poGridRow.Tag = Me
         For Each loCell As Cell In Me.Cells
             If loCell.ReadOnly OrElse Not loCell.Enabled OrElse loCell.IsDisplayOnly Then loCell.ReadOnly = loCell.ReadOnly
         Next
+        If lbHidden Then Me.Visible = False
     End Sub
 
     Friend ReadOnly Property IsAttached() As Boolean

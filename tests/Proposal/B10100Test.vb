@@ -244,7 +244,7 @@ Public Class B10100Test
     End Sub
 
     <Fact>
-    Public Sub DollarSlipReopenedTakesAChangedQuantityAndADeletedLine()
+    Public Sub DollarSlipReopenedTakesAChangedQuantityADeletedLineThatStaysHiddenAndANewLine()
         SeedStore()
         Dim oModel As B10100.ClsMainModel = NewModel(B10100.emSysInputMode.Regist, {"A1", 2D, 100D, 250D}, {"A2", 3D, 100D, 250D})
         oModel.DTKbn = "D"
@@ -269,12 +269,24 @@ Public Class B10100Test
             Find(Of Button)(oForm, "Btn_Delete").PerformClick()
             Assert.Equal("9", Find(Of TextBox)(oForm, "Txt_SuryoTotal").Text)
 
+            ' A new line typed and taken with Tab from its last cell: the deleted line stays hidden.
+            oGrid.CurrentCell = oGrid.Rows(2).Cells("Tcl_Cmb_HSyohin")
+            oGrid.Rows(2).Cells("Tcl_Cmb_HSyohin").Value = "A1"
+            oGrid.Rows(2).Cells("Tcl_Cmb_Trjk").Value = "J1"
+            oGrid.Rows(2).Cells("txtKataban").Value = "KT-3"
+            oGrid.Rows(2).Cells("Txt_MlcR_Suryo").Value = 4
+            oGrid.Rows(2).Cells("Txt_MlcR_Gentanka").Value = 100
+            oGrid.Rows(2).Cells("Txt_MlcR_Baitanka").Value = 250
+            oGrid.CurrentCell = oGrid.Rows(2).Cells("Txt_MlcR_Baitanka")
+            PressTab(oGrid)
+            Assert.Equal({True, False, True, True}, oGrid.Rows.Select(Function(r) r.Visible).ToArray())
+            Assert.Equal("13", Find(Of TextBox)(oForm, "Txt_SuryoTotal").Text)
+
             Find(Of Button)(oForm, "Btn_Touroku").PerformClick()
             Assert.Equal({"rQ1005：更新します。よろしいですか？", "rI1004：更新処理が終了しました。"}, oAnswerer.Texts.ToArray())
         End Using
         Dim oLines As DataTable = Lines("7700001")
-        Assert.Equal(1, oLines.Rows.Count)
-        Assert.Equal({"A1", "9"}, {CStr(oLines.Rows(0)("百貨店商品コード")), CDec(oLines.Rows(0)("納品提案数量")).ToString()})
+        Assert.Equal({"A1 9", "A1 4"}, oLines.AsEnumerable().Select(Function(r) CStr(r("百貨店商品コード")) & " " & CDec(r("納品提案数量")).ToString()).ToArray())
     End Sub
 
     <Fact>
