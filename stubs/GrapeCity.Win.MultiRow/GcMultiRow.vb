@@ -728,6 +728,7 @@ Public Class GcMultiRow
             mPendingNew = poPending
             Return
         End If
+        Dim loKept As Dictionary(Of DataRow, Row) = KeptRows()
         If poPending.IsNew Then
             Try
                 poPending.EndEdit()
@@ -736,21 +737,20 @@ Public Class GcMultiRow
                 Return
             End Try
         End If
-        ResyncRows()
+        ResyncRows(loKept)
         EnsurePendingNewRow()
     End Sub
 
-    ''' <summary>グリッドの行数がデータと合わなくなったとき（Mono の連結は追加の確定で行を余分に足す）、連結し直して現在セルを戻す</summary>
-    Private Sub ResyncRows()
+    ''' <summary>
+    ''' グリッドの行数がデータと合わなくなったとき（Mono の連結は追加の確定で行を余分に足す）、または poKept（確定の前に集めた行。
+    ''' 並べ替えた連結では確定で動いた行をグリッドが作り直す）があるとき、連結し直して現在セルを戻す
+    ''' </summary>
+    Private Sub ResyncRows(Optional ByVal poKept As Dictionary(Of DataRow, Row) = Nothing)
         Dim loView As DataView = BoundView()
-        If loView Is Nothing OrElse mGrid.Rows.Count = loView.Count Then Return
+        If loView Is Nothing OrElse (poKept Is Nothing AndAlso mGrid.Rows.Count = loView.Count) Then Return
         Dim ptCurrent As Point = mGrid.CurrentCellAddress
-        ' 行ごとの設定（行の色、セルの色・読み取り専用）は、連結し直した後も同じデータ行の行に残す
-        Dim loKept As New Dictionary(Of DataRow, Row)
-        For Each loGridRow As DataGridViewRow In mGrid.Rows
-            Dim loItem As DataRowView = TryCast(loGridRow.DataBoundItem, DataRowView)
-            If loItem IsNot Nothing AndAlso loGridRow.Tag IsNot Nothing Then loKept(loItem.Row) = DirectCast(loGridRow.Tag, Row)
-        Next
+        ' 行ごとの設定（行の色、セルの色・読み取り専用、隠した行）は、連結し直した後も同じデータ行の行に残す
+        Dim loKept As Dictionary(Of DataRow, Row) = If(poKept, KeptRows())
         mBuilding = True
         Try
             mGrid.DataSource = Nothing
@@ -774,6 +774,16 @@ Public Class GcMultiRow
         mCurrentRowIndex = mGrid.CurrentCellAddress.Y
         mCurrentColumnIndex = mGrid.CurrentCellAddress.X
     End Sub
+
+    ''' <summary>グリッドの行のうちデータ行に付いている行（データ行ごと）</summary>
+    Private Function KeptRows() As Dictionary(Of DataRow, Row)
+        Dim loKept As New Dictionary(Of DataRow, Row)
+        For Each loGridRow As DataGridViewRow In mGrid.Rows
+            Dim loItem As DataRowView = TryCast(loGridRow.DataBoundItem, DataRowView)
+            If loItem IsNot Nothing AndAlso loGridRow.Tag IsNot Nothing Then loKept(loItem.Row) = DirectCast(loGridRow.Tag, Row)
+        Next
+        Return loKept
+    End Function
 
     ''' <summary>グリッドの処理が終わってから行う（ハンドルが無ければすぐ行う）</summary>
     Private Sub RunLater(ByVal poAction As Action)

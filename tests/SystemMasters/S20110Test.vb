@@ -143,6 +143,8 @@ Public Class S20110Test
             Assert.Equal({"123456", "456789", "222222", ""}, oGrid.Rows.Select(Function(r) Convert.ToString(r.Cells("Mrt_HinbetsuNo").Value)).ToArray())
             Assert.Equal(2, oGrid.CurrentCell.RowIndex)
             Assert.True(oGrid.Rows(3).IsNewRow)
+            ' The saved rows keep their read-only store and number through the commit.
+            Assert.Equal({True, False, True, False}, oGrid.Rows.Select(Function(r) r.Cells("Tcl_Cmb_Tenpo").ReadOnly).ToArray())
 
             DirectCast(oForm.Controls.Find("Btn_Decide", True)(0), Button).PerformClick()
             Application.DoEvents()
