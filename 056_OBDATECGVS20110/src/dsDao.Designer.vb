@@ -415,10 +415,10 @@ Partial Public Class dsDao
             Return New Global.System.Collections.Generic.List(Of Global.System.Data.DataColumn)(New Global.System.Data.DataColumn() {Me.column百貨店店舗ＧＬＮ, Me.column品別番号})
         End Function
         
-        '''<summary>組合せの一意チェックをするか（行の検証中は切る）</summary>
+        '''<summary>画面が行の検証の間 False にする（保持のみ。行の検証は一意の組合せの重複を rE1046 で知らせる）</summary>
         Private mIsCheckUnique As Boolean = True
         
-        '''<summary>組合せの一意チェックをするか（行の検証中は切る）</summary>
+        '''<summary>画面が行の検証の間 False にする（保持のみ。行の検証は一意の組合せの重複を rE1046 で知らせる）</summary>
         Public Property IsCheckUnique() As Boolean
             Get
                 Return mIsCheckUnique
@@ -428,13 +428,9 @@ Partial Public Class dsDao
             End Set
         End Property
         
-        '''<summary>一意の組合せの列（店舗・品別番号・主キー補助）。IsCheckUnique が False の間は無し</summary>
+        '''<summary>一意の組合せの列（店舗・品別番号・主キー補助）</summary>
         Public Function GetUniqueColumns() As Global.System.Collections.Generic.List(Of Global.System.Data.DataColumn) Implements OBDATEC.FW.CommonProc.IUniqueCheckable.GetUniqueColumns
-            Dim loList As New Global.System.Collections.Generic.List(Of Global.System.Data.DataColumn)
-            If mIsCheckUnique Then
-                loList.AddRange(New Global.System.Data.DataColumn() {Me.column百貨店店舗ＧＬＮ, Me.column品別番号, Me.column主キー補助})
-            End If
-            Return loList
+            Return New Global.System.Collections.Generic.List(Of Global.System.Data.DataColumn)(New Global.System.Data.DataColumn() {Me.column百貨店店舗ＧＬＮ, Me.column品別番号, Me.column主キー補助})
         End Function
         
     End Class

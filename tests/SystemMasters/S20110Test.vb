@@ -119,7 +119,7 @@ Public Class S20110Test
     End Sub
 
     <Fact>
-    Public Sub NewRowLeftByAClickOnAnotherRowIsTakenAndSortedIntoPlace()
+    Public Sub NewRowLeftByAClickOnAnotherRowIsRefusedOnAListedKeyElseTakenAndSortedIntoPlace()
         FreshStores()
         TestDb.Execute("INSERT INTO 企業情報マスタ (仕入企業ＧＬＮ, 仕入企業事業所ＧＬＮ, 仕入企業事業所コード) VALUES ('4900000009991', '4900000009992', '01')")
         TestDb.Execute("INSERT INTO 百貨店企業マスタ (百貨店企業ＧＬＮ, 百貨店企業コード, 百貨店企業名, 品別番号桁数) VALUES (?, '01', '丸越', 6)", DEPT)
@@ -129,15 +129,22 @@ Public Class S20110Test
             DirectCast(oForm.Controls.Find("Cmb_Dept", True)(0), ComboBox).SelectedValue = DEPT
             DirectCast(oForm.Controls.Find("Uco_TenpoList", True)(0), OBDATEC.UserControll.Uco_TenpoList).SetAllItemChecked(True)
             DirectCast(oForm.Controls.Find("Btn_Search", True)(0), Button).PerformClick()
+            Application.DoEvents()
             Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = DirectCast(oForm.Controls.Find("Tbl_D_Hinbetsu", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
             Assert.Equal(3, oGrid.Rows.Count)
 
-            ' 本店 456789 typed into the entry row sorts between the two saved rows; the click is on 支店's 品別番号.
+            ' 本店 123456 typed into the entry row repeats a listed key: refused when left, the row stays the entry row.
             oGrid.Focus()
             oGrid.CurrentCell = oGrid.Rows(2).Cells("Tcl_Cmb_Tenpo")
             oGrid.Rows(2).Cells("Tcl_Cmb_Tenpo").Value = "4900000000101"
-            oGrid.Rows(2).Cells("Mrt_HinbetsuNo").Value = "456789"
+            oGrid.Rows(2).Cells("Mrt_HinbetsuNo").Value = "123456"
             oGrid.Rows(2).Cells("Mrt_UribaNm").Value = "食品"
+            ClickCell(oGrid, 1, "Mrt_HinbetsuNo")
+            Assert.StartsWith("rE1046", oAnswerer.Texts.Single())
+            Assert.True(oGrid.Rows(2).IsNewRow)
+
+            ' Made 456789 it sorts between the two saved rows; the click is on 支店's 品別番号.
+            oGrid.Rows(2).Cells("Mrt_HinbetsuNo").Value = "456789"
             ClickCell(oGrid, 1, "Mrt_HinbetsuNo")
 
             Assert.Equal({"123456", "456789", "222222", ""}, oGrid.Rows.Select(Function(r) Convert.ToString(r.Cells("Mrt_HinbetsuNo").Value)).ToArray())
@@ -148,7 +155,7 @@ Public Class S20110Test
 
             DirectCast(oForm.Controls.Find("Btn_Decide", True)(0), Button).PerformClick()
             Application.DoEvents()
-            Assert.Equal({"rQ1001：確定処理を実行します。よろしいですか？"}, oAnswerer.Texts.ToArray())
+            Assert.Equal("rQ1001：確定処理を実行します。よろしいですか？", oAnswerer.Texts.Last())
             Assert.Equal({"rI1005：確定処理が終了しました。"}, oPlain.Texts.ToArray())
         End Using
         Assert.Equal("123456 婦人|456789 食品|222222 紳士", String.Join("|", TestDb.Query("SELECT 品別番号, 売場名称 FROM 品別番号マスタ ORDER BY 百貨店店舗ＧＬＮ, 品別番号").Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1))))
