@@ -111,6 +111,20 @@ Public Class frmBase
         End Using
     End Sub
 
+    ''' <summary>
+    ''' 有効化・無効化時処理
+    ''' 概要：メッセージや子画面を閉じて有効に戻ったら、Windows と同じくアクティブなコントロールにフォーカスを戻す
+    ''' </summary>
+    ''' <remarks>
+    ''' Mono はキー入力を自分の覚えるフォーカス窓に送り、メッセージを閉じるとそれを失う。戻すのは呼出元の活性化だけで、
+    ''' X ではウィンドウマネージャへの依頼（_NET_ACTIVE_WINDOW）なので、それがないとキー入力はどこにも届かず、
+    ''' フォーカスを失ったアクティブな入力欄はクリックしても戻らない
+    ''' </remarks>
+    Protected Overrides Sub OnEnabledChanged(ByVal e As EventArgs)
+        MyBase.OnEnabledChanged(e)
+        If Me.Enabled AndAlso Me.ActiveControl IsNot Nothing Then Me.ActiveControl.Focus()
+    End Sub
+
 #End Region
 
 #Region "メッセージ"

@@ -6,7 +6,7 @@ Imports M10120 = OBDATEC.GV.M10120
 ''' 商品一覧 (M10110) and 商品修正 (M10120) on a fresh database: the check bus rules (duplicate JAN, close
 ''' question), the update bus (JAN price change, JAN deletion, new JAN, tax change) with the 小売別商品マスタ
 ''' it deletes or marks for resending, the list's delete bus, and the form showing the style's dates and saving a
-''' changed 有効日.
+''' changed 有効日 (the box keeps the keyboard focus when the confirmation is cancelled).
 ''' </summary>
 <Collection("WinForms")>
 Public Class ProductEditTest
@@ -160,14 +160,21 @@ Public Class ProductEditTest
     End Sub
 
     <Fact>
-    Public Sub FormShowsTheStylesDatesAndSavesAChangedYukobi()
+    Public Sub FormShowsTheStylesDatesRefocusesAfterACancelAndSavesAChangedYukobi()
         Seed()
         TestDb.Execute("INSERT INTO 企業情報マスタ (仕入企業ＧＬＮ, 仕入企業事業所ＧＬＮ, 仕入企業事業所コード) VALUES ('4900000009991', '4900000009992', '01')")
         TestDb.Execute("UPDATE 商品マスタ_カタログ_型番 SET 有効日 = ?, 削除予定日 = ?, 展開予定開始日 = ?, 展開予定終了日 = ? WHERE 取引先型番 = ?", #1/1/2027#, #12/31/2027#, #2/1/2027#, #8/31/2027#, "K1")
         Using oForm As New M10120.frmMain("K1")
             oForm.Show()
             Assert.Equal({"2027/01/01", "2027/12/31", "2027/02/01", "2027/08/31"}, {"Txt_Yukobi", "Txt_DelYoteibi", "Txt_TYKaisibi", "Txt_TYSyuryobi"}.Select(Function(s) oForm.Controls.Find(s, True)(0).Text).ToArray())
-            oForm.Controls.Find("Txt_Yukobi", True)(0).Text = "2027/03/01"
+            Dim oYukobi As Control = oForm.Controls.Find("Txt_Yukobi", True)(0)
+            oYukobi.Text = "2027/03/01"
+            oYukobi.Focus()
+            Using oAnswerer As New MessageBoxAnswerer(oForm.Text, DialogResult.OK, DialogResult.Cancel)
+                DirectCast(oForm.Controls.Find("Btn_Decision", True)(0), Button).PerformClick()
+                Assert.Equal("rQ1001：確定処理を実行します。よろしいですか？", oAnswerer.Texts.Last())
+            End Using
+            Assert.True(oYukobi.Focused) ' keys go to Mono's focus window, lost with the message box's OK button
             Using oAnswerer As New MessageBoxAnswerer(oForm.Text, DialogResult.OK, DialogResult.OK, DialogResult.OK)
                 DirectCast(oForm.Controls.Find("Btn_Decision", True)(0), Button).PerformClick()
                 Assert.Equal(3, oAnswerer.Texts.Count)
