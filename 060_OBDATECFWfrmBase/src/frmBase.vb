@@ -34,8 +34,15 @@ Public Class frmBase
     ''' <summary>
     ''' ロード時処理
     ''' 概要：企業情報マスタの登録を確認してから Load を発生させる。未登録なら rC1008 を出して画面を閉じる
+    '''       オーナーなしでモーダルに開いた画面は、Windows と同じく呼出元（開いている最後の画面）をオーナーにする
     ''' </summary>
+    ''' <remarks>
+    ''' Mono の ShowDialog() はオーナーを X の _NET_ACTIVE_WINDOW（ウィンドウマネージャがなければ X の入力フォーカス）の窓に
+    ''' するが、ウィンドウマネージャがないとそれは呼出元を指さない。オーナーがないと CenterParent は中央寄せされず、
+    ''' X の既定位置（開くたびに 22 px ずつ右下）に出る
+    ''' </remarks>
     Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+        If Me.Modal AndAlso Me.Owner Is Nothing Then Me.Owner = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f IsNot Me AndAlso f.Visible)
         If mIsCheckKigyoMst AndAlso Not Me.DesignMode Then
             If clsAppConfig.Get仕入企業テーブル().Rows.Count = 0 Then
                 CsShowWarningMessage(clsWarningMessage.rC1008, String.Empty)

@@ -132,6 +132,36 @@ Public Class ProductRegisterTest
         Assert.Equal("赤シャツ", oSearch.Model.JANList(0).商品単品名称)
     End Sub
 
+    ''' <summary>
+    ''' 型番オプション (CenterParent, shown by M10100 with ShowDialog() and no owner) opens centred over M10100 each
+    ''' time and closes with 閉じる, though no window manager tells Mono which window is active.
+    ''' </summary>
+    <Fact>
+    Public Sub OptionDialogOpensCentredOverTheScreenEachTime()
+        TestDb.Fresh()
+        TestDb.Execute("INSERT INTO 企業情報マスタ (仕入企業ＧＬＮ, 仕入企業事業所ＧＬＮ, 仕入企業事業所コード) VALUES ('4900000009991', '4900000009992', '01')")
+        Dim oCentres As New List(Of Point)
+        Dim oClose As EventHandler = Sub()
+                                         For Each oDialog As M10120.frmKataOp In Application.OpenForms.OfType(Of M10120.frmKataOp)().ToList()
+                                             oCentres.Add(New Point(oDialog.Left + oDialog.Width \ 2, oDialog.Top + oDialog.Height \ 2))
+                                             DirectCast(oDialog.Controls.Find("Btn_Close", True)(0), Button).PerformClick()
+                                         Next
+                                     End Sub
+        Using oForm As New M10100.frmMain
+            oForm.Show()
+            AddHandler Application.Idle, oClose
+            Try
+                For i As Integer = 1 To 2
+                    DirectCast(oForm.Controls.Find("Btn_KatabanOp", True)(0), Button).PerformClick()
+                Next
+            Finally
+                RemoveHandler Application.Idle, oClose
+            End Try
+            Dim oCentre As New Point(oForm.Left + oForm.Width \ 2, oForm.Top + oForm.Height \ 2)
+            Assert.Equal({oCentre, oCentre}, oCentres.ToArray())
+        End Using
+    End Sub
+
     <Fact>
     Public Sub RegisteredProductIsListedEditedAndDeleted()
         TestDb.Fresh()
