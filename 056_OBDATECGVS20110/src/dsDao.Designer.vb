@@ -416,17 +416,7 @@ Partial Public Class dsDao
         End Function
         
         '''<summary>画面が行の検証の間 False にする（保持のみ。行の検証は一意の組合せの重複を rE1046 で知らせる）</summary>
-        Private mIsCheckUnique As Boolean = True
-        
-        '''<summary>画面が行の検証の間 False にする（保持のみ。行の検証は一意の組合せの重複を rE1046 で知らせる）</summary>
-        Public Property IsCheckUnique() As Boolean
-            Get
-                Return mIsCheckUnique
-            End Get
-            Set(ByVal value As Boolean)
-                mIsCheckUnique = value
-            End Set
-        End Property
+        Public Property IsCheckUnique As Boolean = True
         
         '''<summary>一意の組合せの列（店舗・品別番号・主キー補助）</summary>
         Public Function GetUniqueColumns() As Global.System.Collections.Generic.List(Of Global.System.Data.DataColumn) Implements OBDATEC.FW.CommonProc.IUniqueCheckable.GetUniqueColumns

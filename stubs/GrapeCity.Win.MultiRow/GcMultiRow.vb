@@ -348,14 +348,11 @@ Public Class GcMultiRow
             EndEdit()
             CancelPendingNewRow()
             ' 行ごとの設定（一覧・連動先・読み取り専用のセル）と非連結セルの値は、並べ替えた後も同じデータ行の行に残す
-            Dim loKept As New Dictionary(Of DataRow, Row)
+            Dim loKept As Dictionary(Of DataRow, Row) = KeptRows()
             Dim loValues As New Dictionary(Of Cell, Object)
-            For Each loGridRow As DataGridViewRow In mGrid.Rows
-                Dim loItem As DataRowView = TryCast(loGridRow.DataBoundItem, DataRowView)
-                If loItem Is Nothing OrElse loGridRow.Tag Is Nothing Then Continue For
-                loKept(loItem.Row) = DirectCast(loGridRow.Tag, Row)
-                For Each loCell As Cell In loKept(loItem.Row).Cells
-                    If Not loItem.Row.Table.Columns.Contains(loCell.DataField) Then loValues(loCell) = loKept(loItem.Row).GridRowCell(loCell).Value
+            For Each loPair As KeyValuePair(Of DataRow, Row) In loKept
+                For Each loCell As Cell In loPair.Value.Cells
+                    If Not loPair.Key.Table.Columns.Contains(loCell.DataField) Then loValues(loCell) = loPair.Value.GridRowCell(loCell).Value
                 Next
             Next
             loView.Sort = String.Join(", ", loParts.ToArray())
@@ -1172,11 +1169,13 @@ Friend Class MultiRowInnerGrid
             GetType(DataGridView).GetField("currentCellAddress", liFlags).SetValue(Me, New Point(-1, -1))
         End If
         ' 離れる新しい行は LeaveCurrentRow がデータに加える：連結の並べ替えで行が動いたら、移る先は同じデータ行の今の行
-        Dim loTarget As DataRowView = If(rowIndex >= 0 AndAlso rowIndex < Me.Rows.Count, TryCast(Me.Rows(rowIndex).DataBoundItem, DataRowView), Nothing)
+        Dim loTarget As DataRow = BoundRow(rowIndex)
         If Not Owner.LeaveCurrentRow(rowIndex) Then Return False
-        For Each loRow As DataGridViewRow In Me.Rows
-            If loTarget IsNot Nothing AndAlso TypeOf loRow.DataBoundItem Is DataRowView AndAlso DirectCast(loRow.DataBoundItem, DataRowView).Row Is loTarget.Row Then rowIndex = loRow.Index
-        Next
+        If loTarget IsNot Nothing AndAlso BoundRow(rowIndex) IsNot loTarget Then
+            For liRow As Integer = 0 To Me.Rows.Count - 1
+                If BoundRow(liRow) Is loTarget Then rowIndex = liRow
+            Next
+        End If
         Dim ptLeft As Point = Me.CurrentCellAddress
         Try
             Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
@@ -1185,6 +1184,13 @@ Friend Class MultiRowInnerGrid
             Owner.RaiseCommitError(ex, ptLeft)
             Return False
         End Try
+    End Function
+
+    ''' <summary>その行に連結したデータ行（範囲外や連結の無い行は Nothing）</summary>
+    Private Function BoundRow(ByVal piRow As Integer) As DataRow
+        If piRow < 0 OrElse piRow >= Me.Rows.Count Then Return Nothing
+        Dim loItem As DataRowView = TryCast(Me.Rows(piRow).DataBoundItem, DataRowView)
+        Return If(loItem Is Nothing, Nothing, loItem.Row)
     End Function
 
     ''' <summary>Esc：セルの編集中でなければ、現在行の確定していない追加・変更を破棄する（画面は [Esc] で明細行の追加・変更を破棄すると案内する）</summary>
