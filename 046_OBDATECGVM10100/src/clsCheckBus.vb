@@ -5,7 +5,7 @@ Imports OBDATEC.FW.MVCCommon
 ''' <summary>
 ''' クラス名:clsCheckBus
 ''' 説明    ：商品登録の入力チェック。型番の必須項目・数値・日付、JAN メーカーコード、各 JAN 行（アイテムコード、
-'''           レシート商品名、カラー、サイズ、ＪＡＮ売価）、画面内と登録済みの JAN・型番の重複。最初の1件だけを SetErrObj する。
+'''           レシート商品名（全角）、カラー、サイズ、ＪＡＮ売価）、画面内と登録済みの JAN・型番の重複。最初の1件だけを SetErrObj する。
 '''           チェックを通った行には JAN コード（商品コード_ＧＴＩＮ）を設定する
 ''' </summary>
 Public Class clsCheckBus
@@ -78,6 +78,7 @@ Public Class clsCheckBus
     Private Sub PsCheckJAN()
         Dim oJANs As New HashSet(Of String)
         Dim intRows As Integer = 0
+        Dim strErrMsg As String = String.Empty
 
         If PfIsEmpty(moModel.JanMBrand, CTRL_JANメーカー) Then Exit Sub
         If moModel.SyohinList IsNot Nothing Then
@@ -88,6 +89,11 @@ Public Class clsCheckBus
                    OrElse oRow.Is細分類メーカーサイズコードNull OrElse oRow.IsJAN売価Null _
                    OrElse String.IsNullOrEmpty(oRow.メーカーカラーコード) OrElse String.IsNullOrEmpty(oRow.細分類メーカーサイズコード) Then
                     moModel.SetErrObj(CTRL_JAN明細, "rE1016：必須入力項目に入力されていません。")
+                    Exit Sub
+                End If
+                'レシート商品名は全角（商品修正の JAN 行と同じチェック）
+                If OBDATEC.FW.CommonProc.clsDtCheck.全角(moModel.SyohinList.レシート商品名Column, oRow.レシート商品名.Trim, strErrMsg, 0) Then
+                    moModel.SetErrObj(CTRL_JAN明細, strErrMsg & vbCrLf & "【レシート商品名】" & oRow.レシート商品名)
                     Exit Sub
                 End If
                 oRow.JANメーカーコード = moModel.JanMBrand

@@ -6,7 +6,8 @@ Imports M10120 = OBDATEC.GV.M10120
 ''' <summary>
 ''' 商品登録 (M10100) on a fresh database: the check bus (JAN code with its check digit, duplicate JAN in the
 ''' rows and in the database, style already registered), then a product registered, listed (M10110),
-''' edited (M10120) and deleted, each read back; a product entered on the form with 有効日, シーズン and its options.
+''' edited (M10120) and deleted, each read back; a product entered on the form with 有効日, シーズン and its options,
+''' and one refused for a half-width レシート商品名 (全角 as in M10120).
 ''' </summary>
 <Collection("WinForms")>
 Public Class ProductRegisterTest
@@ -24,7 +25,7 @@ Public Class ProductRegisterTest
         For Each strItem As String In psItems
             Dim oRow As M10100.dsSyohinMstDao.JAN情報Row = oModel.SyohinList.NewJAN情報Row
             oRow.JANアイテムコード = strItem
-            oRow.レシート商品名 = "ｼｬﾂ"
+            oRow.レシート商品名 = "シャツ"
             oRow.メーカーカラーコード = "RED"
             oRow.細分類メーカーサイズコード = "01M"
             oRow.共通サイズコード = "0100001"
@@ -79,29 +80,36 @@ Public Class ProductRegisterTest
         Next
     End Sub
 
-    <Fact>
-    Public Sub FormRegistersTheDatesSeasonAndOptions()
+    ''' <summary>A fresh database with the masters the form lists, and M10100 shown with style K1 and one JAN row entered.</summary>
+    Private Shared Function ShowEnteredForm(ByVal psReceiptName As String) As M10100.frmMain
         TestDb.Fresh()
         TestDb.Execute("INSERT INTO 企業情報マスタ (仕入企業ＧＬＮ, 仕入企業事業所ＧＬＮ, 仕入企業事業所コード) VALUES ('4900000009991', '4900000009992', '01')")
         TestDb.Execute("INSERT INTO コードリスト (区分, 番号, コード, 内容) VALUES (0, 6, 'SS', '春夏')")
         TestDb.Execute("INSERT INTO ＪＡＮメーカーコードマスタ (ＪＡＮメーカーコード) VALUES ('4912345')")
         TestDb.Execute("INSERT INTO カラーマスタ (メーカーカラーコード, カラー名称) VALUES ('RED', '赤')")
         TestDb.Execute("INSERT INTO サイズマスタ (細分類コード, メーカーサイズコード, 共通サイズコード, サイズ名称) VALUES ('01', 'M', '0100001', 'エム')")
-        Using oForm As New M10100.frmMain
-            oForm.Show()
-            For Each oInput As String() In {({"Txt_Group", "000001"}), ({"Txt_KatabanCd", "K1"}), ({"Txt_SyohinN", "シャツ"}), ({"Txt_Baika", "1000"}), ({"Txt_Yukobi", "2026/04/01"})}
-                oForm.Controls.Find(oInput(0), True)(0).Text = oInput(1)
-            Next
-            DirectCast(oForm.Controls.Find("Cmb_ZeiKbn", True)(0), ComboBox).SelectedValue = "1"
-            DirectCast(oForm.Controls.Find("Cmb_SeasonCd", True)(0), ComboBox).SelectedValue = "SS"
-            DirectCast(oForm.Controls.Find("Cmb_JanMakerCd", True)(0), ComboBox).SelectedIndex = 0
+        Dim oForm As New M10100.frmMain
+        oForm.Show()
+        For Each oInput As String() In {({"Txt_Group", "000001"}), ({"Txt_KatabanCd", "K1"}), ({"Txt_SyohinN", "シャツ"}), ({"Txt_Baika", "1000"}), ({"Txt_Yukobi", "2026/04/01"})}
+            oForm.Controls.Find(oInput(0), True)(0).Text = oInput(1)
+        Next
+        DirectCast(oForm.Controls.Find("Cmb_ZeiKbn", True)(0), ComboBox).SelectedValue = "1"
+        DirectCast(oForm.Controls.Find("Cmb_SeasonCd", True)(0), ComboBox).SelectedValue = "SS"
+        DirectCast(oForm.Controls.Find("Cmb_JanMakerCd", True)(0), ComboBox).SelectedIndex = 0
+        Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = DirectCast(oForm.Controls.Find("Tbl_JanInput", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
+        ' The JAN row entered in the grid's new row, which is still being added when its JANオプション is pressed.
+        oGrid.Focus()
+        oGrid.CurrentCell = oGrid.Rows(0).Cells("Mrt_ItemCd")
+        For Each oCell As Object() In {({"Mrt_ItemCd", "00001"}), ({"Mrt_ReceiptName", psReceiptName}), ({"Mrc_MColor", "RED"}), ({"Mrc_MSize", "01M"}), ({"Mrt_JANPrice", 1000})}
+            oGrid.Rows(0).Cells(CStr(oCell(0))).Value = oCell(1)
+        Next
+        Return oForm
+    End Function
+
+    <Fact>
+    Public Sub FormRegistersTheDatesSeasonAndOptions()
+        Using oForm As M10100.frmMain = ShowEnteredForm("シャツ")
             Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = DirectCast(oForm.Controls.Find("Tbl_JanInput", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
-            ' The JAN row entered in the grid's new row, which is still being added when its JANオプション is pressed.
-            oGrid.Focus()
-            oGrid.CurrentCell = oGrid.Rows(0).Cells("Mrt_ItemCd")
-            For Each oCell As Object() In {({"Mrt_ItemCd", "00001"}), ({"Mrt_ReceiptName", "ｼｬﾂ"}), ({"Mrc_MColor", "RED"}), ({"Mrc_MSize", "01M"}), ({"Mrt_JANPrice", 1000})}
-                oGrid.Rows(0).Cells(CStr(oCell(0))).Value = oCell(1)
-            Next
 
             ' 型番オプション, then the JAN row's JANオプション button (Mono's grid raises the click in OnCellContentClick).
             AddHandler Application.Idle, AddressOf EnterOptions
@@ -130,6 +138,21 @@ Public Class ProductRegisterTest
         oSearch.CsActionBus()
         Assert.Equal("0123456789", oSearch.Model.KataTbl.Rows(0)("素材１"))
         Assert.Equal("赤シャツ", oSearch.Model.JANList(0).商品単品名称)
+    End Sub
+
+    ''' <summary>A half-width レシート商品名, which M10120 refuses (全角), is refused on 登録 with rE1027 and nothing is saved.</summary>
+    <Fact>
+    Public Sub FormRefusesAHalfWidthReceiptName()
+        Using oForm As M10100.frmMain = ShowEnteredForm("RedM")
+            Using oAnswerer As New MessageBoxAnswerer(oForm.Text, DialogResult.OK, DialogResult.OK)
+                Dim oDecision As Button = DirectCast(oForm.Controls.Find("Btn_Decision", True)(0), Button)
+                oDecision.Focus()
+                oDecision.PerformClick()
+                Assert.StartsWith("rE1027", oAnswerer.Texts.Single())
+            End Using
+        End Using
+        Assert.Equal(0, TestDb.Query("SELECT * FROM 商品マスタ_カタログ_型番").Rows.Count)
+        Assert.Equal(0, TestDb.Query("SELECT * FROM 商品マスタ_カタログ_単品").Rows.Count)
     End Sub
 
     ''' <summary>
