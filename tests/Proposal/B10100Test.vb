@@ -244,6 +244,21 @@ Public Class B10100Test
     End Sub
 
     <Fact>
+    Public Sub CloseButtonLiesClearAtTheBottomLeftAndClosesTheScreen()
+        Seed()
+        For Each sDTKbn As String In {"J", "D"}
+            Using oForm As New B10100.frmMain(sDTKbn, B10100.emSysInputMode.Regist)
+                oForm.Show()
+                Dim oClose As Button = Find(Of Button)(oForm, "Btn_Close")
+                Assert.True(oForm.ClientRectangle.Contains(oClose.Bounds), oClose.Bounds.ToString())
+                Assert.Empty(oForm.Controls.Cast(Of Control)().Where(Function(c) c IsNot oClose AndAlso c.Visible AndAlso c.Bounds.IntersectsWith(oClose.Bounds)).Select(Function(c) c.Name))
+                oClose.PerformClick()
+                Assert.True(oForm.IsDisposed)
+            End Using
+        Next
+    End Sub
+
+    <Fact>
     Public Sub DollarSlipReopenedTakesAChangedQuantityADeletedLineThatStaysHiddenAndANewLine()
         SeedStore()
         Dim oModel As B10100.ClsMainModel = NewModel(B10100.emSysInputMode.Regist, {"A1", 2D, 100D, 250D}, {"A2", 3D, 100D, 250D})
