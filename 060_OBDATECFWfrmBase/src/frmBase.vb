@@ -20,8 +20,9 @@ Public Class frmBase
     ''' <summary>ロード時に企業情報マスタの登録を確認するか（登録前に使う画面は False にする）</summary>
     Protected mIsCheckKigyoMst As Boolean = True
 
-    ''' <summary>基底が置いた閉じるボタンの位置（画面が置き直していなければこの位置のまま）</summary>
+    ''' <summary>基底が置いた閉じるボタンの位置（画面が置き直していなければこの位置のまま）と下端からの間隔</summary>
     Private mBtnCloseLocation As Point
+    Private mBtnCloseBottom As Integer
 
 #End Region
 
@@ -31,23 +32,7 @@ Public Class frmBase
     Public Sub New()
         InitializeComponent()
         mBtnCloseLocation = Btn_Close.Location
-    End Sub
-
-    ''' <summary>
-    ''' クライアント領域の大きさ設定
-    ''' 概要：画面が基底より大きくし、閉じるボタンを置き直していなければ、アンカー（下・左）どおり下端との間隔を保って下げる
-    ''' </summary>
-    ''' <remarks>
-    ''' 派生画面の InitializeComponent は SuspendLayout 中に ClientSize を広げ、ResumeLayout(False) で終える。Mono の
-    ''' ResumeLayout(False) は保留中のレイアウトをせずに子のアンカー距離を今の大きさから取り直すので、継承した閉じるボタンは
-    ''' 基底の位置に残り、画面のコントロールの下に隠れる。基底より小さい画面（進行状況など）では領域の外のままにする
-    ''' </remarks>
-    Protected Overrides Sub SetClientSizeCore(ByVal x As Integer, ByVal y As Integer)
-        Dim intHeight As Integer = Me.ClientSize.Height
-        MyBase.SetClientSizeCore(x, y)
-        If Not mBtnCloseLocation.IsEmpty AndAlso Btn_Close.Location = mBtnCloseLocation AndAlso Me.ClientSize.Height > intHeight Then
-            Btn_Close.Top += Me.ClientSize.Height - intHeight
-        End If
+        mBtnCloseBottom = Me.ClientSize.Height - Btn_Close.Top
     End Sub
 
 #Region "ロード"
@@ -56,12 +41,16 @@ Public Class frmBase
     ''' ロード時処理
     ''' 概要：企業情報マスタの登録を確認してから Load を発生させる。未登録なら rC1008 を出して画面を閉じる
     '''       オーナーなしでモーダルに開いた画面は、Windows と同じく呼出元（開いている最後の画面）をオーナーにする
-    '''       閉じるボタンは画面のコントロールの前に出す
+    '''       画面が置き直していない閉じるボタンは、アンカー（下・左）どおり基底と同じ下端からの間隔に置き、画面のコントロールの前に出す
+    '''       （閉じるボックスのない進行状況などの画面では領域の外のまま）
     ''' </summary>
     ''' <remarks>
     ''' Mono の ShowDialog() はオーナーを X の _NET_ACTIVE_WINDOW（ウィンドウマネージャがなければ X の入力フォーカス）の窓に
     ''' するが、ウィンドウマネージャがないとそれは呼出元を指さない。オーナーがないと CenterParent は中央寄せされず、
-    ''' X の既定位置（開くたびに 22 px ずつ右下）に出る
+    ''' X の既定位置（開くたびに 22 px ずつ右下）に出る。
+    ''' 派生画面の InitializeComponent は SuspendLayout 中に ClientSize を変え、ResumeLayout(False) で終える。Mono の
+    ''' ResumeLayout(False) は保留中のレイアウトをせずに子のアンカー距離を今の大きさから取り直すので、継承した閉じるボタンは
+    ''' 基底の位置に残る
     ''' </remarks>
     Protected Overrides Sub OnLoad(ByVal e As EventArgs)
         If Me.Modal AndAlso Me.Owner Is Nothing Then Me.Owner = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f IsNot Me AndAlso f.Visible)
@@ -72,6 +61,7 @@ Public Class frmBase
                 Exit Sub
             End If
         End If
+        If Me.ControlBox AndAlso Btn_Close.Location = mBtnCloseLocation Then Btn_Close.Top = Me.ClientSize.Height - mBtnCloseBottom
         Btn_Close.BringToFront()
         MyBase.OnLoad(e)
     End Sub
