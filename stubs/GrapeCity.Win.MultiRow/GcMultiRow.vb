@@ -1023,9 +1023,28 @@ Public Class GcMultiRow
         Return True
     End Function
 
-    ''' <summary>行の中で列 piColumnIndex より後の、Tab で止まる（見えて、選べて、TabStop の）セルの列（無ければ -1）</summary>
-    Private Function TabColumnAfter(ByVal piRowIndex As Integer, ByVal piColumnIndex As Integer) As Integer
-        For liColumn As Integer = piColumnIndex + 1 To mGrid.Columns.Count - 1
+    ''' <summary>
+    ''' Tab / Shift+Tab：行の中の次（前）の Tab で止まるセルへ移る。Shift+Tab は行の最初の止まるセルからは前の見える行の最後の
+    ''' 止まるセルへ。移さなかったら（後ろに止まるセルの無い Tab、最初の行の最初のセルからの Shift+Tab）False。
+    ''' </summary>
+    Friend Function TabWithinRow(ByVal pbBack As Boolean) As Boolean
+        Dim ptCell As Point = mGrid.CurrentCellAddress
+        If ptCell.Y < 0 Then Return False
+        Dim liColumn As Integer = TabColumnAfter(ptCell.Y, ptCell.X, pbBack)
+        If liColumn < 0 AndAlso pbBack Then
+            ptCell.Y = mGrid.Rows.GetPreviousRow(ptCell.Y, DataGridViewElementStates.Visible)
+            liColumn = TabColumnAfter(ptCell.Y, mGrid.Columns.Count, True)
+        End If
+        If liColumn < 0 Then Return False
+        If mGrid.IsCurrentCellInEditMode AndAlso Not mGrid.EndEdit() Then Return True
+        mGrid.CurrentCell = mGrid.Rows(ptCell.Y).Cells(liColumn)
+        Return True
+    End Function
+
+    ''' <summary>行の中で列 piColumnIndex より後（pbBack なら前）の、Tab で止まる（見えて、選べて、TabStop の）セルの列（無ければ -1）</summary>
+    Private Function TabColumnAfter(ByVal piRowIndex As Integer, ByVal piColumnIndex As Integer, Optional ByVal pbBack As Boolean = False) As Integer
+        Dim liStep As Integer = If(pbBack, -1, 1)
+        For liColumn As Integer = piColumnIndex + liStep To If(pbBack, 0, mGrid.Columns.Count - 1) Step liStep
             Dim loCell As Cell = CellOf(piRowIndex, liColumn)
             If mGrid.Columns(liColumn).Visible AndAlso loCell IsNot Nothing AndAlso loCell.Visible AndAlso loCell.Selectable AndAlso loCell.TabStop Then Return liColumn
         Next
@@ -1186,6 +1205,29 @@ Friend Class MultiRowInnerGrid
         End Try
     End Function
 
+    ''' <summary>マウスを押したセル（列, 行）とそのときの表示位置</summary>
+    Private mPressedCell As Point = New Point(-1, -1)
+    Private mPressedAt As Point
+
+    Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+        Dim loHit As HitTestInfo = Me.HitTest(e.X, e.Y)
+        mPressedCell = If(loHit.Type = DataGridViewHitTestType.Cell, New Point(loHit.ColumnIndex, loHit.RowIndex), New Point(-1, -1))
+        If mPressedCell.X >= 0 Then mPressedAt = Me.GetCellDisplayRectangle(mPressedCell.X, mPressedCell.Y, False).Location
+        MyBase.OnMouseDown(e)
+    End Sub
+
+    ''' <summary>
+    ''' クリックは押したセルのもの：押して別の行へ移ると Mono は連結の位置の変更で現在セルまでスクロールするので、クリックの位置を
+    ''' 押したセルの今の表示位置に合わせる（チェックボックスの切り替えが、押して現在セルになったセルに届く）
+    ''' </summary>
+    Protected Overrides Sub OnMouseClick(ByVal e As MouseEventArgs)
+        If mPressedCell.X >= 0 AndAlso mPressedCell.X < Me.ColumnCount AndAlso mPressedCell.Y < Me.RowCount Then
+            Dim loNow As Rectangle = Me.GetCellDisplayRectangle(mPressedCell.X, mPressedCell.Y, False)
+            If Not loNow.IsEmpty Then e = New MouseEventArgs(e.Button, e.Clicks, e.X + loNow.X - mPressedAt.X, e.Y + loNow.Y - mPressedAt.Y, e.Delta)
+        End If
+        MyBase.OnMouseClick(e)
+    End Sub
+
     ''' <summary>その行に連結したデータ行（範囲外や連結の無い行は Nothing）</summary>
     Private Function BoundRow(ByVal piRow As Integer) As DataRow
         If piRow < 0 OrElse piRow >= Me.Rows.Count Then Return Nothing
@@ -1199,9 +1241,10 @@ Friend Class MultiRowInnerGrid
         Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
-    ''' <summary>Tab：行の最後のセルからは次の行へ（GcMultiRow が移す）</summary>
+    ''' <summary>Tab / Shift+Tab：テンプレートが Tab で止めるセルへ、行の最後のセルからは次の行へ（GcMultiRow が移す。Mono は隣の列へ移す）</summary>
     Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
         If keyData = Keys.Tab AndAlso Owner.TabToNextRow() Then Return True
+        If (keyData Or Keys.Shift) = (Keys.Tab Or Keys.Shift) AndAlso Owner.TabWithinRow(keyData <> Keys.Tab) Then Return True
         Return MyBase.ProcessDialogKey(keyData)
     End Function
 

@@ -200,9 +200,9 @@ Public Class B10100Test
         End Using
     End Sub
 
-    ''' <summary>Tab as the message loop hands it to the focused grid.</summary>
+    ''' <summary>Tab as the message loop hands it to the focused control (the cell's editing box, else the grid).</summary>
     Private Shared Sub PressTab(ByVal poGrid As GrapeCity.Win.MultiRow.GcMultiRow)
-        Dim oFocused As Control = poGrid.Controls(0)
+        Dim oFocused As Control = If(poGrid.EditingControl, poGrid.Controls(0))
         Dim oMsg As Message = Message.Create(oFocused.Handle, &H100, New IntPtr(Keys.Tab), IntPtr.Zero)
         oFocused.PreProcessMessage(oMsg)
         Application.DoEvents()
@@ -214,19 +214,22 @@ Public Class B10100Test
         Using oForm As B10100.frmMain = NewSlipScreen("D"), oAnswerer As New MessageBoxAnswerer(oForm.Text)
             Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = Find(Of GrapeCity.Win.MultiRow.GcMultiRow)(oForm, "MlcR_Denpyou")
             oGrid.Focus()
-            ' Two lines typed into the entry line; Tab from a line's last cell (売単価) takes it and opens the next line.
+            ' Two lines typed into the entry line: 数量, Tab, 原単価, Tab, 売単価 (Tab passes over 行, which the template leaves
+            ' out), and Tab from the line's last cell takes it and opens the next line.
             For i As Integer = 0 To 1
                 Assert.True(oGrid.Rows(i).IsNewRow)
                 oGrid.CurrentCell = oGrid.Rows(i).Cells("Tcl_Cmb_HSyohin")
                 oGrid.Rows(i).Cells("Tcl_Cmb_HSyohin").Value = "A" & (i + 1)
                 oGrid.Rows(i).Cells("Tcl_Cmb_Trjk").Value = "J1"
                 oGrid.Rows(i).Cells("txtKataban").Value = "KT-" & i
-                oGrid.Rows(i).Cells("Txt_MlcR_Suryo").Value = 2 + i
-                oGrid.Rows(i).Cells("Txt_MlcR_Gentanka").Value = 100
-                oGrid.Rows(i).Cells("Txt_MlcR_Baitanka").Value = 250
-                oGrid.CurrentCell = oGrid.Rows(i).Cells("Txt_MlcR_Baitanka")
-                PressTab(oGrid)
+                oGrid.CurrentCell = oGrid.Rows(i).Cells("Txt_MlcR_Suryo")
+                For Each sTyped As String In {CStr(2 + i), "100", "250"}
+                    Assert.True(oGrid.BeginEdit(True))
+                    oGrid.EditingControl.Text = sTyped
+                    PressTab(oGrid)
+                Next
                 Assert.Equal(i + 1, oGrid.CurrentCell.RowIndex)
+                Assert.Equal({2D + i, 100D, 250D}, {"Txt_MlcR_Suryo", "Txt_MlcR_Gentanka", "Txt_MlcR_Baitanka"}.Select(Function(s) CDec(oGrid.Rows(i).Cells(s).Value)).ToArray())
             Next
             Assert.Equal("500", Find(Of TextBox)(oForm, "Txt_genkaTotal").Text)
 

@@ -96,6 +96,65 @@ Public Class B20100Test
         Assert.Equal("HD0002", dt.Rows(0)("発注伝票番号").ToString)
     End Sub
 
+    ''' <summary>A left click as the window system hands it to a control (press and release), at a point of it.</summary>
+    Private Shared Sub ClickAt(ByVal poControl As Control, ByVal ptAt As Point)
+        For Each iMsg As Integer In {&H201, &H202}
+            Dim oArgs As Object() = {Message.Create(poControl.Handle, iMsg, New IntPtr(If(iMsg = &H201, 1, 0)), New IntPtr((ptAt.Y << 16) Or ptAt.X))}
+            GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(poControl, oArgs)
+        Next
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>明細印刷 as the user presses it: the slips of the statement it opens (B20120, modal), which is closed.</summary>
+    Private Shared Function StatementSlips(ByVal poForm As B20100.frmMain) As String()
+        Dim strSlips As String() = Nothing
+        Dim oIdle As EventHandler = Sub(sender, e)
+                                        For Each oOpen As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                            If oOpen.Modal AndAlso TypeOf oOpen Is OBDATEC.GV.B20120.frmMain AndAlso strSlips Is Nothing Then
+                                                strSlips = DirectCast(oOpen, OBDATEC.GV.B20120.frmMain).MeisaiData.AsEnumerable().Select(Function(r) CStr(r("伝票番号"))).Distinct().OrderBy(Function(s) s).ToArray()
+                                                oOpen.Close()
+                                            End If
+                                        Next
+                                    End Sub
+        AddHandler Application.Idle, oIdle
+        DirectCast(poForm.Controls.Find("Btn_PrintMeisai", True)(0), Button).PerformClick()
+        RemoveHandler Application.Idle, oIdle
+        Return strSlips
+    End Function
+
+    <Fact>
+    Public Sub SlipsTickedByClickingTheirBoxesWhileAnotherRowIsCurrentAreAllInTheStatement()
+        AddSlips()
+        SlipData.AddSlip("D0004", 3, #2026/12/03#)
+        TestDb.Execute("INSERT INTO 百貨店企業マスタ (百貨店企業ＧＬＮ, 百貨店企業名) VALUES (?, '百貨店')", SlipData.Dept)
+        Using oForm As New B20100.frmMain(3) With {.Statsu = 3}
+            oForm.Show()
+            DirectCast(oForm.Controls.Find("Cmb_Company", True)(0), ComboBox).SelectedValue = SlipData.Dept
+            DirectCast(oForm.Controls.Find("btn_Search", True)(0), Button).PerformClick()
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = DirectCast(oForm.Controls.Find("Tbl_DenpyouPrint", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
+            Dim oInner As DataGridView = oGrid.Controls.OfType(Of DataGridView)().First()
+            Assert.Equal(3, oGrid.Rows.Count)
+            ' 選択 is the last column, beyond the grid's width: scrolled to by two clicks right of the scroll box.
+            Dim oBar As HScrollBar = oInner.Controls.OfType(Of HScrollBar)().First()
+            For i As Integer = 1 To 2
+                ClickAt(oBar, New Point(oBar.Width - 30, oBar.Height \ 2))
+            Next
+            ' Each box clicked while the row above it is current (the grid scrolls to the clicked row's box).
+            Dim oBox As Func(Of Integer, Point) = Function(i)
+                                                      Dim oCell As Rectangle = oInner.GetCellDisplayRectangle(oInner.Columns("ck_Action").Index, i, False)
+                                                      Return New Point(oCell.X + oCell.Width \ 2, oCell.Y + oCell.Height \ 2)
+                                                  End Function
+            For i As Integer = 0 To 2
+                ClickAt(oInner, oBox(i))
+            Next
+            Assert.Equal({"D0001", "D0002", "D0004"}, StatementSlips(oForm))
+            ' The second row's box clicked again while the third row is current: its slip is left out.
+            Dim strLeft As String = Mid(CStr(oGrid.Rows(1).Cells("Lbl_HachuDenpyouNo").Value), 2)
+            ClickAt(oInner, oBox(1))
+            Assert.Equal({"D0001", "D0002", "D0004"}.Where(Function(s) s <> strLeft).ToArray(), StatementSlips(oForm))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub CheckBusRulesDateRangeSelectionAndThreeHundredSlips()
         Dim oModel As New B20100.clsMainModel With {.ChFromDate = "2026/12/05", .ChEndDate = "2026/12/01"}
