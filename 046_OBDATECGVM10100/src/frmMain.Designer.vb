@@ -87,6 +87,7 @@ Partial Class frmMain
         'Txt_KatabanCd
         '
         Me.Txt_KatabanCd.Location = New System.Drawing.Point(150, 41)
+        Me.Txt_KatabanCd.MaxLength = 30
         Me.Txt_KatabanCd.Name = "Txt_KatabanCd"
         Me.Txt_KatabanCd.Size = New System.Drawing.Size(160, 20)
         Me.Txt_KatabanCd.TabIndex = 1
@@ -101,6 +102,7 @@ Partial Class frmMain
         'Txt_SyohinN
         '
         Me.Txt_SyohinN.Location = New System.Drawing.Point(150, 67)
+        Me.Txt_SyohinN.MaxLength = 50
         Me.Txt_SyohinN.Name = "Txt_SyohinN"
         Me.Txt_SyohinN.Size = New System.Drawing.Size(300, 20)
         Me.Txt_SyohinN.TabIndex = 2
@@ -129,6 +131,7 @@ Partial Class frmMain
         'Txt_Baika
         '
         Me.Txt_Baika.Location = New System.Drawing.Point(150, 119)
+        Me.Txt_Baika.MaxLength = 8
         Me.Txt_Baika.Name = "Txt_Baika"
         Me.Txt_Baika.Size = New System.Drawing.Size(100, 20)
         Me.Txt_Baika.TabIndex = 4
@@ -143,6 +146,7 @@ Partial Class frmMain
         'Txt_Irisu
         '
         Me.Txt_Irisu.Location = New System.Drawing.Point(150, 145)
+        Me.Txt_Irisu.MaxLength = 4
         Me.Txt_Irisu.Name = "Txt_Irisu"
         Me.Txt_Irisu.Size = New System.Drawing.Size(60, 20)
         Me.Txt_Irisu.TabIndex = 5
@@ -157,6 +161,7 @@ Partial Class frmMain
         'Txt_MBrand
         '
         Me.Txt_MBrand.Location = New System.Drawing.Point(150, 171)
+        Me.Txt_MBrand.MaxLength = 6
         Me.Txt_MBrand.Name = "Txt_MBrand"
         Me.Txt_MBrand.Size = New System.Drawing.Size(80, 20)
         Me.Txt_MBrand.TabIndex = 6
@@ -256,6 +261,7 @@ Partial Class frmMain
         'Txt_KatabanHojoCd
         '
         Me.Txt_KatabanHojoCd.Location = New System.Drawing.Point(620, 145)
+        Me.Txt_KatabanHojoCd.MaxLength = 10
         Me.Txt_KatabanHojoCd.Name = "Txt_KatabanHojoCd"
         Me.Txt_KatabanHojoCd.Size = New System.Drawing.Size(100, 20)
         Me.Txt_KatabanHojoCd.TabIndex = 13
@@ -270,6 +276,7 @@ Partial Class frmMain
         'Txt_SyohinBunruiCd
         '
         Me.Txt_SyohinBunruiCd.Location = New System.Drawing.Point(620, 171)
+        Me.Txt_SyohinBunruiCd.MaxLength = 6
         Me.Txt_SyohinBunruiCd.Name = "Txt_SyohinBunruiCd"
         Me.Txt_SyohinBunruiCd.Size = New System.Drawing.Size(70, 20)
         Me.Txt_SyohinBunruiCd.TabIndex = 14
