@@ -81,6 +81,10 @@ Public Class frmMain
             If loModel.TorihikiList Is Nothing Then
                 Exit Sub
             End If
+            '入力中の行も検証して一覧に加える（通らなければ確定しない）
+            If Not Me.ValidateChildren() Then
+                Exit Sub
+            End If
 
             Dim loCheckBus As New clsCheckBus(loModel, 2)
             loCheckBus.CsActionBus()
@@ -159,6 +163,37 @@ Public Class frmMain
     End Sub
 
     ''' <summary>
+    ''' 行の検証：各列の入力と、取引条件の重複（入力中の新規行も）。エラーなら行に留まる
+    ''' </summary>
+    Private Sub Grid_RowValidating(ByVal sender As Object, ByVal e As GrapeCity.Win.MultiRow.CellCancelEventArgs) Handles Tbl_Torihikijk.RowValidating
+        Try
+            Dim loGcRow As GrapeCity.Win.MultiRow.Row = Tbl_Torihikijk.Rows(e.RowIndex)
+            Dim loRow As dsDao.取引条件マスタRow = PfGetBindRow(loGcRow)
+            If loRow Is Nothing OrElse loRow.Is入力状態区分Null OrElse loRow.入力状態区分 = 2 Then
+                Exit Sub
+            End If
+
+            '列ごとの検証は主キーを外して行い、削除にした同じ取引条件の行を除けてから重複を見る
+            Dim loTable As dsDao.取引条件マスタDataTable = DirectCast(Tbl_Torihikijk.DataSource, dsDao.取引条件マスタDataTable)
+            Dim loKey As DataColumn() = loTable.PrimaryKey
+            loTable.PrimaryKey = Nothing
+            Dim lsErrMsg As String = clsMultirowUtil.CheckErrBindingSource(loGcRow)
+            loTable.PrimaryKey = loKey
+            If String.IsNullOrEmpty(lsErrMsg) Then
+                PsMatchDeletedRow(loRow)
+                lsErrMsg = clsMultirowUtil.CheckErrBindingSource(loGcRow)
+            End If
+
+            If Not String.IsNullOrEmpty(lsErrMsg) Then
+                CsShowErrMessage(lsErrMsg, String.Empty)
+                e.Cancel = True
+            End If
+        Catch ex As Exception
+            CsShowExceptionMessage(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' 閉じるとき：未確定の変更があれば確認する
     ''' </summary>
     Protected Overrides Function CsCheckCloseBtn() As DialogResult
@@ -208,6 +243,25 @@ Public Class frmMain
             Dim loRow As dsDao.取引条件マスタRow = PfGetBindRow(loGcRow)
             If loRow IsNot Nothing AndAlso loRow.入力状態区分 = -1 Then
                 clsMultirowUtil.CsSetReadOnly(loGcRow.Cells(MRT_CODE), True)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' 削除（2）にした行と同じ取引条件が入力された行：削除の行の主キー補助を進め、キーが重ならないようにする
+    ''' （確定では削除してから登録する）
+    ''' </summary>
+    Private Sub PsMatchDeletedRow(ByVal poRow As dsDao.取引条件マスタRow)
+        Dim loTable As dsDao.取引条件マスタDataTable = DirectCast(Tbl_Torihikijk.DataSource, dsDao.取引条件マスタDataTable)
+        Dim liMax As Integer = 0
+        If poRow.IsNull(loTable.取引条件Column) Then Exit Sub
+        For Each loRow As dsDao.取引条件マスタRow In loTable
+            If loRow.取引条件 = poRow.取引条件 Then liMax = Math.Max(liMax, loRow.主キー補助)
+        Next
+        For Each loRow As dsDao.取引条件マスタRow In loTable
+            If loRow IsNot poRow AndAlso loRow.入力状態区分 = 2 AndAlso loRow.取引条件 = poRow.取引条件 AndAlso loRow.主キー補助 = poRow.主キー補助 Then
+                loRow.主キー補助 = liMax + 1
+                Exit Sub
             End If
         Next
     End Sub

@@ -107,18 +107,11 @@ Public Class S20140S20150Test
 
     <Fact>
     Public Sub DuplicateCodeInTheNewRowIsRefusedOnTheScreen()
-        TestDb.Fresh()
-        TestDb.Execute("INSERT INTO 企業情報マスタ (仕入企業ＧＬＮ, 仕入企業事業所ＧＬＮ, 仕入企業事業所コード) VALUES ('4900000009991', '4900000009992', '01')")
-        TestDb.Execute("INSERT INTO 百貨店企業マスタ (百貨店企業ＧＬＮ, 百貨店企業コード, 百貨店企業名) VALUES (?, '01', '丸越')", DEPT)
-        TestDb.Execute("INSERT INTO 百貨店情報マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 百貨店店舗コード, 百貨店店舗名) VALUES (?, ?, '01', '本店')", DEPT, TENPO)
-        TestDb.Execute("INSERT INTO 品別番号マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 売場名称) VALUES (?, ?, ?, '婦人')", DEPT, TENPO, HIN)
+        SeedSelection()
         TestDb.Execute("INSERT INTO 百貨店商品コードマスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 百貨店商品コード, 百貨店商品コード名称, 税区分) VALUES (?, ?, ?, '100001', 'ブラウス', '1')", DEPT, TENPO, HIN)
         Using oForm As New S20140.frmMain, oAnswerer As New MessageBoxAnswerer("百貨店商品コード登録")
             oForm.Show()
-            DirectCast(oForm.Controls.Find("Cmb_Dept", True)(0), ComboBox).SelectedValue = DEPT
-            DirectCast(oForm.Controls.Find("Cmb_Tenpo", True)(0), ComboBox).SelectedValue = TENPO
-            DirectCast(oForm.Controls.Find("Cmb_Hinbetsu", True)(0), ComboBox).SelectedValue = HIN
-            DirectCast(oForm.Controls.Find("Btn_Search", True)(0), Button).PerformClick()
+            Search(oForm)
             Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = DirectCast(oForm.Controls.Find("Tbl_HSyohin", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
             Assert.True(oGrid.Rows(1).IsNewRow)
 
@@ -136,6 +129,41 @@ Public Class S20140S20150Test
             Assert.Equal(1, oGrid.CurrentCell.RowIndex)
             Assert.Equal(1, DirectCast(oGrid.DataSource, DataTable).Rows.Count)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub RepeatedJokenInTheNewRowIsRefusedWhenTheRowIsLeft()
+        SeedSelection()
+        TestDb.Execute("INSERT INTO 取引条件マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 取引条件, 取引条件名称, 仕入区分, 原価率) VALUES (?, ?, ?, '01', '条件01', '1', 60)", DEPT, TENPO, HIN)
+        Using oForm As New S20150.frmMain, oAnswerer As New MessageBoxAnswerer("取引条件登録")
+            oForm.Show()
+            Search(oForm)
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = DirectCast(oForm.Controls.Find("Tbl_Torihikijk", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
+            oGrid.CurrentCell = oGrid.Rows(1).Cells("Mrt_TorihikiJokenCd")
+            oGrid.BeginEdit(True)
+            oGrid.EditingControl.Text = "01"
+            oGrid.EndEdit()
+            oGrid.CurrentCell = oGrid.Rows(0).Cells("Mrt_TorihikiJokenNm")
+            Application.DoEvents()
+
+            Assert.Single(oAnswerer.Texts)
+            Assert.StartsWith("rE1046", oAnswerer.Texts(0))
+        End Using
+    End Sub
+
+    Private Shared Sub SeedSelection()
+        TestDb.Fresh()
+        TestDb.Execute("INSERT INTO 企業情報マスタ (仕入企業ＧＬＮ, 仕入企業事業所ＧＬＮ, 仕入企業事業所コード) VALUES ('4900000009991', '4900000009992', '01')")
+        TestDb.Execute("INSERT INTO 百貨店企業マスタ (百貨店企業ＧＬＮ, 百貨店企業コード, 百貨店企業名) VALUES (?, '01', '丸越')", DEPT)
+        TestDb.Execute("INSERT INTO 百貨店情報マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 百貨店店舗コード, 百貨店店舗名) VALUES (?, ?, '01', '本店')", DEPT, TENPO)
+        TestDb.Execute("INSERT INTO 品別番号マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 売場名称) VALUES (?, ?, ?, '婦人')", DEPT, TENPO, HIN)
+    End Sub
+
+    Private Shared Sub Search(ByVal poForm As Form)
+        DirectCast(poForm.Controls.Find("Cmb_Dept", True)(0), ComboBox).SelectedValue = DEPT
+        DirectCast(poForm.Controls.Find("Cmb_Tenpo", True)(0), ComboBox).SelectedValue = TENPO
+        DirectCast(poForm.Controls.Find("Cmb_Hinbetsu", True)(0), ComboBox).SelectedValue = HIN
+        DirectCast(poForm.Controls.Find("Btn_Search", True)(0), Button).PerformClick()
     End Sub
 
 End Class
