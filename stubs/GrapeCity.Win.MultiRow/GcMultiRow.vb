@@ -1213,7 +1213,10 @@ Friend Class MultiRowInnerGrid
         Dim loHit As HitTestInfo = Me.HitTest(e.X, e.Y)
         mPressedCell = If(loHit.Type = DataGridViewHitTestType.Cell, New Point(loHit.ColumnIndex, loHit.RowIndex), New Point(-1, -1))
         If mPressedCell.X >= 0 Then mPressedAt = Me.GetCellDisplayRectangle(mPressedCell.X, mPressedCell.Y, False).Location
+        Dim liOffset As Integer = Me.HorizontalScrollingOffset
         MyBase.OnMouseDown(e)
+        ' 見えているセルを押したら横にはスクロールしない（Mono は押して移った現在セルまで、見えない列の幅も数えて送る）
+        If mPressedCell.X >= 0 AndAlso Me.HorizontalScrollingOffset <> liOffset Then ScrollHorizontallyTo(liOffset)
     End Sub
 
     ''' <summary>
@@ -1241,10 +1244,13 @@ Friend Class MultiRowInnerGrid
         Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
-    ''' <summary>Tab / Shift+Tab：テンプレートが Tab で止めるセルへ、行の最後のセルからは次の行へ（GcMultiRow が移す。Mono は隣の列へ移す）</summary>
+    ''' <summary>
+    ''' Tab / Shift+Tab：テンプレートが Tab で止めるセルへ、行の最後のセルからは次の行へ（GcMultiRow が移す。Mono は隣の列へ移す）。
+    ''' 最後（最初）の止まるセルからは移らない（グリッドの MoveToNextCell / MoveToPreviousCell はコントロールの外へ出さない）
+    ''' </summary>
     Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
         If keyData = Keys.Tab AndAlso Owner.TabToNextRow() Then Return True
-        If (keyData Or Keys.Shift) = (Keys.Tab Or Keys.Shift) AndAlso Owner.TabWithinRow(keyData <> Keys.Tab) Then Return True
+        If (keyData Or Keys.Shift) = (Keys.Tab Or Keys.Shift) AndAlso (Owner.TabWithinRow(keyData <> Keys.Tab) OrElse Me.CurrentCellAddress.Y >= 0) Then Return True
         Return MyBase.ProcessDialogKey(keyData)
     End Function
 

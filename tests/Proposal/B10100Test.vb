@@ -172,8 +172,8 @@ Public Class B10100Test
         Next
     End Sub
 
-    <Fact>
-    Public Sub TanpinLineDeletedBeforeSavingGoesWithoutAnError()
+    ''' <summary>Three 単品 products (KT1's three JANs) for the store, for 商品追加 to pick.</summary>
+    Private Shared Sub SeedTanpinProducts()
         SeedStore()
         For i As Integer = 1 To 3
             TestDb.Execute("INSERT INTO 商品マスタ_プロファイル (取引先型番, 商品コード_ＧＴＩＮ, 百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 有効日, 百貨店商品コード, 取引条件コード, 仕入区分, 店別原単価税抜, 店別原単価税込) VALUES ('KT1', ?, ?, '4900000000101', '11', ?, 'A1', 'J1', '14', 100, 110)",
@@ -181,6 +181,11 @@ Public Class B10100Test
             TestDb.Execute("INSERT INTO 商品マスタ_カタログ_単品 (取引先型番, 商品コード_ＧＴＩＮ, レシート商品名, メーカーカラーコード, 共通サイズコード, メーカーサイズコード, 小売指示売単価税抜, 小売指示売単価税込) VALUES ('KT1', ?, '品', 'RED', '0101', 'S', 300, 330)", "490000000001" & i)
         Next
         TestDb.Execute("INSERT INTO 商品マスタ_カタログ_型番 (取引先型番, 税区分, 税率, 発注単位入数, 発注単位数) VALUES ('KT1', '1', 10, 1, 1)")
+    End Sub
+
+    <Fact>
+    Public Sub TanpinLineDeletedBeforeSavingGoesWithoutAnError()
+        SeedTanpinProducts()
         Using oForm As B10100.frmMain = NewSlipScreen("J"), oAnswerer As New MessageBoxAnswerer(oForm.Text)
             Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = Find(Of GrapeCity.Win.MultiRow.GcMultiRow)(oForm, "MlcR_Denpyou")
             AddHandler Application.Idle, AddressOf PickAllProducts
@@ -206,6 +211,21 @@ Public Class B10100Test
         Dim oMsg As Message = Message.Create(oFocused.Handle, &H100, New IntPtr(Keys.Tab), IntPtr.Zero)
         oFocused.PreProcessMessage(oMsg)
         Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub TanpinTabFromTheLastLinesQuantityStaysOnIt()
+        SeedTanpinProducts()
+        Using oForm As B10100.frmMain = NewSlipScreen("J"), oAnswerer As New MessageBoxAnswerer(oForm.Text)
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = Find(Of GrapeCity.Win.MultiRow.GcMultiRow)(oForm, "MlcR_Denpyou")
+            AddHandler Application.Idle, AddressOf PickAllProducts
+            Find(Of Button)(oForm, "Btn_AddItems").PerformClick()
+            ' 数量 is the last line's last Tab stop: Tab leaves the current cell there (行 after it is no Tab stop).
+            oGrid.Focus()
+            oGrid.CurrentCell = oGrid.Rows(2).Cells("Txt_MlcR_Suryo")
+            PressTab(oGrid)
+            Assert.Equal({"Txt_MlcR_Suryo", "2"}, {oGrid.CurrentCell.Name, CStr(oGrid.CurrentCell.RowIndex)})
+        End Using
     End Sub
 
     <Fact>

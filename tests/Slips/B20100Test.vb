@@ -123,7 +123,7 @@ Public Class B20100Test
     End Function
 
     <Fact>
-    Public Sub SlipsTickedByClickingTheirBoxesWhileAnotherRowIsCurrentAreAllInTheStatement()
+    Public Sub SlipsTickedByClickingTheirBoxesWhereTheyStandAfterAScrollAreAllInTheStatement()
         AddSlips()
         SlipData.AddSlip("D0004", 3, #2026/12/03#)
         TestDb.Execute("INSERT INTO 百貨店企業マスタ (百貨店企業ＧＬＮ, 百貨店企業名) VALUES (?, '百貨店')", SlipData.Dept)
@@ -139,14 +139,16 @@ Public Class B20100Test
             For i As Integer = 1 To 2
                 ClickAt(oBar, New Point(oBar.Width - 30, oBar.Height \ 2))
             Next
-            ' Each box clicked while the row above it is current (the grid scrolls to the clicked row's box).
-            Dim oBox As Func(Of Integer, Point) = Function(i)
-                                                      Dim oCell As Rectangle = oInner.GetCellDisplayRectangle(oInner.Columns("ck_Action").Index, i, False)
-                                                      Return New Point(oCell.X + oCell.Width \ 2, oCell.Y + oCell.Height \ 2)
-                                                  End Function
+            ' Each box clicked at the place it stands after the scroll, while the row above it is current: the grid does not move.
+            Dim iScrolled As Integer = oInner.HorizontalScrollingOffset
+            Dim oBox As Point() = Enumerable.Range(0, 3).Select(Function(i)
+                                                                    Dim oCell As Rectangle = oInner.GetCellDisplayRectangle(oInner.Columns("ck_Action").Index, i, False)
+                                                                    Return New Point(oCell.X + oCell.Width \ 2, oCell.Y + oCell.Height \ 2)
+                                                                End Function).ToArray()
             For i As Integer = 0 To 2
                 ClickAt(oInner, oBox(i))
             Next
+            Assert.Equal(iScrolled, oInner.HorizontalScrollingOffset)
             Assert.Equal({"D0001", "D0002", "D0004"}, StatementSlips(oForm))
             ' The second row's box clicked again while the third row is current: its slip is left out.
             Dim strLeft As String = Mid(CStr(oGrid.Rows(1).Cells("Lbl_HachuDenpyouNo").Value), 2)
