@@ -42,6 +42,7 @@ Public Class clsOrderUpdate
         値札方法 = 47
         発注形態 = 48
         販売場所区分 = 49
+        仕入伝票行番号 = 51
         出荷伝票番号 = 52
         発注集約管理番号 = 53
         発注伝票番号 = 54
@@ -298,6 +299,7 @@ Public Class clsOrderUpdate
             resultRS.Fields("初回作成日").Value = Now
         End If
         resultRS.Fields("仕入伝票番号").Value = Fs_値(row(発注メッセージ.仕入伝票番号))
+        resultRS.Fields("仕入伝票行番号").Value = Fs_値(row(発注メッセージ.仕入伝票行番号))
         resultRS.Fields("発注伝票行番号").Value = CInt(row(発注メッセージ.発注伝票行番号))
         resultRS.Fields("出荷伝票行番号").Value = Fs_値(row(発注メッセージ.出荷伝票行番号))
         resultRS.Fields("百貨店商品コード").Value = Fs_値(row(発注メッセージ.百貨店商品コード))

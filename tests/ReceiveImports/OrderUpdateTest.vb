@@ -1,6 +1,8 @@
 Imports System.IO
 Imports Xunit
 Imports B90120 = OBDATEC.GV.B90120
+Imports OBDATEC.FW.SystemInfo
+Imports OBDATEC.GV.B20130
 
 ''' <summary>
 ''' 発注 receive import (B90120) on files in the translator's 発注受信CSV layout (99 fields): a slip of
@@ -47,6 +49,24 @@ Public Class OrderUpdateTest
         ' The same file again rewrites the slip instead of adding rows.
         Assert.Equal("X000", RunImport(Function() B90120.clsOrderUpdate.OrderUpdate(sFile)).ReturnCode)
         Assert.Equal(2, TestDb.Query("SELECT * FROM 実績明細").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub ReceivedSlipPrintsEachLineOnItsOwnRowInB20130()
+        ' The retailer's 仕入伝票番号 (field 55) and 仕入伝票行番号 (field 51) come with each line;
+        ' the print takes 取引先コード and ＢＲ from the 8-digit 仕入企業事業所コード (field 28).
+        Dim f1 As String() = Line("D0001", 1, "4912345000011", "1000", "2").Split(","c)
+        Dim f2 As String() = Line("D0001", 2, "4912345000028", "1200", "3").Split(","c)
+        f1(55) = "S0001" : f1(51) = "1" : f2(55) = "S0001" : f2(51) = "2" : f1(28) = "12345678" : f2(28) = "12345678"
+        Dim sFile As String = FreshCsv("order.csv", String.Join(",", f1), String.Join(",", f2))
+        Assert.Equal("X000", RunImport(Function() B90120.clsOrderUpdate.OrderUpdate(sFile)).ReturnCode)
+        TestDb.Execute("INSERT INTO 百貨店企業マスタ (百貨店企業ＧＬＮ, 伝票行集約方法) VALUES (?, 'J')", DEPT)
+
+        Dim prm As New clsSystemStructure.仕入伝票_出荷明細発行 With {.百貨店企業ＧＬＮ = DEPT, .仕入企業ＧＬＮ = SHIIRE, .伝票番号 = {"D0001"}}
+        Dim pages As List(Of strc伝票印刷ページ) = New clsDenpyoPrinter(prm).GetPrintDataOf実績テーブル(prm)
+        Assert.Equal({"S0001"}, pages.Select(Function(p) p.H_伝票番号).ToArray())
+        Assert.Equal({"2 ", "3 "}, pages(0).M_明細.Select(Function(m) m.M_発注数量).ToArray())
+        Assert.Equal("1200  ", pages(0).M_明細(1).M_原単価)
     End Sub
 
     <Fact>
