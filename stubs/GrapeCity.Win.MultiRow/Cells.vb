@@ -455,7 +455,7 @@ Public Class ComboBoxCell
     Public Property DataSource() As Object
     Public Property DisplayMember() As String = String.Empty
     Public Property ValueMember() As String = String.Empty
-    Public Property DropDownStyle() As MultiRowComboBoxStyle = MultiRowComboBoxStyle.DropDown
+    Public Property DropDownStyle() As MultiRowComboBoxStyle = MultiRowComboBoxStyle.DropDownList
     Public Property DropDownWidth() As Integer = -1
 
     ''' <summary>リストの項目（DataSource の一覧）</summary>

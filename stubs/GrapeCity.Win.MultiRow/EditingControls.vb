@@ -206,6 +206,18 @@ Public Class ComboBoxEditingControl
     Public Sub PrepareEditingControlForEdit(ByVal selectAll As Boolean) Implements IDataGridViewEditingControl.PrepareEditingControlForEdit
     End Sub
 
+    ''' <summary>
+    ''' Tab・Shift+Tab・Enter：グリッドが編集を終えて移る前に、開いたリストを閉じ、閉じた知らせ（ポインタの捕捉を解く）を受け終える
+    ''' （移るとこのコントロールは破棄され、そのあとに届く知らせは消えたウィンドウを指して X のエラーになり、プログラムが落ちる）
+    ''' </summary>
+    Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
+        If Me.DroppedDown AndAlso ((keyData And Keys.KeyCode) = Keys.Tab OrElse (keyData And Keys.KeyCode) = Keys.Enter) Then
+            Me.DroppedDown = False
+            Application.DoEvents()
+        End If
+        Return MyBase.ProcessDialogKey(keyData)
+    End Function
+
     Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
         MyBase.OnSelectedIndexChanged(e)
         mChanged = True

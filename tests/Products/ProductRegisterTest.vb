@@ -155,6 +155,25 @@ Public Class ProductRegisterTest
         Assert.Equal(0, TestDb.Query("SELECT * FROM 商品マスタ_カタログ_単品").Rows.Count)
     End Sub
 
+    ''' <summary>A text typed into the JAN row's サイズ cell that is not in its list leaves no value outside the list: 登録 saves the size picked from the list.</summary>
+    <Fact>
+    Public Sub SizeCellTakesNoTextOutsideItsList()
+        Using oForm As M10100.frmMain = ShowEnteredForm("シャツ")
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = DirectCast(oForm.Controls.Find("Tbl_JanInput", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
+            oGrid.CurrentCell = oGrid.Rows(0).Cells("Mrc_MSize")
+            oGrid.BeginEdit(True)
+            oGrid.EditingControl.Text = "M"
+            Using oAnswerer As New MessageBoxAnswerer(oForm.Text, DialogResult.OK, DialogResult.OK)
+                Dim oDecision As Button = DirectCast(oForm.Controls.Find("Btn_Decision", True)(0), Button)
+                oDecision.Focus()
+                oDecision.PerformClick()
+                Assert.Equal({"rQ1001：確定処理を実行します。よろしいですか？", "rI1005：確定処理が終了しました。"}, oAnswerer.Texts.ToArray())
+            End Using
+        End Using
+        Dim oJan As DataRow = TestDb.Query("SELECT メーカーサイズコード, 共通サイズコード FROM 商品マスタ_カタログ_単品 WHERE 商品コード_ＧＴＩＮ = '4912345000019'").Rows(0)
+        Assert.Equal({"M", "0100001"}, {oJan(0), oJan(1)})
+    End Sub
+
     ''' <summary>
     ''' 型番オプション (CenterParent, shown by M10100 with ShowDialog() and no owner) opens centred over M10100 each
     ''' time and closes with 閉じる, though no window manager tells Mono which window is active.

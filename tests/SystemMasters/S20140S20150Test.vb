@@ -105,13 +105,18 @@ Public Class S20140S20150Test
         Assert.Equal("03", oJRows.Rows(1)("取引条件"))
     End Sub
 
-    <Fact>
-    Public Sub DuplicateCodeInTheNewRowIsRefusedOnTheScreen()
+    ''' <summary>A fresh database with the company, retailer, store and 品別番号 the screen selects.</summary>
+    Private Shared Sub SeedStore()
         TestDb.Fresh()
         TestDb.Execute("INSERT INTO 企業情報マスタ (仕入企業ＧＬＮ, 仕入企業事業所ＧＬＮ, 仕入企業事業所コード) VALUES ('4900000009991', '4900000009992', '01')")
         TestDb.Execute("INSERT INTO 百貨店企業マスタ (百貨店企業ＧＬＮ, 百貨店企業コード, 百貨店企業名) VALUES (?, '01', '丸越')", DEPT)
         TestDb.Execute("INSERT INTO 百貨店情報マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 百貨店店舗コード, 百貨店店舗名) VALUES (?, ?, '01', '本店')", DEPT, TENPO)
         TestDb.Execute("INSERT INTO 品別番号マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 売場名称) VALUES (?, ?, ?, '婦人')", DEPT, TENPO, HIN)
+    End Sub
+
+    <Fact>
+    Public Sub DuplicateCodeInTheNewRowIsRefusedOnTheScreen()
+        SeedStore()
         TestDb.Execute("INSERT INTO 百貨店商品コードマスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 百貨店商品コード, 百貨店商品コード名称, 税区分) VALUES (?, ?, ?, '100001', 'ブラウス', '1')", DEPT, TENPO, HIN)
         Using oForm As New S20140.frmMain, oAnswerer As New MessageBoxAnswerer("百貨店商品コード登録")
             oForm.Show()
@@ -135,6 +140,42 @@ Public Class S20140S20150Test
             Assert.All(oAnswerer.Texts, Sub(t) Assert.StartsWith("rE1046", t))
             Assert.Equal(1, oGrid.CurrentCell.RowIndex)
             Assert.Equal(1, DirectCast(oGrid.DataSource, DataTable).Rows.Count)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Tab from the new row's 税区分 with its list dropped down (as a double-click opens it) commits the row with the chosen
+    ''' 税区分 and goes on; the list is closed before the grid drops the box (left open, the X error that follows kills the program).
+    ''' </summary>
+    <Fact>
+    Public Sub TabWithTheTaxListOpenCommitsTheRow()
+        SeedStore()
+        Using oForm As New S20140.frmMain, oAnswerer As New MessageBoxAnswerer("百貨店商品コード登録")
+            oForm.Show()
+            DirectCast(oForm.Controls.Find("Cmb_Dept", True)(0), ComboBox).SelectedValue = DEPT
+            DirectCast(oForm.Controls.Find("Cmb_Tenpo", True)(0), ComboBox).SelectedValue = TENPO
+            DirectCast(oForm.Controls.Find("Cmb_Hinbetsu", True)(0), ComboBox).SelectedValue = HIN
+            DirectCast(oForm.Controls.Find("Btn_Search", True)(0), Button).PerformClick()
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = DirectCast(oForm.Controls.Find("Tbl_HSyohin", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
+            oGrid.Focus()
+            For Each oInput As String() In {({"Mrt_ShohinCd", "100001"}), ({"Mrt_ShohinCdNm", "ブラウス"}), ({"Tcl_Cmb_TaxKbn", ""})}
+                oGrid.CurrentCell = oGrid.Rows(0).Cells(oInput(0))
+                oGrid.BeginEdit(True)
+                oGrid.EditingControl.Text = oInput(1)
+            Next
+            Dim oCombo As ComboBox = DirectCast(oGrid.EditingControl, ComboBox)
+            oCombo.DroppedDown = True
+            oCombo.SelectedIndex = 2
+            Dim oMsg As Message = Message.Create(oCombo.Handle, &H100, New IntPtr(Keys.Tab), IntPtr.Zero)
+            oCombo.PreProcessMessage(oMsg)
+            Application.DoEvents()
+
+            Assert.True(oCombo.IsDisposed)
+            Assert.False(oCombo.DroppedDown)
+            Assert.Empty(oAnswerer.Texts)
+            Assert.Equal(1, oGrid.CurrentCell.RowIndex)
+            Dim oRows As DataTable = DirectCast(oGrid.DataSource, DataTable)
+            Assert.Equal({"100001", "2"}, {oRows.Rows(0)("百貨店商品コード"), oRows.Rows(0)("税区分")})
         End Using
     End Sub
 
