@@ -166,4 +166,37 @@ Public Class S20140S20150Test
         DirectCast(poForm.Controls.Find("Btn_Search", True)(0), Button).PerformClick()
     End Sub
 
+    ''' <summary>
+    ''' Tab from the new row's 税区分 with its list dropped down (as a double-click opens it) commits the row with the chosen
+    ''' 税区分 and goes on; the list is closed before the grid drops the box (left open, the X error that follows kills the program).
+    ''' </summary>
+    <Fact>
+    Public Sub TabWithTheTaxListOpenCommitsTheRow()
+        SeedSelection()
+        Using oForm As New S20140.frmMain, oAnswerer As New MessageBoxAnswerer("百貨店商品コード登録")
+            oForm.Show()
+            Search(oForm)
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = DirectCast(oForm.Controls.Find("Tbl_HSyohin", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
+            oGrid.Focus()
+            For Each oInput As String() In {({"Mrt_ShohinCd", "100001"}), ({"Mrt_ShohinCdNm", "ブラウス"}), ({"Tcl_Cmb_TaxKbn", ""})}
+                oGrid.CurrentCell = oGrid.Rows(0).Cells(oInput(0))
+                oGrid.BeginEdit(True)
+                oGrid.EditingControl.Text = oInput(1)
+            Next
+            Dim oCombo As ComboBox = DirectCast(oGrid.EditingControl, ComboBox)
+            oCombo.DroppedDown = True
+            oCombo.SelectedIndex = 2
+            Dim oMsg As Message = Message.Create(oCombo.Handle, &H100, New IntPtr(Keys.Tab), IntPtr.Zero)
+            oCombo.PreProcessMessage(oMsg)
+            Application.DoEvents()
+
+            Assert.True(oCombo.IsDisposed)
+            Assert.False(oCombo.DroppedDown)
+            Assert.Empty(oAnswerer.Texts)
+            Assert.Equal(1, oGrid.CurrentCell.RowIndex)
+            Dim oRows As DataTable = DirectCast(oGrid.DataSource, DataTable)
+            Assert.Equal({"100001", "2"}, {oRows.Rows(0)("百貨店商品コード"), oRows.Rows(0)("税区分")})
+        End Using
+    End Sub
+
 End Class
