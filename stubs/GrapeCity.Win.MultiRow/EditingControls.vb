@@ -204,6 +204,23 @@ Public Class ComboBoxEditingControl
     End Function
 
     Public Sub PrepareEditingControlForEdit(ByVal selectAll As Boolean) Implements IDataGridViewEditingControl.PrepareEditingControlForEdit
+        mTyped = String.Empty
+    End Sub
+
+    Private mTyped As String = String.Empty
+    Private mTypedAt As Integer
+
+    ''' <summary>リストのみ：間を置かずに打った文字をつなぎ、その全部で始まる最初の項目を選ぶ（合う項目が無ければそのまま、間が空けば打ち直し）</summary>
+    Protected Overrides Sub OnKeyPress(ByVal e As KeyPressEventArgs)
+        If Me.DropDownStyle <> ComboBoxStyle.DropDownList OrElse Char.IsControl(e.KeyChar) Then
+            MyBase.OnKeyPress(e)
+            Return
+        End If
+        If Environment.TickCount - mTypedAt > 1000 Then mTyped = String.Empty
+        mTypedAt = Environment.TickCount
+        mTyped &= e.KeyChar
+        Dim liIndex As Integer = Me.FindString(mTyped)
+        If liIndex >= 0 Then Me.SelectedIndex = liIndex
     End Sub
 
     ''' <summary>

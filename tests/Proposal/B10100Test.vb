@@ -266,6 +266,41 @@ Public Class B10100Test
         Assert.Equal({2D, 3D}, TestDb.Query("SELECT 納品提案数量 FROM 実績明細 ORDER BY 伝票行番号").AsEnumerable().Select(Function(r) CDec(r(0))).ToArray())
     End Sub
 
+    ''' <summary>Keys as the message loop hands them to the current cell's editing control (key down, then its character).</summary>
+    Private Shared Sub TypeKeys(ByVal poGrid As GrapeCity.Win.MultiRow.GcMultiRow, ByVal psKeys As String)
+        Dim oWndProc As Reflection.MethodInfo = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        For Each cKey As Char In psKeys
+            oWndProc.Invoke(poGrid.EditingControl, {Message.Create(poGrid.EditingControl.Handle, &H100, New IntPtr(AscW(cKey)), IntPtr.Zero)})
+            oWndProc.Invoke(poGrid.EditingControl, {Message.Create(poGrid.EditingControl.Handle, &H102, New IntPtr(AscW(cKey)), IntPtr.Zero)})
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub DollarLineSavesTheCodeTypedIntoItsListCell()
+        SeedStore()
+        TestDb.Execute("INSERT INTO 百貨店商品コードマスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 百貨店商品コード, 百貨店商品コード名称, 税区分) VALUES (?, '4900000000101', '11', '100001', 'ブラウス', '1'), (?, '4900000000101', '11', '100002', 'スカート', '1')", DEPT, DEPT)
+        Using oForm As B10100.frmMain = NewSlipScreen("D"), oAnswerer As New MessageBoxAnswerer(oForm.Text)
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = Find(Of GrapeCity.Win.MultiRow.GcMultiRow)(oForm, "MlcR_Denpyou")
+            oGrid.Focus()
+            ' 100001 typed in quick succession into 百貨店商品コード: the item starting with all six characters, not 100002.
+            oGrid.CurrentCell = oGrid.Rows(0).Cells("Tcl_Cmb_HSyohin")
+            Assert.True(oGrid.BeginEdit(True))
+            TypeKeys(oGrid, "100001")
+            PressTab(oGrid)
+            oGrid.Rows(0).Cells("Tcl_Cmb_Trjk").Value = "J1"
+            oGrid.Rows(0).Cells("txtKataban").Value = "KT-1"
+            oGrid.CurrentCell = oGrid.Rows(0).Cells("Txt_MlcR_Suryo")
+            For Each sTyped As String In {"2", "100", "250"}
+                Assert.True(oGrid.BeginEdit(True))
+                oGrid.EditingControl.Text = sTyped
+                PressTab(oGrid)
+            Next
+            Find(Of Button)(oForm, "Btn_Touroku").PerformClick()
+            Assert.Equal("rI1002：登録処理が終了しました。", oAnswerer.Texts.Last())
+        End Using
+        Assert.Equal({"100001"}, TestDb.Query("SELECT 百貨店商品コード FROM 実績明細").AsEnumerable().Select(Function(r) CStr(r(0))).ToArray())
+    End Sub
+
     <Fact>
     Public Sub CloseButtonLiesClearAtTheBottomLeftAndClosesTheScreen()
         Seed()
