@@ -717,7 +717,7 @@ Public Class GcMultiRow
 
     ''' <summary>
     ''' 入力のある新しい行の検証の後：取り消されたら新しい行のまま（入力は残す）にし、通ったらすぐデータに加えて次の新しい行を
-    ''' 用意する（連結の並べ替えで行が動いても、グリッドが移る前に行を合わせておく）。
+    ''' 用意する（連結の並べ替えで行が動いても、グリッドが移る前に行を合わせておく）。検証の通った変更中のデータ行も同じように確定する。
     ''' </summary>
     Private Sub EndPendingNewRow(ByVal poPending As DataRowView, ByVal pbValid As Boolean)
         If poPending Is Nothing Then Return
@@ -726,7 +726,7 @@ Public Class GcMultiRow
             Return
         End If
         Dim loKept As Dictionary(Of DataRow, Row) = KeptRows()
-        If poPending.IsNew Then
+        If poPending.IsNew OrElse poPending.IsEdit Then
             Try
                 poPending.EndEdit()
             Catch ex As DataException
@@ -737,6 +737,11 @@ Public Class GcMultiRow
         ResyncRows(loKept)
         EnsurePendingNewRow()
     End Sub
+
+    ''' <summary>検証の通った、変更中の（行を離れるまで確定しない）データ行（無ければ Nothing）</summary>
+    Private Shared Function EditedRow(ByVal poItem As DataRowView, ByVal pbValid As Boolean) As DataRowView
+        Return If(pbValid AndAlso poItem IsNot Nothing AndAlso poItem.IsEdit AndAlso Not poItem.IsNew, poItem, Nothing)
+    End Function
 
     ''' <summary>
     ''' グリッドの行数がデータと合わなくなったとき（Mono の連結は追加の確定で行を余分に足す）、または poKept（確定の前に集めた行。
@@ -831,6 +836,9 @@ Public Class GcMultiRow
             Dim loArgs As New RowsAddingEventArgs(e.RowIndex, 1)
             RaiseEvent RowsAdding(Me, loArgs)
             If loArgs.Cancel Then e.Cancel = True
+        ElseIf loView IsNot Nothing AndAlso Not loView.IsNew Then
+            ' 連結した行の変更は行を離れるまでデータ行の編集中に置く（Mono は値をすぐデータに書き、並べ替えた連結で行が動く）
+            loView.BeginEdit()
         End If
     End Sub
 
@@ -954,8 +962,9 @@ Public Class GcMultiRow
             Return True
         End If
         If loLeftNew IsNot Nothing Then LeavePendingNewRow(loLeftNew.Row)
+        Dim loLeftEdit As DataRowView = TryCast(mGrid.Rows(liOldRow).DataBoundItem, DataRowView)
         Dim lbValid As Boolean = ValidateRow(liOldRow, mGrid.CurrentCellAddress.X)
-        EndPendingNewRow(loLeftNew, lbValid)
+        EndPendingNewRow(If(loLeftNew, EditedRow(loLeftEdit, lbValid)), lbValid)
         Return lbValid AndAlso (loLeftNew Is Nothing OrElse Not loLeftNew.IsNew)
     End Function
 
@@ -1071,9 +1080,10 @@ Public Class GcMultiRow
             e.Cancel = True
         ElseIf Not mValidatingRow AndAlso mCurrentRowIndex >= 0 AndAlso mCurrentRowIndex < mGrid.Rows.Count AndAlso mCurrentRowIndex = mGrid.CurrentCellAddress.Y Then
             Dim loLeftNew As DataRowView = If(IsPendingNewRow(mGrid.Rows(mCurrentRowIndex)), mPendingNew, Nothing)
+            Dim loLeftEdit As DataRowView = TryCast(mGrid.Rows(mCurrentRowIndex).DataBoundItem, DataRowView)
             If loLeftNew Is Nothing OrElse LeavePendingNewRow(loLeftNew.Row) Then
                 Dim lbValid As Boolean = ValidateRow(mCurrentRowIndex, mCurrentColumnIndex)
-                EndPendingNewRow(loLeftNew, lbValid)
+                EndPendingNewRow(If(loLeftNew, EditedRow(loLeftEdit, lbValid)), lbValid)
                 If Not lbValid OrElse (loLeftNew IsNot Nothing AndAlso loLeftNew.IsNew) Then e.Cancel = True
             End If
         End If

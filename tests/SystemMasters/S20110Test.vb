@@ -161,4 +161,51 @@ Public Class S20110Test
         Assert.Equal("123456 婦人|456789 食品|222222 紳士", String.Join("|", TestDb.Query("SELECT 品別番号, 売場名称 FROM 品別番号マスタ ORDER BY 百貨店店舗ＧＬＮ, 品別番号").Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1))))
     End Sub
 
+    ''' <summary>
+    ''' 全店: a number typed into a store's empty row, after a new row of that store has been sorted in below it, stays in that row
+    ''' (the new row keeps its own number), and 確定 saves both.
+    ''' </summary>
+    <Fact>
+    Public Sub NumberTypedIntoAStoresEmptyRowAboveItsNewRowStaysInThatRowAndBothSave()
+        FreshStores()
+        TestDb.Execute("INSERT INTO 企業情報マスタ (仕入企業ＧＬＮ, 仕入企業事業所ＧＬＮ, 仕入企業事業所コード) VALUES ('4900000009991', '4900000009992', '01')")
+        TestDb.Execute("INSERT INTO 百貨店企業マスタ (百貨店企業ＧＬＮ, 百貨店企業コード, 百貨店企業名, 品別番号桁数) VALUES (?, '01', '丸越', 3)", DEPT)
+        TestDb.Execute("INSERT INTO 品別番号マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 売場名称) VALUES (?, '4900000000101', '101', '婦人')", DEPT)
+        Using oForm As New S20110.frmMain, oAnswerer As New MessageBoxAnswerer("品別番号登録"), oPlain As New MessageBoxAnswerer(String.Empty)
+            oForm.Show()
+            DirectCast(oForm.Controls.Find("Cmb_Dept", True)(0), ComboBox).SelectedValue = DEPT
+            DirectCast(oForm.Controls.Find("Uco_TenpoList", True)(0), OBDATEC.UserControll.Uco_TenpoList).SetAllItemChecked(True)
+            DirectCast(oForm.Controls.Find("Btn_Search", True)(0), Button).PerformClick()
+            Application.DoEvents()
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = DirectCast(oForm.Controls.Find("Tbl_D_Hinbetsu", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
+            Dim fRows As Func(Of String) = Function() String.Join("|", oGrid.Rows.Select(Function(r) r.Cells("Mrt_HinbetsuNo").Value & " " & r.Cells("Mrt_UribaNm").Value))
+
+            ' 支店 102 紳士服 in the entry row, taken by a click on 支店's empty row, sorts in below that row.
+            oGrid.Focus()
+            oGrid.CurrentCell = oGrid.Rows(2).Cells("Tcl_Cmb_Tenpo")
+            oGrid.Rows(2).Cells("Tcl_Cmb_Tenpo").Value = "4900000000102"
+            oGrid.Rows(2).Cells("Mrt_HinbetsuNo").Value = "102"
+            oGrid.Rows(2).Cells("Mrt_UribaNm").Value = "紳士服"
+            ClickCell(oGrid, 1, "Mrt_HinbetsuNo")
+            Assert.Equal("101 婦人| |102 紳士服| ", fRows())
+
+            ' 104 typed into the empty row's 品別番号, then Tab.
+            oGrid.BeginEdit(True)
+            oGrid.EditingControl.Text = "104"
+            Dim oMsg As Message = Message.Create(oGrid.EditingControl.Handle, &H100, New IntPtr(Keys.Tab), IntPtr.Zero)
+            oGrid.EditingControl.PreProcessMessage(oMsg)
+            Application.DoEvents()
+            Assert.Equal("101 婦人|104 |102 紳士服| ", fRows())
+            Assert.Equal("Mrt_UribaNm", oGrid.CurrentCell.Name)
+
+            Dim oDecide As Button = DirectCast(oForm.Controls.Find("Btn_Decide", True)(0), Button)
+            oDecide.Focus()
+            oDecide.PerformClick()
+            Application.DoEvents()
+            Assert.Equal({"rQ1001：確定処理を実行します。よろしいですか？"}, oAnswerer.Texts.ToArray())
+            Assert.Equal({"rI1005：確定処理が終了しました。"}, oPlain.Texts.ToArray())
+        End Using
+        Assert.Equal("4900000000101 101 婦人|4900000000102 102 紳士服|4900000000102 104 ", String.Join("|", TestDb.Query("SELECT 百貨店店舗ＧＬＮ, 品別番号, 売場名称 FROM 品別番号マスタ ORDER BY 百貨店店舗ＧＬＮ, 品別番号").Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1) & " " & r(2))))
+    End Sub
+
 End Class
