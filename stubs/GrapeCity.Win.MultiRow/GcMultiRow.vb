@@ -1205,6 +1205,14 @@ Friend Class MultiRowInnerGrid
         End Try
     End Function
 
+    ''' <summary>行を除いたら、現在セルの位置を現在セルの今の行に合わせる（Mono は除いた行より下の現在セルの位置をずらさない）</summary>
+    Protected Overrides Sub OnRowsRemoved(ByVal e As DataGridViewRowsRemovedEventArgs)
+        If Me.CurrentCell IsNot Nothing AndAlso Me.CurrentCell.RowIndex >= 0 AndAlso Me.CurrentCell.RowIndex <> Me.CurrentCellAddress.Y Then
+            GetType(DataGridView).GetField("currentCellAddress", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(Me, New Point(Me.CurrentCell.ColumnIndex, Me.CurrentCell.RowIndex))
+        End If
+        MyBase.OnRowsRemoved(e)
+    End Sub
+
     ''' <summary>マウスを押したセル（列, 行）とそのときの表示位置</summary>
     Private mPressedCell As Point = New Point(-1, -1)
     Private mPressedAt As Point

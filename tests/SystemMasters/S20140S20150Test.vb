@@ -199,4 +199,50 @@ Public Class S20140S20150Test
         End Using
     End Sub
 
+    ''' <summary>
+    ''' 削除 of a row typed in and not yet saved takes it out of the list; a click on the grid after it moves to the clicked cell
+    ''' (the grid no longer leaves the removed row, which killed the program) and 確定 saves the other rows.
+    ''' </summary>
+    <Fact>
+    Public Sub ClickAfterDeletingANewRowGoesOnAndDecideSavesTheRest()
+        SeedSelection()
+        TestDb.Execute("INSERT INTO 取引条件マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 取引条件, 取引条件名称, 仕入区分, 原価率) VALUES (?, ?, ?, '01', '条件01', '1', 60)", DEPT, TENPO, HIN)
+        Using oForm As New S20150.frmMain, oAnswerer As New MessageBoxAnswerer("取引条件登録")
+            oForm.Show()
+            Search(oForm)
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = DirectCast(oForm.Controls.Find("Tbl_Torihikijk", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
+            oGrid.Focus()
+            For Each oInput As String() In {({"Mrt_TorihikiJokenCd", "09"}), ({"Mrt_TorihikiJokenNm", "条件09"}), ({"Mrt_Genkaritsu", "65"})}
+                oGrid.CurrentCell = oGrid.Rows(1).Cells(oInput(0))
+                oGrid.BeginEdit(True)
+                oGrid.EditingControl.Text = oInput(1)
+                oGrid.EndEdit()
+            Next
+            ClickCell(oGrid, 0, "Mrt_TorihikiJokenNm")
+            ClickCell(oGrid, 1, "Mrc_Sentaku")
+            DirectCast(oForm.Controls.Find("Btn_Delete", True)(0), Button).PerformClick()
+            ClickCell(oGrid, 0, "Mrt_TorihikiJokenNm")
+            oGrid.BeginEdit(True)
+            oGrid.EditingControl.Text = "条件01改"
+            oGrid.EndEdit()
+            DirectCast(oForm.Controls.Find("Btn_Decide", True)(0), Button).PerformClick()
+
+            Assert.Equal(2, oAnswerer.Texts.Count)
+            Dim oRows As DataTable = TestDb.Query("SELECT 取引条件, 取引条件名称 FROM 取引条件マスタ")
+            Assert.Equal(1, oRows.Rows.Count)
+            Assert.Equal({"01", "条件01改"}, {oRows.Rows(0)("取引条件"), oRows.Rows(0)("取引条件名称")})
+        End Using
+    End Sub
+
+    ''' <summary>A click as the mouse gives it to the grid, on a cell of a row.</summary>
+    Private Shared Sub ClickCell(ByVal poGrid As GrapeCity.Win.MultiRow.GcMultiRow, ByVal piRow As Integer, ByVal psCell As String)
+        Dim oInner As DataGridView = poGrid.Controls.OfType(Of DataGridView)().First()
+        Dim oRect As Rectangle = oInner.GetCellDisplayRectangle(oInner.Columns(psCell).Index, piRow, False)
+        For Each iMsg As Integer In {&H201, &H202}
+            Dim oArgs As Object() = {Message.Create(oInner.Handle, iMsg, New IntPtr(If(iMsg = &H201, 1, 0)), New IntPtr(((oRect.Y + oRect.Height \ 2) << 16) Or (oRect.X + oRect.Width \ 2)))}
+            GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(oInner, oArgs)
+        Next
+        Application.DoEvents()
+    End Sub
+
 End Class
