@@ -205,14 +205,6 @@ Public Class B10100Test
         End Using
     End Sub
 
-    ''' <summary>Tab as the message loop hands it to the focused control (the cell's editing box, else the grid).</summary>
-    Private Shared Sub PressTab(ByVal poGrid As GrapeCity.Win.MultiRow.GcMultiRow)
-        Dim oFocused As Control = If(poGrid.EditingControl, poGrid.Controls(0))
-        Dim oMsg As Message = Message.Create(oFocused.Handle, &H100, New IntPtr(Keys.Tab), IntPtr.Zero)
-        oFocused.PreProcessMessage(oMsg)
-        Application.DoEvents()
-    End Sub
-
     <Fact>
     Public Sub TanpinTabFromTheLastLinesQuantityStaysOnIt()
         SeedTanpinProducts()

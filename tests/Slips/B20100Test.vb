@@ -96,15 +96,6 @@ Public Class B20100Test
         Assert.Equal("HD0002", dt.Rows(0)("発注伝票番号").ToString)
     End Sub
 
-    ''' <summary>A left click as the window system hands it to a control (press and release), at a point of it.</summary>
-    Private Shared Sub ClickAt(ByVal poControl As Control, ByVal ptAt As Point)
-        For Each iMsg As Integer In {&H201, &H202}
-            Dim oArgs As Object() = {Message.Create(poControl.Handle, iMsg, New IntPtr(If(iMsg = &H201, 1, 0)), New IntPtr((ptAt.Y << 16) Or ptAt.X))}
-            GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(poControl, oArgs)
-        Next
-        Application.DoEvents()
-    End Sub
-
     ''' <summary>明細印刷 as the user presses it: the slips of the statement it opens (B20120, modal), which is closed.</summary>
     Private Shared Function StatementSlips(ByVal poForm As B20100.frmMain) As String()
         Dim strSlips As String() = Nothing

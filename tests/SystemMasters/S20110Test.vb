@@ -107,30 +107,29 @@ Public Class S20110Test
         Assert.Equal(3, oBus.Model.HinbetsuList.Count)
     End Sub
 
-    ''' <summary>A click as the mouse gives it to the grid, on a cell of a row.</summary>
-    Private Shared Sub ClickCell(ByVal poGrid As GrapeCity.Win.MultiRow.GcMultiRow, ByVal piRow As Integer, ByVal psCell As String)
-        Dim oInner As DataGridView = poGrid.Controls.OfType(Of DataGridView)().First()
-        Dim oRect As Rectangle = oInner.GetCellDisplayRectangle(oInner.Columns(psCell).Index, piRow, False)
-        Dim oArgs As New MouseEventArgs(MouseButtons.Left, 1, oRect.X + 5, oRect.Y + 5, 0)
-        For Each sHandler As String In {"OnMouseDown", "OnMouseUp"}
-            GetType(Control).GetMethod(sHandler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(oInner, {oArgs})
-        Next
-        Application.DoEvents()
+    ''' <summary>The two stores, a company and the retailer 丸越 with 品別番号 of piDigits digits (the screen's combo lists it).</summary>
+    Private Shared Sub FreshRetailer(ByVal piDigits As Integer)
+        FreshStores()
+        TestDb.Execute("INSERT INTO 企業情報マスタ (仕入企業ＧＬＮ, 仕入企業事業所ＧＬＮ, 仕入企業事業所コード) VALUES ('4900000009991', '4900000009992', '01')")
+        TestDb.Execute("INSERT INTO 百貨店企業マスタ (百貨店企業ＧＬＮ, 百貨店企業コード, 百貨店企業名, 品別番号桁数) VALUES (?, '01', '丸越', ?)", DEPT, piDigits)
     End Sub
+
+    ''' <summary>Shows the form and searches 丸越 over all its stores (全店ON, 検索); returns the list grid.</summary>
+    Private Shared Function SearchAllStores(ByVal poForm As S20110.frmMain) As GrapeCity.Win.MultiRow.GcMultiRow
+        poForm.Show()
+        DirectCast(poForm.Controls.Find("Cmb_Dept", True)(0), ComboBox).SelectedValue = DEPT
+        DirectCast(poForm.Controls.Find("Uco_TenpoList", True)(0), OBDATEC.UserControll.Uco_TenpoList).SetAllItemChecked(True)
+        DirectCast(poForm.Controls.Find("Btn_Search", True)(0), Button).PerformClick()
+        Application.DoEvents()
+        Return DirectCast(poForm.Controls.Find("Tbl_D_Hinbetsu", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
+    End Function
 
     <Fact>
     Public Sub NewRowLeftByAClickOnAnotherRowIsRefusedOnAListedKeyElseTakenAndSortedIntoPlace()
-        FreshStores()
-        TestDb.Execute("INSERT INTO 企業情報マスタ (仕入企業ＧＬＮ, 仕入企業事業所ＧＬＮ, 仕入企業事業所コード) VALUES ('4900000009991', '4900000009992', '01')")
-        TestDb.Execute("INSERT INTO 百貨店企業マスタ (百貨店企業ＧＬＮ, 百貨店企業コード, 百貨店企業名, 品別番号桁数) VALUES (?, '01', '丸越', 6)", DEPT)
+        FreshRetailer(6)
         TestDb.Execute("INSERT INTO 品別番号マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 売場名称) VALUES (?, '4900000000101', '123456', '婦人'), (?, '4900000000102', '222222', '紳士')", DEPT, DEPT)
         Using oForm As New S20110.frmMain, oAnswerer As New MessageBoxAnswerer("品別番号登録"), oPlain As New MessageBoxAnswerer(String.Empty)
-            oForm.Show()
-            DirectCast(oForm.Controls.Find("Cmb_Dept", True)(0), ComboBox).SelectedValue = DEPT
-            DirectCast(oForm.Controls.Find("Uco_TenpoList", True)(0), OBDATEC.UserControll.Uco_TenpoList).SetAllItemChecked(True)
-            DirectCast(oForm.Controls.Find("Btn_Search", True)(0), Button).PerformClick()
-            Application.DoEvents()
-            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = DirectCast(oForm.Controls.Find("Tbl_D_Hinbetsu", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = SearchAllStores(oForm)
             Assert.Equal(3, oGrid.Rows.Count)
 
             ' 本店 123456 typed into the entry row repeats a listed key: refused when left, the row stays the entry row.
@@ -167,17 +166,10 @@ Public Class S20110Test
     ''' </summary>
     <Fact>
     Public Sub NumberTypedIntoAStoresEmptyRowAboveItsNewRowStaysInThatRowAndBothSave()
-        FreshStores()
-        TestDb.Execute("INSERT INTO 企業情報マスタ (仕入企業ＧＬＮ, 仕入企業事業所ＧＬＮ, 仕入企業事業所コード) VALUES ('4900000009991', '4900000009992', '01')")
-        TestDb.Execute("INSERT INTO 百貨店企業マスタ (百貨店企業ＧＬＮ, 百貨店企業コード, 百貨店企業名, 品別番号桁数) VALUES (?, '01', '丸越', 3)", DEPT)
+        FreshRetailer(3)
         TestDb.Execute("INSERT INTO 品別番号マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 売場名称) VALUES (?, '4900000000101', '101', '婦人')", DEPT)
         Using oForm As New S20110.frmMain, oAnswerer As New MessageBoxAnswerer("品別番号登録"), oPlain As New MessageBoxAnswerer(String.Empty)
-            oForm.Show()
-            DirectCast(oForm.Controls.Find("Cmb_Dept", True)(0), ComboBox).SelectedValue = DEPT
-            DirectCast(oForm.Controls.Find("Uco_TenpoList", True)(0), OBDATEC.UserControll.Uco_TenpoList).SetAllItemChecked(True)
-            DirectCast(oForm.Controls.Find("Btn_Search", True)(0), Button).PerformClick()
-            Application.DoEvents()
-            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = DirectCast(oForm.Controls.Find("Tbl_D_Hinbetsu", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = SearchAllStores(oForm)
             Dim fRows As Func(Of String) = Function() String.Join("|", oGrid.Rows.Select(Function(r) r.Cells("Mrt_HinbetsuNo").Value & " " & r.Cells("Mrt_UribaNm").Value))
 
             ' 支店 102 紳士服 in the entry row, taken by a click on 支店's empty row, sorts in below that row.
@@ -192,9 +184,7 @@ Public Class S20110Test
             ' 104 typed into the empty row's 品別番号, then Tab.
             oGrid.BeginEdit(True)
             oGrid.EditingControl.Text = "104"
-            Dim oMsg As Message = Message.Create(oGrid.EditingControl.Handle, &H100, New IntPtr(Keys.Tab), IntPtr.Zero)
-            oGrid.EditingControl.PreProcessMessage(oMsg)
-            Application.DoEvents()
+            PressTab(oGrid)
             Assert.Equal("101 婦人|104 |102 紳士服| ", fRows())
             Assert.Equal("Mrt_UribaNm", oGrid.CurrentCell.Name)
 

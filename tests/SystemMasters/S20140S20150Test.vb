@@ -186,9 +186,7 @@ Public Class S20140S20150Test
             Dim oCombo As ComboBox = DirectCast(oGrid.EditingControl, ComboBox)
             oCombo.DroppedDown = True
             oCombo.SelectedIndex = 2
-            Dim oMsg As Message = Message.Create(oCombo.Handle, &H100, New IntPtr(Keys.Tab), IntPtr.Zero)
-            oCombo.PreProcessMessage(oMsg)
-            Application.DoEvents()
+            PressTab(oGrid)
 
             Assert.True(oCombo.IsDisposed)
             Assert.False(oCombo.DroppedDown)
@@ -232,17 +230,6 @@ Public Class S20140S20150Test
             Assert.Equal(1, oRows.Rows.Count)
             Assert.Equal({"01", "条件01改"}, {oRows.Rows(0)("取引条件"), oRows.Rows(0)("取引条件名称")})
         End Using
-    End Sub
-
-    ''' <summary>A click as the mouse gives it to the grid, on a cell of a row.</summary>
-    Private Shared Sub ClickCell(ByVal poGrid As GrapeCity.Win.MultiRow.GcMultiRow, ByVal piRow As Integer, ByVal psCell As String)
-        Dim oInner As DataGridView = poGrid.Controls.OfType(Of DataGridView)().First()
-        Dim oRect As Rectangle = oInner.GetCellDisplayRectangle(oInner.Columns(psCell).Index, piRow, False)
-        For Each iMsg As Integer In {&H201, &H202}
-            Dim oArgs As Object() = {Message.Create(oInner.Handle, iMsg, New IntPtr(If(iMsg = &H201, 1, 0)), New IntPtr(((oRect.Y + oRect.Height \ 2) << 16) Or (oRect.X + oRect.Width \ 2)))}
-            GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(oInner, oArgs)
-        Next
-        Application.DoEvents()
     End Sub
 
 End Class
