@@ -757,13 +757,13 @@ Public Class GcMultiRow
         Try
             mGrid.DataSource = Nothing
             mGrid.DataSource = mDataSource
+            For Each loGridRow As DataGridViewRow In mGrid.Rows
+                Dim loItem As DataRowView = TryCast(loGridRow.DataBoundItem, DataRowView)
+                If loItem IsNot Nothing AndAlso loKept.ContainsKey(loItem.Row) Then loKept(loItem.Row).Attach(loGridRow)
+            Next
         Finally
             mBuilding = False
         End Try
-        For Each loGridRow As DataGridViewRow In mGrid.Rows
-            Dim loItem As DataRowView = TryCast(loGridRow.DataBoundItem, DataRowView)
-            If loItem IsNot Nothing AndAlso loKept.ContainsKey(loItem.Row) Then loKept(loItem.Row).Attach(loGridRow)
-        Next
         AttachAllRows()
         If ptCurrent.Y >= 0 AndAlso ptCurrent.Y < mGrid.Rows.Count AndAlso ptCurrent.X >= 0 Then
             mReturning = True
@@ -783,6 +783,7 @@ Public Class GcMultiRow
         For Each loGridRow As DataGridViewRow In mGrid.Rows
             Dim loItem As DataRowView = TryCast(loGridRow.DataBoundItem, DataRowView)
             If loItem IsNot Nothing AndAlso loGridRow.Tag IsNot Nothing Then loKept(loItem.Row) = DirectCast(loGridRow.Tag, Row)
+            If loItem IsNot Nothing AndAlso loGridRow.Tag IsNot Nothing Then loKept(loItem.Row).KeepValues()
         Next
         Return loKept
     End Function

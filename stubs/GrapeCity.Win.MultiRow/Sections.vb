@@ -73,6 +73,7 @@ Public Class Row
 
     Private mGrid As GcMultiRow
     Private mGridRow As DataGridViewRow
+    Private mKeptValues As Object()
 
     Public Sub New()
     End Sub
@@ -88,15 +89,22 @@ Public Class Row
         Attach(poGridRow)
     End Sub
 
-    ''' <summary>DataGridView の行に付ける（連結し直したときは新しい行に付け替える）。セルの読み取り専用と隠した行を行に写す。</summary>
+    ''' <summary>DataGridView の行に付ける（連結し直したときは新しい行に付け替える）。セルの読み取り専用と隠した行、KeepValues で覚えた値を行に写す。</summary>
     Friend Sub Attach(ByVal poGridRow As DataGridViewRow)
         Dim lbHidden As Boolean = mGridRow IsNot Nothing AndAlso Not mGridRow.Visible
         mGridRow = poGridRow
         poGridRow.Tag = Me
         For Each loCell As Cell In Me.Cells
             If loCell.ReadOnly OrElse Not loCell.Enabled OrElse loCell.IsDisplayOnly Then loCell.ReadOnly = loCell.ReadOnly
+            If mKeptValues IsNot Nothing AndAlso Not GridRowCell(loCell).OwningColumn.IsDataBound Then GridRowCell(loCell).Value = mKeptValues(loCell.CellIndex)
         Next
+        mKeptValues = Nothing
         If lbHidden Then Me.Visible = False
+    End Sub
+
+    ''' <summary>データ列の無いセルの値（グリッドのセルにしか無い）を、連結し直す前に覚えておく</summary>
+    Friend Sub KeepValues()
+        mKeptValues = Me.Cells.Select(Function(c) If(GridRowCell(c).OwningColumn.IsDataBound, Nothing, GridRowCell(c).Value)).ToArray()
     End Sub
 
     Friend ReadOnly Property IsAttached() As Boolean

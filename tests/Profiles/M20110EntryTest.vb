@@ -55,4 +55,42 @@ Public Class M20110EntryTest
         Assert.Equal("01", oRows.Rows(0)(2))
     End Sub
 
+    ''' <summary>
+    ''' 原価 typed into a store row, the row left by a click on the other store row: both rows keep 仕入区分 (filled by the
+    ''' 取引条件 list, in no data column), and 確定 saves the typed 原価.
+    ''' </summary>
+    <Fact>
+    Public Sub CostTypedIntoAStoreRowIsSavedAfterTheRowIsLeft()
+        ProfileBusTest.PsSeed()
+        TestDb.Execute("INSERT INTO 百貨店企業マスタ (百貨店企業ＧＬＮ, 百貨店企業コード, 百貨店企業名) VALUES (?, '01', '丸越')", ProfileBusTest.DEPT)
+        TestDb.Execute("INSERT INTO 百貨店商品コードマスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 百貨店商品コード, 百貨店商品コード名称, 税区分) SELECT 百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 'H1', 'ブラウス', '1' FROM 品別番号マスタ")
+        TestDb.Execute("INSERT INTO 取引条件マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 取引条件, 取引条件名称, 仕入区分, 原価入力区分, 原価算出区分, 原価率) SELECT 百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 'T1', '買取', '01', '01', '1', 0 FROM 品別番号マスタ")
+        ProfileBusTest.PfRegister()
+        Using oForm As New OBDATEC.GV.M20110.frmMain
+            oForm.Show()
+            Find(Of ComboBox)(oForm, "Cmb_Depart").SelectedValue = ProfileBusTest.DEPT
+            Find(Of TextBox)(oForm, "Txt_Group").Text = "000001"
+            Find(Of Button)(oForm, "Btn_SearchCatalog").PerformClick()
+            Dim oCatalog As GcMultiRow = Find(Of GcMultiRow)(oForm, "Tbl_Catalog")
+            oCatalog.CurrentCell = oCatalog.Rows(0).Cells("Mrb_Sentaku")
+            Dim oInner As DataGridView = oCatalog.Controls.OfType(Of DataGridView)().First()
+            GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(oInner, {New DataGridViewCellEventArgs(oInner.CurrentCell.ColumnIndex, 0)})
+
+            Dim oProfile As GcMultiRow = Find(Of GcMultiRow)(oForm, "Tbl_Profile")
+            oProfile.Focus()
+            ClickCell(oProfile, 0, "Mrt_Genka")
+            oProfile.BeginEdit(True)
+            oProfile.EditingControl.Text = "550"
+            ClickCell(oProfile, 1, "Mrt_Genka")
+            Assert.Equal({"01 買取", "01 買取"}, oProfile.Rows.Select(Function(r) Convert.ToString(r.Cells("Mrt_SirKbn").Value)).ToArray())
+
+            Using oAnswerer As New MessageBoxAnswerer(oForm.Text, DialogResult.OK, DialogResult.OK), oPlain As New MessageBoxAnswerer(String.Empty)
+                Find(Of Button)(oForm, "Btn_Decision").PerformClick()
+                Assert.Empty(oPlain.Texts)
+                Assert.Equal({"rQ1001：確定処理を実行します。よろしいですか？", "rI1005：確定処理が終了しました。"}, oAnswerer.Texts.ToArray())
+            End Using
+        End Using
+        Assert.Equal({550D, 600D}, TestDb.Query("SELECT 店別原単価税抜 FROM 商品マスタ_プロファイル ORDER BY 百貨店店舗ＧＬＮ").Rows.Cast(Of DataRow).Select(Function(r) CDec(r(0))).ToArray())
+    End Sub
+
 End Class
