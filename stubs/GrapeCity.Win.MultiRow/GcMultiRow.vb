@@ -1262,6 +1262,13 @@ Friend Class MultiRowInnerGrid
         Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
+    ''' <summary>リストのセルの編集中にグリッドが受けたキーは、Mono がリストへ送ってからグリッドでも処理する：リストが受けるキー（Down・Up など）ではセルを移らない</summary>
+    Protected Overrides Function ProcessDataGridViewKey(ByVal e As KeyEventArgs) As Boolean
+        Dim loCombo As ComboBoxEditingControl = TryCast(Me.EditingControl, ComboBoxEditingControl)
+        If loCombo IsNot Nothing AndAlso loCombo.EditingControlWantsInputKey(e.KeyData, True) Then Return True
+        Return MyBase.ProcessDataGridViewKey(e)
+    End Function
+
     ''' <summary>
     ''' Tab / Shift+Tab：テンプレートが Tab で止めるセルへ、行の最後のセルからは次の行へ（GcMultiRow が移す。Mono は隣の列へ移す）。
     ''' 最後（最初）の止まるセルからは移らない（グリッドの MoveToNextCell / MoveToPreviousCell はコントロールの外へ出さない）

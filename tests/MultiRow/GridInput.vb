@@ -25,4 +25,12 @@ Friend Module GridInput
         Application.DoEvents()
     End Sub
 
+    ''' <summary>A key as the message loop hands it to the grid (it keeps the focus while a list cell is open).</summary>
+    Friend Sub PressKeyOnGrid(ByVal poGrid As GrapeCity.Win.MultiRow.GcMultiRow, ByVal peKey As Keys)
+        Dim oInner As DataGridView = poGrid.Controls.OfType(Of DataGridView)().First()
+        Dim oMsg As Message = Message.Create(oInner.Handle, &H100, New IntPtr(peKey), IntPtr.Zero)
+        If Not oInner.PreProcessMessage(oMsg) Then GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(oInner, {oMsg})
+        Application.DoEvents()
+    End Sub
+
 End Module

@@ -232,4 +232,30 @@ Public Class S20140S20150Test
         End Using
     End Sub
 
+    ''' <summary>
+    ''' In a saved row, Down in the 原価算出区分 list opened by F2 picks the next item and stays in the cell (the grid does not
+    ''' also go to the next row); Tab leaves it and 確定 saves the item.
+    ''' </summary>
+    <Fact>
+    Public Sub DownInASavedRowsListStaysInTheCell()
+        SeedSelection()
+        For Each sJoken As String In {"01", "02"}
+            TestDb.Execute("INSERT INTO 取引条件マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 取引条件, 取引条件名称, 仕入区分, 原価入力区分, 原価算出区分, 原価率) VALUES (?, ?, ?, ?, '条件', '01', '01', '1', 60)", DEPT, TENPO, HIN, sJoken)
+        Next
+        Using oForm As New S20150.frmMain, oAnswerer As New MessageBoxAnswerer("取引条件登録")
+            oForm.Show()
+            Search(oForm)
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = DirectCast(oForm.Controls.Find("Tbl_Torihikijk", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
+            ClickCell(oGrid, 0, "Tcl_Cmb_GenkaCalKbn")
+            PressKeyOnGrid(oGrid, Keys.F2)
+            PressKeyOnGrid(oGrid, Keys.Down)
+
+            Assert.Equal(0, oGrid.CurrentCell.RowIndex)
+            Assert.Equal("2 一位そのまま", oGrid.EditingControl.Text)
+            PressTab(oGrid)
+            DirectCast(oForm.Controls.Find("Btn_Decide", True)(0), Button).PerformClick()
+            Assert.Equal("2", TestDb.Query("SELECT 原価算出区分 FROM 取引条件マスタ WHERE 取引条件 = '01'").Rows(0)(0))
+        End Using
+    End Sub
+
 End Class
