@@ -1110,7 +1110,7 @@ Public Class GcMultiRow
     End Sub
 
     Private Sub mGrid_RowsRemoved(ByVal sender As Object, ByVal e As DataGridViewRowsRemovedEventArgs) Handles mGrid.RowsRemoved
-        If mBuilding Then Return
+        If mBuilding OrElse e.RowCount = 0 Then Return
         ' 行の削除（データの変更）の通知の中では新しい行を用意せず、グリッドの処理が終わってから用意する
         mAddingNew = True
         Try

@@ -378,6 +378,20 @@ Public Class B10100Test
         Assert.Equal({9D, 3D}, Lines("7700001").AsEnumerable().Select(Function(r) CDec(r("納品提案数量"))).ToArray())
     End Sub
 
+    <Fact>
+    Public Sub TanpinSlipOpenedForUpdateShowsItsSavedTotals()
+        SeedStore()
+        Dim oModel As B10100.ClsMainModel = NewModel(B10100.emSysInputMode.Regist, {"A1", 2D, 100D, 250D}, {"A2", 3D, 50D, 120D})
+        oModel.NouhinTeianNo = "7700001"
+        Save(oModel)
+
+        Using oForm As New B10100.frmMain("J", B10100.emSysInputMode.Update)
+            oForm.MainModel = New B10100.ClsMainModel With {.CompanyGln = DEPT, .NouhinTeianNo = "7700001", .Status = 1, .DTKbn = "J", .ZeikuKbn = "1", .Zeirtisu = "10"}
+            oForm.Show()
+            Assert.Equal({"5", "350", "860"}, {"Txt_SuryoTotal", "Txt_genkaTotal", "Txt_TeianTotal"}.Select(Function(s) Find(Of TextBox)(oForm, s).Text).ToArray())
+        End Using
+    End Sub
+
     Private Shared Function Check(ByVal poModel As B10100.ClsMainModel, ByVal piMode As Integer) As B10100.ClsMainModel
         Dim oBus As New B10100.clsCheckBus(poModel, piMode)
         oBus.CsActionBus()
