@@ -9,7 +9,7 @@ Partial Class dsDao
         ''' </summary>
         ''' <remarks>数量は GetOverZeroColumns で登録前に調べる</remarks>
         Public Function GetNoNullColumns() As List(Of Global.System.Data.DataColumn) Implements OBDATEC.FW.CommonProc.IDtNullCheckable.GetNoNullColumns
-            Return New List(Of Global.System.Data.DataColumn) From {Me.百貨店商品コードColumn}
+            Return New List(Of Global.System.Data.DataColumn) From {Me.百貨店商品コードColumn, Me.取引条件コードColumn, Me.原単価Column}
         End Function
 
         ''' <summary>

@@ -412,7 +412,7 @@ Partial Public Class dsDao
         
         '''<summary>必須入力の列</summary>
         Public Function GetNoNullColumns() As Global.System.Collections.Generic.List(Of Global.System.Data.DataColumn) Implements OBDATEC.FW.CommonProc.IDtNullCheckable.GetNoNullColumns
-            Return New Global.System.Collections.Generic.List(Of Global.System.Data.DataColumn)(New Global.System.Data.DataColumn() {Me.column百貨店店舗ＧＬＮ, Me.column品別番号})
+            Return New Global.System.Collections.Generic.List(Of Global.System.Data.DataColumn)(New Global.System.Data.DataColumn() {Me.column百貨店店舗ＧＬＮ})
         End Function
         
         '''<summary>画面が行の検証の間 False にする（保持のみ。行の検証は一意の組合せの重複を rE1046 で知らせる）</summary>

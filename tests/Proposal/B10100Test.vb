@@ -293,6 +293,29 @@ Public Class B10100Test
         Assert.Equal({"100001"}, TestDb.Query("SELECT 百貨店商品コード FROM 実績明細").AsEnumerable().Select(Function(r) CStr(r(0))).ToArray())
     End Sub
 
+    ''' <summary>ダラー: a line without 取引条件 (原単価 stays locked and empty) answers rE1016 when left and when the grid is left for 登録.</summary>
+    <Fact>
+    Public Sub DollarLineWithoutTradeTermIsRefusedWhenLeftAndWhenTheGridIsLeftForRegister()
+        SeedStore()
+        Using oForm As B10100.frmMain = NewSlipScreen("D"), oAnswerer As New MessageBoxAnswerer(oForm.Text)
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = Find(Of GrapeCity.Win.MultiRow.GcMultiRow)(oForm, "MlcR_Denpyou")
+            oGrid.Focus()
+            oGrid.CurrentCell = oGrid.Rows(0).Cells("Tcl_Cmb_HSyohin")
+            oGrid.Rows(0).Cells("Tcl_Cmb_HSyohin").Value = "A1"
+            oGrid.Rows(0).Cells("txtKataban").Value = "KT-1"
+            oGrid.Rows(0).Cells("Txt_MlcR_Suryo").Value = 2
+            oGrid.Rows(0).Cells("Txt_MlcR_Baitanka").Value = 250
+            oGrid.CurrentCell = oGrid.Rows(0).Cells("Txt_MlcR_Baitanka")
+            PressTab(oGrid)
+            Assert.StartsWith("rE1016", oAnswerer.Texts.Single())
+
+            ' Leaving the grid for 登録 answers it again, and the focus stays on the line.
+            Assert.False(Find(Of Button)(oForm, "Btn_Touroku").Focus())
+            Assert.Equal(2, oAnswerer.Texts.Count)
+            Assert.All(oAnswerer.Texts, Sub(s) Assert.StartsWith("rE1016", s))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub CloseButtonLiesClearAtTheBottomLeftAndClosesTheScreen()
         Seed()

@@ -198,4 +198,28 @@ Public Class S20110Test
         Assert.Equal("4900000000101 101 婦人|4900000000102 102 紳士服|4900000000102 104 ", String.Join("|", TestDb.Query("SELECT 百貨店店舗ＧＬＮ, 品別番号, 売場名称 FROM 品別番号マスタ ORDER BY 百貨店店舗ＧＬＮ, 品別番号").Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1) & " " & r(2))))
     End Sub
 
+    ''' <summary>全店: a store's empty row clicked into and left (by a click, by 確定) answers nothing; a change in another row is saved.</summary>
+    <Fact>
+    Public Sub EmptyStoreRowClickedIntoAndLeftAnswersNothingAndAChangeInAnotherRowSaves()
+        FreshRetailer(3)
+        TestDb.Execute("INSERT INTO 品別番号マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 売場名称) VALUES (?, '4900000000101', '101', '婦人')", DEPT)
+        Using oForm As New S20110.frmMain, oAnswerer As New MessageBoxAnswerer("品別番号登録"), oPlain As New MessageBoxAnswerer(String.Empty)
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = SearchAllStores(oForm)
+            oGrid.Focus()
+            ClickCell(oGrid, 1, "Mrt_HinbetsuNo")
+            ClickCell(oGrid, 0, "Mrt_UribaNm")
+            Assert.Empty(oAnswerer.Texts)
+
+            oGrid.BeginEdit(True)
+            oGrid.EditingControl.Text = "婦人服"
+            PressTab(oGrid)
+            Assert.Equal(1, oGrid.CurrentCell.RowIndex)
+            DirectCast(oForm.Controls.Find("Btn_Decide", True)(0), Button).PerformClick()
+            Application.DoEvents()
+            Assert.Equal({"rQ1001：確定処理を実行します。よろしいですか？"}, oAnswerer.Texts.ToArray())
+            Assert.Equal({"rI1005：確定処理が終了しました。"}, oPlain.Texts.ToArray())
+        End Using
+        Assert.Equal("4900000000101 101 婦人服", String.Join("|", TestDb.Query("SELECT 百貨店店舗ＧＬＮ, 品別番号, 売場名称 FROM 品別番号マスタ").Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1) & " " & r(2))))
+    End Sub
+
 End Class

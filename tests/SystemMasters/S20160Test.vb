@@ -77,4 +77,35 @@ Public Class S20160Test
         Assert.Equal(3, oBus.Model.NouhinbasyoList.Count)
     End Sub
 
+    ''' <summary>A new row with only 販売場所名称 answers rE1016 when left (Tab from its last cell), and Esc drops it.</summary>
+    <Fact>
+    Public Sub NewRowWithoutACodeAnswersRequiredEntryWhenLeftAndEscDropsIt()
+        TestDb.Fresh()
+        TestDb.Execute("INSERT INTO 企業情報マスタ (仕入企業ＧＬＮ, 仕入企業事業所ＧＬＮ, 仕入企業事業所コード) VALUES ('4900000009991', '4900000009992', '01')")
+        TestDb.Execute("INSERT INTO 百貨店企業マスタ (百貨店企業ＧＬＮ, 百貨店企業コード, 百貨店企業名, 販売場所コード桁数) VALUES (?, '01', '丸越', 3)", DEPT)
+        TestDb.Execute("INSERT INTO 販売場所マスタ (百貨店企業ＧＬＮ, 販売場所コード, 販売場所名称) VALUES (?, '001', '婦人')", DEPT)
+        Using oForm As New S20160.frmMain, oAnswerer As New MessageBoxAnswerer("販売場所登録"), oPlain As New MessageBoxAnswerer(String.Empty)
+            oForm.Show()
+            DirectCast(oForm.Controls.Find("Cmb_Dept", True)(0), ComboBox).SelectedValue = DEPT
+            DirectCast(oForm.Controls.Find("Btn_Search", True)(0), Button).PerformClick()
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = DirectCast(oForm.Controls.Find("Tbl_Hanbaibasho", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
+            Assert.Equal(2, oGrid.Rows.Count)
+
+            oGrid.Focus()
+            oGrid.CurrentCell = oGrid.Rows(1).Cells("Mrt_HanbaibashoNM")
+            oGrid.BeginEdit(True)
+            oGrid.EditingControl.Text = "紳士"
+            PressTab(oGrid)
+            Assert.StartsWith("rE1016", oAnswerer.Texts.Concat(oPlain.Texts).Single())
+
+            Dim oFocused As Control = If(oGrid.EditingControl, oGrid.Controls(0))
+            oFocused.PreProcessMessage(Message.Create(oFocused.Handle, &H100, New IntPtr(Keys.Escape), IntPtr.Zero))
+            oGrid.CurrentCell = oGrid.Rows(0).Cells("Mrt_HanbaibashoNM")
+            Application.DoEvents()
+            Assert.Single(oAnswerer.Texts.Concat(oPlain.Texts))
+            Assert.Equal(2, oGrid.Rows.Count)
+            Assert.True(oGrid.Rows(1).IsNewRow)
+        End Using
+    End Sub
+
 End Class

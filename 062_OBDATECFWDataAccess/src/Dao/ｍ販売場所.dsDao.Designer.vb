@@ -35,6 +35,7 @@ Namespace Dao.ｍ販売場所
         <Global.System.Serializable()> _
         Partial Public Class 販売場所マスタDataTable
             Inherits Global.System.Data.TypedTableBase(Of 販売場所マスタRow)
+            Implements OBDATEC.FW.CommonProc.IDtNullCheckable
 
             Private column選択 As Global.System.Data.DataColumn
             Private column百貨店企業ＧＬＮ As Global.System.Data.DataColumn
@@ -132,6 +133,11 @@ Namespace Dao.ｍ販売場所
 
             Protected Overrides Function GetRowType() As Global.System.Type
                 Return GetType(販売場所マスタRow)
+            End Function
+
+            '''<summary>必須入力の列</summary>
+            Public Function GetNoNullColumns() As Global.System.Collections.Generic.List(Of Global.System.Data.DataColumn) Implements OBDATEC.FW.CommonProc.IDtNullCheckable.GetNoNullColumns
+                Return New Global.System.Collections.Generic.List(Of Global.System.Data.DataColumn)(New Global.System.Data.DataColumn() {Me.column販売場所コード})
             End Function
         End Class
 
