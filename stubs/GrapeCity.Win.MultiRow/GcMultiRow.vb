@@ -1215,10 +1215,14 @@ Friend Class MultiRowInnerGrid
         End Try
     End Function
 
-    ''' <summary>行を除いたら、現在セルの位置を現在セルの今の行に合わせる（Mono は除いた行より下の現在セルの位置をずらさない）</summary>
+    ''' <summary>
+    ''' 行を除いたら、現在セルの位置と連結の現在位置を現在セルの今の行に合わせる（Mono は除いた行より下の現在セルの位置をずらさず、
+    ''' 連結の現在位置は除く前の行番号で置くので、別のデータ行（末尾の新しい行など）を指したままになる）
+    ''' </summary>
     Protected Overrides Sub OnRowsRemoved(ByVal e As DataGridViewRowsRemovedEventArgs)
         If Me.CurrentCell IsNot Nothing AndAlso Me.CurrentCell.RowIndex >= 0 AndAlso Me.CurrentCell.RowIndex <> Me.CurrentCellAddress.Y Then
             GetType(DataGridView).GetField("currentCellAddress", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(Me, New Point(Me.CurrentCell.ColumnIndex, Me.CurrentCell.RowIndex))
+            If Me.DataSource IsNot Nothing Then GetType(CurrencyManager).GetField("listposition", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(Me.BindingContext(Me.DataSource, Me.DataMember), Me.CurrentCell.RowIndex)
         End If
         MyBase.OnRowsRemoved(e)
     End Sub

@@ -232,4 +232,35 @@ Public Class S20140S20150Test
         End Using
     End Sub
 
+    ''' <summary>
+    ''' 削除 of the upper of two new rows, then a click on the grid moves there: the binding stood on the empty new row at the end,
+    ''' whose refused commit came back again and again until the stack overflowed. 確定 saves the kept row.
+    ''' </summary>
+    <Fact>
+    Public Sub ClickAfterDeletingTheUpperOfTwoNewRowsGoesOnAndDecideSavesTheLower()
+        SeedSelection()
+        Using oForm As New S20150.frmMain, oAnswerer As New MessageBoxAnswerer("取引条件登録")
+            oForm.Show()
+            Search(oForm)
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = DirectCast(oForm.Controls.Find("Tbl_Torihikijk", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
+            oGrid.Focus()
+            For Each sCode As String In {"07", "08"}
+                For Each oInput As String() In {({"Mrt_TorihikiJokenCd", sCode}), ({"Mrt_TorihikiJokenNm", "条件" & sCode}), ({"Mrt_Genkaritsu", "65"}), ({"Tcl_Cmb_GenkaCalKbn", ""})}
+                    ClickCell(oGrid, oGrid.Rows.Count - 1, oInput(0))
+                    oGrid.BeginEdit(True)
+                    oGrid.EditingControl.Text = oInput(1)
+                Next
+                PressTab(oGrid)
+            Next
+            ClickCell(oGrid, 0, "Mrc_Sentaku")
+            DirectCast(oForm.Controls.Find("Btn_Delete", True)(0), Button).PerformClick()
+            ClickCell(oGrid, 0, "Mrt_TorihikiJokenNm")
+            DirectCast(oForm.Controls.Find("Btn_Decide", True)(0), Button).PerformClick()
+
+            Assert.Equal(2, oAnswerer.Texts.Count)
+            Dim oRows As DataTable = TestDb.Query("SELECT 取引条件 FROM 取引条件マスタ")
+            Assert.Equal({"08"}, oRows.Rows.Cast(Of DataRow)().Select(Function(r) r("取引条件")))
+        End Using
+    End Sub
+
 End Class
