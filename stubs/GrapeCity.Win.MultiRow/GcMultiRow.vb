@@ -1217,6 +1217,33 @@ Friend Class MultiRowInnerGrid
     End Function
 
     ''' <summary>
+    ''' Mono の EndEdit は値を確定できない（型に合わないなど）ときも連結の現在の編集を終える（新しい行をデータに加える）：加えられ
+    ''' なかったら（空の新しい行など）確定できなかった行として知らせ、確定できなかったときの Mono のようにセルの編集を続ける
+    ''' </summary>
+    Private Sub EditNotCommitted(ByVal poError As DataException)
+        Owner.RaiseCommitError(poError, Me.CurrentCellAddress)
+        If Me.EditingControl IsNot Nothing Then Me.EditingControl.Focus()
+    End Sub
+
+    ''' <summary>セルの編集を終える。終えられなかったら False（EditNotCommitted）</summary>
+    Friend Shadows Function EndEdit() As Boolean
+        Try
+            Return MyBase.EndEdit()
+        Catch ex As DataException
+            EditNotCommitted(ex)
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>グリッドを離れるとき：セルの編集を終えられなかったら、そのままにする（GcMultiRow の検証が終え直して知らせる）</summary>
+    Protected Overrides Sub OnLeave(ByVal e As EventArgs)
+        Try
+            MyBase.OnLeave(e)
+        Catch ex As DataException
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' 行を除いたら、現在セルの位置と連結の現在位置を現在セルの今の行に合わせる（Mono は除いた行より下の現在セルの位置をずらさず、
     ''' 連結の現在位置は除く前の行番号で置くので、別のデータ行（末尾の新しい行など）を指したままになる）
     ''' </summary>
@@ -1237,7 +1264,11 @@ Friend Class MultiRowInnerGrid
         mPressedCell = If(loHit.Type = DataGridViewHitTestType.Cell, New Point(loHit.ColumnIndex, loHit.RowIndex), New Point(-1, -1))
         If mPressedCell.X >= 0 Then mPressedAt = Me.GetCellDisplayRectangle(mPressedCell.X, mPressedCell.Y, False).Location
         Dim liOffset As Integer = Me.HorizontalScrollingOffset
-        MyBase.OnMouseDown(e)
+        Try
+            MyBase.OnMouseDown(e)
+        Catch ex As DataException
+            EditNotCommitted(ex)
+        End Try
         ' 見えているセルを押したら横にはスクロールしない（Mono は押して移った現在セルまで、見えない列の幅も数えて送る）
         If mPressedCell.X >= 0 AndAlso Me.HorizontalScrollingOffset <> liOffset Then ScrollHorizontallyTo(liOffset)
     End Sub
@@ -1271,7 +1302,12 @@ Friend Class MultiRowInnerGrid
     Protected Overrides Function ProcessDataGridViewKey(ByVal e As KeyEventArgs) As Boolean
         Dim loCombo As ComboBoxEditingControl = TryCast(Me.EditingControl, ComboBoxEditingControl)
         If loCombo IsNot Nothing AndAlso loCombo.EditingControlWantsInputKey(e.KeyData, True) Then Return True
-        Return MyBase.ProcessDataGridViewKey(e)
+        Try
+            Return MyBase.ProcessDataGridViewKey(e)
+        Catch ex As DataException
+            EditNotCommitted(ex)
+            Return True
+        End Try
     End Function
 
     ''' <summary>

@@ -289,4 +289,29 @@ Public Class S20140S20150Test
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Text 原価率 can't take, typed into the new row, then Tab: the grid stays in the cell and says why (the commit of the empty
+    ''' new row that followed killed the program); a number typed then goes on.
+    ''' </summary>
+    <Fact>
+    Public Sub TabFromTextTheRateCannotTakeInTheNewRowStaysInTheCell()
+        SeedSelection()
+        Using oForm As New S20150.frmMain, oAnswerer As New MessageBoxAnswerer("取引条件登録")
+            oForm.Show()
+            Search(oForm)
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = DirectCast(oForm.Controls.Find("Tbl_Torihikijk", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
+            ClickCell(oGrid, 0, "Mrt_Genkaritsu")
+            oGrid.BeginEdit(True)
+            oGrid.EditingControl.Text = "abc"
+            PressTab(oGrid)
+
+            Assert.Single(oAnswerer.Texts)
+            Assert.Equal({0, "Mrt_Genkaritsu"}, {oGrid.CurrentCell.RowIndex, oGrid.CurrentCell.Name})
+            Assert.True(oGrid.Rows(0).IsNewRow)
+            oGrid.EditingControl.Text = "65"
+            PressTab(oGrid)
+            Assert.Equal("Tcl_Cmb_GenkaCalKbn", oGrid.CurrentCell.Name)
+        End Using
+    End Sub
+
 End Class
