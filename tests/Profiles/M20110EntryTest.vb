@@ -12,26 +12,35 @@ Public Class M20110EntryTest
         Return DirectCast(poForm.Controls.Find(psName, True)(0), T)
     End Function
 
-    <Fact>
-    Public Sub ChosenStylesProfilesAreShownWithTheirListsAndAChangeIsSaved()
+    ''' <summary>The registered style's profiles at the retailer's stores, with codes H1 / H2 and 取引条件 T1 in their lists.</summary>
+    Private Shared Sub SeedChosenStyle()
         ProfileBusTest.PsSeed()
         TestDb.Execute("INSERT INTO 百貨店企業マスタ (百貨店企業ＧＬＮ, 百貨店企業コード, 百貨店企業名) VALUES (?, '01', '丸越')", ProfileBusTest.DEPT)
         TestDb.Execute("INSERT INTO 百貨店商品コードマスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 百貨店商品コード, 百貨店商品コード名称, 税区分) SELECT 百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 'H1', 'ブラウス', '1' FROM 品別番号マスタ UNION ALL SELECT 百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 'H2', 'シャツ', '1' FROM 品別番号マスタ")
         TestDb.Execute("INSERT INTO 取引条件マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 取引条件, 取引条件名称, 仕入区分, 原価入力区分, 原価算出区分, 原価率) SELECT 百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 'T1', '買取', '01', '01', '1', 0 FROM 品別番号マスタ")
         ProfileBusTest.PfRegister()
+    End Sub
+
+    ''' <summary>Shows the screen, searches group 000001 and chooses the style; returns the profile grid.</summary>
+    Private Shared Function ChooseStyle(ByVal poForm As Form) As GcMultiRow
+        poForm.Show()
+        Find(Of ComboBox)(poForm, "Cmb_Depart").SelectedValue = ProfileBusTest.DEPT
+        Find(Of TextBox)(poForm, "Txt_Group").Text = "000001"
+        Find(Of Button)(poForm, "Btn_SearchCatalog").PerformClick()
+
+        ' 選択 clicked on the style's row
+        Dim oCatalog As GcMultiRow = Find(Of GcMultiRow)(poForm, "Tbl_Catalog")
+        oCatalog.CurrentCell = oCatalog.Rows(0).Cells("Mrb_Sentaku")
+        Dim oInner As DataGridView = oCatalog.Controls.OfType(Of DataGridView)().First()
+        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(oInner, {New DataGridViewCellEventArgs(oInner.CurrentCell.ColumnIndex, 0)})
+        Return Find(Of GcMultiRow)(poForm, "Tbl_Profile")
+    End Function
+
+    <Fact>
+    Public Sub ChosenStylesProfilesAreShownWithTheirListsAndAChangeIsSaved()
+        SeedChosenStyle()
         Using oForm As New OBDATEC.GV.M20110.frmMain
-            oForm.Show()
-            Find(Of ComboBox)(oForm, "Cmb_Depart").SelectedValue = ProfileBusTest.DEPT
-            Find(Of TextBox)(oForm, "Txt_Group").Text = "000001"
-            Find(Of Button)(oForm, "Btn_SearchCatalog").PerformClick()
-
-            ' 選択 clicked on the style's row
-            Dim oCatalog As GcMultiRow = Find(Of GcMultiRow)(oForm, "Tbl_Catalog")
-            oCatalog.CurrentCell = oCatalog.Rows(0).Cells("Mrb_Sentaku")
-            Dim oInner As DataGridView = oCatalog.Controls.OfType(Of DataGridView)().First()
-            GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(oInner, {New DataGridViewCellEventArgs(oInner.CurrentCell.ColumnIndex, 0)})
-
-            Dim oProfile As GcMultiRow = Find(Of GcMultiRow)(oForm, "Tbl_Profile")
+            Dim oProfile As GcMultiRow = ChooseStyle(oForm)
             Assert.Equal(2, oProfile.Rows.Count)
             Dim oRow As Row = oProfile.Rows(0)
             Assert.Equal("101", oRow.Cells("Mrl_TenpoCd").Value)
@@ -61,22 +70,9 @@ Public Class M20110EntryTest
     ''' </summary>
     <Fact>
     Public Sub CostTypedIntoAStoreRowIsSavedAfterTheRowIsLeft()
-        ProfileBusTest.PsSeed()
-        TestDb.Execute("INSERT INTO 百貨店企業マスタ (百貨店企業ＧＬＮ, 百貨店企業コード, 百貨店企業名) VALUES (?, '01', '丸越')", ProfileBusTest.DEPT)
-        TestDb.Execute("INSERT INTO 百貨店商品コードマスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 百貨店商品コード, 百貨店商品コード名称, 税区分) SELECT 百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 'H1', 'ブラウス', '1' FROM 品別番号マスタ")
-        TestDb.Execute("INSERT INTO 取引条件マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 取引条件, 取引条件名称, 仕入区分, 原価入力区分, 原価算出区分, 原価率) SELECT 百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 'T1', '買取', '01', '01', '1', 0 FROM 品別番号マスタ")
-        ProfileBusTest.PfRegister()
+        SeedChosenStyle()
         Using oForm As New OBDATEC.GV.M20110.frmMain
-            oForm.Show()
-            Find(Of ComboBox)(oForm, "Cmb_Depart").SelectedValue = ProfileBusTest.DEPT
-            Find(Of TextBox)(oForm, "Txt_Group").Text = "000001"
-            Find(Of Button)(oForm, "Btn_SearchCatalog").PerformClick()
-            Dim oCatalog As GcMultiRow = Find(Of GcMultiRow)(oForm, "Tbl_Catalog")
-            oCatalog.CurrentCell = oCatalog.Rows(0).Cells("Mrb_Sentaku")
-            Dim oInner As DataGridView = oCatalog.Controls.OfType(Of DataGridView)().First()
-            GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(oInner, {New DataGridViewCellEventArgs(oInner.CurrentCell.ColumnIndex, 0)})
-
-            Dim oProfile As GcMultiRow = Find(Of GcMultiRow)(oForm, "Tbl_Profile")
+            Dim oProfile As GcMultiRow = ChooseStyle(oForm)
             oProfile.Focus()
             ClickCell(oProfile, 0, "Mrt_Genka")
             oProfile.BeginEdit(True)

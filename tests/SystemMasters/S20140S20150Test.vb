@@ -110,9 +110,7 @@ Public Class S20140S20150Test
         SeedSelection()
         TestDb.Execute("INSERT INTO 百貨店商品コードマスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 百貨店商品コード, 百貨店商品コード名称, 税区分) VALUES (?, ?, ?, '100001', 'ブラウス', '1')", DEPT, TENPO, HIN)
         Using oForm As New S20140.frmMain, oAnswerer As New MessageBoxAnswerer("百貨店商品コード登録")
-            oForm.Show()
-            Search(oForm)
-            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = DirectCast(oForm.Controls.Find("Tbl_HSyohin", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = Search(oForm, "Tbl_HSyohin")
             Assert.True(oGrid.Rows(1).IsNewRow)
 
             ' the listed code typed into the new row, then 確定, then a click on the listed row
@@ -136,9 +134,7 @@ Public Class S20140S20150Test
         SeedSelection()
         TestDb.Execute("INSERT INTO 取引条件マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 取引条件, 取引条件名称, 仕入区分, 原価率) VALUES (?, ?, ?, '01', '条件01', '1', 60)", DEPT, TENPO, HIN)
         Using oForm As New S20150.frmMain, oAnswerer As New MessageBoxAnswerer("取引条件登録")
-            oForm.Show()
-            Search(oForm)
-            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = DirectCast(oForm.Controls.Find("Tbl_Torihikijk", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = Search(oForm, "Tbl_Torihikijk")
             oGrid.CurrentCell = oGrid.Rows(1).Cells("Mrt_TorihikiJokenCd")
             oGrid.BeginEdit(True)
             oGrid.EditingControl.Text = "01"
@@ -159,12 +155,15 @@ Public Class S20140S20150Test
         TestDb.Execute("INSERT INTO 品別番号マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 売場名称) VALUES (?, ?, ?, '婦人')", DEPT, TENPO, HIN)
     End Sub
 
-    Private Shared Sub Search(ByVal poForm As Form)
+    ''' <summary>Shows the screen, searches the selection and returns the screen's grid.</summary>
+    Private Shared Function Search(ByVal poForm As Form, ByVal psGrid As String) As GrapeCity.Win.MultiRow.GcMultiRow
+        poForm.Show()
         DirectCast(poForm.Controls.Find("Cmb_Dept", True)(0), ComboBox).SelectedValue = DEPT
         DirectCast(poForm.Controls.Find("Cmb_Tenpo", True)(0), ComboBox).SelectedValue = TENPO
         DirectCast(poForm.Controls.Find("Cmb_Hinbetsu", True)(0), ComboBox).SelectedValue = HIN
         DirectCast(poForm.Controls.Find("Btn_Search", True)(0), Button).PerformClick()
-    End Sub
+        Return DirectCast(poForm.Controls.Find(psGrid, True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
+    End Function
 
     ''' <summary>
     ''' Tab from the new row's 税区分 with its list dropped down (as a double-click opens it) commits the row with the chosen
@@ -174,9 +173,7 @@ Public Class S20140S20150Test
     Public Sub TabWithTheTaxListOpenCommitsTheRow()
         SeedSelection()
         Using oForm As New S20140.frmMain, oAnswerer As New MessageBoxAnswerer("百貨店商品コード登録")
-            oForm.Show()
-            Search(oForm)
-            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = DirectCast(oForm.Controls.Find("Tbl_HSyohin", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = Search(oForm, "Tbl_HSyohin")
             oGrid.Focus()
             For Each oInput As String() In {({"Mrt_ShohinCd", "100001"}), ({"Mrt_ShohinCdNm", "ブラウス"}), ({"Tcl_Cmb_TaxKbn", ""})}
                 oGrid.CurrentCell = oGrid.Rows(0).Cells(oInput(0))
@@ -206,9 +203,7 @@ Public Class S20140S20150Test
         SeedSelection()
         TestDb.Execute("INSERT INTO 取引条件マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 取引条件, 取引条件名称, 仕入区分, 原価率) VALUES (?, ?, ?, '01', '条件01', '1', 60)", DEPT, TENPO, HIN)
         Using oForm As New S20150.frmMain, oAnswerer As New MessageBoxAnswerer("取引条件登録")
-            oForm.Show()
-            Search(oForm)
-            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = DirectCast(oForm.Controls.Find("Tbl_Torihikijk", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = Search(oForm, "Tbl_Torihikijk")
             oGrid.Focus()
             For Each oInput As String() In {({"Mrt_TorihikiJokenCd", "09"}), ({"Mrt_TorihikiJokenNm", "条件09"}), ({"Mrt_Genkaritsu", "65"})}
                 oGrid.CurrentCell = oGrid.Rows(1).Cells(oInput(0))
@@ -243,9 +238,7 @@ Public Class S20140S20150Test
             TestDb.Execute("INSERT INTO 取引条件マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 取引条件, 取引条件名称, 仕入区分, 原価入力区分, 原価算出区分, 原価率) VALUES (?, ?, ?, ?, '条件', '01', '01', '1', 60)", DEPT, TENPO, HIN, sJoken)
         Next
         Using oForm As New S20150.frmMain, oAnswerer As New MessageBoxAnswerer("取引条件登録")
-            oForm.Show()
-            Search(oForm)
-            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = DirectCast(oForm.Controls.Find("Tbl_Torihikijk", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = Search(oForm, "Tbl_Torihikijk")
             ClickCell(oGrid, 0, "Tcl_Cmb_GenkaCalKbn")
             PressKeyOnGrid(oGrid, Keys.F2)
             PressKeyOnGrid(oGrid, Keys.Down)
@@ -266,9 +259,7 @@ Public Class S20140S20150Test
     Public Sub ClickAfterDeletingTheUpperOfTwoNewRowsGoesOnAndDecideSavesTheLower()
         SeedSelection()
         Using oForm As New S20150.frmMain, oAnswerer As New MessageBoxAnswerer("取引条件登録")
-            oForm.Show()
-            Search(oForm)
-            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = DirectCast(oForm.Controls.Find("Tbl_Torihikijk", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = Search(oForm, "Tbl_Torihikijk")
             oGrid.Focus()
             For Each sCode As String In {"07", "08"}
                 For Each oInput As String() In {({"Mrt_TorihikiJokenCd", sCode}), ({"Mrt_TorihikiJokenNm", "条件" & sCode}), ({"Mrt_Genkaritsu", "65"}), ({"Tcl_Cmb_GenkaCalKbn", ""})}
@@ -297,9 +288,7 @@ Public Class S20140S20150Test
     Public Sub TabFromTextTheRateCannotTakeInTheNewRowStaysInTheCell()
         SeedSelection()
         Using oForm As New S20150.frmMain, oAnswerer As New MessageBoxAnswerer("取引条件登録")
-            oForm.Show()
-            Search(oForm)
-            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = DirectCast(oForm.Controls.Find("Tbl_Torihikijk", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = Search(oForm, "Tbl_Torihikijk")
             ClickCell(oGrid, 0, "Mrt_Genkaritsu")
             oGrid.BeginEdit(True)
             oGrid.EditingControl.Text = "abc"
