@@ -782,8 +782,10 @@ Public Class GcMultiRow
         Dim loKept As New Dictionary(Of DataRow, Row)
         For Each loGridRow As DataGridViewRow In mGrid.Rows
             Dim loItem As DataRowView = TryCast(loGridRow.DataBoundItem, DataRowView)
-            If loItem IsNot Nothing AndAlso loGridRow.Tag IsNot Nothing Then loKept(loItem.Row) = DirectCast(loGridRow.Tag, Row)
-            If loItem IsNot Nothing AndAlso loGridRow.Tag IsNot Nothing Then loKept(loItem.Row).KeepValues()
+            If loItem IsNot Nothing AndAlso loGridRow.Tag IsNot Nothing Then
+                loKept(loItem.Row) = DirectCast(loGridRow.Tag, Row)
+                loKept(loItem.Row).KeepValues()
+            End If
         Next
         Return loKept
     End Function
