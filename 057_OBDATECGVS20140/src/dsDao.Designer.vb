@@ -348,7 +348,7 @@ Partial Public Class dsDao
         
         '''<summary>必須入力の列</summary>
         Public Function GetNoNullColumns() As Global.System.Collections.Generic.List(Of Global.System.Data.DataColumn) Implements OBDATEC.FW.CommonProc.IDtNullCheckable.GetNoNullColumns
-            Return New Global.System.Collections.Generic.List(Of Global.System.Data.DataColumn)(New Global.System.Data.DataColumn() {Me.column百貨店商品コード})
+            Return New Global.System.Collections.Generic.List(Of Global.System.Data.DataColumn)(New Global.System.Data.DataColumn() {Me.column百貨店商品コード, Me.column税区分})
         End Function
         
     End Class

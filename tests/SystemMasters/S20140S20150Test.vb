@@ -113,10 +113,13 @@ Public Class S20140S20150Test
             Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = Search(oForm, "Tbl_HSyohin")
             Assert.True(oGrid.Rows(1).IsNewRow)
 
-            ' the listed code typed into the new row, then 確定, then a click on the listed row
+            ' the listed code typed into the new row (and a 税区分 chosen), then 確定, then a click on the listed row
             oGrid.CurrentCell = oGrid.Rows(1).Cells("Mrt_ShohinCd")
             oGrid.BeginEdit(True)
             oGrid.EditingControl.Text = "100001"
+            oGrid.CurrentCell = oGrid.Rows(1).Cells("Tcl_Cmb_TaxKbn")
+            oGrid.BeginEdit(True)
+            DirectCast(oGrid.EditingControl, ComboBox).SelectedIndex = 1
             oGrid.EndEdit()
             DirectCast(oForm.Controls.Find("Btn_Decide", True)(0), Button).PerformClick()
             oGrid.CurrentCell = oGrid.Rows(0).Cells("Mrt_ShohinCdNm")
@@ -191,6 +194,29 @@ Public Class S20140S20150Test
             Assert.Equal(1, oGrid.CurrentCell.RowIndex)
             Dim oRows As DataTable = DirectCast(oGrid.DataSource, DataTable)
             Assert.Equal({"100001", "2"}, {oRows.Rows(0)("百貨店商品コード"), oRows.Rows(0)("税区分")})
+        End Using
+    End Sub
+
+    ''' <summary>A new row without 税区分 (marked required) is refused on leaving it and at 確定; nothing is written.</summary>
+    <Fact>
+    Public Sub NewRowWithoutTaxIsRefused()
+        SeedSelection()
+        Using oForm As New S20140.frmMain, oAnswerer As New MessageBoxAnswerer("百貨店商品コード登録")
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = Search(oForm, "Tbl_HSyohin")
+            oGrid.Focus()
+            For Each oInput As String() In {({"Mrt_ShohinCd", "100001"}), ({"Mrt_ShohinCdNm", "ブラウス"})}
+                oGrid.CurrentCell = oGrid.Rows(0).Cells(oInput(0))
+                oGrid.BeginEdit(True)
+                oGrid.EditingControl.Text = oInput(1)
+            Next
+            oGrid.CurrentCell = oGrid.Rows(0).Cells("Tcl_Cmb_TaxKbn")
+            PressTab(oGrid)
+            Assert.Equal(0, oGrid.CurrentCell.RowIndex)
+            DirectCast(oForm.Controls.Find("Btn_Decide", True)(0), Button).PerformClick()
+
+            Assert.Equal(2, oAnswerer.Texts.Count)
+            Assert.All(oAnswerer.Texts, Sub(t) Assert.StartsWith("rE1016", t))
+            Assert.Empty(TestDb.Query("SELECT * FROM 百貨店商品コードマスタ").Rows)
         End Using
     End Sub
 
