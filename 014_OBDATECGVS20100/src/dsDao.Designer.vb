@@ -350,7 +350,7 @@ Partial Public Class dsDao
         
         '''<summary>必須入力の列</summary>
         Public Function GetNoNullColumns() As Global.System.Collections.Generic.List(Of Global.System.Data.DataColumn) Implements OBDATEC.FW.CommonProc.IDtNullCheckable.GetNoNullColumns
-            Return New Global.System.Collections.Generic.List(Of Global.System.Data.DataColumn)(New Global.System.Data.DataColumn() {Me.column百貨店店舗ＧＬＮ})
+            Return New Global.System.Collections.Generic.List(Of Global.System.Data.DataColumn)(New Global.System.Data.DataColumn() {Me.column百貨店店舗ＧＬＮ, Me.column百貨店店舗コード, Me.column百貨店店舗名, Me.column百貨店店舗略称名})
         End Function
         
     End Class

@@ -14,7 +14,9 @@ Public Class S20100Test
                                      ByVal piStatus As Integer, Optional ByVal piKeyHojo As Integer = 1) As S20100.dsDao.百貨店情報マスタRow
         Dim oRow As S20100.dsDao.百貨店情報マスタRow = poTable.New百貨店情報マスタRow()
         oRow.百貨店店舗ＧＬＮ = psGLN
+        oRow.百貨店店舗コード = psGLN.Substring(10)
         oRow.百貨店店舗名 = psName
+        oRow.百貨店店舗略称名 = psName
         oRow.入力状態区分 = piStatus
         oRow.主キー補助 = piKeyHojo
         poTable.Add百貨店情報マスタRow(oRow)
@@ -58,6 +60,20 @@ Public Class S20100Test
             oRow.入力状態区分 = -1
         Next
         Assert.Equal(String.Empty, Check(oModel, S20100.E_Mode.閉じる))
+    End Sub
+
+    ''' <summary>A new store row without 店舗コード, 店舗名称 or 店舗略称 (the template's blue headers) is refused at 確定 with rE1016.</summary>
+    <Fact>
+    Public Sub CheckBusRefusesANewStoreWithoutItsCodeNameOrShortName()
+        Dim oModel As New S20100.clsMainModel With {.DeptGLN = DEPT, .TenpoList = New S20100.dsDao.百貨店情報マスタDataTable}
+        Dim oRow As S20100.dsDao.百貨店情報マスタRow = AddStore(oModel.TenpoList, "4900000000101", "本店", 1)
+        Assert.Equal(String.Empty, Check(oModel, S20100.E_Mode.確定))
+        For Each strColumn As String In {"百貨店店舗コード", "百貨店店舗名", "百貨店店舗略称名"}
+            Dim strKept As String = CStr(oRow(strColumn))
+            oRow(strColumn) = String.Empty
+            Assert.StartsWith("rE1016", Check(oModel, S20100.E_Mode.確定))
+            oRow(strColumn) = strKept
+        Next
     End Sub
 
     <Fact>
