@@ -387,7 +387,7 @@ Partial Public Class dsDao
         
         '''<summary>必須入力の列</summary>
         Public Function GetNoNullColumns() As Global.System.Collections.Generic.List(Of Global.System.Data.DataColumn) Implements OBDATEC.FW.CommonProc.IDtNullCheckable.GetNoNullColumns
-            Return New Global.System.Collections.Generic.List(Of Global.System.Data.DataColumn)(New Global.System.Data.DataColumn() {Me.column取引条件})
+            Return New Global.System.Collections.Generic.List(Of Global.System.Data.DataColumn)(New Global.System.Data.DataColumn() {Me.column取引条件, Me.column仕入区分, Me.column原価入力区分})
         End Function
         
     End Class

@@ -132,13 +132,15 @@ Public Class S20140S20150Test
     <Fact>
     Public Sub RepeatedJokenInTheNewRowIsRefusedWhenTheRowIsLeft()
         SeedSelection()
-        TestDb.Execute("INSERT INTO 取引条件マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 取引条件, 取引条件名称, 仕入区分, 原価率) VALUES (?, ?, ?, '01', '条件01', '1', 60)", DEPT, TENPO, HIN)
+        TestDb.Execute("INSERT INTO 取引条件マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 取引条件, 取引条件名称, 仕入区分, 原価入力区分, 原価率) VALUES (?, ?, ?, '01', '条件01', '1', '01', 60)", DEPT, TENPO, HIN)
         Using oForm As New S20150.frmMain, oAnswerer As New MessageBoxAnswerer("取引条件登録")
             Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = Search(oForm, "Tbl_Torihikijk")
-            oGrid.CurrentCell = oGrid.Rows(1).Cells("Mrt_TorihikiJokenCd")
-            oGrid.BeginEdit(True)
-            oGrid.EditingControl.Text = "01"
-            oGrid.EndEdit()
+            For Each oInput As String() In {({"Mrt_TorihikiJokenCd", "01"}), ({"Tcl_Cmb_ShiireKbn", "01 買取"}), ({"Tcl_Cmb_GenkaNyuryokuKbn", "01 入力"})}
+                oGrid.CurrentCell = oGrid.Rows(1).Cells(oInput(0))
+                oGrid.BeginEdit(True)
+                oGrid.EditingControl.Text = oInput(1)
+                oGrid.EndEdit()
+            Next
             oGrid.CurrentCell = oGrid.Rows(0).Cells("Mrt_TorihikiJokenNm")
             Application.DoEvents()
 
@@ -201,11 +203,11 @@ Public Class S20140S20150Test
     <Fact>
     Public Sub ClickAfterDeletingANewRowGoesOnAndDecideSavesTheRest()
         SeedSelection()
-        TestDb.Execute("INSERT INTO 取引条件マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 取引条件, 取引条件名称, 仕入区分, 原価率) VALUES (?, ?, ?, '01', '条件01', '1', 60)", DEPT, TENPO, HIN)
+        TestDb.Execute("INSERT INTO 取引条件マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 取引条件, 取引条件名称, 仕入区分, 原価入力区分, 原価率) VALUES (?, ?, ?, '01', '条件01', '1', '01', 60)", DEPT, TENPO, HIN)
         Using oForm As New S20150.frmMain, oAnswerer As New MessageBoxAnswerer("取引条件登録")
             Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = Search(oForm, "Tbl_Torihikijk")
             oGrid.Focus()
-            For Each oInput As String() In {({"Mrt_TorihikiJokenCd", "09"}), ({"Mrt_TorihikiJokenNm", "条件09"}), ({"Mrt_Genkaritsu", "65"})}
+            For Each oInput As String() In {({"Mrt_TorihikiJokenCd", "09"}), ({"Mrt_TorihikiJokenNm", "条件09"}), ({"Tcl_Cmb_ShiireKbn", "01 買取"}), ({"Tcl_Cmb_GenkaNyuryokuKbn", "01 入力"}), ({"Mrt_Genkaritsu", "65"})}
                 oGrid.CurrentCell = oGrid.Rows(1).Cells(oInput(0))
                 oGrid.BeginEdit(True)
                 oGrid.EditingControl.Text = oInput(1)
@@ -262,7 +264,7 @@ Public Class S20140S20150Test
             Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = Search(oForm, "Tbl_Torihikijk")
             oGrid.Focus()
             For Each sCode As String In {"07", "08"}
-                For Each oInput As String() In {({"Mrt_TorihikiJokenCd", sCode}), ({"Mrt_TorihikiJokenNm", "条件" & sCode}), ({"Mrt_Genkaritsu", "65"}), ({"Tcl_Cmb_GenkaCalKbn", ""})}
+                For Each oInput As String() In {({"Mrt_TorihikiJokenCd", sCode}), ({"Mrt_TorihikiJokenNm", "条件" & sCode}), ({"Tcl_Cmb_ShiireKbn", "01 買取"}), ({"Tcl_Cmb_GenkaNyuryokuKbn", "01 入力"}), ({"Mrt_Genkaritsu", "65"}), ({"Tcl_Cmb_GenkaCalKbn", ""})}
                     ClickCell(oGrid, oGrid.Rows.Count - 1, oInput(0))
                     oGrid.BeginEdit(True)
                     oGrid.EditingControl.Text = oInput(1)
@@ -300,6 +302,32 @@ Public Class S20140S20150Test
             oGrid.EditingControl.Text = "65"
             PressTab(oGrid)
             Assert.Equal("Tcl_Cmb_GenkaCalKbn", oGrid.CurrentCell.Name)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' A new row without 仕入区分 (required by the template) is refused with rE1016 when it is left and at 確定; nothing is written.
+    ''' </summary>
+    <Fact>
+    Public Sub NewRowWithoutShiireKbnIsRefusedAndNotSaved()
+        SeedSelection()
+        TestDb.Execute("INSERT INTO 取引条件マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 取引条件, 取引条件名称, 仕入区分, 原価入力区分, 原価率) VALUES (?, ?, ?, '01', '条件01', '01', '01', 60)", DEPT, TENPO, HIN)
+        Using oForm As New S20150.frmMain, oAnswerer As New MessageBoxAnswerer("取引条件登録")
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = Search(oForm, "Tbl_Torihikijk")
+            For Each oInput As String() In {({"Mrt_TorihikiJokenCd", "04"}), ({"Tcl_Cmb_GenkaNyuryokuKbn", "01 入力"})}
+                oGrid.CurrentCell = oGrid.Rows(1).Cells(oInput(0))
+                oGrid.BeginEdit(True)
+                oGrid.EditingControl.Text = oInput(1)
+                oGrid.EndEdit()
+            Next
+            oGrid.CurrentCell = oGrid.Rows(0).Cells("Mrt_TorihikiJokenNm")
+            Application.DoEvents()
+            DirectCast(oForm.Controls.Find("Btn_Decide", True)(0), Button).PerformClick()
+
+            Assert.Equal(2, oAnswerer.Texts.Count)
+            Assert.All(oAnswerer.Texts, Sub(t) Assert.StartsWith("rE1016", t))
+            Assert.Equal(1, oGrid.CurrentCell.RowIndex)
+            Assert.Equal(1, TestDb.Query("SELECT 取引条件 FROM 取引条件マスタ").Rows.Count)
         End Using
     End Sub
 
