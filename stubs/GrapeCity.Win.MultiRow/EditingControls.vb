@@ -22,6 +22,14 @@ Public Class NumericUpDownEditingControl
     Implements IMultiRowEditingControl
 
     Public Property GcMultiRow() As GcMultiRow Implements IMultiRowEditingControl.GcMultiRow
+
+    ''' <summary>KeyPress の処理の後、数値ボックスの受ける文字（数字、小数点、桁区切り、負号、BackSpace、Ctrl/Alt との組み合わせ）のほかは受けない</summary>
+    Protected Overrides Sub OnKeyPress(ByVal e As KeyPressEventArgs)
+        MyBase.OnKeyPress(e)
+        Dim loFormat As Globalization.NumberFormatInfo = Globalization.NumberFormatInfo.CurrentInfo
+        If Not Char.IsDigit(e.KeyChar) AndAlso e.KeyChar <> ControlChars.Back AndAlso (Control.ModifierKeys And (Keys.Control Or Keys.Alt)) = Keys.None _
+           AndAlso Array.IndexOf({loFormat.NumberDecimalSeparator, loFormat.NumberGroupSeparator, loFormat.NegativeSign}, e.KeyChar.ToString()) < 0 Then e.Handled = True
+    End Sub
 End Class
 
 ''' <summary>マスク付きテキストセルの編集コントロール</summary>

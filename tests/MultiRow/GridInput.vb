@@ -33,4 +33,13 @@ Friend Module GridInput
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Keys as the message loop hands them to the current cell's editing control (key down, then its character).</summary>
+    Friend Sub TypeKeys(ByVal poGrid As GrapeCity.Win.MultiRow.GcMultiRow, ByVal psKeys As String)
+        Dim oWndProc As Reflection.MethodInfo = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        For Each cKey As Char In psKeys
+            oWndProc.Invoke(poGrid.EditingControl, {Message.Create(poGrid.EditingControl.Handle, &H100, New IntPtr(AscW(cKey)), IntPtr.Zero)})
+            oWndProc.Invoke(poGrid.EditingControl, {Message.Create(poGrid.EditingControl.Handle, &H102, New IntPtr(AscW(cKey)), IntPtr.Zero)})
+        Next
+    End Sub
+
 End Module

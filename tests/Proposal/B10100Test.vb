@@ -258,15 +258,6 @@ Public Class B10100Test
         Assert.Equal({2D, 3D}, TestDb.Query("SELECT 納品提案数量 FROM 実績明細 ORDER BY 伝票行番号").AsEnumerable().Select(Function(r) CDec(r(0))).ToArray())
     End Sub
 
-    ''' <summary>Keys as the message loop hands them to the current cell's editing control (key down, then its character).</summary>
-    Private Shared Sub TypeKeys(ByVal poGrid As GrapeCity.Win.MultiRow.GcMultiRow, ByVal psKeys As String)
-        Dim oWndProc As Reflection.MethodInfo = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        For Each cKey As Char In psKeys
-            oWndProc.Invoke(poGrid.EditingControl, {Message.Create(poGrid.EditingControl.Handle, &H100, New IntPtr(AscW(cKey)), IntPtr.Zero)})
-            oWndProc.Invoke(poGrid.EditingControl, {Message.Create(poGrid.EditingControl.Handle, &H102, New IntPtr(AscW(cKey)), IntPtr.Zero)})
-        Next
-    End Sub
-
     <Fact>
     Public Sub DollarLineSavesTheCodeTypedIntoItsListCell()
         SeedStore()

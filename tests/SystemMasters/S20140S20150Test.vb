@@ -281,7 +281,7 @@ Public Class S20140S20150Test
     End Sub
 
     ''' <summary>
-    ''' Text 原価率 can't take, typed into the new row, then Tab: the grid stays in the cell and says why (the commit of the empty
+    ''' Text 原価率 can't take, put into the new row's box as a paste puts it, then Tab: the grid stays in the cell and says why (the commit of the empty
     ''' new row that followed killed the program); a number typed then goes on.
     ''' </summary>
     <Fact>
@@ -299,6 +299,22 @@ Public Class S20140S20150Test
             Assert.True(oGrid.Rows(0).IsNewRow)
             oGrid.EditingControl.Text = "65"
             PressTab(oGrid)
+            Assert.Equal("Tcl_Cmb_GenkaCalKbn", oGrid.CurrentCell.Name)
+        End Using
+    End Sub
+
+    ''' <summary>Letters typed into 原価率 of the new row leave the box as it was, digits go in; Tab goes on without a word.</summary>
+    <Fact>
+    Public Sub LettersTypedIntoTheRateAreRefusedAndDigitsGoIn()
+        SeedSelection()
+        Using oForm As New S20150.frmMain, oAnswerer As New MessageBoxAnswerer("取引条件登録")
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = Search(oForm, "Tbl_Torihikijk")
+            ClickCell(oGrid, 0, "Mrt_Genkaritsu")
+            oGrid.BeginEdit(True)
+            TypeKeys(oGrid, "a6bc5")
+            Assert.Equal("65", oGrid.EditingControl.Text)
+            PressTab(oGrid)
+            Assert.Empty(oAnswerer.Texts)
             Assert.Equal("Tcl_Cmb_GenkaCalKbn", oGrid.CurrentCell.Name)
         End Using
     End Sub
