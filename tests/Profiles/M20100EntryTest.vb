@@ -61,11 +61,7 @@ Public Class M20100EntryTest
                 oRow.Cells("Mrc_Select").Value = True
             Next
 
-            Using oAnswerer As New MessageBoxAnswerer(oForm.Text, DialogResult.OK, DialogResult.OK), oPlain As New MessageBoxAnswerer(String.Empty)
-                Find(Of Button)(oForm, "Btn_Decision").PerformClick()
-                Assert.Empty(oPlain.Texts)
-                Assert.Equal({"rQ1001：確定処理を実行します。よろしいですか？", "rI1005：確定処理が終了しました。"}, oAnswerer.Texts.ToArray())
-            End Using
+            M20110EntryTest.DecideAndSeeItDone(oForm)
         End Using
 
         Dim oRows As DataTable = TestDb.Query("SELECT 百貨店商品コード, 取引条件コード, 仕入区分, 店別原単価税抜 FROM 商品マスタ_プロファイル ORDER BY 百貨店店舗ＧＬＮ")

@@ -36,6 +36,15 @@ Public Class M20110EntryTest
         Return Find(Of GcMultiRow)(poForm, "Tbl_Profile")
     End Function
 
+    ''' <summary>確定 with OK to its question: asked rQ1001, answered rI1005, no other message (also for M20100's form)</summary>
+    Friend Shared Sub DecideAndSeeItDone(ByVal poForm As Form)
+        Using oAnswerer As New MessageBoxAnswerer(poForm.Text, DialogResult.OK, DialogResult.OK), oPlain As New MessageBoxAnswerer(String.Empty)
+            Find(Of Button)(poForm, "Btn_Decision").PerformClick()
+            Assert.Empty(oPlain.Texts)
+            Assert.Equal({"rQ1001：確定処理を実行します。よろしいですか？", "rI1005：確定処理が終了しました。"}, oAnswerer.Texts.ToArray())
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ChosenStylesProfilesAreShownWithTheirListsAndAChangeIsSaved()
         SeedChosenStyle()
@@ -50,11 +59,7 @@ Public Class M20110EntryTest
             oRow.Cells("Mrc_Hsyohin").Value = "H2"
             oRow.Cells("Mrt_Genka").Value = 550
 
-            Using oAnswerer As New MessageBoxAnswerer(oForm.Text, DialogResult.OK, DialogResult.OK), oPlain As New MessageBoxAnswerer(String.Empty)
-                Find(Of Button)(oForm, "Btn_Decision").PerformClick()
-                Assert.Empty(oPlain.Texts)
-                Assert.Equal({"rQ1001：確定処理を実行します。よろしいですか？", "rI1005：確定処理が終了しました。"}, oAnswerer.Texts.ToArray())
-            End Using
+            DecideAndSeeItDone(oForm)
         End Using
 
         Dim oRows As DataTable = TestDb.Query("SELECT 百貨店商品コード, 店別原単価税抜, 仕入区分 FROM 商品マスタ_プロファイル ORDER BY 百貨店店舗ＧＬＮ")
@@ -80,11 +85,7 @@ Public Class M20110EntryTest
             ClickCell(oProfile, 1, "Mrt_Genka")
             Assert.Equal({"01 買取", "01 買取"}, oProfile.Rows.Select(Function(r) Convert.ToString(r.Cells("Mrt_SirKbn").Value)).ToArray())
 
-            Using oAnswerer As New MessageBoxAnswerer(oForm.Text, DialogResult.OK, DialogResult.OK), oPlain As New MessageBoxAnswerer(String.Empty)
-                Find(Of Button)(oForm, "Btn_Decision").PerformClick()
-                Assert.Empty(oPlain.Texts)
-                Assert.Equal({"rQ1001：確定処理を実行します。よろしいですか？", "rI1005：確定処理が終了しました。"}, oAnswerer.Texts.ToArray())
-            End Using
+            DecideAndSeeItDone(oForm)
         End Using
         Assert.Equal({550D, 600D}, TestDb.Query("SELECT 店別原単価税抜 FROM 商品マスタ_プロファイル ORDER BY 百貨店店舗ＧＬＮ").Rows.Cast(Of DataRow).Select(Function(r) CDec(r(0))).ToArray())
     End Sub

@@ -138,12 +138,7 @@ Public Class S20140S20150Test
         TestDb.Execute("INSERT INTO 取引条件マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 取引条件, 取引条件名称, 仕入区分, 原価入力区分, 原価率) VALUES (?, ?, ?, '01', '条件01', '1', '01', 60)", DEPT, TENPO, HIN)
         Using oForm As New S20150.frmMain, oAnswerer As New MessageBoxAnswerer("取引条件登録")
             Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = Search(oForm, "Tbl_Torihikijk")
-            For Each oInput As String() In {({"Mrt_TorihikiJokenCd", "01"}), ({"Tcl_Cmb_ShiireKbn", "01 買取"}), ({"Tcl_Cmb_GenkaNyuryokuKbn", "01 入力"})}
-                oGrid.CurrentCell = oGrid.Rows(1).Cells(oInput(0))
-                oGrid.BeginEdit(True)
-                oGrid.EditingControl.Text = oInput(1)
-                oGrid.EndEdit()
-            Next
+            FillRow(oGrid, 1, True, {"Mrt_TorihikiJokenCd", "01"}, {"Tcl_Cmb_ShiireKbn", "01 買取"}, {"Tcl_Cmb_GenkaNyuryokuKbn", "01 入力"})
             oGrid.CurrentCell = oGrid.Rows(0).Cells("Mrt_TorihikiJokenNm")
             Application.DoEvents()
 
@@ -170,6 +165,16 @@ Public Class S20140S20150Test
         Return DirectCast(poForm.Controls.Find(psGrid, True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
     End Function
 
+    ''' <summary>Puts each (cell, text) into the row's cell through its editing box, ending each edit when pbEndEdit</summary>
+    Private Shared Sub FillRow(ByVal poGrid As GrapeCity.Win.MultiRow.GcMultiRow, ByVal piRow As Integer, ByVal pbEndEdit As Boolean, ByVal ParamArray paInputs As String()())
+        For Each oInput As String() In paInputs
+            poGrid.CurrentCell = poGrid.Rows(piRow).Cells(oInput(0))
+            poGrid.BeginEdit(True)
+            poGrid.EditingControl.Text = oInput(1)
+            If pbEndEdit Then poGrid.EndEdit()
+        Next
+    End Sub
+
     ''' <summary>
     ''' Tab from the new row's 税区分 with its list dropped down (as a double-click opens it) commits the row with the chosen
     ''' 税区分 and goes on; the list is closed before the grid drops the box (left open, the X error that follows kills the program).
@@ -180,11 +185,7 @@ Public Class S20140S20150Test
         Using oForm As New S20140.frmMain, oAnswerer As New MessageBoxAnswerer("百貨店商品コード登録")
             Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = Search(oForm, "Tbl_HSyohin")
             oGrid.Focus()
-            For Each oInput As String() In {({"Mrt_ShohinCd", "100001"}), ({"Mrt_ShohinCdNm", "ブラウス"}), ({"Tcl_Cmb_TaxKbn", ""})}
-                oGrid.CurrentCell = oGrid.Rows(0).Cells(oInput(0))
-                oGrid.BeginEdit(True)
-                oGrid.EditingControl.Text = oInput(1)
-            Next
+            FillRow(oGrid, 0, False, {"Mrt_ShohinCd", "100001"}, {"Mrt_ShohinCdNm", "ブラウス"}, {"Tcl_Cmb_TaxKbn", ""})
             Dim oCombo As ComboBox = DirectCast(oGrid.EditingControl, ComboBox)
             oCombo.DroppedDown = True
             oCombo.SelectedIndex = 2
@@ -206,11 +207,7 @@ Public Class S20140S20150Test
         Using oForm As New S20140.frmMain, oAnswerer As New MessageBoxAnswerer("百貨店商品コード登録")
             Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = Search(oForm, "Tbl_HSyohin")
             oGrid.Focus()
-            For Each oInput As String() In {({"Mrt_ShohinCd", "100001"}), ({"Mrt_ShohinCdNm", "ブラウス"})}
-                oGrid.CurrentCell = oGrid.Rows(0).Cells(oInput(0))
-                oGrid.BeginEdit(True)
-                oGrid.EditingControl.Text = oInput(1)
-            Next
+            FillRow(oGrid, 0, False, {"Mrt_ShohinCd", "100001"}, {"Mrt_ShohinCdNm", "ブラウス"})
             oGrid.CurrentCell = oGrid.Rows(0).Cells("Tcl_Cmb_TaxKbn")
             PressTab(oGrid)
             Assert.Equal(0, oGrid.CurrentCell.RowIndex)
@@ -233,12 +230,7 @@ Public Class S20140S20150Test
         Using oForm As New S20150.frmMain, oAnswerer As New MessageBoxAnswerer("取引条件登録")
             Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = Search(oForm, "Tbl_Torihikijk")
             oGrid.Focus()
-            For Each oInput As String() In {({"Mrt_TorihikiJokenCd", "09"}), ({"Mrt_TorihikiJokenNm", "条件09"}), ({"Tcl_Cmb_ShiireKbn", "01 買取"}), ({"Tcl_Cmb_GenkaNyuryokuKbn", "01 入力"}), ({"Mrt_Genkaritsu", "65"})}
-                oGrid.CurrentCell = oGrid.Rows(1).Cells(oInput(0))
-                oGrid.BeginEdit(True)
-                oGrid.EditingControl.Text = oInput(1)
-                oGrid.EndEdit()
-            Next
+            FillRow(oGrid, 1, True, {"Mrt_TorihikiJokenCd", "09"}, {"Mrt_TorihikiJokenNm", "条件09"}, {"Tcl_Cmb_ShiireKbn", "01 買取"}, {"Tcl_Cmb_GenkaNyuryokuKbn", "01 入力"}, {"Mrt_Genkaritsu", "65"})
             ClickCell(oGrid, 0, "Mrt_TorihikiJokenNm")
             ClickCell(oGrid, 1, "Mrc_Sentaku")
             DirectCast(oForm.Controls.Find("Btn_Delete", True)(0), Button).PerformClick()
@@ -340,12 +332,7 @@ Public Class S20140S20150Test
         TestDb.Execute("INSERT INTO 取引条件マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 取引条件, 取引条件名称, 仕入区分, 原価入力区分, 原価率) VALUES (?, ?, ?, '01', '条件01', '01', '01', 60)", DEPT, TENPO, HIN)
         Using oForm As New S20150.frmMain, oAnswerer As New MessageBoxAnswerer("取引条件登録")
             Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = Search(oForm, "Tbl_Torihikijk")
-            For Each oInput As String() In {({"Mrt_TorihikiJokenCd", "04"}), ({"Tcl_Cmb_GenkaNyuryokuKbn", "01 入力"})}
-                oGrid.CurrentCell = oGrid.Rows(1).Cells(oInput(0))
-                oGrid.BeginEdit(True)
-                oGrid.EditingControl.Text = oInput(1)
-                oGrid.EndEdit()
-            Next
+            FillRow(oGrid, 1, True, {"Mrt_TorihikiJokenCd", "04"}, {"Tcl_Cmb_GenkaNyuryokuKbn", "01 入力"})
             oGrid.CurrentCell = oGrid.Rows(0).Cells("Mrt_TorihikiJokenNm")
             Application.DoEvents()
             DirectCast(oForm.Controls.Find("Btn_Decide", True)(0), Button).PerformClick()
