@@ -424,10 +424,10 @@ Public Class NumericUpDownCell
 
     Protected Friend Overrides Function ParseText(ByVal text As String, ByVal valueType As Type) As Object
         If String.IsNullOrEmpty(text) Then Return DBNull.Value
-        Dim ldValue As Decimal = Decimal.Parse(text, Globalization.NumberStyles.Number)
-        If ldValue < Minimum OrElse ldValue > Maximum Then
-            Throw New ArgumentOutOfRangeException(Me.Name, ldValue, "The value is out of the range from Minimum to Maximum.")
-        End If
+        ' 数値ボックスは離れるとき拒まない：数でない文字列は編集前の値に戻し、Minimum・Maximum の外は近いほうの限りにする
+        Dim ldValue As Decimal
+        If Not Decimal.TryParse(text, Globalization.NumberStyles.Number, Nothing, ldValue) Then Return Me.Value
+        ldValue = Math.Min(Math.Max(ldValue, Minimum), Maximum)
         If valueType Is Nothing OrElse valueType Is GetType(Object) OrElse valueType Is GetType(String) Then Return ldValue
         Return Convert.ChangeType(ldValue, valueType)
     End Function

@@ -301,11 +301,11 @@ Public Class S20140S20150Test
     End Sub
 
     ''' <summary>
-    ''' Text 原価率 can't take, put into the new row's box as a paste puts it, then Tab: the grid stays in the cell and says why (the commit of the empty
-    ''' new row that followed killed the program); a number typed then goes on.
+    ''' Text 原価率 can't take, put into the new row's box as a paste puts it, then Tab: the box gives back its empty value and Tab goes on
+    ''' in the new row without a word (the commit of the empty new row that followed a refused value killed the program).
     ''' </summary>
     <Fact>
-    Public Sub TabFromTextTheRateCannotTakeInTheNewRowStaysInTheCell()
+    Public Sub TabFromTextTheRateCannotTakeInTheNewRowGoesOn()
         SeedSelection()
         Using oForm As New S20150.frmMain, oAnswerer As New MessageBoxAnswerer("取引条件登録")
             Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = Search(oForm, "Tbl_Torihikijk")
@@ -314,12 +314,9 @@ Public Class S20140S20150Test
             oGrid.EditingControl.Text = "abc"
             PressTab(oGrid)
 
-            Assert.Single(oAnswerer.Texts)
-            Assert.Equal({0, "Mrt_Genkaritsu"}, {oGrid.CurrentCell.RowIndex, oGrid.CurrentCell.Name})
+            Assert.Empty(oAnswerer.Texts)
+            Assert.Equal({0, "Tcl_Cmb_GenkaCalKbn"}, {oGrid.CurrentCell.RowIndex, oGrid.CurrentCell.Name})
             Assert.True(oGrid.Rows(0).IsNewRow)
-            oGrid.EditingControl.Text = "65"
-            PressTab(oGrid)
-            Assert.Equal("Tcl_Cmb_GenkaCalKbn", oGrid.CurrentCell.Name)
         End Using
     End Sub
 
@@ -357,6 +354,27 @@ Public Class S20140S20150Test
             PressTab(oGrid)
             Assert.Empty(oAnswerer.Texts)
             Assert.Equal("Tcl_Cmb_GenkaCalKbn", oGrid.CurrentCell.Name)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' A saved row's 原価率 (0 to 100) on Tab, as a numeric up-down box leaves: text that is no number (put in as a paste puts it)
+    ''' gives back the value it had, a number outside the range becomes the nearest bound; the edit ends and 確定 saves what it shows.
+    ''' </summary>
+    <Fact>
+    Public Sub RateGivesBackItsValueForTextAndTakesTheNearestBound()
+        SeedSelection()
+        TestDb.Execute("INSERT INTO 取引条件マスタ (百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 取引条件, 取引条件名称, 仕入区分, 原価入力区分, 原価率) VALUES (?, ?, ?, '01', '条件01', '01', '01', 60)", DEPT, TENPO, HIN)
+        Using oForm As New S20150.frmMain, oAnswerer As New MessageBoxAnswerer("取引条件登録")
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = Search(oForm, "Tbl_Torihikijk")
+            For Each oStep As String() In {({"12ab", "60.00000"}), ({"-5", "0.00000"}), ({"150", "100.00000"})}
+                FillRow(oGrid, 0, False, {"Mrt_Genkaritsu", oStep(0)})
+                PressTab(oGrid)
+                Assert.Equal({"Tcl_Cmb_GenkaCalKbn", oStep(1)}, {oGrid.CurrentCell.Name, oGrid.Rows(0).Cells("Mrt_Genkaritsu").EditedFormattedValue})
+            Next
+            Assert.Empty(oAnswerer.Texts)
+            DirectCast(oForm.Controls.Find("Btn_Decide", True)(0), Button).PerformClick()
+            Assert.Equal(100D, Convert.ToDecimal(TestDb.Query("SELECT 原価率 FROM 取引条件マスタ").Rows(0)(0)))
         End Using
     End Sub
 
