@@ -1157,9 +1157,18 @@ Public Class GcMultiRow
     End Sub
 #End Region
 
+    ''' <summary>
+    ''' フォーカスは内部の DataGridView へ渡す。離れる検証を取り消してフォーカスが戻ったときは、その取り消しの印（Mono の
+    ''' ContainerControl.validation_failed。押したボタンはこれを見てマウスを捕らえない）を渡す処理（ActiveControl の設定）で消さない
+    ''' （消すとボタンがマウスを捕らえたままになり、次のクリックはグリッドの中でもそのボタンへ行って、検証をやり直す）
+    ''' </summary>
     Protected Overrides Sub OnGotFocus(ByVal e As EventArgs)
         MyBase.OnGotFocus(e)
+        Dim loFailed As Reflection.FieldInfo = GetType(ContainerControl).GetField("validation_failed", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        Dim loContainer As ContainerControl = TryCast(GetContainerControl(), ContainerControl)
+        Dim lbFailed As Boolean = loContainer IsNot Nothing AndAlso CBool(loFailed.GetValue(loContainer))
         mGrid.Focus()
+        If lbFailed Then loFailed.SetValue(loContainer, True)
     End Sub
 
     Public Sub BeginInit() Implements ISupportInitialize.BeginInit

@@ -108,4 +108,35 @@ Public Class S20160Test
         End Using
     End Sub
 
+    ''' <summary>
+    ''' 確定 pressed on a new row with only 販売場所名称 answers rE1016 and goes no further; a click into that row's
+    ''' 販売場所コード reaches the cell without the row check again, and with the code typed 確定 saves the row.
+    ''' </summary>
+    <Fact>
+    Public Sub RefusedRowTakesAClickIntoItsCodeAndDecideSavesIt()
+        TestDb.Fresh()
+        TestDb.Execute("INSERT INTO 企業情報マスタ (仕入企業ＧＬＮ, 仕入企業事業所ＧＬＮ, 仕入企業事業所コード) VALUES ('4900000009991', '4900000009992', '01')")
+        TestDb.Execute("INSERT INTO 百貨店企業マスタ (百貨店企業ＧＬＮ, 百貨店企業コード, 百貨店企業名, 販売場所コード桁数) VALUES (?, '01', '丸越', 3)", DEPT)
+        Using oForm As New S20160.frmMain, oAnswerer As New MessageBoxAnswerer("販売場所登録"), oPlain As New MessageBoxAnswerer(String.Empty)
+            oForm.Show()
+            DirectCast(oForm.Controls.Find("Cmb_Dept", True)(0), ComboBox).SelectedValue = DEPT
+            DirectCast(oForm.Controls.Find("Btn_Search", True)(0), Button).PerformClick()
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = DirectCast(oForm.Controls.Find("Tbl_Hanbaibasho", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
+            Dim oDecide As Button = DirectCast(oForm.Controls.Find("Btn_Decide", True)(0), Button)
+            ClickCell(oGrid, 0, "Mrt_HanbaibashoNM")
+            oGrid.BeginEdit(True)
+            TypeKeys(oGrid, "紳士")
+
+            ClickAt(oDecide, New Point(10, 10))
+            ClickCell(oGrid, 0, "Mrt_HanbaibashoCd")
+            Assert.StartsWith("rE1016", oAnswerer.Texts.Concat(oPlain.Texts).Single())
+            Assert.Equal("Mrt_HanbaibashoCd", oGrid.CurrentCell.Name)
+
+            TypeKeys(oGrid, "002")
+            ClickAt(oDecide, New Point(10, 10))
+            Assert.StartsWith("rI1005", oAnswerer.Texts.Concat(oPlain.Texts).Last())
+            Assert.Equal("紳士", TestDb.Query("SELECT 販売場所名称 FROM 販売場所マスタ WHERE 販売場所コード = '002'").Rows(0)(0))
+        End Using
+    End Sub
+
 End Class
