@@ -1166,7 +1166,7 @@ Public Class GcMultiRow
         MyBase.OnGotFocus(e)
         Dim loFailed As Reflection.FieldInfo = GetType(ContainerControl).GetField("validation_failed", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
         Dim loContainer As ContainerControl = TryCast(GetContainerControl(), ContainerControl)
-        Dim lbFailed As Boolean = loContainer IsNot Nothing AndAlso CBool(loFailed.GetValue(loContainer))
+        Dim lbFailed As Boolean = loFailed IsNot Nothing AndAlso loContainer IsNot Nothing AndAlso CBool(loFailed.GetValue(loContainer))
         mGrid.Focus()
         If lbFailed Then loFailed.SetValue(loContainer, True)
     End Sub
