@@ -22,6 +22,21 @@ Public Class S20160Test
         Return oRow
     End Function
 
+    ''' <summary>A fresh database with the company and the retailer DEPT (販売場所コード of 3 digits).</summary>
+    Private Shared Sub SeedRetailer()
+        TestDb.Fresh()
+        TestDb.Execute("INSERT INTO 企業情報マスタ (仕入企業ＧＬＮ, 仕入企業事業所ＧＬＮ, 仕入企業事業所コード) VALUES ('4900000009991', '4900000009992', '01')")
+        TestDb.Execute("INSERT INTO 百貨店企業マスタ (百貨店企業ＧＬＮ, 百貨店企業コード, 百貨店企業名, 販売場所コード桁数) VALUES (?, '01', '丸越', 3)", DEPT)
+    End Sub
+
+    ''' <summary>Shows the screen, chooses DEPT and presses 検索; gives the grid.</summary>
+    Private Shared Function SearchRetailer(ByVal oForm As S20160.frmMain) As GrapeCity.Win.MultiRow.GcMultiRow
+        oForm.Show()
+        DirectCast(oForm.Controls.Find("Cmb_Dept", True)(0), ComboBox).SelectedValue = DEPT
+        DirectCast(oForm.Controls.Find("Btn_Search", True)(0), Button).PerformClick()
+        Return DirectCast(oForm.Controls.Find("Tbl_Hanbaibasho", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
+    End Function
+
     <Fact>
     Public Sub CheckBusNeedsARetailerAndNoTwoLiveRowsWithOneCode()
         Dim oModel As New S20160.clsMainModel
@@ -80,15 +95,10 @@ Public Class S20160Test
     ''' <summary>A new row with only 販売場所名称 answers rE1016 when left (Tab from its last cell), and Esc drops it.</summary>
     <Fact>
     Public Sub NewRowWithoutACodeAnswersRequiredEntryWhenLeftAndEscDropsIt()
-        TestDb.Fresh()
-        TestDb.Execute("INSERT INTO 企業情報マスタ (仕入企業ＧＬＮ, 仕入企業事業所ＧＬＮ, 仕入企業事業所コード) VALUES ('4900000009991', '4900000009992', '01')")
-        TestDb.Execute("INSERT INTO 百貨店企業マスタ (百貨店企業ＧＬＮ, 百貨店企業コード, 百貨店企業名, 販売場所コード桁数) VALUES (?, '01', '丸越', 3)", DEPT)
+        SeedRetailer()
         TestDb.Execute("INSERT INTO 販売場所マスタ (百貨店企業ＧＬＮ, 販売場所コード, 販売場所名称) VALUES (?, '001', '婦人')", DEPT)
         Using oForm As New S20160.frmMain, oAnswerer As New MessageBoxAnswerer("販売場所登録"), oPlain As New MessageBoxAnswerer(String.Empty)
-            oForm.Show()
-            DirectCast(oForm.Controls.Find("Cmb_Dept", True)(0), ComboBox).SelectedValue = DEPT
-            DirectCast(oForm.Controls.Find("Btn_Search", True)(0), Button).PerformClick()
-            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = DirectCast(oForm.Controls.Find("Tbl_Hanbaibasho", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = SearchRetailer(oForm)
             Assert.Equal(2, oGrid.Rows.Count)
 
             oGrid.Focus()
@@ -114,14 +124,9 @@ Public Class S20160Test
     ''' </summary>
     <Fact>
     Public Sub RefusedRowTakesAClickIntoItsCodeAndDecideSavesIt()
-        TestDb.Fresh()
-        TestDb.Execute("INSERT INTO 企業情報マスタ (仕入企業ＧＬＮ, 仕入企業事業所ＧＬＮ, 仕入企業事業所コード) VALUES ('4900000009991', '4900000009992', '01')")
-        TestDb.Execute("INSERT INTO 百貨店企業マスタ (百貨店企業ＧＬＮ, 百貨店企業コード, 百貨店企業名, 販売場所コード桁数) VALUES (?, '01', '丸越', 3)", DEPT)
+        SeedRetailer()
         Using oForm As New S20160.frmMain, oAnswerer As New MessageBoxAnswerer("販売場所登録"), oPlain As New MessageBoxAnswerer(String.Empty)
-            oForm.Show()
-            DirectCast(oForm.Controls.Find("Cmb_Dept", True)(0), ComboBox).SelectedValue = DEPT
-            DirectCast(oForm.Controls.Find("Btn_Search", True)(0), Button).PerformClick()
-            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = DirectCast(oForm.Controls.Find("Tbl_Hanbaibasho", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = SearchRetailer(oForm)
             Dim oDecide As Button = DirectCast(oForm.Controls.Find("Btn_Decide", True)(0), Button)
             ClickCell(oGrid, 0, "Mrt_HanbaibashoNM")
             oGrid.BeginEdit(True)
