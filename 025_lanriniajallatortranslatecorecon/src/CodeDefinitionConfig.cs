@@ -25,11 +25,11 @@ namespace lanrinia.jallator.translate.core.config {
             }
 
             // A missing file is reported as a TranslatorException carrying
-            // ConfigExceptionType.FileNotFound, cast to ExceptionType, so callers can tell it
+            // ConfigExceptionType.FileNotFound, so callers can tell it
             // apart from argument errors.
             if(!File.Exists(configFilePath)) {
                 TranslatorException ex =
-                    new TranslatorException((ExceptionType)ConfigExceptionType.FileNotFound);
+                    new TranslatorException(ConfigExceptionType.FileNotFound);
                 throw ex;
             }
 

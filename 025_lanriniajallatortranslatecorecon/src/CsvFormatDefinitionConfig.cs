@@ -28,7 +28,7 @@ namespace lanrinia.jallator.translate.core.config {
             // ConfigExceptionType.FileNotFound, the same as in the code definition loader.
             if(!File.Exists(configFilePath)) {
                 TranslatorException ex =
-                    new TranslatorException((ExceptionType)ConfigExceptionType.FileNotFound);
+                    new TranslatorException(ConfigExceptionType.FileNotFound);
                 throw ex;
             }
 

@@ -35,7 +35,7 @@ namespace lanrinia.jallator.translate.core.config
                 {
                     // A missing file raises TranslatorException directly and is not turned into
                     // ReadError.
-                    throw new TranslatorException((ExceptionType)ConfigExceptionType.FileNotFound);
+                    throw new TranslatorException(ConfigExceptionType.FileNotFound);
                 }
                 
                 XmlDocument doc = new XmlDocument();
@@ -138,7 +138,7 @@ namespace lanrinia.jallator.translate.core.config
                 lanrinia.jallator.translate.common.department.v1_0.utility.CommonProcs.putLog(ex.Message);
                 // Only a ConfigException is logged and then replaced with ReadError. The original
                 // exception is not attached, so its detail survives only in the log.
-                throw new TranslatorException((ExceptionType)ConfigExceptionType.ReadError);
+                throw new TranslatorException(ConfigExceptionType.ReadError);
             }
         }
         

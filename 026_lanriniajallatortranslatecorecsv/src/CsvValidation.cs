@@ -130,7 +130,7 @@ namespace lanrinia.jallator.translate.core.csv2csv
                     sb.Append(System.Environment.NewLine);
                 }
                 lanrinia.jallator.translate.common.department.v1_0.utility.CommonProcs.putLog(sb.ToString());
-                throw new lanrinia.jallator.translate.common.exception.TranslatorException((lanrinia.jallator.translate.common.department.v1_0.@enum.ExceptionType)lanrinia.jallator.translate.common.department.v1_0.@enum.ConfigExceptionType.ValueOrConfigError);
+                throw new lanrinia.jallator.translate.common.exception.TranslatorException(lanrinia.jallator.translate.common.department.v1_0.@enum.ConfigExceptionType.ValueOrConfigError);
             }
         }
 

@@ -31,11 +31,11 @@ namespace lanrinia.jallator.translate.manager.messageType
 			if(!File.Exists(inputFilePath)){
 				// Missing input fails fast with the XML-side code, before any schema or config
 				// lookup is attempted.
-				throw new TranslatorException((ExceptionType)XmlExceptionType.FileNotFound);
+				throw new TranslatorException(XmlExceptionType.FileNotFound);
 			}
 			// An existing output file is never overwritten; the run stops before any work.
 			if(File.Exists(outputFilePath)){
-				throw new TranslatorException((ExceptionType)XmlExceptionType.FileNotStored);
+				throw new TranslatorException(XmlExceptionType.FileNotStored);
 			}
 			
 			// Only SchemaFormatException becomes a schema error; other exceptions from the steps
@@ -95,7 +95,7 @@ namespace lanrinia.jallator.translate.manager.messageType
 				
 				// The schema detail is only logged; the caller receives just the XML schema error
 				// code.
-				throw new TranslatorException((ExceptionType)XmlExceptionType.SchemaError);
+				throw new TranslatorException(XmlExceptionType.SchemaError);
 			}
 		}
 		
@@ -114,11 +114,11 @@ namespace lanrinia.jallator.translate.manager.messageType
 			///==========================================================
 			if(!File.Exists(inputFilePath)){
 				// The CSV direction reports through CsvExceptionType rather than XmlExceptionType.
-				throw new TranslatorException((ExceptionType)CsvExceptionType.FileNotFound);
+				throw new TranslatorException(CsvExceptionType.FileNotFound);
 			}
 			if(File.Exists(outputFilePath)){
 				// An existing output file stops the run, so nothing is ever overwritten.
-				throw new TranslatorException((ExceptionType)CsvExceptionType.FileNotStored);
+				throw new TranslatorException(CsvExceptionType.FileNotStored);
 			}
 			
 			// Only SchemaFormatException is mapped; reader and translation errors pass through as
@@ -188,7 +188,7 @@ namespace lanrinia.jallator.translate.manager.messageType
 				
 				// The schema detail is only logged; the caller receives just the CSV schema error
 				// code.
-				throw new TranslatorException((ExceptionType)CsvExceptionType.SchemaError);
+				throw new TranslatorException(CsvExceptionType.SchemaError);
 			}
 		}
 	}

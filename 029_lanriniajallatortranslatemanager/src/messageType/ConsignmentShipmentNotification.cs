@@ -31,7 +31,7 @@ namespace lanrinia.jallator.translate.manager.messageType
             // FileNotFound rather than surfacing later as an I/O error from the schema step.
             if (!File.Exists(inputFilePath))
             {
-                throw new TranslatorException((ExceptionType)
+                throw new TranslatorException(
                                                     XmlExceptionType.FileNotFound);
             }
 
@@ -39,7 +39,7 @@ namespace lanrinia.jallator.translate.manager.messageType
             // before any conversion work or intermediate file is produced.
             if (File.Exists(outputFilePath))
             {
-                throw new TranslatorException((ExceptionType)
+                throw new TranslatorException(
                                                     XmlExceptionType.FileNotStored);
             }
 
@@ -99,7 +99,7 @@ namespace lanrinia.jallator.translate.manager.messageType
                 // Only schema failures are converted here; the message is logged first because the
                 // thrown TranslatorException carries only the SchemaError type. Other exceptions
                 // pass through unchanged.
-                throw new TranslatorException((ExceptionType)
+                throw new TranslatorException(
                                                     XmlExceptionType.SchemaError);
             }
         }
@@ -116,13 +116,13 @@ namespace lanrinia.jallator.translate.manager.messageType
             // caller can tell which direction failed.
             if (!File.Exists(inputFilePath))
             {
-                throw new TranslatorException((ExceptionType)
+                throw new TranslatorException(
                                                     CsvExceptionType.FileNotFound);
             }
 
             if (File.Exists(outputFilePath))
             {
-                throw new TranslatorException((ExceptionType)
+                throw new TranslatorException(
                                                     CsvExceptionType.FileNotStored);
             }
             try
@@ -171,7 +171,7 @@ namespace lanrinia.jallator.translate.manager.messageType
             catch (SchemaFormatException e)
             {
                 CommonProcs.putLog(e.Message);
-                throw new TranslatorException((ExceptionType)
+                throw new TranslatorException(
                                                     CsvExceptionType.SchemaError);
             }
         }

@@ -31,13 +31,13 @@ namespace lanrinia.jallator.translate.manager.messageType
 			// any schema work starts.
 			if ( !File.Exists( inputFilePath ) ) { // ファイルがない？
 				// ファイルなしの場合はエラー
-				throw new TranslatorException( (ExceptionType)XmlExceptionType.FileNotFound );
+				throw new TranslatorException( XmlExceptionType.FileNotFound );
 			}
 			// An existing output file is never overwritten; the run stops so earlier results are
 			// kept.
 			if ( File.Exists( outputFilePath ) ) { // ファイルがある？
 				// ファイルありの場合はエラー
-				throw new TranslatorException( (ExceptionType)XmlExceptionType.FileNotStored );
+				throw new TranslatorException( XmlExceptionType.FileNotStored );
 			}
 			
 			// Only SchemaFormatException becomes SchemaError; every other exception, including the
@@ -74,7 +74,7 @@ namespace lanrinia.jallator.translate.manager.messageType
 			} catch ( SchemaFormatException e ) {
 				// Only the log keeps the schema message; the exception carries just the code.
 				CommonProcs.putLog( e.Message );
-				throw new TranslatorException( (ExceptionType)XmlExceptionType.SchemaError );
+				throw new TranslatorException( XmlExceptionType.SchemaError );
 			}
 		}
 		
@@ -90,12 +90,12 @@ namespace lanrinia.jallator.translate.manager.messageType
 			// CSV-side error codes mark failures in this direction apart from the XML-to-CSV ones.
 			if ( !File.Exists( inputFilePath ) ) { // ファイルがない？
 				// ファイルなしの場合はエラー
-				throw new TranslatorException( (ExceptionType)CsvExceptionType.FileNotFound );
+				throw new TranslatorException( CsvExceptionType.FileNotFound );
 			}
 			// Refuses to replace an existing output file.
 			if ( File.Exists( outputFilePath ) ) { // ファイルがある？
 				// ファイルありの場合はエラー
-				throw new TranslatorException( (ExceptionType)CsvExceptionType.FileNotStored );
+				throw new TranslatorException( CsvExceptionType.FileNotStored );
 			}
 			
 			// Non-schema exceptions are not caught here and propagate unchanged.
@@ -140,7 +140,7 @@ namespace lanrinia.jallator.translate.manager.messageType
 			} catch ( SchemaFormatException e ) {
 				// The schema message is logged because the rethrown exception keeps only the code.
 				CommonProcs.putLog( e.Message );
-				throw new TranslatorException( (ExceptionType)CsvExceptionType.SchemaError );
+				throw new TranslatorException( CsvExceptionType.SchemaError );
 			}
 		}
 		

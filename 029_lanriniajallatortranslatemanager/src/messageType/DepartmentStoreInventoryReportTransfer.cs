@@ -28,7 +28,7 @@ namespace lanrinia.jallator.translate.manager.messageType
             // A missing input is rejected with FileNotFound before schema or config work begins.
             if (!File.Exists(inputFilePath))
             {
-                throw new TranslatorException((ExceptionType)
+                throw new TranslatorException(
                                                     XmlExceptionType.FileNotFound);
             }
 
@@ -36,7 +36,7 @@ namespace lanrinia.jallator.translate.manager.messageType
             // intermediate file is written.
             if (File.Exists(outputFilePath))
             {
-                throw new TranslatorException((ExceptionType)
+                throw new TranslatorException(
                                                     XmlExceptionType.FileNotStored);
             }
             
@@ -95,7 +95,7 @@ namespace lanrinia.jallator.translate.manager.messageType
                 CommonProcs.putLog(e.Message);
                 // Schema errors are logged because the thrown TranslatorException carries only the
                 // SchemaError type; exceptions of any other kind are not caught here.
-                throw new TranslatorException((ExceptionType)
+                throw new TranslatorException(
                                                     XmlExceptionType.SchemaError);
             }
         }
@@ -112,13 +112,13 @@ namespace lanrinia.jallator.translate.manager.messageType
             // existing-output checks so the failing direction is identifiable.
             if (!File.Exists(inputFilePath))
             {
-                throw new TranslatorException((ExceptionType)
+                throw new TranslatorException(
                                                     CsvExceptionType.FileNotFound);
             }
 
             if (File.Exists(outputFilePath))
             {
-                throw new TranslatorException((ExceptionType)
+                throw new TranslatorException(
                                                     CsvExceptionType.FileNotStored);
             }
             try
@@ -168,7 +168,7 @@ namespace lanrinia.jallator.translate.manager.messageType
             catch (SchemaFormatException e)
             {
                 CommonProcs.putLog(e.Message);
-                throw new TranslatorException((ExceptionType)
+                throw new TranslatorException(
                                                     CsvExceptionType.SchemaError);
             }
         }

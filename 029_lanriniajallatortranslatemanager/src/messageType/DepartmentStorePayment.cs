@@ -29,13 +29,13 @@ namespace lanrinia.jallator.translate.manager.messageType
             {
                 // This check runs outside the try block, so a missing input is never reported as a
                 // schema error.
-                throw new TranslatorException((ExceptionType)XmlExceptionType.FileNotFound);
+                throw new TranslatorException(XmlExceptionType.FileNotFound);
             }
             // 出力ファイル未作成確認
             if (File.Exists(outputFilePath))
             {
                 // An existing output is never overwritten.
-                throw new TranslatorException((ExceptionType)XmlExceptionType.FileNotStored);
+                throw new TranslatorException(XmlExceptionType.FileNotStored);
             }
             try
             {
@@ -68,7 +68,7 @@ namespace lanrinia.jallator.translate.manager.messageType
                 CommonProcs.putLog(ex.Message);
                 // Only schema failures are converted and their message is only logged; other
                 // exceptions pass through.
-                throw new TranslatorException((ExceptionType)XmlExceptionType.SchemaError);
+                throw new TranslatorException(XmlExceptionType.SchemaError);
             }
         }
 
@@ -87,12 +87,12 @@ namespace lanrinia.jallator.translate.manager.messageType
             // 入力ファイル確認
             if (!File.Exists(inputFilePath))
             {
-                throw new TranslatorException((ExceptionType)CsvExceptionType.FileNotFound);
+                throw new TranslatorException(CsvExceptionType.FileNotFound);
             }
             // 出力ファイル未作成確認
             if (File.Exists(outputFilePath))
             {
-                throw new TranslatorException((ExceptionType)CsvExceptionType.FileNotStored);
+                throw new TranslatorException(CsvExceptionType.FileNotStored);
             }
             try
             {
@@ -126,7 +126,7 @@ namespace lanrinia.jallator.translate.manager.messageType
             {
                 CommonProcs.putLog(ex.Message);
                 // CSV-side error codes match the CSV input of this direction.
-                throw new TranslatorException((ExceptionType)CsvExceptionType.SchemaError);
+                throw new TranslatorException(CsvExceptionType.SchemaError);
             }
         }
 

@@ -29,14 +29,14 @@ namespace lanrinia.jallator.translate.manager.messageType
             {
                 // These checks run before the try block, so a missing input is reported as
                 // FileNotFound and is never turned into a SchemaError.
-                throw new TranslatorException((ExceptionType)XmlExceptionType.FileNotFound);
+                throw new TranslatorException(XmlExceptionType.FileNotFound);
             }
             // 出力ファイル未作成確認
             if (File.Exists(outputFilePath))
             {
                 // An existing output file is never overwritten; the caller has to remove it before
                 // the call.
-                throw new TranslatorException((ExceptionType)XmlExceptionType.FileNotStored);
+                throw new TranslatorException(XmlExceptionType.FileNotStored);
             }
             try
             {
@@ -72,7 +72,7 @@ namespace lanrinia.jallator.translate.manager.messageType
                 CommonProcs.putLog(ex.Message);
                 // Only schema failures are turned into SchemaError, and the detail goes only to
                 // the log; any other exception reaches the caller unchanged.
-                throw new TranslatorException((ExceptionType)XmlExceptionType.SchemaError);
+                throw new TranslatorException(XmlExceptionType.SchemaError);
             }
         }
 
@@ -91,12 +91,12 @@ namespace lanrinia.jallator.translate.manager.messageType
             // 入力ファイル確認
             if (!File.Exists(inputFilePath))
             {
-                throw new TranslatorException((ExceptionType)CsvExceptionType.FileNotFound);
+                throw new TranslatorException(CsvExceptionType.FileNotFound);
             }
             // 出力ファイル未作成確認
             if (File.Exists(outputFilePath))
             {
-                throw new TranslatorException((ExceptionType)CsvExceptionType.FileNotStored);
+                throw new TranslatorException(CsvExceptionType.FileNotStored);
             }
             try
             {
@@ -131,7 +131,7 @@ namespace lanrinia.jallator.translate.manager.messageType
             {
                 CommonProcs.putLog(ex.Message);
                 // CSV-side error codes are used here, matching the CSV input of this direction.
-                throw new TranslatorException((ExceptionType)CsvExceptionType.SchemaError);
+                throw new TranslatorException(CsvExceptionType.SchemaError);
             }
         }
 

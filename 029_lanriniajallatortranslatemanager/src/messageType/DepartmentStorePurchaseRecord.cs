@@ -31,12 +31,12 @@ namespace lanrinia.jallator.translate.manager.messageType
 			if(!File.Exists(inputFilePath)){
 				// Missing input fails fast with the XML-side code, before any schema or config
 				// lookup is attempted.
-				throw new TranslatorException((ExceptionType)XmlExceptionType.FileNotFound);
+				throw new TranslatorException(XmlExceptionType.FileNotFound);
 			}
 			// An existing output file is never overwritten; the run stops here so a previous
 			// result is left untouched.
 			if(File.Exists(outputFilePath)){
-				throw new TranslatorException((ExceptionType)XmlExceptionType.FileNotStored);
+				throw new TranslatorException(XmlExceptionType.FileNotStored);
 			}
 			
 			// Only SchemaFormatException is turned into a schema error; any other exception from
@@ -96,7 +96,7 @@ namespace lanrinia.jallator.translate.manager.messageType
 				
 				// The schema detail is only logged; the caller receives just the XML schema error
 				// code.
-				throw new TranslatorException((ExceptionType)XmlExceptionType.SchemaError);
+				throw new TranslatorException(XmlExceptionType.SchemaError);
 			}
 		}
 		
@@ -116,11 +116,11 @@ namespace lanrinia.jallator.translate.manager.messageType
 			if(!File.Exists(inputFilePath)){
 				// The CSV direction reports through CsvExceptionType, so callers can tell which
 				// direction failed from the code alone.
-				throw new TranslatorException((ExceptionType)CsvExceptionType.FileNotFound);
+				throw new TranslatorException(CsvExceptionType.FileNotFound);
 			}
 			if(File.Exists(outputFilePath)){
 				// An existing output file is never overwritten, matching the XML-to-CSV direction.
-				throw new TranslatorException((ExceptionType)CsvExceptionType.FileNotStored);
+				throw new TranslatorException(CsvExceptionType.FileNotStored);
 			}
 			
 			// Only SchemaFormatException is mapped; errors from reading or translating the CSV
@@ -191,7 +191,7 @@ namespace lanrinia.jallator.translate.manager.messageType
 				
 				// The schema detail is only logged; the caller receives just the CSV schema error
 				// code.
-				throw new TranslatorException((ExceptionType)CsvExceptionType.SchemaError);
+				throw new TranslatorException(CsvExceptionType.SchemaError);
 			}
 		}
 	}

@@ -31,12 +31,12 @@ namespace lanrinia.jallator.translate.manager.messageType
 			// consulted.
 			if ( !File.Exists( inputFilePath ) ) { // ファイルがない？
 				// ファイルなしの場合はエラー
-				throw new TranslatorException( (ExceptionType)XmlExceptionType.FileNotFound );
+				throw new TranslatorException( XmlExceptionType.FileNotFound );
 			}
 			// Existing output aborts the conversion; nothing is overwritten.
 			if ( File.Exists( outputFilePath ) ) { // ファイルがある？
 				// ファイルありの場合はエラー
-				throw new TranslatorException( (ExceptionType)XmlExceptionType.FileNotStored );
+				throw new TranslatorException( XmlExceptionType.FileNotStored );
 			}
 			
 			// Only SchemaFormatException is converted; other exceptions reach the caller as they
@@ -71,7 +71,7 @@ namespace lanrinia.jallator.translate.manager.messageType
 			} catch ( SchemaFormatException e ) {
 				// Only the log records the schema message.
 				CommonProcs.putLog( e.Message );
-				throw new TranslatorException( (ExceptionType)XmlExceptionType.SchemaError );
+				throw new TranslatorException( XmlExceptionType.SchemaError );
 			}
 		}
 		
@@ -87,12 +87,12 @@ namespace lanrinia.jallator.translate.manager.messageType
 			// The CSV-side code marks a missing input in this direction.
 			if ( !File.Exists( inputFilePath ) ) { // ファイルがない？
 				// ファイルなしの場合はエラー
-				throw new TranslatorException( (ExceptionType)CsvExceptionType.FileNotFound );
+				throw new TranslatorException( CsvExceptionType.FileNotFound );
 			}
 			// Refuses to overwrite an existing output file.
 			if ( File.Exists( outputFilePath ) ) { // ファイルがある？
 				// ファイルありの場合はエラー
-				throw new TranslatorException( (ExceptionType)CsvExceptionType.FileNotStored );
+				throw new TranslatorException( CsvExceptionType.FileNotStored );
 			}
 			
 			// Non-schema failures propagate unchanged.
@@ -137,7 +137,7 @@ namespace lanrinia.jallator.translate.manager.messageType
 				// The schema message is logged because the rethrown exception carries only the
 				// code.
 				CommonProcs.putLog( e.Message );
-				throw new TranslatorException( (ExceptionType)CsvExceptionType.SchemaError );
+				throw new TranslatorException( CsvExceptionType.SchemaError );
 			}
 		}
 		

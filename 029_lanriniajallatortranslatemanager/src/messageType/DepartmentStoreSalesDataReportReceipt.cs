@@ -30,12 +30,12 @@ namespace lanrinia.jallator.translate.manager.messageType
 			// Missing input is rejected up front with the XML-side FileNotFound code.
 			if ( !File.Exists( inputFilePath ) ) { // ファイルがない？
 				// ファイルなしの場合はエラー
-				throw new TranslatorException( (ExceptionType)XmlExceptionType.FileNotFound );
+				throw new TranslatorException( XmlExceptionType.FileNotFound );
 			}
 			// Output is never overwritten; an existing file aborts the conversion before any work.
 			if ( File.Exists( outputFilePath ) ) { // ファイルがある？
 				// ファイルありの場合はエラー
-				throw new TranslatorException( (ExceptionType)XmlExceptionType.FileNotStored );
+				throw new TranslatorException( XmlExceptionType.FileNotStored );
 			}
 			
 			// Only schema format errors are mapped to SchemaError; anything else propagates.
@@ -70,7 +70,7 @@ namespace lanrinia.jallator.translate.manager.messageType
 			} catch ( SchemaFormatException e ) {
 				// Schema detail survives only in the log.
 				CommonProcs.putLog( e.Message );
-				throw new TranslatorException( (ExceptionType)XmlExceptionType.SchemaError );
+				throw new TranslatorException( XmlExceptionType.SchemaError );
 			}
 		}
 		
@@ -86,12 +86,12 @@ namespace lanrinia.jallator.translate.manager.messageType
 			// Uses the CSV-side error code for a missing input in this direction.
 			if ( !File.Exists( inputFilePath ) ) { // ファイルがない？
 				// ファイルなしの場合はエラー
-				throw new TranslatorException( (ExceptionType)CsvExceptionType.FileNotFound );
+				throw new TranslatorException( CsvExceptionType.FileNotFound );
 			}
 			// An existing output file stops the run rather than being replaced.
 			if ( File.Exists( outputFilePath ) ) { // ファイルがある？
 				// ファイルありの場合はエラー
-				throw new TranslatorException( (ExceptionType)CsvExceptionType.FileNotStored );
+				throw new TranslatorException( CsvExceptionType.FileNotStored );
 			}
 			
 			// Other exception types pass through without mapping.
@@ -136,7 +136,7 @@ namespace lanrinia.jallator.translate.manager.messageType
 			} catch ( SchemaFormatException e ) {
 				// The log keeps the schema message; the caller gets only the CSV-side SchemaError.
 				CommonProcs.putLog( e.Message );
-				throw new TranslatorException( (ExceptionType)CsvExceptionType.SchemaError );
+				throw new TranslatorException( CsvExceptionType.SchemaError );
 			}
 		}
 		

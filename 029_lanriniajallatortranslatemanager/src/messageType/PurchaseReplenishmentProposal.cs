@@ -31,13 +31,13 @@ namespace lanrinia.jallator.translate.manager.messageType
 			// XML-side FileNotFound rather than surfacing as an IO exception later.
 			if ( !File.Exists( inputFilePath ) ) { // ファイルがない？
 				// ファイルなしの場合はエラー
-				throw new TranslatorException( (ExceptionType)XmlExceptionType.FileNotFound );
+				throw new TranslatorException( XmlExceptionType.FileNotFound );
 			}
 			// An existing output file is never overwritten: the conversion refuses to start, so a
 			// rerun needs the previous output removed or moved first.
 			if ( File.Exists( outputFilePath ) ) { // ファイルがある？
 				// ファイルありの場合はエラー
-				throw new TranslatorException( (ExceptionType)XmlExceptionType.FileNotStored );
+				throw new TranslatorException( XmlExceptionType.FileNotStored );
 			}
 			
 			// Only SchemaFormatException is caught and mapped to SchemaError; any other failure,
@@ -76,7 +76,7 @@ namespace lanrinia.jallator.translate.manager.messageType
 				// The schema detail is only written to the log; callers receive just the
 				// SchemaError code.
 				CommonProcs.putLog( e.Message );
-				throw new TranslatorException( (ExceptionType)XmlExceptionType.SchemaError );
+				throw new TranslatorException( XmlExceptionType.SchemaError );
 			}
 		}
 		
@@ -93,13 +93,13 @@ namespace lanrinia.jallator.translate.manager.messageType
 			// the two conversion directions distinguishable.
 			if ( !File.Exists( inputFilePath ) ) { // ファイルがない？
 				// ファイルなしの場合はエラー
-				throw new TranslatorException( (ExceptionType)CsvExceptionType.FileNotFound );
+				throw new TranslatorException( CsvExceptionType.FileNotFound );
 			}
 			// As in the XML direction, an existing output file stops the run instead of being
 			// replaced.
 			if ( File.Exists( outputFilePath ) ) { // ファイルがある？
 				// ファイルありの場合はエラー
-				throw new TranslatorException( (ExceptionType)CsvExceptionType.FileNotStored );
+				throw new TranslatorException( CsvExceptionType.FileNotStored );
 			}
 			
 			// Only schema errors are translated into SchemaError; reader and translation failures
@@ -149,7 +149,7 @@ namespace lanrinia.jallator.translate.manager.messageType
 				// code.
 				CommonProcs.putLog( e.Message );
 				// Mapped to the CSV-side code because this is the CSV-to-XML direction.
-				throw new TranslatorException( (ExceptionType)CsvExceptionType.SchemaError );
+				throw new TranslatorException( CsvExceptionType.SchemaError );
 			}
 		}
 		
