@@ -28,9 +28,7 @@ namespace lanrinia.jallator.translate.core.config {
             // ConfigExceptionType.FileNotFound, so callers can tell it
             // apart from argument errors.
             if(!File.Exists(configFilePath)) {
-                TranslatorException ex =
-                    new TranslatorException(ConfigExceptionType.FileNotFound);
-                throw ex;
+                throw new TranslatorException(ConfigExceptionType.FileNotFound);
             }
 
             XmlDocument configRoot = new XmlDocument();

@@ -27,9 +27,7 @@ namespace lanrinia.jallator.translate.core.config {
             // A missing file is reported as a TranslatorException carrying
             // ConfigExceptionType.FileNotFound, the same as in the code definition loader.
             if(!File.Exists(configFilePath)) {
-                TranslatorException ex =
-                    new TranslatorException(ConfigExceptionType.FileNotFound);
-                throw ex;
+                throw new TranslatorException(ConfigExceptionType.FileNotFound);
             }
 
             XmlDocument configRoot = new XmlDocument();

@@ -105,8 +105,7 @@ namespace lanrinia.jallator.translate.core.csv2xml.bms.department.v1_0
             //<relevant tag="44" maxlength="13">請求先第１階層GLN</relevant>
             //<relevant tag="46" maxlength="30">請求先第１階層コード</relevant>
             //<relevant tag="45" maxlength="30">請求先第１階層法人名</relevant>
-            String key_List =
-                new System.Text.StringBuilder()
+            return new System.Text.StringBuilder()
                 .Append(csvData[52])
                 .Append(csvData[56])
                 .Append(csvData[53])
@@ -114,7 +113,6 @@ namespace lanrinia.jallator.translate.core.csv2xml.bms.department.v1_0
                 .Append(csvData[46])
                 .Append(csvData[45])
                 .ToString();
-            return key_List;
         }
         /// <summary>
         /// Extends the list key with the receiving-location columns. A row belongs to the same
@@ -132,8 +130,7 @@ namespace lanrinia.jallator.translate.core.csv2xml.bms.department.v1_0
             //<relevant tag="47" maxlength="13">仕入部門第１階層GLN</relevant>
             //<relevant tag="50" maxlength="11">仕入部門第１階層コード</relevant>
             //<relevant tag="341" maxlength="30">ベンダーからの受領場所GLN</relevant>
-            String key_Receiving =
-                new System.Text.StringBuilder()
+            return new System.Text.StringBuilder()
                 .Append(getKey_List(csvData))
                 .Append(csvData[68])
                 .Append(csvData[69])
@@ -146,7 +143,6 @@ namespace lanrinia.jallator.translate.core.csv2xml.bms.department.v1_0
                 .Append(csvData[50])
                 .Append(csvData[341])
                 .ToString();
-            return key_Receiving;
         }
         /// <summary>
         /// Extends the receiving key with the order, purchase and shipping trade numbers, plus
@@ -157,23 +153,20 @@ namespace lanrinia.jallator.translate.core.csv2xml.bms.department.v1_0
             //<relevant tag="132" maxlength="9">発注データ発行までの番号</relevant>
             //<relevant tag="123" maxlength="9">出荷案内書番号</relevant>
             //<relevant tag="342" maxlength="30">最終仕入先AOS-ID</relevant>
-            String key_ReceivingNotification =
-                new System.Text.StringBuilder()
+            return new System.Text.StringBuilder()
                 .Append(getKey_Receiving(csvData))
                 .Append(csvData[130])
                 .Append(csvData[132])
                 .Append(csvData[123])
                 .Append(csvData[342])
                 .ToString();
-            return key_ReceivingNotification;
         }
         /// <summary>
         /// Extends the notification key with every column copied into a line item, so any differing
         /// detail value gives a different key.
         /// </summary>
         private static String getKey_lineItem(String[] csvData) {
-            String key_lineItem =
-                new System.Text.StringBuilder()
+            return new System.Text.StringBuilder()
                 .Append(getKey_ReceivingNotification(csvData))
                 .Append(csvData[117])
                 .Append(csvData[137])
@@ -198,7 +191,6 @@ namespace lanrinia.jallator.translate.core.csv2xml.bms.department.v1_0
                 .Append(csvData[272])
                 .Append(csvData[343])
                 .ToString();
-            return key_lineItem;
         }
 
         /// <summary>

@@ -105,8 +105,7 @@ namespace lanrinia.jallator.translate.core.csv2csv.script
                 // The method name is meth_ followed by the mapping index, matching what
                 // AnalyzedExpression generated. Its string[] argument reaches the object[]
                 // parameter through array covariance.
-                string returnData = scriptRunner.InvokeStaticFunction("TempClass", methods[MappDefIndex].Mehtod, new object[] { args }).ToString();
-                return returnData;
+                return scriptRunner.InvokeStaticFunction("TempClass", methods[MappDefIndex].Mehtod, new object[] { args }).ToString();
             }
             catch (ScriptException exc)
             {
