@@ -117,10 +117,10 @@ namespace lanrinia.jallator.translate.core.config {
 
             // Records are kept in document order; an empty table gives an empty array.
             foreach(XmlNode csvFormDefRecordNode in XmlLoader.GetNodeList(node, "record")) {
-                CsvFormatDefinitionConfigRecord codeDefRecord = CsvFormatDefinitionConfigRecord.Load(csvFormDefRecordNode);
+                CsvFormatDefinitionConfigRecord csvFormDefRecord = CsvFormatDefinitionConfigRecord.Load(csvFormDefRecordNode);
 
                 // CSV電文定義レコードのリストに値を追加
-                csvFormDefRecordsList.Add(codeDefRecord);
+                csvFormDefRecordsList.Add(csvFormDefRecord);
             }
 
             // CSV電文定義テーブルのコンフィグオブジェクトのCSV電文定義レコードリストに値を格納
@@ -394,10 +394,10 @@ namespace lanrinia.jallator.translate.core.config {
             List<CsvFormatDefinitionConfigChooseGroupItem> csvFormDefChooseGroupItemsList = new List<CsvFormatDefinitionConfigChooseGroupItem>();
 
             foreach (XmlNode csvFormDefChooseGroupItemNode in XmlLoader.GetNodeList(node, "item")) {
-                CsvFormatDefinitionConfigChooseGroupItem csvFormDefRecord = CsvFormatDefinitionConfigChooseGroupItem.Load(csvFormDefChooseGroupItemNode);
+                CsvFormatDefinitionConfigChooseGroupItem csvFormDefChooseGroupItem = CsvFormatDefinitionConfigChooseGroupItem.Load(csvFormDefChooseGroupItemNode);
 
                 // チューズグループアイテムのリストに値を追加
-                csvFormDefChooseGroupItemsList.Add(csvFormDefRecord);
+                csvFormDefChooseGroupItemsList.Add(csvFormDefChooseGroupItem);
             }
 
             // CSV電文定義テーブルのチューズグループコンフィグオブジェクトの

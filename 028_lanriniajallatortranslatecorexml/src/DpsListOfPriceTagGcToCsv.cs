@@ -2,7 +2,7 @@ using System;
 using System.Collections.Generic;
 using System.Linq;
 using lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_pricetag;
-using SaleReport = lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_pricetag;
+using PriceTag = lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_pricetag;
 namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
 {
     /// <summary>
@@ -286,7 +286,7 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
         /// Builds a new 431-column row using the price tag namespace's header types. Apart from
         /// those types, it follows the same rules as the inventory report version.
         /// </summary>
-        protected static void CreateHeader(SaleReport.StandardBusinessDocumentHeader pHeader, SaleReport.MessageType pMessage)
+        protected static void CreateHeader(PriceTag.StandardBusinessDocumentHeader pHeader, PriceTag.MessageType pMessage)
         {
             aLine_ = new string[431];
 
