@@ -101,7 +101,7 @@ namespace lanrinia.jallator.translate.core.csv2csv
 
 		private int GetColumnCount(List<MappingDefinition> mapDef)
 		{
-			// For the Cash layout the width is fixed at 431 columns whatever the number of
+			// For the Csv2Xml layout the width is fixed at 431 columns whatever the number of
 			// definitions. For any other layout the width equals the definition count, so Ids past
 			// that count never get a value.
 			if (loader.GetTranslateFormatDefinitionTable().TypeCode == TranslateFormatDefinitionTypeCode.Csv2Xml) {

@@ -63,7 +63,7 @@ namespace lanrinia.jallator.translate.core.csv2csv {
             }
             List<string[]> result = new List<string[]>();
             if (formated == null) {
-                // GetFrontFormat returns the input array itself, in its original order, not a
+                // 処理順にソートして処理を続行 returns the input array itself, in its original order, not a
                 // copy.
                 if (sortKeyBehavCode == SortKeyOverlapBehaviorCode.処理順にソートして処理を続行) {
                     return values;
