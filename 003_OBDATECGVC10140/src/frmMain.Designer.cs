@@ -78,7 +78,7 @@ namespace OBDATEC.GV.C10140
 			try
 			{
 				// ボタンログ出力
-				WriteBtnPushLog((object)sender, false);
+				WriteBtnPushLog(sender, false);
 
 				// グループを選択し、処理を終了します
 				SelectGroup();
@@ -94,7 +94,7 @@ namespace OBDATEC.GV.C10140
 			try
 			{
 				// ボタンログ出力
-				WriteBtnPushLog((object)sender, false);
+				WriteBtnPushLog(sender, false);
 
 				// 画面を閉じます
 				Close();

@@ -334,7 +334,7 @@ Public Class frmMain
 
 
             ' The selection box is enabled once a non-new row has been validated.
-            DirectCast(Tbl_Hanbaibasho.Rows(e.RowIndex), Global.GrapeCity.Win.MultiRow.Section).Cells(MRC_SENTAKU).Enabled = True
+            Tbl_Hanbaibasho.Rows(e.RowIndex).Cells(MRC_SENTAKU).Enabled = True
 
         Catch ex As Exception
             CsShowExceptionMessage(ex)
@@ -355,7 +355,7 @@ Public Class frmMain
 
         Try
             'チェックボックスを非活性にする
-            DirectCast(Tbl_Hanbaibasho.Rows(e.RowIndex), Section).Cells(MRC_SENTAKU).Enabled = False
+            Tbl_Hanbaibasho.Rows(e.RowIndex).Cells(MRC_SENTAKU).Enabled = False
         Catch ex As Exception
             CsShowExceptionMessage(ex)
         End Try
@@ -469,7 +469,7 @@ Public Class frmMain
 
             ' The template is assigned back after its row color is changed, so that new rows are
             ' drawn in the new-entry color.
-            DirectCast(GridTemplate.Row, Global.GrapeCity.Win.MultiRow.Section).BackColor = C_新規入力色
+            GridTemplate.Row.BackColor = C_新規入力色
 
             Tbl_Hanbaibasho.Template = GridTemplate
 
@@ -527,7 +527,7 @@ Public Class frmMain
         moGcRow = Tbl_Hanbaibasho.Rows(piRowIndex)
         oData = PfGetBindRow(moGcRow)
         '該当行の販売場所コードの値を退避
-        sDeletedHanbaihashoCD = GetCellValToString(DirectCast(moGcRow, Section).Cells(MRT_HANBAIBASHOCD))
+        sDeletedHanbaihashoCD = GetCellValToString(moGcRow.Cells(MRT_HANBAIBASHOCD))
 
         If String.IsNullOrEmpty(sDeletedHanbaihashoCD) Then
             Return
@@ -549,10 +549,10 @@ Public Class frmMain
                 oData.入力状態区分 = 0
 
                 '追加した行の販売場所コードを読み込み専用にする
-                CsSetReadOnly(DirectCast(moGcRow, Section).Cells(MRT_HANBAIBASHOCD), True)
+                CsSetReadOnly(moGcRow.Cells(MRT_HANBAIBASHOCD), True)
                 'スタイル更新
                 CsChangeStyle(Tbl_Hanbaibasho)
-                DirectCast(moGcRow, Section).Cells(MRC_SENTAKU).Enabled = True
+                moGcRow.Cells(MRC_SENTAKU).Enabled = True
                 Exit Sub
             End If
         Next
@@ -576,7 +576,7 @@ Public Class frmMain
                 ' Rows in state 1 or 2 are left as they are.
                 If intEventFlg = -1 Or intEventFlg = 0 Then
                     '主キーは読み込み専用にする
-                    CsSetReadOnly(DirectCast(gcRow, Global.GrapeCity.Win.MultiRow.Section).Cells(MRT_HANBAIBASHOCD), True)
+                    CsSetReadOnly(gcRow.Cells(MRT_HANBAIBASHOCD), True)
                 End If
             End If
         Next

@@ -381,7 +381,7 @@ Public Class frmMain
                 Exit Sub
             Else
                 '選択可能にする
-                DirectCast(Tbl_Misedashi.Rows(e.RowIndex), Section).Cells(MRC_SENTAKU).Enabled = True
+                Tbl_Misedashi.Rows(e.RowIndex).Cells(MRC_SENTAKU).Enabled = True
             End If
 
         Catch ex As Exception
@@ -403,7 +403,7 @@ Public Class frmMain
     Private Sub Tbl_Misedashi_RowsAdded(sender As Object, e As GrapeCity.Win.MultiRow.RowsAddedEventArgs) Handles Tbl_Misedashi.RowsAdded
         Try
             'セルを選択不可にする
-            DirectCast(Tbl_Misedashi.Rows(e.RowIndex), Section).Cells(MRC_SENTAKU).Enabled = False
+            Tbl_Misedashi.Rows(e.RowIndex).Cells(MRC_SENTAKU).Enabled = False
 
         Catch ex As Exception
             CsShowExceptionMessage(ex)
@@ -527,7 +527,7 @@ Public Class frmMain
         If poModel.MisedashiList IsNot Nothing Then
             '新規追加行の表示色を変更する
             loTmp = Tbl_Misedashi.Template
-            DirectCast(loTmp.Row, Section).BackColor = clsSystemConst.C_新規入力色
+            loTmp.Row.BackColor = clsSystemConst.C_新規入力色
             Tbl_Misedashi.Template = loTmp
             Tbl_Misedashi.AllowUserToAddRows = True
         End If
@@ -582,7 +582,7 @@ Public Class frmMain
             lodtMisedashi = DirectCast(Tbl_Misedashi.DataSource, dsDao.店出場所マスタDataTable)
             loGcRow = Tbl_Misedashi.Rows(piRowIndex)
             lirowMisedashi = PfGetBindRow(loGcRow)
-            lstrMiseCd = clsMultirowUtil.GetCellValToString(DirectCast(loGcRow, GrapeCity.Win.MultiRow.Section).Cells(MRT_MISEDASHICD))
+            lstrMiseCd = clsMultirowUtil.GetCellValToString(loGcRow.Cells(MRT_MISEDASHICD))
             '2015/6/18 deleteflg削除
             If String.IsNullOrEmpty(lstrMiseCd) Then
                 ' An empty code cannot match a deleted row.
@@ -607,10 +607,10 @@ Public Class frmMain
                     ' The row being edited becomes a new row with a locked code, and its check
                     ' box is enabled as if it had been validated.
                     lirowMisedashi.入力状態区分 = clsMultirowUtil.enumRowStatus.新規行
-                    clsMultirowUtil.CsSetReadOnly(DirectCast(loGcRow, GrapeCity.Win.MultiRow.Section).Cells(MRT_MISEDASHICD), True)
+                    clsMultirowUtil.CsSetReadOnly(loGcRow.Cells(MRT_MISEDASHICD), True)
 
                     clsMultirowUtil.CsChangeStyle(Tbl_Misedashi)
-                    DirectCast(loGcRow, Section).Cells(MRC_SENTAKU).Enabled = True
+                    loGcRow.Cells(MRC_SENTAKU).Enabled = True
                     Exit Sub
                 End If
                 liRowIdx += 1
@@ -631,7 +631,7 @@ Public Class frmMain
                 liStatus = loRow.入力状態区分
                 ' The code is locked on unentered and new rows.
                 If liStatus = clsMultirowUtil.enumRowStatus.未入力 Or liStatus = clsMultirowUtil.enumRowStatus.新規行 Then
-                    clsMultirowUtil.CsSetReadOnly(DirectCast(loGcRow, Section).Cells(MRT_MISEDASHICD), True)
+                    clsMultirowUtil.CsSetReadOnly(loGcRow.Cells(MRT_MISEDASHICD), True)
                 End If
             End If
         Next

@@ -449,7 +449,7 @@ Public Class frmMain
 
             ' The template is assigned back so the grid takes up the new-entry back color.
             Dim loTmpRow As GrapeCity.Win.MultiRow.Template = Tbl_SizeList.Template
-            DirectCast(loTmpRow.Row, GrapeCity.Win.MultiRow.Section).BackColor = clsSystemConst.C_新規入力色
+            loTmpRow.Row.BackColor = clsSystemConst.C_新規入力色
             Tbl_SizeList.Template = loTmpRow
 
             'データ取得
@@ -553,7 +553,7 @@ Public Class frmMain
             oCheckBus.CsActionBus()
 
             '確定チェック                                           
-            If Me.CsShowModelMsg(CType(oCheckBus.Model, clsBaseModel)) <> System.Windows.Forms.DialogResult.OK Then
+            If Me.CsShowModelMsg(oCheckBus.Model) <> System.Windows.Forms.DialogResult.OK Then
                 Exit Sub
             End If
 

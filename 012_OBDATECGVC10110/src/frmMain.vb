@@ -70,7 +70,7 @@ Public Class frmMain
     End Sub
 
     Private Sub Btn_TenpoSelectDecision_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn_TenpoSelectDecision.Click
-        Call WriteBtnPushLog(CType(sender, System.Object), False)
+        Call WriteBtnPushLog(sender, False)
 
         Call Me.Close()
         Call Me.Dispose()
@@ -95,7 +95,7 @@ Public Class frmMain
     ''' <remarks></remarks>
     Private Sub Btn_ZentenOn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_ZentenOn.Click
         Try
-            Call WriteBtnPushLog(CType(sender, System.Object), False)
+            Call WriteBtnPushLog(sender, False)
             Call Me.ZentenCheck(True)
         Catch ex As Exception
             Call Me.CsShowExceptionMessage(ex)
@@ -109,7 +109,7 @@ Public Class frmMain
     ''' <remarks></remarks>
     Private Sub Btn_ZentenOff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_ZentenOff.Click
         Try
-            Call WriteBtnPushLog(CType(sender, System.Object), False)
+            Call WriteBtnPushLog(sender, False)
             Call Me.ZentenCheck(False)
         Catch ex As Exception
             Call Me.CsShowExceptionMessage(ex)

@@ -35,14 +35,14 @@ Public Class frmMain
         ' Department settings must be loaded before the Get calls below.
         DeptInfo.LoadDeptInfo()
 
-        CType(templateHeader.Row, Section).Cells("Txt_HinbanName").Value = DeptInfo.GetHinbetsu(mMainModel.DeptGLN)
-        CType(hclColumn, Section).Cells("Hcl_ProductCD").Value = DeptInfo.GetHSyohin(mMainModel.DeptGLN)         '品番項目名
-        CType(hclColumn, Section).Cells("Hcl_DealCondition").Value = DeptInfo.GetTrjk(mMainModel.DeptGLN)        '取引条件項目名
-        CType(hclColumn, Section).Cells("Hcl_ProductSubCD").Value = DeptInfo.GetHSyohinSub(mMainModel.DeptGLN)   '品番サブ項目名
+        templateHeader.Row.Cells("Txt_HinbanName").Value = DeptInfo.GetHinbetsu(mMainModel.DeptGLN)
+        hclColumn.Cells("Hcl_ProductCD").Value = DeptInfo.GetHSyohin(mMainModel.DeptGLN)         '品番項目名
+        hclColumn.Cells("Hcl_DealCondition").Value = DeptInfo.GetTrjk(mMainModel.DeptGLN)        '取引条件項目名
+        hclColumn.Cells("Hcl_ProductSubCD").Value = DeptInfo.GetHSyohinSub(mMainModel.DeptGLN)   '品番サブ項目名
 
         ' A blank sub-code label means the department has no sub code, so that header and its
         ' detail column are removed.
-        If String.IsNullOrEmpty(CType(hclColumn, Section).Cells("Hcl_ProductSubCD").Value.ToString()) Then
+        If String.IsNullOrEmpty(hclColumn.Cells("Hcl_ProductSubCD").Value.ToString()) Then
             clsMultirowUtil.cfDellColumn(Mrs_ShiireMeisai, "Hcl_ProductSubCD", "Lbl_ProductSubCD")
         End If
 

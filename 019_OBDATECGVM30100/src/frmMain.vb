@@ -38,7 +38,7 @@ Public Class frmMain
         Try
 
             oNew_Template = Tbl_ColorList.Template
-            CType(oNew_Template.Row, GrapeCity.Win.MultiRow.Section).BackColor = clsSystemConst.C_新規入力色
+            oNew_Template.Row.BackColor = clsSystemConst.C_新規入力色
             ' Assigning the template back applies the changed row colour to the grid.
             Tbl_ColorList.Template = oNew_Template
 
