@@ -157,7 +157,7 @@ Public Class frmMain
 
       ' Status 1 never allows slip printing. Cmb_Company_SelectedValueChanged applies this again
       ' on each company change.
-      If Me.Statsu = 1 Then
+      If Me.Statsu = C_TehaiStatus_NouhinTeian Then
         Btn_PrintDenpyou.Enabled = False
       End If
 
@@ -180,7 +180,7 @@ Public Class frmMain
       End If
       clsDeptInfo = New UserControll.clsDeptInfo
       clsDeptInfo.LoadDeptInfo()
-      If mStatus = 1 Then
+      If mStatus = C_TehaiStatus_NouhinTeian Then
         Btn_PrintDenpyou.Enabled = False
       End If
 
@@ -188,7 +188,7 @@ Public Class frmMain
       ' At other statuses, slip printing follows the retailer's slip format, and format "03"
       ' disables it.
       strKeisikiKbn = clsDeptInfo.GetDenpyoKeisiki(Me.Cmb_Company.SelectedDeptGLN)
-      If Me.Statsu = 1 Then
+      If Me.Statsu = C_TehaiStatus_NouhinTeian Then
         Btn_PrintDenpyou.Enabled = False
       ElseIf strKeisikiKbn = "03" Then
         Me.Btn_PrintDenpyou.Enabled = False
@@ -962,7 +962,7 @@ Public Class frmMain
           rowCount += 1
         End If
       Next
-      If rowCount > 300 Then
+      If rowCount > clsCheckBus.C_最大選択数 Then
         CsShowErrMessage("rE1543：一度に選択可能な伝票数は300伝票までです。" & vbCrLf & "最後に選択した伝票のチェックをオフにしてください。", "")
         e.Cancel = True
         ' The edit is cancelled and the cell is also set back to False, so the row is left
