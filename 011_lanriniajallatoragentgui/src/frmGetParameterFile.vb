@@ -340,7 +340,7 @@ Public Class frmGetParameterFile
         ' error text.
         Dim importResult As Integer = xml.PatternFileImporter.Import(logger, inputInfo, deleteFileName)
 
-        If importResult = 0 Then
+        If importResult = xml.ImportReturnCode.IMPORT_SUCCESS Then
 
             ' After success the list is rebuilt from the folder, so a new or replaced file shows
             ' with its current version.
@@ -427,7 +427,7 @@ Public Class frmGetParameterFile
         ' パターンファイルを再度作成、上書き保存する。
         Dim importResult As Integer = xml.PatternFileImporter.Import(logger, inputInfo, inputInfo.PatternFilePath)
 
-        If importResult = 0 Then
+        If importResult = xml.ImportReturnCode.IMPORT_SUCCESS Then
 
             MessageBox.Show("パターンファイルを取込みました。", _
                             "取り込み成功", _
@@ -499,7 +499,7 @@ Public Class frmGetParameterFile
         ' プロキシ設定する。
         Dim importResult As Integer = xml.ProxySetter.SetProxy(logger, proxyInfo)
 
-        If importResult = 0 Then
+        If importResult = xml.ImportReturnCode.IMPORT_SUCCESS Then
 
             MessageBox.Show("プロキシ情報を更新しました。", _
                             "更新成功", _

@@ -523,7 +523,7 @@ namespace lanrinia.jallator.agent.batch
         {
             // The cutoff is measured from now in local time. For example, a run at 09:00 on day 20
             // deletes files last written before 09:00 on day 10.
-            DateTime targetDate = DateTime.Now.AddDays(-10);
+            DateTime targetDate = DateTime.Now.AddDays(ConstantValue.CleaningDate);
             string[] files;
             DateTime dt;
 
