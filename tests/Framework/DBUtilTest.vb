@@ -47,22 +47,22 @@ Public Class DBUtilTest
             moTbl = poUpdateTbl
         End Sub
 
-        Private Function V(ByVal i As Integer, ByVal psCol As String) As String
+        Private Function Quoted(ByVal i As Integer, ByVal psCol As String) As String
             Return "'" & moTbl.Rows(i)(psCol).ToString() & "'"
         End Function
 
         Public Function CreateInsertSQL(ByVal pintRowNum As Integer) As String Implements IUpDelInsertable.CreateInsertSQL
             Return "INSERT INTO " & mTable & " (百貨店企業ＧＬＮ, " & mCodeCol & ", " & mNameCol & ") VALUES (" &
-                   V(pintRowNum, "GLN") & ", " & V(pintRowNum, "CODE") & ", " & V(pintRowNum, "NAME") & ")"
+                   Quoted(pintRowNum, "GLN") & ", " & Quoted(pintRowNum, "CODE") & ", " & Quoted(pintRowNum, "NAME") & ")"
         End Function
 
         Public Function CreateUpdateSQL(ByVal pintRowNum As Integer) As String Implements IUpDelInsertable.CreateUpdateSQL
-            Return "UPDATE " & mTable & " SET " & mNameCol & " = " & V(pintRowNum, "NAME") &
-                   " WHERE 百貨店企業ＧＬＮ = " & V(pintRowNum, "GLN") & " AND " & mCodeCol & " = " & V(pintRowNum, "CODE")
+            Return "UPDATE " & mTable & " SET " & mNameCol & " = " & Quoted(pintRowNum, "NAME") &
+                   " WHERE 百貨店企業ＧＬＮ = " & Quoted(pintRowNum, "GLN") & " AND " & mCodeCol & " = " & Quoted(pintRowNum, "CODE")
         End Function
 
         Public Function CreateDeleteSQL(ByVal pintRowNum As Integer) As String Implements IUpDelInsertable.CreateDeleteSQL
-            Return "DELETE FROM " & mTable & " WHERE 百貨店企業ＧＬＮ = " & V(pintRowNum, "GLN") & " AND " & mCodeCol & " = " & V(pintRowNum, "CODE")
+            Return "DELETE FROM " & mTable & " WHERE 百貨店企業ＧＬＮ = " & Quoted(pintRowNum, "GLN") & " AND " & mCodeCol & " = " & Quoted(pintRowNum, "CODE")
         End Function
 
         Public Function GetInputJotaiKbn(ByVal pintRowNum As Integer) As Integer Implements IUpDelInsertable.GetInputJotaiKbn
