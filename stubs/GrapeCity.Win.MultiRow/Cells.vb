@@ -347,7 +347,7 @@ Public Class HeaderCell
     Inherits Cell
 
     Public Property FlatStyle() As FlatStyle = FlatStyle.Standard
-    Public ReadOnly Property FlatAppearance() As FlatButtonAppearanceStandIn = New FlatButtonAppearanceStandIn()
+    Public ReadOnly Property FlatAppearance() As MultiRowFlatButtonAppearance = New MultiRowFlatButtonAppearance()
 
     Friend Overrides ReadOnly Property IsDisplayOnly() As Boolean
         Get
@@ -357,7 +357,7 @@ Public Class HeaderCell
 End Class
 
 ''' <summary>フラット表示の外観（保持のみ）</summary>
-Public Class FlatButtonAppearanceStandIn
+Public Class MultiRowFlatButtonAppearance
     Public Property BorderColor() As Color = Color.Empty
 End Class
 
