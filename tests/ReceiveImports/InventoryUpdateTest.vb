@@ -23,8 +23,7 @@ Public Class InventoryUpdateTest
     <Fact>
     Public Sub StockLinesBecomeHistoryRows()
         Dim sFile As String = FreshCsv("stock.csv", Line("4912345000011", "8"), Line("", "3"))
-        Dim r = RunImport(Function() I90130.clsInventoryUpdate.InventoryUpdate(sFile))
-        Assert.Equal("X000", r.ReturnCode)
+        Assert.Equal("X000", RunImport(Function() I90130.clsInventoryUpdate.InventoryUpdate(sFile)).ReturnCode)
         Dim t As DataTable = TestDb.Query("SELECT 商品コード, 単品ダラー区分, 帳簿在庫数量, 取引先型番 FROM 店頭在庫履歴 WHERE 在庫日付 = ? ORDER BY 商品コード", New Date(2026, 12, 2))
         Assert.Equal(2, t.Rows.Count)
         Assert.Equal("123456", t.Rows(0)("商品コード"))

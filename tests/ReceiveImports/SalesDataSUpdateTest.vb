@@ -36,8 +36,7 @@ Public Class SalesDataSUpdateTest
     <Fact>
     Public Sub WrongFieldCountStopsWithX001()
         Dim sFile As String = FreshCsv("items.csv", Line("4912345000011", "2"), "x")
-        Dim r = RunImport(Function() I90150.clsSalesDataSUpdate.SalesDataSUpdate(sFile))
-        Assert.Equal("X001", r.ReturnCode)
+        Assert.Equal("X001", RunImport(Function() I90150.clsSalesDataSUpdate.SalesDataSUpdate(sFile)).ReturnCode)
         Assert.Equal(0, TestDb.Query("SELECT * FROM 売上商品別集計").Rows.Count)
     End Sub
 

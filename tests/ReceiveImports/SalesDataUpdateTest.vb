@@ -24,8 +24,7 @@ Public Class SalesDataUpdateTest
     <Fact>
     Public Sub ReceiptLinesAndDailySummary()
         Dim sFile As String = FreshCsv("sales.csv", Line("R1", 1, "4912345000011", "1", "2"), Line("R2", 2, "4912345000011", "1", "1"), Line("R3", 3, "", "1", "1"))
-        Dim r = RunImport(Function() I90120.clsSalesDataUpdate.SalesDataUpdate(sFile))
-        Assert.Equal("X000", r.ReturnCode)
+        Assert.Equal("X000", RunImport(Function() I90120.clsSalesDataUpdate.SalesDataUpdate(sFile)).ReturnCode)
         Assert.Equal(3, TestDb.Query("SELECT * FROM 売上レシート明細 WHERE 売上日 = ?", New Date(2026, 12, 1)).Rows.Count)
         ' Again: the lines are rewritten, the summary built again.
         Assert.Equal("X000", RunImport(Function() I90120.clsSalesDataUpdate.SalesDataUpdate(sFile)).ReturnCode)
@@ -41,8 +40,7 @@ Public Class SalesDataUpdateTest
     <Fact>
     Public Sub WrongFieldCountStopsWithX001()
         Dim sFile As String = FreshCsv("sales.csv", Line("R1", 1, "4912345000011", "1", "2") & ",")
-        Dim r = RunImport(Function() I90120.clsSalesDataUpdate.SalesDataUpdate(sFile))
-        Assert.Equal("X001", r.ReturnCode)
+        Assert.Equal("X001", RunImport(Function() I90120.clsSalesDataUpdate.SalesDataUpdate(sFile)).ReturnCode)
         Assert.Equal(0, TestDb.Query("SELECT * FROM 売上レシート明細").Rows.Count)
     End Sub
 

@@ -34,8 +34,7 @@ Public Class StockDemandUpdateTest
     <Fact>
     Public Sub WrongFieldCountStopsWithX001()
         Dim sFile As String = FreshCsv("demand.csv", Line("4912345000011", "2026-12-03") & ",")
-        Dim r = RunImport(Function() I90140.clsStockDemandUpdate.StockDemandUpdate(sFile))
-        Assert.Equal("X001", r.ReturnCode)
+        Assert.Equal("X001", RunImport(Function() I90140.clsStockDemandUpdate.StockDemandUpdate(sFile)).ReturnCode)
         Assert.Equal(0, TestDb.Query("SELECT * FROM 店頭在庫履歴").Rows.Count)
     End Sub
 

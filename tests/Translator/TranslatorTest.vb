@@ -120,8 +120,7 @@ Public Class TranslatorTest
         Dim csv As String = WriteSendCsv("repl.csv", rows)
         Dim xml As String = Path.Combine(work, "repl.xml")
 
-        Dim r = Translate(16, csv, xml)
-        Assert.Equal(0, r.ReturnCode)
+        Assert.Equal(0, Translate(16, csv, xml).ReturnCode)
         Dim doc = LoadXml(xml)
         Assert.Equal("Purchase_ReplenishmentProposal", Text(doc, "DocumentIdentification/Type"))
         Assert.Equal("4900000000011", Text(doc, "Sender/Identifier"))
