@@ -653,13 +653,13 @@ Public Class clsReplenishmentProposalCsv
     End Function
 
     Private Function PfCheck_仕入伝票番号(ByVal check_params As clsMyCheckParams) As Boolean
-        Static cif_kensyu_no_idx As Integer = PfGetCsvItemIndex("仕入伝票番号")
+        Static shiire_denpyo_no_idx As Integer = PfGetCsvItemIndex("仕入伝票番号")
         'エラーメッセージ内に項目名を記述する為、文字列型とする
         Static t_err_message1 As String = ""
 
-        Dim ShirrePno As String = CStr(check_params.CsvDataRow.Item(cif_kensyu_no_idx))
+        Dim ShirrePno As String = CStr(check_params.CsvDataRow.Item(shiire_denpyo_no_idx))
 
-        If Not PfCheck_必須入力(check_params, "", cif_kensyu_no_idx, ShirrePno) Then
+        If Not PfCheck_必須入力(check_params, "", shiire_denpyo_no_idx, ShirrePno) Then
             Return False
         End If
 
@@ -680,7 +680,7 @@ Public Class clsReplenishmentProposalCsv
         End If
 
         If t_err_message1 <> "" Then
-            PsAddCsvErrorList(check_params, cif_kensyu_no_idx, t_err_message1)
+            PsAddCsvErrorList(check_params, shiire_denpyo_no_idx, t_err_message1)
             Return False
         Else
             Return True
@@ -689,86 +689,86 @@ Public Class clsReplenishmentProposalCsv
     End Function
 
     Private Function PfCheck_ダラー単品区分(ByVal check_params As clsMyCheckParams) As Boolean
-        Static ddsin_ku_bunn_idx As Integer = PfGetCsvItemIndex("ダラー単品区分")
+        Static dollar_tanpin_kbn_idx As Integer = PfGetCsvItemIndex("ダラー単品区分")
 
-        Dim ZeiWari As String = check_params.CsvDataRow.Item(ddsin_ku_bunn_idx).ToString
+        Dim t_dollar_tanpin_kbn As String = check_params.CsvDataRow.Item(dollar_tanpin_kbn_idx).ToString
 
-        If ZeiWari <> "D" And ZeiWari <> "J" Then
-            PsAddCsvErrorList(check_params, ddsin_ku_bunn_idx, "ダラー単品区分に規約外の値が設定されています。")
+        If t_dollar_tanpin_kbn <> "D" And t_dollar_tanpin_kbn <> "J" Then
+            PsAddCsvErrorList(check_params, dollar_tanpin_kbn_idx, "ダラー単品区分に規約外の値が設定されています。")
             Return False
         End If
         Return True
     End Function
 
     Private Function PfCheck_小売(ByVal check_params As clsMyCheckParams) As Boolean
-        Static ton_hen_nou_hin_ten_kbn_idx As Integer = PfGetCsvItemIndex("小売")
-        Static row_twhke_half_way As DataRow = Nothing
+        Static kouri_idx As Integer = PfGetCsvItemIndex("小売")
+        Static row_hyakka_kigyou As DataRow = Nothing
 
-        Dim t_hyakkakigyou_code As String = check_params.CsvDataRow.Item(ton_hen_nou_hin_ten_kbn_idx).ToString
+        Dim t_hyakkakigyou_code As String = check_params.CsvDataRow.Item(kouri_idx).ToString
 
         If check_params.LastRetailer <> t_hyakkakigyou_code Then
-            row_twhke_half_way = mDao.CfGetRow_百貨店企業マスタ(t_hyakkakigyou_code)
-            If row_twhke_half_way Is Nothing Then
+            row_hyakka_kigyou = mDao.CfGetRow_百貨店企業マスタ(t_hyakkakigyou_code)
+            If row_hyakka_kigyou Is Nothing Then
                 '百貨店企業マスタが存在しない旨を記録
-                PsAddCsvErrorList(check_params, ton_hen_nou_hin_ten_kbn_idx, "小売がマスタに登録されていません。")
+                PsAddCsvErrorList(check_params, kouri_idx, "小売がマスタに登録されていません。")
                 Return False
 
             End If
 
             '小売が先行レコードと異なるもの
             If check_params.LastRetailer <> "" Then
-                PsAddCsvErrorList(check_params, ton_hen_nou_hin_ten_kbn_idx, "小売が先行するレコードと一致していません。")
+                PsAddCsvErrorList(check_params, kouri_idx, "小売が先行するレコードと一致していません。")
                 Return False
             End If
 
             check_params.LastRetailer = t_hyakkakigyou_code
 
-            mDao.DepartGLN = row_twhke_half_way.Item("百貨店企業GLN").ToString
+            mDao.DepartGLN = row_hyakka_kigyou.Item("百貨店企業GLN").ToString
             mDao.StoreGLN = ""
             mDao.HinBan = ""
 
-            check_params.SlipFormat = row_twhke_half_way.Item("伝票形式").ToString
-            check_params.SlipSumType = row_twhke_half_way.Item("伝票行集約方法").ToString
-            check_params.SlipMaxLine = row_twhke_half_way.Item("伝票最大行数").ToString
-            check_params.ShohinSubCDMax = CInt(row_twhke_half_way.Item("百貨店商品補助コード桁数"))
+            check_params.SlipFormat = row_hyakka_kigyou.Item("伝票形式").ToString
+            check_params.SlipSumType = row_hyakka_kigyou.Item("伝票行集約方法").ToString
+            check_params.SlipMaxLine = row_hyakka_kigyou.Item("伝票最大行数").ToString
+            check_params.ShohinSubCDMax = CInt(row_hyakka_kigyou.Item("百貨店商品補助コード桁数"))
 
         End If
 
         '企業マスタから取るべき情報を設定する
 
-        check_params.CsvDataRow.Item("百貨店企業ＧＬＮ") = row_twhke_half_way.Item("百貨店企業ＧＬＮ")
-        check_params.CsvDataRow.Item("百貨店企業コード") = row_twhke_half_way.Item("百貨店企業コード")
-        check_params.CsvDataRow.Item("百貨店企業名") = row_twhke_half_way.Item("百貨店企業名")
-        check_params.CsvDataRow.Item("伝票形式") = row_twhke_half_way.Item("伝票形式")
+        check_params.CsvDataRow.Item("百貨店企業ＧＬＮ") = row_hyakka_kigyou.Item("百貨店企業ＧＬＮ")
+        check_params.CsvDataRow.Item("百貨店企業コード") = row_hyakka_kigyou.Item("百貨店企業コード")
+        check_params.CsvDataRow.Item("百貨店企業名") = row_hyakka_kigyou.Item("百貨店企業名")
+        check_params.CsvDataRow.Item("伝票形式") = row_hyakka_kigyou.Item("伝票形式")
 
         Return True
     End Function
 
     Private Function PfCheck_店舗(ByVal check_params As clsMyCheckParams) As Boolean
-        Static ten_twskpo_idx As Integer = PfGetCsvItemIndex("店舗")
-        Static row_wbtenosho As DataRow = Nothing
+        Static tenpo_idx As Integer = PfGetCsvItemIndex("店舗")
+        Static row_tenpo As DataRow = Nothing
 
-        Dim t_tensyutenpo As String = check_params.CsvDataRow.Item(ten_twskpo_idx).ToString
+        Dim t_tenpo As String = check_params.CsvDataRow.Item(tenpo_idx).ToString
 
         '店舗が先行レコードと異なるもの
-        If check_params.LastStore <> t_tensyutenpo Then
+        If check_params.LastStore <> t_tenpo Then
             check_params.LastStore = ""
             mDao.StoreGLN = ""
             mDao.HinBan = ""
-            row_wbtenosho = mDao.CfGetRow_百貨店情報マスタ(t_tensyutenpo)
-            If row_wbtenosho Is Nothing Then
+            row_tenpo = mDao.CfGetRow_百貨店情報マスタ(t_tenpo)
+            If row_tenpo Is Nothing Then
                 '百貨店店舗マスタが存在しない旨を記録
-                PsAddCsvErrorList(check_params, ten_twskpo_idx, "店舗がマスタに登録されていません。")
+                PsAddCsvErrorList(check_params, tenpo_idx, "店舗がマスタに登録されていません。")
                 Return False  '店舗マスタが存在しない時点で検証をやめる
             End If
-            check_params.LastStore = t_tensyutenpo
-            mDao.StoreGLN = row_wbtenosho.Item("百貨店店舗ＧＬＮ").ToString
+            check_params.LastStore = t_tenpo
+            mDao.StoreGLN = row_tenpo.Item("百貨店店舗ＧＬＮ").ToString
         End If
 
         '百貨店店舗ＧＬＮ
-        check_params.CsvDataRow.Item("百貨店店舗ＧＬＮ") = row_wbtenosho.Item("百貨店店舗ＧＬＮ")
+        check_params.CsvDataRow.Item("百貨店店舗ＧＬＮ") = row_tenpo.Item("百貨店店舗ＧＬＮ")
         '百貨店店舗名
-        check_params.CsvDataRow.Item("百貨店店舗名") = row_wbtenosho.Item("百貨店店舗名")
+        check_params.CsvDataRow.Item("百貨店店舗名") = row_tenpo.Item("百貨店店舗名")
         Return True
     End Function
 
@@ -841,46 +841,46 @@ Public Class clsReplenishmentProposalCsv
     End Function
 
     Private Function PfCheck_販売場所(ByVal check_params As clsMyCheckParams) As Boolean
-        Static smap_byor_y_kubun_idx As Integer = PfGetCsvItemIndex("販売場所")
+        Static hanbai_basyo_idx As Integer = PfGetCsvItemIndex("販売場所")
 
-        Dim t_uba_basyu As String = check_params.CsvDataRow.Item(smap_byor_y_kubun_idx).ToString
+        Dim t_hanbai_basyo As String = check_params.CsvDataRow.Item(hanbai_basyo_idx).ToString
 
         'データがある場合は販売場所マスタに存在するか
-        If t_uba_basyu <> "" AndAlso mDao.CfGetRow_販売場所マスタ(t_uba_basyu) Is Nothing Then
+        If t_hanbai_basyo <> "" AndAlso mDao.CfGetRow_販売場所マスタ(t_hanbai_basyo) Is Nothing Then
             'データがあり、存在しない場合エラー
-            PsAddCsvErrorList(check_params, smap_byor_y_kubun_idx, "販売場所がマスタに登録されていません。")
+            PsAddCsvErrorList(check_params, hanbai_basyo_idx, "販売場所がマスタに登録されていません。")
             Return False
         End If
         Return True
     End Function
 
     Private Function PfCheck_納品場所(ByVal check_params As clsMyCheckParams) As Boolean
-        Static nou_hin_bkasyo_idx As Integer = PfGetCsvItemIndex("納品場所")
-        Dim t_nouhinbasyu As String = check_params.CsvDataRow.Item(nou_hin_bkasyo_idx).ToString
+        Static nouhin_basyo_idx As Integer = PfGetCsvItemIndex("納品場所")
+        Dim t_nouhinbasyu As String = check_params.CsvDataRow.Item(nouhin_basyo_idx).ToString
 
         '納品場所が店舗ＧＬＮと違う場合に限りチェック
         If t_nouhinbasyu <> mDao.StoreGLN Then
-            Dim row_needefbasyo As DataRow = mDao.CfGetRow_納品場所マスタ(t_nouhinbasyu)
-            If row_needefbasyo Is Nothing Then
+            Dim row_nouhin_basyo As DataRow = mDao.CfGetRow_納品場所マスタ(t_nouhinbasyu)
+            If row_nouhin_basyo Is Nothing Then
                 '納品場所が納品場所マスタにない
-                PsAddCsvErrorList(check_params, nou_hin_bkasyo_idx, "納品場所がマスタに登録されていません。")
+                PsAddCsvErrorList(check_params, nouhin_basyo_idx, "納品場所がマスタに登録されていません。")
                 Return False
             End If
-            check_params.CsvDataRow.Item("納品場所名称") = row_needefbasyo.Item("納品場所名称")
+            check_params.CsvDataRow.Item("納品場所名称") = row_nouhin_basyo.Item("納品場所名称")
         End If
         Return True
     End Function
 
     Private Function PfCheck_店出場所(ByVal check_params As clsMyCheckParams) As Boolean
-        Static tennsyutu_bbasyo_idx As Integer = PfGetCsvItemIndex("店出場所")
-        Dim t_tensyutuMbasyo As String = check_params.CsvDataRow.Item(tennsyutu_bbasyo_idx).ToString
+        Static tensyutu_basyo_idx As Integer = PfGetCsvItemIndex("店出場所")
+        Dim t_tensyutu_basyo As String = check_params.CsvDataRow.Item(tensyutu_basyo_idx).ToString
 
         '空白は許容する
-        If t_tensyutuMbasyo <> "" Then
+        If t_tensyutu_basyo <> "" Then
 
-            Dim row_tensyutu_basyo As DataRow = mDao.CfGetRow_店出場所マスタ(t_tensyutuMbasyo)
+            Dim row_tensyutu_basyo As DataRow = mDao.CfGetRow_店出場所マスタ(t_tensyutu_basyo)
             If row_tensyutu_basyo Is Nothing Then
-                PsAddCsvErrorList(check_params, tennsyutu_bbasyo_idx, "店出場所がマスタに登録されていません。")
+                PsAddCsvErrorList(check_params, tensyutu_basyo_idx, "店出場所がマスタに登録されていません。")
                 Return False
             End If
             check_params.CsvDataRow.Item("店出場所名称") = row_tensyutu_basyo.Item("店出場所名称")
@@ -891,13 +891,13 @@ Public Class clsReplenishmentProposalCsv
     End Function
 
     Private Function PfCheck_販売場所区分(ByVal check_params As clsMyCheckParams) As Boolean
-        Static smap_byor_y_kubun_idx As Integer = PfGetCsvItemIndex("販売場所区分")
+        Static hanbai_basyo_kubun_idx As Integer = PfGetCsvItemIndex("販売場所区分")
 
-        Dim t_uba_basyo_kubun As String = check_params.CsvDataRow.Item(smap_byor_y_kubun_idx).ToString
+        Dim t_hanbai_basyo_kubun As String = check_params.CsvDataRow.Item(hanbai_basyo_kubun_idx).ToString
 
         'データがあり販売場所区分コードリストに存在しない場合エラー
-        If t_uba_basyo_kubun <> "" AndAlso mDao.CfGetRow_コードリスト(clsDao.C_コードリスト番号.販売場所区分, t_uba_basyo_kubun) Is Nothing Then
-            PsAddCsvErrorList(check_params, smap_byor_y_kubun_idx, "販売場所区分がコードリストに登録されていません。")
+        If t_hanbai_basyo_kubun <> "" AndAlso mDao.CfGetRow_コードリスト(clsDao.C_コードリスト番号.販売場所区分, t_hanbai_basyo_kubun) Is Nothing Then
+            PsAddCsvErrorList(check_params, hanbai_basyo_kubun_idx, "販売場所区分がコードリストに登録されていません。")
             Return False
         End If
 
@@ -933,7 +933,7 @@ Public Class clsReplenishmentProposalCsv
     Private Function PfCheck_出荷伝票行番号(ByVal check_params As clsMyCheckParams) As Boolean
         Static ship_slip_line_no_idx As Integer = PfGetCsvItemIndex("出荷伝票行番号")
 
-        Dim t_shhupkni_line_no As String = check_params.CsvDataRow.Item(ship_slip_line_no_idx).ToString
+        Dim t_shukka_line_no As String = check_params.CsvDataRow.Item(ship_slip_line_no_idx).ToString
 
         If check_params.ShipSlipLineNo < 0 Then
             '行番号の検査を行わない
@@ -943,7 +943,7 @@ Public Class clsReplenishmentProposalCsv
         '出荷伝票行番号が連続していない場合はエラー
         '（順番が正しくない場合と、同一番号がある場合）
         Dim before_line_no As Integer = check_params.ShipSlipLineNo
-        check_params.ShipSlipLineNo = Integer.Parse(t_shhupkni_line_no)
+        check_params.ShipSlipLineNo = Integer.Parse(t_shukka_line_no)
         If check_params.ShipSlipLineNo = 0 Then
             PsAddCsvErrorList(check_params, ship_slip_line_no_idx, "出荷伝票行番号にゼロが指定されています。(行番号は１から開始してください。)")
             Return False
@@ -967,13 +967,13 @@ Public Class clsReplenishmentProposalCsv
                     If (check_params.DollarJanType = "D" Or _
                         (check_params.DollarJanType = "J" And _
                          check_params.SlipSumType = "J")) AndAlso _
-                       CInt(t_shhupkni_line_no) > CInt(check_params.SlipMaxLine) Then
+                       CInt(t_shukka_line_no) > CInt(check_params.SlipMaxLine) Then
                         PsAddCsvErrorList(check_params, ship_slip_line_no_idx, "出荷伝票行番号が伝票最大行数をオーバーしています。")
                         Return False
                     End If
 
                 Case "03"
-                    If CInt(t_shhupkni_line_no) > CInt(check_params.SlipMaxLine) Then
+                    If CInt(t_shukka_line_no) > CInt(check_params.SlipMaxLine) Then
                         PsAddCsvErrorList(check_params, ship_slip_line_no_idx, "出荷伝票行番号が伝票最大行数をオーバーしています。")
                         Return False
                     End If
@@ -1040,15 +1040,15 @@ Public Class clsReplenishmentProposalCsv
     Private Function PfCheck_百貨店商品コード(ByVal check_params As clsMyCheckParams) As Boolean
         Static hya_kka_ten_syoh_hin_code_idx As Integer = PfGetCsvItemIndex("百貨店商品コード")
 
-        Dim t_byakkaten_code As String = check_params.CsvDataRow.Item(hya_kka_ten_syoh_hin_code_idx).ToString
-        If Not PfCheck_必須入力(check_params, "", hya_kka_ten_syoh_hin_code_idx, t_byakkaten_code) Then
+        Dim t_hyakkaten_code As String = check_params.CsvDataRow.Item(hya_kka_ten_syoh_hin_code_idx).ToString
+        If Not PfCheck_必須入力(check_params, "", hya_kka_ten_syoh_hin_code_idx, t_hyakkaten_code) Then
             Return False
         End If
 
         If mDao.HinBan <> "" Then
             '百貨店商品コードマスタに存在しない場合エラー
             Dim row_hyakkaten As DataRow
-            row_hyakkaten = mDao.CfGetRow_百貨店商品コードマスタ(t_byakkaten_code)
+            row_hyakkaten = mDao.CfGetRow_百貨店商品コードマスタ(t_hyakkaten_code)
 
             If row_hyakkaten Is Nothing Then
                 PsAddCsvErrorList(check_params, hya_kka_ten_syoh_hin_code_idx, "百貨店商品コードがマスタに登録されていません。")
@@ -1067,10 +1067,10 @@ Public Class clsReplenishmentProposalCsv
     End Function
 
     Private Function PfCheck_取引条件コード(ByVal check_params As clsMyCheckParams) As Boolean
-        Static syouh_min_modori_idx As Integer = PfGetCsvItemIndex("取引条件コード")
+        Static tori_hiki_jyouken_cd_idx As Integer = PfGetCsvItemIndex("取引条件コード")
 
-        Dim t_tori_hiki_jyouken_cd As String = check_params.CsvDataRow.Item(syouh_min_modori_idx).ToString
-        If Not PfCheck_必須入力(check_params, "", syouh_min_modori_idx, t_tori_hiki_jyouken_cd) Then
+        Dim t_tori_hiki_jyouken_cd As String = check_params.CsvDataRow.Item(tori_hiki_jyouken_cd_idx).ToString
+        If Not PfCheck_必須入力(check_params, "", tori_hiki_jyouken_cd_idx, t_tori_hiki_jyouken_cd) Then
             Return False
         End If
 
@@ -1079,13 +1079,13 @@ Public Class clsReplenishmentProposalCsv
             Dim row_tor_hikijoken As DataRow
             row_tor_hikijoken = mDao.CfGetRow_取引条件マスタ(t_tori_hiki_jyouken_cd)
             If row_tor_hikijoken Is Nothing Then
-                PsAddCsvErrorList(check_params, syouh_min_modori_idx, "取引条件コードがマスタに登録されていません。")
+                PsAddCsvErrorList(check_params, tori_hiki_jyouken_cd_idx, "取引条件コードがマスタに登録されていません。")
                 Return False
             End If
             Dim t_siirekbn As String = row_tor_hikijoken.Item("仕入区分").ToString.Trim
             If t_siirekbn <> "" AndAlso check_params.StockType <> t_siirekbn Then
                 '取引条件マスタに設定されている仕入区分とCSVの仕入区分が異なった場合エラー
-                PsAddCsvErrorList(check_params, syouh_min_modori_idx, "取引条件コードの仕入区分がCSVの設定と不一致です。")
+                PsAddCsvErrorList(check_params, tori_hiki_jyouken_cd_idx, "取引条件コードの仕入区分がCSVの設定と不一致です。")
                 Return False
             End If
 
@@ -1097,14 +1097,14 @@ Public Class clsReplenishmentProposalCsv
     End Function
 
     Private Function PfCheck_百貨店商品補助コード(ByVal check_params As clsMyCheckParams) As Boolean
-        Static syouh_min_modori_index As Integer = PfGetCsvItemIndex("百貨店商品補助コード")
+        Static ho_zyo_cd_idx As Integer = PfGetCsvItemIndex("百貨店商品補助コード")
 
-        Dim t_ho_zyo_Cd As String = check_params.CsvDataRow.Item(syouh_min_modori_index).ToString
+        Dim t_ho_zyo_Cd As String = check_params.CsvDataRow.Item(ho_zyo_cd_idx).ToString
 
         If t_ho_zyo_Cd <> "" Then
             If check_params.ShohinSubCDMax > 0 AndAlso check_params.ShohinSubCDMax < t_ho_zyo_Cd.Length Then
                 '最大桁数があり、それをオーバーした場合エラー
-                PsAddCsvErrorList(check_params, syouh_min_modori_index, "百貨店商品補助コードが最大桁数をオーバーしています。")
+                PsAddCsvErrorList(check_params, ho_zyo_cd_idx, "百貨店商品補助コードが最大桁数をオーバーしています。")
                 Return False
             End If
         End If
@@ -1115,18 +1115,18 @@ Public Class clsReplenishmentProposalCsv
     Private Function PfCheck_型番(ByVal check_params As clsMyCheckParams) As Boolean
         Static kata_ban_idx As Integer = PfGetCsvItemIndex("型番")
 
-        Dim t_kCata_ban As String = check_params.CsvDataRow.Item(kata_ban_idx).ToString
-        If Not PfCheck_必須入力(check_params, "", kata_ban_idx, t_kCata_ban) Then
+        Dim t_kata_ban As String = check_params.CsvDataRow.Item(kata_ban_idx).ToString
+        If Not PfCheck_必須入力(check_params, "", kata_ban_idx, t_kata_ban) Then
             Return False
         End If
         Return True
     End Function
 
     Private Function PfCheck_JANコード(ByVal check_params As clsMyCheckParams) As Boolean
-        Static zan_kodo_idx As Integer = PfGetCsvItemIndex("JANコード")
+        Static jan_code_idx As Integer = PfGetCsvItemIndex("JANコード")
 
-        Dim t_zankod As String = check_params.CsvDataRow.Item(zan_kodo_idx).ToString
-        If Not PfCheck_必須入力(check_params, "", zan_kodo_idx, t_zankod) Then
+        Dim t_jan_code As String = check_params.CsvDataRow.Item(jan_code_idx).ToString
+        If Not PfCheck_必須入力(check_params, "", jan_code_idx, t_jan_code) Then
             Return False
         End If
 
@@ -1134,21 +1134,21 @@ Public Class clsReplenishmentProposalCsv
         If mDao.HinBan <> "" Then
             Dim row_syouhinmasuta As DataRow
 
-            row_syouhinmasuta = mDao.CfGetRow_商品マスタ(t_zankod)
+            row_syouhinmasuta = mDao.CfGetRow_商品マスタ(t_jan_code)
             If row_syouhinmasuta Is Nothing Then
-                PsAddCsvErrorList(check_params, zan_kodo_idx, "JANコードがマスタに登録されていません。")
+                PsAddCsvErrorList(check_params, jan_code_idx, "JANコードがマスタに登録されていません。")
                 Return False
             End If
             Dim t_zei_kubunn As String = row_syouhinmasuta.Item("税区分").ToString
             If t_zei_kubunn <> "" AndAlso check_params.TaxType <> t_zei_kubunn Then
                 'CSV指定の税区分と商品マスタ上の税区分が異なる場合はエラー
-                PsAddCsvErrorList(check_params, zan_kodo_idx, "JANコードの税区分がCSVの設定と不一致です。")
+                PsAddCsvErrorList(check_params, jan_code_idx, "JANコードの税区分がCSVの設定と不一致です。")
                 Return False
             End If
             Dim t_siirekbn As String = row_syouhinmasuta.Item("仕入区分").ToString.Trim
             If t_siirekbn <> "" AndAlso check_params.StockType <> t_siirekbn Then
                 '商品マスタに設定されている仕入区分とCSVの仕入区分が異なった場合エラー
-                PsAddCsvErrorList(check_params, zan_kodo_idx, "JANコードの仕入区分がCSVの設定と不一致です。")
+                PsAddCsvErrorList(check_params, jan_code_idx, "JANコードの仕入区分がCSVの設定と不一致です。")
                 Return False
             End If
             check_params.CsvDataRow.Item("商品マスタ") = row_syouhinmasuta
@@ -1159,13 +1159,13 @@ Public Class clsReplenishmentProposalCsv
 
     Private Function PfCheck_納品提案数量(ByVal check_params As clsMyCheckParams) As Boolean
         Static nou_hin_tei_an_su_ryou As Integer = PfGetCsvItemIndex("納品提案数量")
-        Dim t_noueist As String = check_params.CsvDataRow.Item(nou_hin_tei_an_su_ryou).ToString
+        Dim t_nouhin_teian_suryou As String = check_params.CsvDataRow.Item(nou_hin_tei_an_su_ryou).ToString
 
-        If Not PfCheck_必須入力(check_params, "", nou_hin_tei_an_su_ryou, t_noueist) Then
+        If Not PfCheck_必須入力(check_params, "", nou_hin_tei_an_su_ryou, t_nouhin_teian_suryou) Then
             Return False
         End If
 
-        check_params.Quantity = CLng(t_noueist)
+        check_params.Quantity = CLng(t_nouhin_teian_suryou)
 
         If check_params.Quantity < 1 Then
             PsAddCsvErrorList(check_params, nou_hin_tei_an_su_ryou, "納品提案数量には１以上を指定してください。")
@@ -1177,8 +1177,8 @@ Public Class clsReplenishmentProposalCsv
     Private Function PfCheck_原単価(ByVal check_params As clsMyCheckParams) As Boolean
         Static gen_tann_ka_indix As Integer = PfGetCsvItemIndex("原単価")
 
-        Dim t_geniutann_ka As String = check_params.CsvDataRow.Item(gen_tann_ka_indix).ToString
-        If Not PfCheck_必須入力(check_params, "", gen_tann_ka_indix, t_geniutann_ka) Then
+        Dim t_gen_tann_ka As String = check_params.CsvDataRow.Item(gen_tann_ka_indix).ToString
+        If Not PfCheck_必須入力(check_params, "", gen_tann_ka_indix, t_gen_tann_ka) Then
             Return False
         End If
 
@@ -1192,11 +1192,11 @@ Public Class clsReplenishmentProposalCsv
         If Not PfCheck_必須入力(check_params, "", urie_tann_ka_index, t_urie_tann_ka) Then
             Return False
         End If
-        Dim toribik_ku_bunn As Long = CLng(t_urie_tann_ka)
+        Dim l_urie_tann_ka As Long = CLng(t_urie_tann_ka)
 
         '原価入力区分：原価率入力の場合
         If check_params.CsvDataRow("原価入力区分").ToString = "02" Then
-            If toribik_ku_bunn < 1 Then
+            If l_urie_tann_ka < 1 Then
                 PsAddCsvErrorList(check_params, urie_tann_ka_index, "売単価には0以上指定してください。（原価入力区分＝原価率入力）")
                 Return False
             End If
@@ -1208,20 +1208,20 @@ Public Class clsReplenishmentProposalCsv
     Private Function PfCheck_出荷伝票合計(ByVal check_params As clsMyCheckParams) As Boolean
         '数量の合計、売価・原価金額および合計が大きすぎないかチェックする
         If check_params.Quantity > 0 Then
-            Dim t_gena As Double = 0
-            Dim t_dsnga As Double = 0
+            Dim t_genka As Double = 0
+            Dim t_baika As Double = 0
             If check_params.DollarJanType = "D" Then  ' ダラー単品区分がDの時
-                Double.TryParse(check_params.CsvDataRow("原単価").ToString, t_gena)
-                Double.TryParse(check_params.CsvDataRow("売単価").ToString, t_dsnga)
+                Double.TryParse(check_params.CsvDataRow("原単価").ToString, t_genka)
+                Double.TryParse(check_params.CsvDataRow("売単価").ToString, t_baika)
             ElseIf check_params.CsvDataRow.Item("商品マスタ") IsNot DBNull.Value Then
                 Dim row_syouhinmasuta As DataRow = check_params.CsvDataRow.Item("商品マスタ")
                 '税区分が内税の場合
                 If check_params.TaxType = "2" Then
-                    Double.TryParse(row_syouhinmasuta.Item("店別原単価税込").ToString, t_gena)
-                    Double.TryParse(row_syouhinmasuta.Item("小売指示売単価税込").ToString, t_dsnga)
+                    Double.TryParse(row_syouhinmasuta.Item("店別原単価税込").ToString, t_genka)
+                    Double.TryParse(row_syouhinmasuta.Item("小売指示売単価税込").ToString, t_baika)
                 Else
-                    Double.TryParse(CStr(row_syouhinmasuta.Item("店別原単価税抜")), t_gena)
-                    Double.TryParse(CStr(row_syouhinmasuta.Item("小売指示売単価税抜")), t_dsnga)
+                    Double.TryParse(CStr(row_syouhinmasuta.Item("店別原単価税抜")), t_genka)
+                    Double.TryParse(CStr(row_syouhinmasuta.Item("小売指示売単価税抜")), t_baika)
                 End If
             End If
 
@@ -1235,12 +1235,12 @@ Public Class clsReplenishmentProposalCsv
             End If
 
             '原価計
-            If t_gena <> 0 Then
-                If t_gena * check_params.Quantity >= 1000000000 Then
+            If t_genka <> 0 Then
+                If t_genka * check_params.Quantity >= 1000000000 Then
                     PsAddCsvErrorList(check_params, PfGetCsvItemIndex("原単価"), "原価金額が9桁をオーバーしています。")
                     Return False
                 End If
-                check_params.TotalCostPrice += t_gena * check_params.Quantity
+                check_params.TotalCostPrice += t_genka * check_params.Quantity
 
                 If check_params.TotalCostPrice >= 10000000000 Then
                     PsAddCsvErrorList(check_params, PfGetCsvItemIndex("原単価"), "原価金額の合計額が10桁をオーバーしています。")
@@ -1249,12 +1249,12 @@ Public Class clsReplenishmentProposalCsv
             End If
 
             '売価計
-            If t_dsnga <> 0 Then
-                If t_dsnga * check_params.Quantity >= 1000000000 Then
+            If t_baika <> 0 Then
+                If t_baika * check_params.Quantity >= 1000000000 Then
                     PsAddCsvErrorList(check_params, PfGetCsvItemIndex("売単価"), "売価金額が9桁をオーバーしています。")
                     Return False
                 End If
-                check_params.TotalSellPrice += t_dsnga * check_params.Quantity
+                check_params.TotalSellPrice += t_baika * check_params.Quantity
 
                 If check_params.TotalSellPrice >= 10000000000 Then
                     PsAddCsvErrorList(check_params, PfGetCsvItemIndex("売単価"), "売価金額の合計額が10桁をオーバーしています。")
@@ -1333,11 +1333,11 @@ Public Class clsReplenishmentProposalCsv
 
         csv_row.Item("仕入企業ＧＬＮ") = mCompanyDataRow.Item("仕入企業ＧＬＮ")
 
-        Dim t_hin_tn_mei As Object = DBNull.Value
+        Dim t_nouhin_basyo_meisyo As Object = DBNull.Value
         If csv_row.Item("納品場所名称").ToString <> "" Then
-            t_hin_tn_mei = csv_row.Item("納品場所名称")
+            t_nouhin_basyo_meisyo = csv_row.Item("納品場所名称")
         Else
-            t_hin_tn_mei = csv_row.Item("百貨店店舗名")
+            t_nouhin_basyo_meisyo = csv_row.Item("百貨店店舗名")
         End If
 
         If keigenFlag = True Then
@@ -1402,7 +1402,7 @@ Public Class clsReplenishmentProposalCsv
         '26-
         l_param.Add(csv_row.Item("納品場所"))
         '27-
-        l_param.Add(t_hin_tn_mei)
+        l_param.Add(t_nouhin_basyo_meisyo)
         '28-
         l_param.Add(csv_row.Item("百貨店店舗ＧＬＮ"))
         '29-
@@ -1730,17 +1730,17 @@ Public Class clsReplenishmentProposalCsv
     End Sub
     Private Function GetHyakkaKigyouGLN(ByVal check_params As clsMyCheckParams) As Boolean
         '小売の取得
-        Static zi_ri_ur_idx As Integer = PfGetCsvItemIndex("小売")
+        Static kouri_idx As Integer = PfGetCsvItemIndex("小売")
 
         Static chk_RetailerData As DataRow = Nothing
 
-        Dim WorkRetailer As String = check_params.CsvDataRow.Item(zi_ri_ur_idx).ToString
+        Dim WorkRetailer As String = check_params.CsvDataRow.Item(kouri_idx).ToString
 
         If check_params.FastRetailer = String.Empty Then
             '百貨店企業マスタにて情報取得
             chk_RetailerData = mDao.CfGetRow_百貨店企業マスタ(WorkRetailer)
             If chk_RetailerData Is Nothing Then
-                PsAddCsvErrorList(check_params, zi_ri_ur_idx, "小売がマスタに登録されていません。")
+                PsAddCsvErrorList(check_params, kouri_idx, "小売がマスタに登録されていません。")
                 check_params.ShipSlipLineNo = -1
                 check_params.StockSlipLineNo = -1
                 Return False
@@ -1789,9 +1789,9 @@ Public Class clsReplenishmentProposalCsv
                                       ByVal NewTaxRateList As ArrayList, _
                                       ByVal ApplyDate As DateTime) As Boolean
         Try
-            Dim t_kCata_ban As String
-            Static taxrate_idx As Integer = PfGetCsvItemIndex("JANコード")
-            t_kCata_ban = check_params.CsvDataRow.Item(taxrate_idx).ToString
+            Dim t_jan_code As String
+            Static jan_code_idx As Integer = PfGetCsvItemIndex("JANコード")
+            t_jan_code = check_params.CsvDataRow.Item(jan_code_idx).ToString
             Static csvtaxrate_idx As Integer = PfGetCsvItemIndex("税率")
             Dim csvtaxrate As Decimal = Decimal.Parse(check_params.CsvDataRow.Item(csvtaxrate_idx).ToString)
             Dim masttaxrate As Decimal = 0
@@ -1807,10 +1807,10 @@ Public Class clsReplenishmentProposalCsv
 
                 Case "J" '◆Ｊコードの場合◆
                     Dim row_syouhinmasuta As DataRow
-                    If t_kCata_ban.Equals(String.Empty) Then
+                    If t_jan_code.Equals(String.Empty) Then
                         Return False
                     End If
-                    row_syouhinmasuta = mDao.CfGetRow_商品マスタ(t_kCata_ban)
+                    row_syouhinmasuta = mDao.CfGetRow_商品マスタ(t_jan_code)
 
                     If row_syouhinmasuta Is Nothing Then
                         Return False
