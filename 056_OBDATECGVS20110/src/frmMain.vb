@@ -331,7 +331,7 @@ Public Class frmMain
 
     Private Sub Btn_Delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Delete.Click
 
-        Dim oimpos As dsDao.品別番号マスタ全店DataTable = Nothing
+        Dim oDt As dsDao.品別番号マスタ全店DataTable = Nothing
         Dim blnSelect As Boolean = False    '選択されているチェックフラグ
         Dim retList As New List(Of dsDao.品別番号マスタ全店Row)    '新規入力行を格納
 
@@ -345,9 +345,9 @@ Public Class frmMain
                 Exit Sub
             End If
 
-            oimpos = CType(Me.Tbl_D_Hinbetsu.DataSource, 品別番号マスタ全店DataTable)
+            oDt = CType(Me.Tbl_D_Hinbetsu.DataSource, 品別番号マスタ全店DataTable)
 
-            For Each row As 品別番号マスタ全店Row In oimpos
+            For Each row As 品別番号マスタ全店Row In oDt
                 ' Rows already marked as deleted and rows without a check are skipped.
                 If row.入力状態区分 = InputType.削除状態 Then Continue For
 
@@ -388,7 +388,7 @@ Public Class frmMain
                 Next
 
                 'データソースから行を削除
-                oimpos.Remove品別番号マスタ全店Row(row)
+                oDt.Remove品別番号マスタ全店Row(row)
                 '行のステータスを削除状態にする
                 If selRow IsNot Nothing Then
                     selRow.Row.Delete()
