@@ -233,7 +233,7 @@ Public Class clsSearchBus
 
             ' InputMode 0 marks each loaded row as -1 and any other mode as 1. This value is
             ' saved per detail row.
-            If moModel.InputMode = 0 Then
+            If moModel.InputMode = emSysInputMode.Update Then
                 drTeian.入力状態区分 = -1
             Else
                 drTeian.入力状態区分 = 1

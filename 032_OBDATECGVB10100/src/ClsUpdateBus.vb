@@ -47,7 +47,7 @@ Public Class clsUpdateBus
 
         ' InputMode 0 lets existing rows be updated or deleted. Any other mode only inserts,
         ' so a proposal number already in the table fails at execution.
-        If moModel.InputMode = 0 Then
+        If moModel.InputMode = emSysInputMode.Update Then
             mltblUpdater.CsAddDelUpsertList(apUpdateHeader, _
                                             AddressOf apUpdateHeader.CreateUpdateSQL, _
                                             AddressOf apUpdateHeader.GetInsertSQL, _

@@ -110,14 +110,14 @@ Partial Public Class frmMain
         name = MlcR_Denpyou.DataSource
 
         ' In modes 1 and 3, any rows at all count as unconfirmed and trigger the question.
-        If mMainModel.InputMode = 1 Or mMainModel.InputMode = 3 Then
+        If mMainModel.InputMode = emSysInputMode.Regist Or mMainModel.InputMode = emSysInputMode.Coppy Then
             If MlcR_Denpyou.DataSource IsNot Nothing AndAlso name.Count <> 0 Then
                 CsCheckCloseBtn = Me.CsShowQuestionMessage("rQ1013：変更内容が確定されていません。終了してもよろしいですか？", String.Empty)
             End If
         End If
         ' In mode 0, the first row in input state 0, 1 or 2 triggers the question. Rows in any
         ' other state never prompt, and OK is returned if none match.
-        If mMainModel.InputMode = 0 Then
+        If mMainModel.InputMode = emSysInputMode.Update Then
             Dim lsChkAdd As New List(Of dsDao.提案入力Row)
             For Each lREx In name
                 Dim lREx1 As dsDao.提案入力Row

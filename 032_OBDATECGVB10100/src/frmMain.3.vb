@@ -76,7 +76,7 @@ Partial Public Class frmMain
 
         ' The dates, and the slip number further below, are set only in mode 0. Other modes keep
         ' whatever the controls already show.
-        If mMainModel.InputMode = 0 Then
+        If mMainModel.InputMode = emSysInputMode.Update Then
             '発注希望日
             If String.IsNullOrEmpty(poModel.HachuKibouDateTxt) = False Then _
                 Txt_HattyuDate.Text = poModel.HachuKibouDateTxt
@@ -188,7 +188,7 @@ Partial Public Class frmMain
         ElseIf mMainModel.DTKbn = "D" Then
             Me.MlcR_Denpyou.AllowUserToAddRows = True
         End If
-        If mMainModel.InputMode = 0 Then
+        If mMainModel.InputMode = emSysInputMode.Update Then
             Me.Lbl_DenpyouNumber.Text = poModel.NouhinTeianNo
         End If
         Call pfChangeColor()
@@ -419,7 +419,7 @@ Partial Public Class frmMain
                                     ' InputMode 1 replaces the bound table with an empty one and
                                     ' drops the current rows. Other modes keep the existing
                                     ' source.
-                                    If mMainModel.InputMode = 1 Then
+                                    If mMainModel.InputMode = emSysInputMode.Regist Then
 
                                         tempDt = New dsDao.提案入力DataTable
                                         MlcR_Denpyou.DataSource = tempDt
@@ -612,7 +612,7 @@ Partial Public Class frmMain
                         Txt_TeianTotal.Text = Nothing
                         ' The totals are cleared in both branches. In other modes the model's
                         ' table is emptied and bound again.
-                        If mMainModel.InputMode <> 0 Then
+                        If mMainModel.InputMode <> emSysInputMode.Update Then
                             '新規入力の場合
                             mMainModel.TeianList.Clear()
                             ' With AllowDBNull False, the table refuses rows whose proposal

@@ -132,7 +132,7 @@ Partial Public Class frmMain
 
         '新規登録の場合、発注日・納品日を当日、翌日で初期表示
 
-        If mMainModel.InputMode <> 0 Then
+        If mMainModel.InputMode <> emSysInputMode.Update Then
             Txt_HattyuDate.SetToday()
             Txt_NounyuDate.SetTommorow()
         End If
