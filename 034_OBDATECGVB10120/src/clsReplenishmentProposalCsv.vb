@@ -1610,15 +1610,15 @@ Public Class clsReplenishmentProposalCsv
 
 
     Private Function PfGetTax(ByVal csv_row As DataRow) As Decimal
-        Dim zei_nuki_tann_ka As Decimal = CDec(csv_row.Item("原価合計"))
+        Dim genka_goukei As Decimal = CDec(csv_row.Item("原価合計"))
         Dim tax_persent As Double = 0
 
-        Dim seishi_zeinuki_gen_tanka As Decimal = 0
-        Dim zeiritu_zeikomi_gen_tanka As Decimal = 0
+        Dim zeikomi_kingaku As Decimal = 0
+        Dim zeinuki_kingaku As Decimal = 0
         Dim zei_gaku As Decimal = 0
 
         Double.TryParse(CStr(mTaxPersent), tax_persent)
-        clsCommonUtil.C_TaxMoneyCalc(CStr(csv_row.Item("税区分")), zei_nuki_tann_ka, tax_persent, seishi_zeinuki_gen_tanka, zeiritu_zeikomi_gen_tanka, zei_gaku)
+        clsCommonUtil.C_TaxMoneyCalc(CStr(csv_row.Item("税区分")), genka_goukei, tax_persent, zeikomi_kingaku, zeinuki_kingaku, zei_gaku)
         Return zei_gaku
 
 
