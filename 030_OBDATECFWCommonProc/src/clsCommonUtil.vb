@@ -2099,8 +2099,6 @@ Public Class clsCommonUtil
 
         Dim iketa As Integer = hyouji.Length
 
-        Dim dourashi As String = String.Empty
-
         ' An empty display number, or the literal text denpyou number, starts the branch series at
         ' 01 after the slip number. Example: denpyou 12345 gives 1234501. Any other value ignores
         ' denpyou and is taken as the previous branch number.

@@ -932,11 +932,7 @@ Public Class CatalogItemSend
     ''' </summary>
     Private Shared Function Ps_FieldGet(ByVal Col As Field) As String
 
-        Dim Rtn As String = ""
-
-        Rtn = IIf(IsDBNull(Col), "", Col.Value.ToString())
-
-        Return Rtn
+        Return IIf(IsDBNull(Col), "", Col.Value.ToString())
     End Function
 
     ''' <summary>
