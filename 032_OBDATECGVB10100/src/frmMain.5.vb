@@ -65,9 +65,9 @@ Partial Public Class frmMain
     '2010/07/13 合計項目のメソッドの変更
     Private Sub MlcR_Denpyou_CellValidated(ByVal sender As Object, ByVal e As GrapeCity.Win.MultiRow.CellEventArgs) Handles MlcR_Denpyou.CellValidated
         ' PsSetTotal receives an empty string here.
-        Dim stMruSurplus As String = String.Empty
+        Dim sMessage As String = String.Empty
         '合計項目 
-        Call PsSetTotal(stMruSurplus)
+        Call PsSetTotal(sMessage)
         ' Totals are recomputed before row numbers on every validated cell.
         Call setRowNumber()
 

@@ -106,13 +106,13 @@ Public Class clsUpdateProfileBus
                                 udtUpdateRow.店別原単価税込 = profileRow.原価
                             End If
                         Else
-                            Dim mkg As Decimal
+                            Dim dGentanka As Decimal
                             udtUpdateRow.原価率 = profileRow.原価
-                            clsCommonUtil.C_CostPriceCalc(profileRow.原価算出区分, row.JAN売価, profileRow.原価, mkg)
+                            clsCommonUtil.C_CostPriceCalc(profileRow.原価算出区分, row.JAN売価, profileRow.原価, dGentanka)
                             If row.税区分 <> "2" Then
-                                udtUpdateRow.店別原単価税抜 = mkg
+                                udtUpdateRow.店別原単価税抜 = dGentanka
                             Else
-                                udtUpdateRow.店別原単価税込 = mkg
+                                udtUpdateRow.店別原単価税込 = dGentanka
                             End If
                         End If
                     End If

@@ -16,7 +16,7 @@ Partial Public Class frmMain
         Dim BlnDateErrFlg As Boolean = False
 
         'データエラーフラグ(True:エラーあり、False:エラーなし)
-        Dim BiolDataErrFlg As Boolean = False
+        Dim DataErrFlg As Boolean = False
 
         'コードリストエラーフラグ
         Dim CodeListErrorFlg As Boolean = False
@@ -55,7 +55,7 @@ Partial Public Class frmMain
                     BlnDateErrFlg = True
                     Lbx_ErrBox.Items.Add(CStr(レコード数) & "レコード目の項目数が正しくありません。(項目数:" & CStr(row.Count) & ")")
                 Else
-                    SizeCheckDNumber(row, BiolDataErrFlg, レコード数)
+                    SizeCheckDNumber(row, DataErrFlg, レコード数)
 
                     SizeCheckType(row, CodeListErrorFlg, レコード数)
                 End If
@@ -63,14 +63,14 @@ Partial Public Class frmMain
 
                 ' A row counts once as an error however many checks failed. The flags are then
                 ' reset so one bad row does not mark the rows after it.
-                If BlnDateErrFlg Or BiolDataErrFlg Or CodeListErrorFlg Then
+                If BlnDateErrFlg Or DataErrFlg Or CodeListErrorFlg Then
                     エラー件数 += 1
                 Else
                     正常件数 += 1
                 End If
                 BlnDateErrFlg = False
 
-                BiolDataErrFlg = False
+                DataErrFlg = False
                 CodeListErrorFlg = False
 
 
