@@ -183,7 +183,7 @@ Public Class clsUpdateBus
 
             ' Rule for this one company GLN. Mid is 1-based, so "ABCDEF123456" gives "123456".
             ' A shorter number gives fewer characters or "" rather than an error.
-            If moModel.CompanyGln = "4580517560007" Then
+            If moModel.CompanyGln = FW.CommonProc.clsCommonUtil.近鉄ＧＬＮ Then
                 ' 仕入伝票番号を格納
                 drActualMeisai.仕入伝票番号 = Mid(moModel.NouhinTeianNo, 7, 6)
 
@@ -265,7 +265,7 @@ Public Class clsUpdateBus
                 End If
                 If Not drTeian.Is発注単位数Null Then
                     '発注数量÷入数、小数点切り上げ
-                    If moModel.CompanyGln = "4918710600006" Then
+                    If moModel.CompanyGln = FW.CommonProc.clsCommonUtil.京王ＧＬＮ Then
                         ' Rounded up to whole units. For example, quantity 25 with 12 per unit
                         ' gives 25 / 12 = 2.08, which becomes 3. An 発注単位入数 of 0 throws
                         ' DivideByZeroException.
@@ -279,7 +279,7 @@ Public Class clsUpdateBus
                 End If
             Else
                 '発注商品マスタは空なので、提案データの発注数量とする
-                If moModel.CompanyGln = "4918710600006" Then
+                If moModel.CompanyGln = FW.CommonProc.clsCommonUtil.京王ＧＬＮ Then
                     drActualMeisai.発注単位数 = drTeian.納品提案数量
                 Else
                     drActualMeisai.発注単位数 = decimal.Parse(moModel.hachuTani)

@@ -430,7 +430,7 @@ Partial Public Class frmMain
         ' number is shown only when sCompany equals this literal, and it is hidden and cleared
         ' otherwise.
         If mMainModel.InputMode <> OBDATEC.FW.SystemInfo.Functions.NyuuryoKanryouGamen Then
-            If sCompany = "4918711330001" Then
+            If sCompany = clsCommonUtil.そごう西武ＧＬＮ Then
                 Lbl_DenpyouNTitle.Visible = True
                 Lbl_DenpyouNumber.Visible = True
                 Lbl_DenpyouNumber.Text = clsCommonUtil.Cf_納品提案番号枝番取得(Cmb_Company.SelectedDeptGLN.ToString(), Denpyou)

@@ -379,7 +379,7 @@ Partial Public Class frmMain
             End If
 
             ' For this one retailer, every line on a slip must share the same purchase code.
-            If Cmb_Company.SelectedDeptGLN = "4918711330001" Then
+            If Cmb_Company.SelectedDeptGLN = clsCommonUtil.そごう西武ＧＬＮ Then
                 If oCheckBus.IsSameTorihikiRows(MlcR_Denpyou) = True Then   '特定小売の場合
                     MessageBox.Show("rE2208：同一伝票において、【仕入コード】が異なる商品は指定できません。")
                     Exit Sub
@@ -416,7 +416,7 @@ Partial Public Class frmMain
                 ' For this retailer, a new number is fetched only outside update mode and when
                 ' the shown number ends in "01". For example, a copy of a slip ending "01"
                 ' gets a new number, while one ending "02" reuses the shown number.
-                If Cmb_Company.SelectedDeptGLN = "4918711330001" Then
+                If Cmb_Company.SelectedDeptGLN = clsCommonUtil.そごう西武ＧＬＮ Then
 
                     Dim num As String = Lbl_DenpyouNumber.Text
 

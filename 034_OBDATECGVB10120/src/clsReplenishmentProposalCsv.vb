@@ -337,7 +337,7 @@ Public Class clsReplenishmentProposalCsv
             Return False
         End If
 
-        If check_params.FastStoreGLN = "4918711330001" Then
+        If check_params.FastStoreGLN = clsCommonUtil.そごう西武ＧＬＮ Then
             '出荷伝票番号の桁数と枝番の検証
             If check_params.CsvDataRow.Item(PfGetCsvItemIndex("出荷伝票番号")).ToString.Length <> 7 Then
                 Dim t_err_message As String = "出荷伝票番号は、サンプル百貨店の場合7桁でなければなりません。"
@@ -1290,7 +1290,7 @@ Public Class clsReplenishmentProposalCsv
             For Each data_row As DataRow In mCsvData.Rows
                 If CInt(data_row.Item("出荷伝票行番号")) = 1 Then
                     latest_header_row = data_row
-                    If data_row.Item("百貨店企業ＧＬＮ") = "4918711330001" Then
+                    If data_row.Item("百貨店企業ＧＬＮ") = clsCommonUtil.そごう西武ＧＬＮ Then
                         data_row.Item("伝票番号") = PfShukkaDenpyouHantei(data_row.Item("出荷伝票番号"))
                     Else
                         data_row.Item("伝票番号") = clsCommonUtil.Cf_納品提案番号取得(mDao.DepartGLN)
@@ -1465,7 +1465,7 @@ Public Class clsReplenishmentProposalCsv
 
         TGVALUE.Add(header_row.Item("伝票番号"))
 
-        If header_row.Item("百貨店企業ＧＬＮ").ToString = "4580517560007" Then
+        If header_row.Item("百貨店企業ＧＬＮ").ToString = clsCommonUtil.近鉄ＧＬＮ Then
             TGVALUE.Add(Mid(CStr(header_row.Item("伝票番号")), 7, 6))
         Else
             TGVALUE.Add(csv_row.Item("仕入伝票番号"))
@@ -1475,7 +1475,7 @@ Public Class clsReplenishmentProposalCsv
 
         TGVALUE.Add(csv_row.Item("出荷伝票行番号"))
 
-        If header_row.Item("百貨店企業ＧＬＮ").ToString = "4580517560007" Then
+        If header_row.Item("百貨店企業ＧＬＮ").ToString = clsCommonUtil.近鉄ＧＬＮ Then
             TGVALUE.Add(csv_row.Item("出荷伝票行番号"))
         Else
             TGVALUE.Add(csv_row.Item("仕入伝票行番号"))
@@ -1503,7 +1503,7 @@ Public Class clsReplenishmentProposalCsv
 
         TGVALUE.Add(csv_row.Item("納品提案数量"))
 
-        If header_row.Item("百貨店企業ＧＬＮ").ToString = "4918710600006" Then
+        If header_row.Item("百貨店企業ＧＬＮ").ToString = clsCommonUtil.京王ＧＬＮ Then
             TGVALUE.Add(csv_row.Item("納品提案数量"))
         Else
             TGVALUE.Add(1)
@@ -1528,7 +1528,7 @@ Public Class clsReplenishmentProposalCsv
 
         l_mList.Add(header_row.Item("伝票番号"))
 
-        If header_row.Item("百貨店企業ＧＬＮ").ToString = "4580517560007" Then
+        If header_row.Item("百貨店企業ＧＬＮ").ToString = clsCommonUtil.近鉄ＧＬＮ Then
             l_mList.Add(Mid(CStr(header_row.Item("伝票番号")), 7, 6))
 
         Else
@@ -1540,7 +1540,7 @@ Public Class clsReplenishmentProposalCsv
 
         l_mList.Add(csv_row.Item("出荷伝票行番号"))
 
-        If header_row.Item("百貨店企業ＧＬＮ").ToString = "4580517560007" Then
+        If header_row.Item("百貨店企業ＧＬＮ").ToString = clsCommonUtil.近鉄ＧＬＮ Then
             l_mList.Add(csv_row.Item("出荷伝票行番号"))
 
         Else
@@ -1595,7 +1595,7 @@ Public Class clsReplenishmentProposalCsv
         '特定の百貨店では数量がバラの個数で挙がってくるので
         '   発注単位に換算する
 
-        If header_row.Item("百貨店企業ＧＬＮ").ToString = "4918710600006" Then
+        If header_row.Item("百貨店企業ＧＬＮ").ToString = clsCommonUtil.京王ＧＬＮ Then
             l_mList.Add(Convert.ToInt32(Math.Ceiling(CDec(csv_row.Item("納品提案数量")) / CDec(jan_data.Item("発注単位入数")))))
 
         Else
