@@ -101,8 +101,8 @@ Public Class clsCheckJANOptionBus
         ' Fields are checked top to bottom: receipt name, full-width name, half-width name,
         ' then attributes 00 to 19. Within a field the order is gap check, width, special
         ' characters, length. Each failure sets one error and leaves, so at most one error is
-        ' reported per run. wJoni receives the output of every C_ChangeEscapeChar call.
-        Dim wJoni As String = String.Empty
+        ' reported per run. strCmnStr receives the output of every C_ChangeEscapeChar call.
+        Dim strCmnStr As String = String.Empty
         ' One flag is shared by every special-character check. Any True result leaves the
         ' method, so it is always False when a later check starts.
         Dim wMsg_idc As Boolean = False
@@ -116,7 +116,7 @@ Public Class clsCheckJANOptionBus
                 Exit Sub
             End If
             '特殊文字チェック
-            Call clsCommonUtil.C_ChangeEscapeChar(moModel.RSyohinNHalf, wJoni, wMsg_idc)
+            Call clsCommonUtil.C_ChangeEscapeChar(moModel.RSyohinNHalf, strCmnStr, wMsg_idc)
 
             If wMsg_idc Then
                 moModel.SetErrObj(CTRL_レシート商品名半角カナ, "rE1501：特殊文字（ｼﾝｸﾞﾙｸｫｰﾃｰｼｮﾝ、ﾀﾞﾌﾞﾙｸｫｰﾃｰｼｮﾝ、ｶﾝﾏ、ｺﾛﾝ、ｾﾐｺﾛﾝ）の入力は出来ません。")
@@ -135,7 +135,7 @@ Public Class clsCheckJANOptionBus
                 Exit Sub
             End If
             '特殊文字チェック
-            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpinN, wJoni, wMsg_idc)
+            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpinN, strCmnStr, wMsg_idc)
             If wMsg_idc Then
                 moModel.SetErrObj(CTRL_商品単品名称, "rE1501：特殊文字（ｼﾝｸﾞﾙｸｫｰﾃｰｼｮﾝ、ﾀﾞﾌﾞﾙｸｫｰﾃｰｼｮﾝ、ｶﾝﾏ、ｺﾛﾝ、ｾﾐｺﾛﾝ）の入力は出来ません。")
                 Exit Sub
@@ -153,7 +153,7 @@ Public Class clsCheckJANOptionBus
                 Exit Sub
             End If
             '特殊文字チェック
-            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpinNHalf, wJoni, wMsg_idc)
+            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpinNHalf, strCmnStr, wMsg_idc)
 
             If wMsg_idc Then
                 moModel.SetErrObj(CTRL_商品単品名称半角カナ, "rE1501：特殊文字（ｼﾝｸﾞﾙｸｫｰﾃｰｼｮﾝ、ﾀﾞﾌﾞﾙｸｫｰﾃｰｼｮﾝ、ｶﾝﾏ、ｺﾛﾝ、ｾﾐｺﾛﾝ）の入力は出来ません。")
@@ -174,7 +174,7 @@ Public Class clsCheckJANOptionBus
                 Exit Sub
             End If
             '特殊文字チェック
-            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin00, wJoni, wMsg_idc)
+            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin00, strCmnStr, wMsg_idc)
 
             If wMsg_idc Then
                 moModel.SetErrObj(CTRL_商品属性単品00, "rE1501：特殊文字（ｼﾝｸﾞﾙｸｫｰﾃｰｼｮﾝ、ﾀﾞﾌﾞﾙｸｫｰﾃｰｼｮﾝ、ｶﾝﾏ、ｺﾛﾝ、ｾﾐｺﾛﾝ）の入力は出来ません。")
@@ -208,7 +208,7 @@ Public Class clsCheckJANOptionBus
                 Exit Sub
             End If
             '特殊文字チェック
-            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin01, wJoni, wMsg_idc)
+            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin01, strCmnStr, wMsg_idc)
 
             If wMsg_idc Then
                 moModel.SetErrObj(CTRL_商品属性単品01, "rE1501：特殊文字（ｼﾝｸﾞﾙｸｫｰﾃｰｼｮﾝ、ﾀﾞﾌﾞﾙｸｫｰﾃｰｼｮﾝ、ｶﾝﾏ、ｺﾛﾝ、ｾﾐｺﾛﾝ）の入力は出来ません。")
@@ -236,7 +236,7 @@ Public Class clsCheckJANOptionBus
                 Exit Sub
             End If
             '特殊文字チェック
-            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin02, wJoni, wMsg_idc)
+            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin02, strCmnStr, wMsg_idc)
 
             If wMsg_idc Then
                 moModel.SetErrObj(CTRL_商品属性単品02, "rE1501：特殊文字（ｼﾝｸﾞﾙｸｫｰﾃｰｼｮﾝ、ﾀﾞﾌﾞﾙｸｫｰﾃｰｼｮﾝ、ｶﾝﾏ、ｺﾛﾝ、ｾﾐｺﾛﾝ）の入力は出来ません。")
@@ -263,7 +263,7 @@ Public Class clsCheckJANOptionBus
                 Exit Sub
             End If
             '特殊文字チェック
-            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin03, wJoni, wMsg_idc)
+            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin03, strCmnStr, wMsg_idc)
 
             If wMsg_idc Then
                 moModel.SetErrObj(CTRL_商品属性単品03, "rE1501：特殊文字（ｼﾝｸﾞﾙｸｫｰﾃｰｼｮﾝ、ﾀﾞﾌﾞﾙｸｫｰﾃｰｼｮﾝ、ｶﾝﾏ、ｺﾛﾝ、ｾﾐｺﾛﾝ）の入力は出来ません。")
@@ -291,7 +291,7 @@ Public Class clsCheckJANOptionBus
                 Exit Sub
             End If
             '特殊文字チェック
-            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin04, wJoni, wMsg_idc)
+            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin04, strCmnStr, wMsg_idc)
 
             If wMsg_idc Then
                 moModel.SetErrObj(CTRL_商品属性単品04, "rE1501：特殊文字（ｼﾝｸﾞﾙｸｫｰﾃｰｼｮﾝ、ﾀﾞﾌﾞﾙｸｫｰﾃｰｼｮﾝ、ｶﾝﾏ、ｺﾛﾝ、ｾﾐｺﾛﾝ）の入力は出来ません。")
@@ -316,7 +316,7 @@ Public Class clsCheckJANOptionBus
                 Exit Sub
             End If
             '特殊文字チェック
-            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin05, wJoni, wMsg_idc)
+            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin05, strCmnStr, wMsg_idc)
 
             If wMsg_idc Then
                 moModel.SetErrObj(CTRL_商品属性単品05, "rE1501：特殊文字（ｼﾝｸﾞﾙｸｫｰﾃｰｼｮﾝ、ﾀﾞﾌﾞﾙｸｫｰﾃｰｼｮﾝ、ｶﾝﾏ、ｺﾛﾝ、ｾﾐｺﾛﾝ）の入力は出来ません。")
@@ -341,7 +341,7 @@ Public Class clsCheckJANOptionBus
                 Exit Sub
             End If
             '特殊文字チェック
-            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin06, wJoni, wMsg_idc)
+            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin06, strCmnStr, wMsg_idc)
 
             If wMsg_idc Then
                 moModel.SetErrObj(CTRL_商品属性単品06, "rE1501：特殊文字（ｼﾝｸﾞﾙｸｫｰﾃｰｼｮﾝ、ﾀﾞﾌﾞﾙｸｫｰﾃｰｼｮﾝ、ｶﾝﾏ、ｺﾛﾝ、ｾﾐｺﾛﾝ）の入力は出来ません。")
@@ -368,7 +368,7 @@ Public Class clsCheckJANOptionBus
                 Exit Sub
             End If
             '特殊文字チェック
-            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin07, wJoni, wMsg_idc)
+            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin07, strCmnStr, wMsg_idc)
 
             If wMsg_idc Then
                 moModel.SetErrObj(CTRL_商品属性単品07, "rE1501：特殊文字（ｼﾝｸﾞﾙｸｫｰﾃｰｼｮﾝ、ﾀﾞﾌﾞﾙｸｫｰﾃｰｼｮﾝ、ｶﾝﾏ、ｺﾛﾝ、ｾﾐｺﾛﾝ）の入力は出来ません。")
@@ -393,7 +393,7 @@ Public Class clsCheckJANOptionBus
                 Exit Sub
             End If
             '特殊文字チェック
-            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin08.ToString, wJoni, wMsg_idc)
+            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin08.ToString, strCmnStr, wMsg_idc)
 
             If wMsg_idc Then
                 moModel.SetErrObj(CTRL_商品属性単品08, "rE1501：特殊文字（ｼﾝｸﾞﾙｸｫｰﾃｰｼｮﾝ、ﾀﾞﾌﾞﾙｸｫｰﾃｰｼｮﾝ、ｶﾝﾏ、ｺﾛﾝ、ｾﾐｺﾛﾝ）の入力は出来ません。")
@@ -418,7 +418,7 @@ Public Class clsCheckJANOptionBus
                 Exit Sub
             End If
             '特殊文字チェック
-            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin09, wJoni, wMsg_idc)
+            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin09, strCmnStr, wMsg_idc)
 
             If wMsg_idc Then
                 moModel.SetErrObj(CTRL_商品属性単品09, "rE1501：特殊文字（ｼﾝｸﾞﾙｸｫｰﾃｰｼｮﾝ、ﾀﾞﾌﾞﾙｸｫｰﾃｰｼｮﾝ、ｶﾝﾏ、ｺﾛﾝ、ｾﾐｺﾛﾝ）の入力は出来ません。")
@@ -443,7 +443,7 @@ Public Class clsCheckJANOptionBus
                 Exit Sub
             End If
             '特殊文字チェック
-            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin10, wJoni, wMsg_idc)
+            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin10, strCmnStr, wMsg_idc)
 
             If wMsg_idc Then
                 moModel.SetErrObj(CTRL_商品属性単品10, "rE1501：特殊文字（ｼﾝｸﾞﾙｸｫｰﾃｰｼｮﾝ、ﾀﾞﾌﾞﾙｸｫｰﾃｰｼｮﾝ、ｶﾝﾏ、ｺﾛﾝ、ｾﾐｺﾛﾝ）の入力は出来ません。")
@@ -468,7 +468,7 @@ Public Class clsCheckJANOptionBus
                 Exit Sub
             End If
             '特殊文字チェック
-            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin11, wJoni, wMsg_idc)
+            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin11, strCmnStr, wMsg_idc)
 
             If wMsg_idc Then
                 moModel.SetErrObj(CTRL_商品属性単品11, "rE1501：特殊文字（ｼﾝｸﾞﾙｸｫｰﾃｰｼｮﾝ、ﾀﾞﾌﾞﾙｸｫｰﾃｰｼｮﾝ、ｶﾝﾏ、ｺﾛﾝ、ｾﾐｺﾛﾝ）の入力は出来ません。")
@@ -495,7 +495,7 @@ Public Class clsCheckJANOptionBus
                 Exit Sub
             End If
             '特殊文字チェック
-            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin12, wJoni, wMsg_idc)
+            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin12, strCmnStr, wMsg_idc)
 
             If wMsg_idc Then
                 moModel.SetErrObj(CTRL_商品属性単品12, "rE1501：特殊文字（ｼﾝｸﾞﾙｸｫｰﾃｰｼｮﾝ、ﾀﾞﾌﾞﾙｸｫｰﾃｰｼｮﾝ、ｶﾝﾏ、ｺﾛﾝ、ｾﾐｺﾛﾝ）の入力は出来ません。")
@@ -521,7 +521,7 @@ Public Class clsCheckJANOptionBus
                 Exit Sub
             End If
             '特殊文字チェック
-            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin13, wJoni, wMsg_idc)
+            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin13, strCmnStr, wMsg_idc)
 
             If wMsg_idc Then
                 moModel.SetErrObj(CTRL_商品属性単品13, "rE1501：特殊文字（ｼﾝｸﾞﾙｸｫｰﾃｰｼｮﾝ、ﾀﾞﾌﾞﾙｸｫｰﾃｰｼｮﾝ、ｶﾝﾏ、ｺﾛﾝ、ｾﾐｺﾛﾝ）の入力は出来ません。")
@@ -548,7 +548,7 @@ Public Class clsCheckJANOptionBus
                 Exit Sub
             End If
             '特殊文字チェック
-            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin14, wJoni, wMsg_idc)
+            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin14, strCmnStr, wMsg_idc)
 
             If wMsg_idc Then
                 moModel.SetErrObj(CTRL_商品属性単品14, "rE1501：特殊文字（ｼﾝｸﾞﾙｸｫｰﾃｰｼｮﾝ、ﾀﾞﾌﾞﾙｸｫｰﾃｰｼｮﾝ、ｶﾝﾏ、ｺﾛﾝ、ｾﾐｺﾛﾝ）の入力は出来ません。")
@@ -574,7 +574,7 @@ Public Class clsCheckJANOptionBus
                 Exit Sub
             End If
             '特殊文字チェック
-            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin15, wJoni, wMsg_idc)
+            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin15, strCmnStr, wMsg_idc)
 
             If wMsg_idc Then
                 moModel.SetErrObj(CTRL_商品属性単品15, "rE1501：特殊文字（ｼﾝｸﾞﾙｸｫｰﾃｰｼｮﾝ、ﾀﾞﾌﾞﾙｸｫｰﾃｰｼｮﾝ、ｶﾝﾏ、ｺﾛﾝ、ｾﾐｺﾛﾝ）の入力は出来ません。")
@@ -599,7 +599,7 @@ Public Class clsCheckJANOptionBus
                 Exit Sub
             End If
             '特殊文字チェック
-            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin16, wJoni, wMsg_idc)
+            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin16, strCmnStr, wMsg_idc)
 
             If wMsg_idc Then
                 moModel.SetErrObj(CTRL_商品属性単品16, "rE1501：特殊文字（ｼﾝｸﾞﾙｸｫｰﾃｰｼｮﾝ、ﾀﾞﾌﾞﾙｸｫｰﾃｰｼｮﾝ、ｶﾝﾏ、ｺﾛﾝ、ｾﾐｺﾛﾝ）の入力は出来ません。")
@@ -624,7 +624,7 @@ Public Class clsCheckJANOptionBus
                 Exit Sub
             End If
             '特殊文字チェック
-            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin17, wJoni, wMsg_idc)
+            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin17, strCmnStr, wMsg_idc)
 
             If wMsg_idc Then
                 moModel.SetErrObj(CTRL_商品属性単品17, "rE1501：特殊文字（ｼﾝｸﾞﾙｸｫｰﾃｰｼｮﾝ、ﾀﾞﾌﾞﾙｸｫｰﾃｰｼｮﾝ、ｶﾝﾏ、ｺﾛﾝ、ｾﾐｺﾛﾝ）の入力は出来ません。")
@@ -648,7 +648,7 @@ Public Class clsCheckJANOptionBus
                 Exit Sub
             End If
             '特殊文字チェック
-            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin18, wJoni, wMsg_idc)
+            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin18, strCmnStr, wMsg_idc)
 
             If wMsg_idc Then
                 moModel.SetErrObj(CTRL_商品属性単品18, "rE1501：特殊文字（ｼﾝｸﾞﾙｸｫｰﾃｰｼｮﾝ、ﾀﾞﾌﾞﾙｸｫｰﾃｰｼｮﾝ、ｶﾝﾏ、ｺﾛﾝ、ｾﾐｺﾛﾝ）の入力は出来ません。")
@@ -674,7 +674,7 @@ Public Class clsCheckJANOptionBus
                 Exit Sub
             End If
             '特殊文字チェック
-            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin19, wJoni, wMsg_idc)
+            Call clsCommonUtil.C_ChangeEscapeChar(moModel.SyohinTanpin19, strCmnStr, wMsg_idc)
 
             If wMsg_idc Then
                 moModel.SetErrObj(CTRL_商品属性単品19, "rE1501：特殊文字（ｼﾝｸﾞﾙｸｫｰﾃｰｼｮﾝ、ﾀﾞﾌﾞﾙｸｫｰﾃｰｼｮﾝ、ｶﾝﾏ、ｺﾛﾝ、ｾﾐｺﾛﾝ）の入力は出来ません。")
