@@ -1431,18 +1431,18 @@ Public Class frmMain
     ''' <remarks></remarks>
     Public Function GetTotalCell(ByVal piAddPt As Integer) As GrapeCity.Win.MultiRow.LabelCell
         Dim constKey As String = String.Empty
-        Dim howIsSo As New GrapeCity.Win.MultiRow.LabelCell
+        Dim oTotalCell As New GrapeCity.Win.MultiRow.LabelCell
 
-        howIsSo.Size = moAddNouhinCellSize
-        howIsSo.Location = New Point(piAddPt, 0)
-        howIsSo.Style.BackColor = clsSystemConst.C_読み取り専用色
-        howIsSo.Value = "0"
-        howIsSo.Style.TextAlign = GrapeCity.Win.MultiRow.MultiRowContentAlignment.MiddleRight
-        howIsSo.Style.Format = "N0"
-        howIsSo.Name = CR_納品数量合計
+        oTotalCell.Size = moAddNouhinCellSize
+        oTotalCell.Location = New Point(piAddPt, 0)
+        oTotalCell.Style.BackColor = clsSystemConst.C_読み取り専用色
+        oTotalCell.Value = "0"
+        oTotalCell.Style.TextAlign = GrapeCity.Win.MultiRow.MultiRowContentAlignment.MiddleRight
+        oTotalCell.Style.Format = "N0"
+        oTotalCell.Name = CR_納品数量合計
         ' The total is computed, so it is skipped when tabbing.
-        howIsSo.TabStop = False
-        Return howIsSo
+        oTotalCell.TabStop = False
+        Return oTotalCell
 
     End Function
 

@@ -521,12 +521,12 @@ Public Class clsUpdateBus
         Dim inSubtractVal As Decimal = 0
 
         Dim inShukkasuryo As Decimal = 0
-        Dim intyusei As Decimal = 0
+        Dim inTeiseisuryo As Decimal = 0
         For Each udrMeisai As dsDao.実績明細Row In moModel.MeisaiList
             Dim udrUpMeisai As dsDao.実績明細Row = odtUpMeisai.New実績明細Row
             Decimal.TryParse(udrMeisai.出荷数量.ToString, inShukkasuryo)
-            Decimal.TryParse(udrMeisai.訂正後数量.ToString, intyusei)
-            inSubtractVal = inShukkasuryo - intyusei
+            Decimal.TryParse(udrMeisai.訂正後数量.ToString, inTeiseisuryo)
+            inSubtractVal = inShukkasuryo - inTeiseisuryo
 
             udrUpMeisai.欠品数量 = inSubtractVal
             udrUpMeisai.入力状態区分 = udrMeisai.入力状態区分                                  '編集ができる入力状態区分である

@@ -320,25 +320,25 @@ Partial Public Class frmMain
             Dim ApplyDateCheck As DateTime = DateTime.MinValue
             Dim dblTaxRate As Decimal = 0
             Dim result As Boolean = False
-            Dim staffConst As String = String.Empty
+            Dim TaxRateFlag As String = String.Empty
 
             '適用開始日チェック用
-            Dim staffApplyDate As String = String.Empty
+            Dim strApplyDate As String = String.Empty
 
             ' The apply date in row(42) (field 43) may be given either as a date string or as
             ' eight digits. Any other value, including a blank, returns without reporting
             ' anything, so the tax rate is not checked at all.
             If clsCommonUtil.C_ChangeDateTimeChar(row(42)) = True Then
-                staffApplyDate = row(42)
-                ApplyDateCheck = DateTime.Parse(staffApplyDate)
+                strApplyDate = row(42)
+                ApplyDateCheck = DateTime.Parse(strApplyDate)
             ElseIf clsCommonUtil.CfCH_CheckNarrowNum(row(42)) = True And row(42).Count = 8 Then
-                staffApplyDate = row(42).Substring(0, 4) & "/" & row(42).Substring(4, 2) & "/" & row(42).Substring(6, 2)
+                strApplyDate = row(42).Substring(0, 4) & "/" & row(42).Substring(4, 2) & "/" & row(42).Substring(6, 2)
                 ' If the rebuilt string is not a valid date (for example month 13), the check
                 ' returns quietly and reports no error.
-                If clsCommonUtil.C_ChangeDateTimeChar(staffApplyDate) = False Then
+                If clsCommonUtil.C_ChangeDateTimeChar(strApplyDate) = False Then
                     Return
                 Else
-                    ApplyDateCheck = DateTime.Parse(staffApplyDate)
+                    ApplyDateCheck = DateTime.Parse(strApplyDate)
                 End If
             Else
                 Return
@@ -362,7 +362,7 @@ Partial Public Class frmMain
                 Next
                 ' This label goes into the message and names which rate list the value was missing
                 ' from.
-                staffConst = "新税率"
+                TaxRateFlag = "新税率"
             Else
                 For Each rate As Decimal In NowTaxRateList
                     If dblTaxRate = rate Then
@@ -370,13 +370,13 @@ Partial Public Class frmMain
                         Exit For
                     End If
                 Next
-                staffConst = "現行税率"
+                TaxRateFlag = "現行税率"
             End If
 
             'MstのTaxTypeに含まれていない場合
             If result = False Then
                 ' Only one message is added per record, and errFlag is set only on a mismatch.
-                Lbx_ErrBox.Items.Add(recordCount & "レコード目の" & C_TARGET_ITEM_NO & "項目(税率)に設定された値が企業情報の[" & staffConst & "]に登録されていません。")
+                Lbx_ErrBox.Items.Add(recordCount & "レコード目の" & C_TARGET_ITEM_NO & "項目(税率)に設定された値が企業情報の[" & TaxRateFlag & "]に登録されていません。")
                 errFlag = True
             End If
 
