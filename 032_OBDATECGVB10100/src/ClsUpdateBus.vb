@@ -305,8 +305,8 @@ Public Class clsUpdateBus
 
         Dim 納品提案金額 As Decimal = 0
         Dim 消費税率 As Double = 0
-        Dim 税抜き金額 As Decimal = 0
         Dim 税込み金額 As Decimal = 0
+        Dim 税抜き金額 As Decimal = 0
         Dim 消費税 As Decimal = 0
 
         ' TryParse leaves 0 if the text does not parse, so the tax is then worked out on a
@@ -317,7 +317,7 @@ Public Class clsUpdateBus
 
         ' Only the tax output is used. The before-tax and tax-included amounts it returns are
         ' discarded.
-        OBDATEC.FW.CommonProc.clsCommonUtil.C_TaxMoneyCalc(moModel.ZeikuKbn, 納品提案金額, 消費税率, 税抜き金額, 税込み金額, 消費税)
+        OBDATEC.FW.CommonProc.clsCommonUtil.C_TaxMoneyCalc(moModel.ZeikuKbn, 納品提案金額, 消費税率, 税込み金額, 税抜き金額, 消費税)
 
         PfGetTax = 消費税
 

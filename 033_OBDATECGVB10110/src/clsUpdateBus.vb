@@ -74,8 +74,8 @@ Public Class clsUpdateBus
         Dim dcBaika As Decimal = 0
         Dim dcGenka As Decimal = 0
         Dim dcSuryo As Decimal = 0
-        Dim dcZeinuki As Decimal = 0
         Dim dcZeikomi As Decimal = 0
+        Dim dcZeinuki As Decimal = 0
         Dim dcTax As Decimal = 0
         Dim oView As DataView = moModel.SelectedItems.Copy.DefaultView
 
@@ -157,7 +157,7 @@ Public Class clsUpdateBus
         drHeader.納品提案原価金額合計 = dcGenka
         drHeader.納品提案発注数量合計 = dcSuryo
         ' Tax is worked out once from the cost total, not summed per line.
-        clsCommonUtil.C_TaxMoneyCalc(moModel.ZeiKbn, dcGenka, drHeader.税率, dcZeinuki, dcZeikomi, dcTax)
+        clsCommonUtil.C_TaxMoneyCalc(moModel.ZeiKbn, dcGenka, drHeader.税率, dcZeikomi, dcZeinuki, dcTax)
         drHeader.納品提案原価消費税金額合計 = dcTax
         pdtHeader.Add実績ヘダーRow(drHeader)
     End Sub
