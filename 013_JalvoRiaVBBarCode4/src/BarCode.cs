@@ -1130,9 +1130,9 @@ namespace JalvoRia.VBBarCode4
 				hdc = GetDC((IntPtr)0);
 				//  バーコードイメージの生成
 				barCode = CreateBarCode();
-				// This early return skips ReleaseDC, so the DC obtained above is not released on
-				// this path.
+				// The DC obtained above is released on this early return too.
 				if (barCode.ErrorNo != ErrorNo.None) {
+					ReleaseDC((IntPtr)0, hdc);
 					return false;
 				}
 				if (barCodeProp.Unit != Unit.Pixel) {
@@ -1370,7 +1370,7 @@ namespace JalvoRia.VBBarCode4
 					Code128 c128 = new Code128(barCodeProp);
 					string value = barCodeProp.Value;
 					//  FNC1 を付加する 
-					if (barCodeProp.Type != BarCodeType.Code128 && value[0] != '~') {
+					if (barCodeProp.Type != BarCodeType.Code128 && value.Length > 0 && value[0] != '~') {
 						value = "~FNC1" + value;
 					}
 					c128.Value = value;
