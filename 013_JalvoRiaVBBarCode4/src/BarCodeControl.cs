@@ -911,6 +911,7 @@ namespace JalvoRia.VBBarCode4
             // get the size in screen pixels.
             Graphics g = this.CreateGraphics();
             BarCodeSizeD size = this.barCode.GetBarCodeSize(Unit.Pixel, g.DpiX, g.DpiY);
+            g.Dispose();
 
             // Raised before the resize, so an Error handler still sees the control at its previous
             // size.
@@ -937,6 +938,7 @@ namespace JalvoRia.VBBarCode4
         {
             // Every size change repaints the whole control, including the changes made by
             // PropertyChange and by the Paint handler.
+            base.OnSizeChanged(e);
             this.Invalidate();
         }
 
