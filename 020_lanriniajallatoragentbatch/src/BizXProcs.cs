@@ -193,12 +193,27 @@ namespace lanrinia.jallator.agent.batch
 
             using (Process p = Process.Start(psInfo))
             {
-                // WaitForExit runs before both streams are read, so a child that fills a pipe
-                // buffer blocks and the wait never ends. Stdout is read after stderr's reader has
-                // not started either, which is the same risk for large stderr.
-                p.WaitForExit();
+                // Stderr is read asynchronously and stdout is read to the end before waiting, so
+                // a child that writes a lot of output does not block on a full pipe buffer.
+                StringBuilder errBuf = new StringBuilder();
+                p.ErrorDataReceived += (sender, e) =>
+                {
+                    if (e.Data != null)
+                    {
+                        lock (errBuf)
+                        {
+                            errBuf.AppendLine(e.Data);
+                        }
+                    }
+                };
+                p.BeginErrorReadLine();
                 string outStr = p.StandardOutput.ReadToEnd();
-                string errStr = p.StandardError.ReadToEnd();
+                p.WaitForExit();
+                string errStr;
+                lock (errBuf)
+                {
+                    errStr = errBuf.ToString();
+                }
                 if (!string.IsNullOrEmpty(errStr))
                 {
                     this.PutLog(string.Format("AGENT ERROR JAVA例外\n{0}", errStr));
