@@ -584,6 +584,7 @@ namespace lanrinia.jallator.agent.batch
             psInfo.WorkingDirectory = Path.Combine(Environment.GetEnvironmentVariable("BIZXCLIENT_HOME"), @"bin");
 
             Process exClient = Process.Start(psInfo);
+            exClient.StandardOutput.ReadToEnd();
             // This blocks with no timeout until the cleaner exits. The exit code is not read.
             exClient.WaitForExit();
 
