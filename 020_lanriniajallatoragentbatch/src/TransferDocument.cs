@@ -475,6 +475,10 @@ namespace lanrinia.jallator.agent.batch
                             // overwritten.
                             string dstFilePath = Path.Combine(dirPath, Path.GetFileNameWithoutExtension(filePath));
                             CommonProcs.putLog(string.Format("AGENT INFO 圧縮ファイル展開[src={0}][dst={1}]", srcFilePath, dstFilePath));
+                            if (File.Exists(dstFilePath))
+                            {
+                                File.Delete(dstFilePath);
+                            }
                             entry.Extract(dirPath);
                             File.Move(srcFilePath, dstFilePath);
                             ret = dstFilePath;
