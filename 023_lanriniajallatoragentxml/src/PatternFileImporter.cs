@@ -186,7 +186,14 @@ namespace lanrinia.jallator.agent.xml
         {
             XmlDocument oPatternDoc = new XmlDocument();
             oPatternDoc.XmlResolver = null;
-            oPatternDoc.Load(filePath);
+            try
+            {
+                oPatternDoc.Load(filePath);
+            }
+            catch (XmlException)
+            {
+                return false;
+            }
 
             // PATTERNタグの有無チェック
             XmlNode docNode = oPatternDoc.DocumentElement;
@@ -570,8 +577,9 @@ namespace lanrinia.jallator.agent.xml
 
         private string GetUtcDateTime()
         {
-            TimeSpan ts = TimeZone.CurrentTimeZone.GetUtcOffset(DateTime.Now);
-            string time = DateTime.UtcNow.ToString("yyyy-MM-ddTHH:mm:ss.fffffff");
+            DateTime now = DateTime.Now;
+            TimeSpan ts = TimeZone.CurrentTimeZone.GetUtcOffset(now);
+            string time = now.ToString("yyyy-MM-ddTHH:mm:ss.fffffff");
             string timeZone = ts.ToString();
             timeZone = (ts.TotalHours >= 0 ? "+" : string.Empty) + timeZone.Substring(0, timeZone.Length - 3);
             return time + timeZone;
