@@ -233,7 +233,7 @@ namespace lanrinia.jallator.translate.core.csv2csv
                 if (point.Length == 2)
                 {
                     // 整数部文字数チェック（入力文字数 - 小数以下文字数 - 小数点）
-                    if (point[0].Length > (configRecord.MaxLength - (configRecord.DecimalLength + 1)))
+                    if ((configRecord.MaxLength > -1) && (point[0].Length > (configRecord.MaxLength - (configRecord.DecimalLength + 1))))
                     {
                         return false;
                     }
