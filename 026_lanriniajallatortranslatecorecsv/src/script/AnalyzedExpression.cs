@@ -15,10 +15,10 @@ namespace lanrinia.jallator.translate.core.csv2csv.script
         /// </summary>
         private const string baseMethStr = "public static string {0}(object[] args){{return ({1}).ToString();}}";
         /// <summary>
-        /// Used for purely numeric literal expressions; the "##.0" format gives 2.5 as "2.5" and 3
-        /// as "3.0".
+        /// Used for purely numeric literal expressions; the "0.0###..." format gives 2.5 as "2.5",
+        /// 3 as "3.0" and 0.25 as "0.25".
         /// </summary>
-        private const string baseMethStr2 = "public static string {0}(object[] args){{return ({1}).ToString(\"##.0\");}}";
+        private const string baseMethStr2 = "public static string {0}(object[] args){{return ({1}).ToString(\"0.0##############\");}}";
 
         /// <summary>
         /// 入力式文字列
