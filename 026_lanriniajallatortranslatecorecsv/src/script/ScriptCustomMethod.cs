@@ -113,9 +113,9 @@ namespace lanrinia.jallator.translate.core.csv2csv.script
         public static int Minus(params string[] args)
         {
             int result = 0;
-            // Every argument is subtracted from zero, including the first: Minus("5","2") returns
-            // -7, not 3.
-            foreach (string arg in args) result -= int.Parse(arg);
+            // The first argument is the starting value and every later argument is subtracted from
+            // it: Minus("5","2") returns 3.
+            for (int i = 0; i < args.Length; i++) result += i == 0 ? int.Parse(args[i]) : -int.Parse(args[i]);
             return result;
         }
 
@@ -143,9 +143,9 @@ namespace lanrinia.jallator.translate.core.csv2csv.script
 
         public static string Format(string src, int format)
         {
-            // The format argument is not used; the output is always zero-padded to 14 digits, e.g.
-            // "42" becomes "00000000000042".
-            return String.Format("{0:" + "00000000000000" + "}", int.Parse(src));
+            // The output is zero-padded to the number of digits given by format, e.g.
+            // "42" with 14 becomes "00000000000042".
+            return String.Format("{0:" + new string('0', format) + "}", int.Parse(src));
         }
     }
 }
