@@ -173,7 +173,8 @@ namespace lanrinia.jallator.translate.core.csv2xml.bms.department.v1_0
                     // For a quoted field, oldPos sits just after the opening quote and i is the
                     // delimiter, so the length i - 1 - oldPos leaves out the closing quote. For
                     // "ab", that is positions 1 to 2.
-                    var readingField = record.Substring(oldPos, i - 1 - oldPos);
+                    var end = (oldPos > 0 && record[oldPos - 1] == config.QuoteMark[0]) ? i - 1 : i;
+                    var readingField = record.Substring(oldPos, end - oldPos);
                     if(readingField.IndexOf(s) > -1){
                         // Undo the doubled-quote escape inside the field, so two quote marks
                         // become one. The IndexOf check only skips Replace when no quote mark is
@@ -181,6 +182,7 @@ namespace lanrinia.jallator.translate.core.csv2xml.bms.department.v1_0
                         readingField = readingField.Replace(s + s, s);
                     }
                     values.Add(readingField);
+                    oldPos = i + 1;
                 }
 
                 // 読み込み終了
@@ -188,7 +190,9 @@ namespace lanrinia.jallator.translate.core.csv2xml.bms.department.v1_0
                 {
                     // The last character of the record closes the final field. An empty record
                     // never enters the loop and yields an empty list.
-                    values.Add(record.Substring(oldPos, i - oldPos));
+                    var s = new string(config.QuoteMark[0], 1);
+                    var end = (oldPos > 0 && record[oldPos - 1] == config.QuoteMark[0]) ? i : i + 1;
+                    values.Add(record.Substring(oldPos, end - oldPos).Replace(s + s, s));
                 }
             }
             return values;
