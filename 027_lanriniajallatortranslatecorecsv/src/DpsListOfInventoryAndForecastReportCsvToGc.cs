@@ -10,13 +10,14 @@ namespace lanrinia.jallator.translate.core.csv2xml.bms.department.v1_0
 		/// Shared by createHeader and CreateGC; it is replaced on every createHeader call, so a
 		/// reference returned earlier stays with its old document.
 		/// </summary>
+		[ThreadStatic]
 		private static StandardBusinessDocument result_ = null;
 		
 		/// <summary>
 		/// Builds one document from rows that share a header; only the first row supplies the
 		/// header fields. csvData must hold at least one row, and every row must have at least 349
-		/// columns, since the highest index read is 348. The document is kept in a static field, so
-		/// concurrent calls overwrite each other's result.
+		/// columns, since the highest index read is 348. The document is kept in a per-thread static
+		/// field, so calls on different threads each build their own result.
 		/// </summary>
 		public static StandardBusinessDocument CreateGC(String[][] csvData)
 		{
