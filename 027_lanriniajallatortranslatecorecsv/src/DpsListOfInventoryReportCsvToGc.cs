@@ -8,9 +8,10 @@ namespace lanrinia.jallator.translate.core.csv2xml.bms.department.v1_0
     public class DpsListOfInventoryReportCsvToGc
     {
         /// <summary>
-        /// Shared static state: CreateGC rebuilds it through createHeader on each call, so
-        /// concurrent calls overwrite each other's document.
+        /// Per-thread static state: CreateGC rebuilds it through createHeader on each call, so
+        /// calls on different threads each build their own document.
         /// </summary>
+        [ThreadStatic]
         private static StandardBusinessDocument result_;
 
         /// <summary>
