@@ -11,9 +11,10 @@ namespace lanrinia.jallator.translate.core.csv2xml.bms.department.v1_0
 	public class DpsListOfPaymentCsvToGc
 	{
 		/// <summary>
-		/// The document under construction is held in a static field that createHeader replaces on
-		/// each call, so concurrent calls to CreateGC share and overwrite one result.
+		/// The document under construction is held in a per-thread static field that createHeader
+		/// replaces on each call, so concurrent calls to CreateGC on different threads keep separate results.
 		/// </summary>
+		[ThreadStatic]
 		private static StandardBusinessDocument result_;
 		/// <summary>
 		/// 創造GC変換。
