@@ -18,6 +18,7 @@ namespace lanrinia.jallator.translate.core.csv2xml.bms.department.v1_0
         /// returns this same field, so a later call rebuilds it and the caller must not rely on an
         /// earlier returned object staying separate.
         /// </summary>
+        [ThreadStatic]
         private static StandardBusinessDocument result_;
 
         /// <summary>
