@@ -7,9 +7,10 @@ namespace lanrinia.jallator.translate.core.csv2xml.bms.department.v1_0
     {
 	    /// <summary>
 	    /// This static field holds the document being built. createHeader replaces it, and CreateGC
-	    /// returns the same reference. Two conversions running at the same time would overwrite
-	    /// each other's result.
+	    /// returns the same reference. Each thread has its own copy, so conversions running at the
+	    /// same time on different threads do not share it.
 	    /// </summary>
+	    [ThreadStatic]
 	    private static StandardBusinessDocument result_;
 
 	    /// <summary>
