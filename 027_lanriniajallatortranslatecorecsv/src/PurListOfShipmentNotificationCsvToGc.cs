@@ -14,9 +14,10 @@ namespace lanrinia.jallator.translate.core.csv2xml.bms.department.v1_0
     public class PurListOfShipmentNotificationCsvToGc
     {
         /// <summary>
-        /// Shared static state: createHeader replaces it, so concurrent calls to CreateGC overwrite
-        /// each other's document.
+        /// Per-thread static state: createHeader replaces it for the calling thread only, so
+        /// concurrent calls to CreateGC on different threads keep separate documents.
         /// </summary>
+        [ThreadStatic]
         private static StandardBusinessDocument result_;
 
         /// <summary>
