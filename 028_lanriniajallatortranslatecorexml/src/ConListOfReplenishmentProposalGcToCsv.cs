@@ -305,7 +305,7 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
                 if( null != pHeader.BusinessScope ) {
                     // "Test" scopes go to columns 12 to 14, and every other InstanceIdentifier
                     // goes to 15 to 17. When scopes repeat, the last one overwrites the earlier
-                    // ones.
+                    // ones, but other scopes never overwrite a "FinalReceiver" scope.
                     for( int i = 0; i < pHeader.BusinessScope.Length; i++ ){
                         lScope = pHeader.BusinessScope[ i ];
                         switch( lScope.InstanceIdentifier )
@@ -323,9 +323,11 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
                                 break;
                             
                             default:
-                                aLine_[15] = lScope.Type;
-                                aLine_[16] = lScope.InstanceIdentifier;
-                                aLine_[17] = lScope.Identifier;
+                                if( "FinalReceiver" != aLine_[16] ) {
+                                    aLine_[15] = lScope.Type;
+                                    aLine_[16] = lScope.InstanceIdentifier;
+                                    aLine_[17] = lScope.Identifier;
+                                }
                                 break;
                         }
                     }
