@@ -145,7 +145,7 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
 			int byteCounts = Encoding.GetEncoding("Shift_JIS").GetByteCount(column);
 			// For example, a field of 10 bytes holding a 3-character, 6-byte string gives 10 - 6 +
 			// 3 = 7 characters, so PadRight adds 4 single-byte characters.
-			return totalWidth - byteCounts + column.Length;
+			return Math.Max(totalWidth - byteCounts + column.Length, 0);
 		}
 
 		/// <summary>
