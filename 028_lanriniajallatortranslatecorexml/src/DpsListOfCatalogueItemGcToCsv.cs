@@ -482,9 +482,9 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
             if (pCatalogueStoreLineItem.dataEffectiveTerm != null)
             {
                 aLine_[(int)cpsl.supply_effective_date] = pCatalogueStoreLineItem.dataEffectiveTerm.dataEffectiveDate.ToString("yyyy-MM-dd");
-                // Here, by contrast, the delete date is written whenever dataEffectiveTerm exists,
-                // so a value the source omitted comes out as the type's default date.
-                aLine_[(int)cpsl.supply_end_date] = pCatalogueStoreLineItem.dataEffectiveTerm.dataDeleteDate.ToString("yyyy-MM-dd");
+                // As on the catalogue item, the delete date is written only when the source marks
+                // it as present, so an omitted value leaves the column null.
+                if (pCatalogueStoreLineItem.dataEffectiveTerm.dataDeleteDateSpecified) aLine_[(int)cpsl.supply_end_date] = pCatalogueStoreLineItem.dataEffectiveTerm.dataDeleteDate.ToString("yyyy-MM-dd");
             }
 
             if (pCatalogueStoreLineItem.extension != null)
