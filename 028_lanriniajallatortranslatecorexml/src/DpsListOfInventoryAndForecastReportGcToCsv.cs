@@ -17,10 +17,11 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
 
 		/// <summary>
 		/// Holds the row currently being filled; CreateHeader replaces it with a fresh array for
-		/// every output row, and CreateCSVLine writes into whatever array is current. Because it is
-		/// a shared static, two conversions running at the same time on different threads would
-		/// write into each other's rows.
+		/// every output row, and CreateCSVLine writes into whatever array is current. It is kept
+		/// per thread, so conversions running at the same time on different threads each fill
+		/// their own rows.
 		/// </summary>
+		[ThreadStatic]
 		private static string[] aLine_;
 		#endregion
 		#endregion
