@@ -11,8 +11,9 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
 	{
 		/// <summary>
 		/// Holds the row currently being built. CreateHeader replaces it for each line item, and it
-		/// is shared static state, so concurrent conversions would interfere with each other.
+		/// is held per thread, so concurrent conversions each build their own rows.
 		/// </summary>
+		[System.ThreadStatic]
 		private static string[] aLine_;
 
 		/// <summary>
