@@ -11,9 +11,9 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
     {
         /// <summary>
         /// Row buffer shared across calls; CreateHeader replaces it with a new array for every line
-        /// item, so a row added to the list is never written again, but concurrent calls on this
-        /// class would interleave rows.
+        /// item, so a row added to the list is never written again; each thread has its own buffer.
         /// </summary>
+        [ThreadStatic]
         private static string[] aLine_;
         
         /// <summary>
