@@ -10,9 +10,10 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
     public class PurListOfReturnNotificationGcToCsv
     {
         /// <summary>
-        /// Shared row buffer; CreateHeader allocates a fresh array per line item, so stored rows
-        /// are not overwritten, but the static field makes concurrent conversions interfere.
+        /// Per-thread row buffer; CreateHeader allocates a fresh array per line item, so stored rows
+        /// are not overwritten, and each thread keeps its own buffer.
         /// </summary>
+        [ThreadStatic]
         private static string[] aLine_;
         
         /// <summary>
@@ -285,7 +286,8 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
                     {
                         Scope aBusinessScope = pHeader.BusinessScope[i];
                         // Every scope other than the test scope goes to slots 15 to 17, so the
-                        // last such scope overwrites earlier ones.
+                        // last such scope overwrites earlier ones, but other scopes never
+                        // overwrite the final receiver scope.
                         switch (aBusinessScope.InstanceIdentifier)
                         {
                             case "Test":
@@ -299,9 +301,12 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
                                 aLine_[17] = aBusinessScope.Identifier;
                                 break;
                             default:
-                                aLine_[15] = aBusinessScope.Type;
-                                aLine_[16] = aBusinessScope.InstanceIdentifier;
-                                aLine_[17] = aBusinessScope.Identifier;
+                                if (aLine_[16] != "FinalReceiver")
+                                {
+                                    aLine_[15] = aBusinessScope.Type;
+                                    aLine_[16] = aBusinessScope.InstanceIdentifier;
+                                    aLine_[17] = aBusinessScope.Identifier;
+                                }
                                 break;
                         }
                     }
