@@ -13,6 +13,7 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
     /// 変換するCSVレイアウトに対応した配列です。
     /// 1行のCSV情報が 1つの配列になります。
     /// </summary>
+    [ThreadStatic]
     private static string[] aLine_;
 
     /// <summary>
