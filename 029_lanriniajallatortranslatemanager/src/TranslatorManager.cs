@@ -78,13 +78,13 @@ namespace lanrinia.jallator.translate.manager
 			try
 			{
 				// 入出力ディレクトリ生成
-				if (!Directory.Exists(Path.GetDirectoryName(inputFilePath)))
+				if (!string.IsNullOrEmpty(Path.GetDirectoryName(inputFilePath)) && !Directory.Exists(Path.GetDirectoryName(inputFilePath)))
 				{
 					// The input directory is created too. A missing input file is then still
 					// reported as FileNotFound by the message handler.
 					Directory.CreateDirectory(Path.GetDirectoryName(inputFilePath));
 				}
-				if (!Directory.Exists(Path.GetDirectoryName(outputFilePath)))
+				if (!string.IsNullOrEmpty(Path.GetDirectoryName(outputFilePath)) && !Directory.Exists(Path.GetDirectoryName(outputFilePath)))
 				{
 					// The output directory must exist before the handler checks for the file and
 					// writes to it.
