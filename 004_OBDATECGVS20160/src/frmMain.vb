@@ -236,12 +236,11 @@ Public Class frmMain
         Else
             'チェック処理
             Dim oCheckBus As New clsCheckBus(oMainModel, 3)
-            ' If both conditions hold, the question is asked twice and only the second answer is
+            ' If either condition holds, the question is asked once and its answer is
             ' returned.
             If oCheckBus.PfIsExistChangedRow() Then
                 oRes = CsShowQuestionMessage("rQ1013：変更内容が確定されていません。終了してもよろしいですか？", "")
-            End If
-            If oCheckBus.PfIsExistCheckedRow() Then
+            ElseIf oCheckBus.PfIsExistCheckedRow() Then
                 oRes = CsShowQuestionMessage("rQ1013：変更内容が確定されていません。終了してもよろしいですか？", "")
             End If
             Return oRes
