@@ -501,11 +501,11 @@ Public Class frmMain
         Dim loTmp As Template = Nothing
 
         '百貨店企業ＧＬＮ
-        If String.IsNullOrEmpty(poModel.DeptGLN) Then
+        If Not String.IsNullOrEmpty(poModel.DeptGLN) Then
             Cmb_Dept.SelectedValue = poModel.DeptGLN
         End If
 
-        If String.IsNullOrEmpty(poModel.TenpoGLN) Then
+        If Not String.IsNullOrEmpty(poModel.TenpoGLN) Then
             Cmb_Tenpo.SelectedValue = poModel.TenpoGLN
         End If
 
