@@ -293,6 +293,10 @@ Public Class ShipmentSend
 
             End Try
 
+            If CN.State <> ADODB.ObjectStateEnum.adStateClosed Then
+                CN.Close()
+            End If
+
             状況画面.CsShowExceptionMessage(ex)
             状況画面.Close()
         End Try
@@ -356,6 +360,7 @@ Public Class ShipmentSend
         ' Counts detail lines across all slips in this file and starts at 1. It becomes データ処理番号 in
         ' the CSV.
         Dim intSeq As Integer = 0
+        Try
         ' Every selected slip is tried in both passes. A slip outside this pass's 仕入区分 filter
         ' returns no row and is skipped.
         For I = LBound(確定送信パラメータ.伝票番号) To UBound(確定送信パラメータ.伝票番号)
@@ -442,10 +447,12 @@ Public Class ShipmentSend
             状況画面.pgb_進行状況.Value = CInt((I + 1) / (UBound(確定送信パラメータ.伝票番号) + 1) * 100)
         Next
 
-        ' SW exists only if a file name was set, so it is closed under the same condition.
-        If SendFileName <> "" Then
-            SW.Close()
-        End If
+        Finally
+            ' SW exists only once its file has been opened, so it is closed under that condition.
+            If SW IsNot Nothing Then
+                SW.Close()
+            End If
+        End Try
 
         ' Returns the CSV path, or "" when no file was written. KakuteiRun stores this path in its
         ' 仕入伝票番号 variable and passes it to the agent as param2.
