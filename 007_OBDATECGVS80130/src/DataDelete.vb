@@ -69,13 +69,16 @@ Public Class DataDelete
         Dim CN As New ADODB.Connection
         CN.Open(clsAppConfig.GetDB接続文字列)
 
-        Ps_期限切れ伝票データ削除実行(CN)
-        Ps_期限切れ情報系データ削除実行(CN)
-        Ps_期限切れ商品マスタ削除実行(CN)
-        Ps_送受信ログ削除実行(CN)
-        Ps_ログファイル削除実行()
-        Ps_実行済日更新(CN)
-        CN.Close()
+        Try
+            Ps_期限切れ伝票データ削除実行(CN)
+            Ps_期限切れ情報系データ削除実行(CN)
+            Ps_期限切れ商品マスタ削除実行(CN)
+            Ps_送受信ログ削除実行(CN)
+            Ps_ログファイル削除実行()
+            Ps_実行済日更新(CN)
+        Finally
+            CN.Close()
+        End Try
 
     End Sub
 
