@@ -491,6 +491,7 @@ Namespace dsDaoTableAdapters
             ' WHERE条件
             sbSQL.Append("WHERE     ")
             sbSQL.Append("          (H.百貨店企業ＧＬＮ = ?)")
+            sbSQL.Append("AND       (H.仕入企業ＧＬＮ = ?) ")
             Dim mlstDenpyouNo As Global.System.Collections.Generic.List(Of String) = SplitInList(pstrDenpyouNo)
             sbSQL.Append("AND       (H.伝票番号 IN (")
             For mintIdx As Integer = 0 To mlstDenpyouNo.Count - 1
@@ -540,6 +541,7 @@ Namespace dsDaoTableAdapters
             Dim myDBCommand As OleDb.OleDbCommand = _
                 New OleDb.OleDbCommand(sbSQL.ToString, Me.Connection)
             myDBCommand.Parameters.AddWithValue("百貨店企業ＧＬＮ", If(pstrDeptGln, String.Empty))
+            myDBCommand.Parameters.AddWithValue("仕入企業ＧＬＮ", If(pstrShiireGln, String.Empty))
             For mintIdx As Integer = 0 To mlstDenpyouNo.Count - 1
                 myDBCommand.Parameters.AddWithValue("伝票番号" & mintIdx.ToString, mlstDenpyouNo(mintIdx))
             Next
