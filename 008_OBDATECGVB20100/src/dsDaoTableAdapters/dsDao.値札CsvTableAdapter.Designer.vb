@@ -348,6 +348,7 @@ Namespace dsDaoTableAdapters
             strQuery.Append("         ON H.税区分 = C.コード) LEFT JOIN 商品マスタ_カタログ_型番 AS M ON D.取引先型番 = M.取引先型番 )  ")
             strQuery.Append("WHERE  ")
             strQuery.Append("          (H.百貨店企業ＧＬＮ = ?)")
+            strQuery.Append(" AND      (H.仕入企業ＧＬＮ = ?) ")
 
             Dim denpyouNoValues As System.Collections.Generic.List(Of Object) = SplitDenpyouNoList(pstrDenpyouNo)
             Dim denpyouNoMarkers As New System.Collections.Generic.List(Of String)
@@ -377,6 +378,7 @@ Namespace dsDaoTableAdapters
 
             Me.Adapter.SelectCommand = New System.Data.OleDb.OleDbCommand(strQuery.ToString, Me.Connection)
             Me.Adapter.SelectCommand.Parameters.AddWithValue("@DeptGln", If(pstrDeptGln, String.Empty))
+            Me.Adapter.SelectCommand.Parameters.AddWithValue("@ShiireGln", If(pstrShiireGln, String.Empty))
             For idx As Integer = 0 To denpyouNoValues.Count - 1
                 Me.Adapter.SelectCommand.Parameters.AddWithValue("@DenpyouNo" & idx.ToString(), denpyouNoValues(idx))
             Next
