@@ -209,9 +209,6 @@ Public Class frmMain
       '入力チェック処理
       Dim mClbus As clsCheckBus = Nothing
 
-      '処理開始ログ
-      Call WriteBtnPushLog(sender, False)
-
       '集約クラス作成
       '画面でチェックを行った後にモデルクラスを作成する
       mClsmodel = Me.PfSetModelData()
@@ -233,7 +230,7 @@ Public Class frmMain
       Me.Tbl_DenpyouPrint.DataSource = mClsmodel.DenpyouList
       ' The grid was rebound first, so a search with no hits still clears the previous list before
       ' this message.
-      If mClsmodel.DenpyouList Is Nothing Or mClsmodel.DenpyouList.Rows.Count = 0 Then
+      If mClsmodel.DenpyouList Is Nothing OrElse mClsmodel.DenpyouList.Rows.Count = 0 Then
         Call CsShowErrMessage("rE1040：該当レコードが存在しません。", "")
       End If
       ' Detail printing is re-enabled on every search and then turned off again for the retailer
