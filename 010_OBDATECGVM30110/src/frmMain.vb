@@ -183,7 +183,7 @@ Public Class frmMain
 
         Try
             ' 行追加時に発生するエラーを吸収(ドロップダウンリストはエラー)
-            If TypeOf e.Exception Is System.ArgumentOutOfRangeException Then
+            If TypeOf e.Exception Is System.ArgumentOutOfRangeException AndAlso mdrLastProc IsNot Nothing Then
                 Dim odtWork As dsDao.サイズマスタDataTable = CType(Tbl_SizeList.DataSource, dsDao.サイズマスタDataTable)
                 ' RowValidating is detached while the row is added, so the add does not run row
                 ' validation on it. It is attached again right after.
