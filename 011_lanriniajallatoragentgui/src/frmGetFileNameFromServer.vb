@@ -14,6 +14,7 @@ Public Class frmGetFileNameFromServer
                   System.Drawing.Color.FromArgb(255, 255, 255), _
                   System.Drawing.Drawing2D.LinearGradientMode.Vertical)
         g.FillRectangle(linGradBrush, rect)
+        linGradBrush.Dispose()
     End Sub
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
         Me.Close()
@@ -40,8 +41,16 @@ Public Class frmGetFileNameFromServer
     Private Sub frmGetFileNameFromServer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'ここでサーバからパラメータファイル名を取得して表示を行う
         Dim lanriniaServiceClient As New LanriniaServiceSoapClient
-        ' A single service call on load; its string reply is shown as is.
-        Dim retFileName As String = lanriniaServiceClient.GetParameterList
-        MessageBox.Show(retFileName)
+        Try
+            ' A single service call on load; its string reply is shown as is.
+            Dim retFileName As String = lanriniaServiceClient.GetParameterList
+            MessageBox.Show(retFileName)
+        Finally
+            If lanriniaServiceClient.State = System.ServiceModel.CommunicationState.Faulted Then
+                lanriniaServiceClient.Abort()
+            Else
+                lanriniaServiceClient.Close()
+            End If
+        End Try
     End Sub
 End Class
