@@ -91,6 +91,7 @@ Public Class frmGetParameterFile
 
         ' グラデーションを描画する。
         g.FillRectangle(b, r)
+        b.Dispose()
 
     End Sub
 
@@ -483,17 +484,17 @@ Public Class frmGetParameterFile
             Exit Sub
         End If
 
-        logger.WriteLog(log.LogLevel.Debug, _
-                        String.Format("入力値：{0}, {1}, {2}, {3}, {4}", _
-                                       proxyInfo.ProxyEnable, proxyInfo.Host, proxyInfo.Port, _
-                                       proxyInfo.UserId, "********"))
-
         ' 入力値を情報へ格納する。
         proxyInfo.ProxyEnable = ppInputForm.ProxyEnable
         proxyInfo.Host = ppInputForm.HostName
         proxyInfo.Port = ppInputForm.PortNumber
         proxyInfo.UserId = ppInputForm.UserId
         proxyInfo.Password = ppInputForm.Password
+
+        logger.WriteLog(log.LogLevel.Debug, _
+                        String.Format("入力値：{0}, {1}, {2}, {3}, {4}", _
+                                       proxyInfo.ProxyEnable, proxyInfo.Host, proxyInfo.Port, _
+                                       proxyInfo.UserId, "********"))
 
 
         ' プロキシ設定する。
