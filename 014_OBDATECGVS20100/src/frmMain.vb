@@ -497,7 +497,7 @@ Public Class frmMain
 
         Dim ltpl As GrapeCity.Win.MultiRow.Template = Nothing
 
-        If String.IsNullOrEmpty(poModel.DeptGLN) Then
+        If Not String.IsNullOrEmpty(poModel.DeptGLN) Then
             Me.Cmb_Dept.SelectedValue = poModel.DeptGLN
         End If
 
