@@ -89,8 +89,10 @@ Public Class clsPaymentUpdate
         PaymentUpdate.ReturnCode = ""
         PaymentUpdate.ErrorMessage = ""
 
+        Dim tfp As Microsoft.VisualBasic.FileIO.TextFieldParser = Nothing
+        Dim cn As ADODB.Connection = Nothing
         Try
-            Dim tfp As New Microsoft.VisualBasic.FileIO.TextFieldParser(処理ファイル名, System.Text.Encoding.Default)
+            tfp = New Microsoft.VisualBasic.FileIO.TextFieldParser(処理ファイル名, System.Text.Encoding.Default)
 
             tfp.TextFieldType = FileIO.FieldType.Delimited
             tfp.SetDelimiters(",")
@@ -138,7 +140,7 @@ Public Class clsPaymentUpdate
 
                 'ワークテーブル本登録処理(ブレイクチェック)
                 'DB接続文字列とオープン
-                Dim cn As New ADODB.Connection
+                cn = New ADODB.Connection
                 cn.Open(OBDATEC.FW.SystemInfo.clsAppConfig.GetDB接続文字列())
                 ' All header and detail upserts share this transaction, which is committed only
                 ' after the last record.
@@ -217,6 +219,11 @@ Public Class clsPaymentUpdate
         Catch ex As Exception
             ' CommitTrans is not reached on this path. ExecCount reports the records processed
             ' before the exception.
+            If tfp IsNot Nothing Then tfp.Close()
+            If cn IsNot Nothing AndAlso cn.State = ADODB.ObjectStateEnum.adStateOpen Then
+                cn.RollbackTrans()
+                cn.Close()
+            End If
             frm.CsShowExceptionMessage(ex)
             frm.Close()
             '処理結果の設定
