@@ -153,8 +153,6 @@ Public Class frmMain
             'ボタンのログ出力
             WriteBtnPushLog(sender, False) 'ボタンのログ出力
 
-            'ボタンのログ出力
-            WriteBtnPushLog(sender, False) 'ボタンのログ出力
             '画面のコントロール状態をMainModelに格納
             Dim lobjMainModel As clsMainModel = PfGetMainModel(True)
 
