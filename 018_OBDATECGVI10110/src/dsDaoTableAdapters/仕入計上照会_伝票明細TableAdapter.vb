@@ -196,9 +196,9 @@ Namespace dsDaoTableAdapters
                              ByVal pstrSirToriKbn As String) As Integer
 
             Dim strSQL As New StringBuilder
-            ' A fresh adapter is made on every call, which bypasses the designer table mapping and
-            ' ClearBeforeFill. Columns land by their AS names, and rows are added to whatever
-            ' pDataTable already holds.
+            ' A fresh adapter is made on every call, which bypasses the designer table mapping.
+            ' Columns land by their AS names, and ClearBeforeFill decides whether rows already in
+            ' pDataTable are kept.
             Dim adpDaoShiireLine As New OleDb.OleDbDataAdapter
 
             strSQL.Append("SELECT")
@@ -270,6 +270,9 @@ Namespace dsDaoTableAdapters
 
             ' Returns the count of lines added, which is zero when the slip has no lines or any
             ' key does not match.
+            If (Me.ClearBeforeFill = true) Then
+                pDataTable.Clear
+            End If
             Return adpDaoShiireLine.Fill(pDataTable)
 
         End Function
