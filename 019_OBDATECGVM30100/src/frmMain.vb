@@ -387,7 +387,7 @@ Public Class frmMain
             If strメーカカラーコード = String.Empty And _
                 str標準カラーコード = String.Empty And _
                 strカラー名称 = String.Empty And _
-                strメーカカラーコード = String.Empty Then
+                strカラー名称半角カナ = String.Empty Then
                 Exit Sub
             End If
 
