@@ -180,9 +180,9 @@ Public Class clsCommonUtil
             result = -10 '空白なので処理しない
         Else
 
-            ' GetInvalidFileNameChars includes \ and /, so a string with a directory part also
-            ' returns -20.
-            If pFileName.IndexOfAny(filters) < 0 Then
+            ' Directory and volume separators are not counted as forbidden, so a string with a
+            ' directory part is checked by the rest of its characters.
+            If pFileName.Replace(Path.DirectorySeparatorChar, " "c).Replace(Path.AltDirectorySeparatorChar, " "c).Replace(Path.VolumeSeparatorChar, " "c).IndexOfAny(filters) < 0 Then
                 '見つからない場合
                 result = 0    'Normal：　ファイル名に使用禁止文字を含まない
             Else
@@ -530,7 +530,7 @@ Public Class clsCommonUtil
         ' NULL stays bare so it is read as the SQL keyword. Every other value, numbers included,
         ' is wrapped in single quotes, so 12 becomes '12'.
         If strReturn <> "NULL" Then
-            strReturn = "'" & strReturn & "'"
+            strReturn = "'" & strReturn.Replace("'", "''") & "'"
         End If
 
         Return strReturn
@@ -1848,6 +1848,7 @@ Public Class clsCommonUtil
 
         ' The group columns become the primary key, so each group appears once.
         dtResult.PrimaryKey = dcPk
+        Dim strOrgFilter As String = dtOriginal.DefaultView.RowFilter
         ' The loop ends when the view is empty. Each pass takes the first visible row as a new
         ' group, then filters that whole group out.
         While dtOriginal.DefaultView.Count > 0
@@ -1864,7 +1865,7 @@ Public Class clsCommonUtil
                     sbFilter.Append(" AND ")
                 End If
                 ' Values are compared as quoted text, for example 部門CD='10'.
-                sbFilter.Append(String.Format("{0}='{1}'", column, dvGrouped.Row(column)))
+                sbFilter.Append(String.Format("{0}='{1}'", column, dvGrouped.Row(column).ToString.Replace("'", "''")))
             Next
 
             'dtGroupedの行を作成
@@ -1888,14 +1889,15 @@ Public Class clsCommonUtil
             '今回集計した行を除外します。
             If dtOriginal.DefaultView.RowFilter.Length > 0 Then
                 ' The exclusion is ANDed onto any filter already on dtOriginal.DefaultView, so an
-                ' existing filter limits which rows start groups. The filter is left in place, so
-                ' after the call dtOriginal.DefaultView shows no rows.
+                ' existing filter limits which rows start groups. The original filter is put back
+                ' after the loop.
                 dtOriginal.DefaultView.RowFilter &= String.Format(" AND (Not ({0}))", sbFilter.ToString)
             Else
                 dtOriginal.DefaultView.RowFilter &= String.Format("(Not ({0}))", sbFilter.ToString)
             End If
 
         End While
+        dtOriginal.DefaultView.RowFilter = strOrgFilter
 
         ' The added rows become Unchanged rather than Added.
         dtResult.AcceptChanges()
@@ -1936,6 +1938,7 @@ Public Class clsCommonUtil
         Dim 仕入企業コード As String = dtSiires.Rows(0)("仕入企業コード").ToString
         dtSiires.Dispose()
 
+        Try
         '接続オープン 
         CN.Open(OBDATEC.FW.SystemInfo.clsAppConfig.GetDB接続文字列())
 
@@ -1992,6 +1995,13 @@ Public Class clsCommonUtil
 
         '接続クローズ 
         CN.Close()
+        Finally
+            If CInt(Rs.State) <> CInt(ObjectStateEnum.adStateClosed) Then
+                If Rs.EditMode <> EditModeEnum.adEditNone Then Rs.CancelUpdate()
+                Rs.Close()
+            End If
+            If CInt(CN.State) <> CInt(ObjectStateEnum.adStateClosed) Then CN.Close()
+        End Try
 
         ' The form depends on the store GLN. 高島屋, 京王, 小田急 and 近鉄 get 0 + supplier company code +
         ' 5-digit number + a right-anchored check digit. そごう西武 gets the 5-digit number + 01, with
@@ -2044,6 +2054,7 @@ Public Class clsCommonUtil
         Dim 仕入企業コード As String = dtSiires.Rows(0)("仕入企業コード").ToString
         dtSiires.Dispose()
 
+        Try
         '接続オープン 
         CN.Open(OBDATEC.FW.SystemInfo.clsAppConfig.GetDB接続文字列())
 
@@ -2085,6 +2096,10 @@ Public Class clsCommonUtil
 
         '接続クローズ 
         CN.Close()
+        Finally
+            If CInt(Rs.State) <> CInt(ObjectStateEnum.adStateClosed) Then Rs.Close()
+            If CInt(CN.State) <> CInt(ObjectStateEnum.adStateClosed) Then CN.Close()
+        End Try
 
         ' The 0000000 format pads to at least 7 digits; longer values keep all their digits.
         Return 枝番更新(伝票番号, 表示番号).ToString("0000000")

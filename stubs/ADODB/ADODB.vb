@@ -485,6 +485,20 @@ Public Class Recordset
     End Sub
 
     ''' <summary>
+    ''' 追加・変更の途中の行を書き込まずに元へ戻す
+    ''' </summary>
+    Public Sub CancelUpdate()
+        Dim row As RsRow = CurrentRow()
+        If row.IsNew Then
+            mRows.RemoveAt(mPos)
+        Else
+            row.Values = CType(row.Original.Clone(), Object())
+            row.Dirty = New Boolean(mNames.Count - 1) {}
+        End If
+        EditMode = EditModeEnum.adEditNone
+    End Sub
+
+    ''' <summary>
     ''' 今の行を表から削除する
     ''' </summary>
     Public Sub Delete(Optional ByVal AffectRecords As AffectEnum = AffectEnum.adAffectCurrent)
