@@ -147,7 +147,7 @@ Public Class clsMultirowUtil
         For Each CurCell As Cell In poRow.Cells
 
             If (CheckSpecialString(CurCell) = True) Then
-                Return ReturnVal
+                Return CurCell.Name
             End If
 
         Next
@@ -348,7 +348,9 @@ Public Class clsMultirowUtil
 
 
         '移動
-        PsLocationUpdate(Template.Row.Cells, lstDeleCell.First)
+        If (lstDeleCell.Count > 0) Then
+            PsLocationUpdate(Template.Row.Cells, lstDeleCell.First)
+        End If
 
 
         'サイズ変更
