@@ -97,6 +97,10 @@ Partial Public Class frmMain
                 PsDefCheck()
             Catch ex As Exception
                 Me.CsShowExceptionMessage(ex)
+            Finally
+                If form IsNot Nothing Then
+                    form.Dispose()
+                End If
             End Try
         End With
     End Sub
@@ -389,7 +393,7 @@ Partial Public Class frmMain
 
                 Else
                     If mMainModel.DTKbn = "J" Then
-                        MlcR_Denpyou.Rows(pintRowIndex).Cells("Txt_MlcR_GenkaK").Value = decGenkaGaku
+                        MlcR_Denpyou.Rows(pintRowIndex).Cells("Txt_MlcR_BaikaK").Value = decBaikaGaku
                         Exit Sub
                     End If
 
