@@ -501,7 +501,7 @@ Partial Public Class frmMain
 
         'マルチとコンボが揃っている場合
         If Me.MlcR_Denpyou.DataSource IsNot Nothing AndAlso Not Cmb_Company.SelectedValue Is Nothing AndAlso Not Cmb_Tenpo.SelectedValue Is Nothing AndAlso _
-           Not Cmb_Hinbetsu.SelectedValue Is Nothing AndAlso Not Cmb_Hinbetsu.SelectedValue Is Nothing AndAlso Not Cmb_Zeiritu.SelectedValue Is Nothing AndAlso _
+           Not Cmb_Hinbetsu.SelectedValue Is Nothing AndAlso Not Cmb_Zeikbun.SelectedValue Is Nothing AndAlso Not Cmb_Zeiritu.SelectedValue Is Nothing AndAlso _
             Not Cmb_Siirebun.SelectedValue Is Nothing Then
 
             ' Nothing happens unless a selection differs from the baseline. For DTKbn "D", a tax
