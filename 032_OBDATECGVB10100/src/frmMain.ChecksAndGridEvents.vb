@@ -634,13 +634,13 @@ Partial Public Class frmMain
             MlcR_Denpyou.Rows(e.RowIndex).Cells(C_選択).Enabled = False
 
             '数量取得
-            Decimal.TryParse(MlcR_Denpyou.Rows(e.RowIndex).Cells("Txt_MlcR_Suryo").Value.ToString(), dSuryo)
+            Decimal.TryParse(Convert.ToString(MlcR_Denpyou.Rows(e.RowIndex).Cells("Txt_MlcR_Suryo").Value), dSuryo)
 
             '原単価取得
-            Decimal.TryParse(MlcR_Denpyou.Rows(e.RowIndex).Cells("Txt_MlcR_Gentanka").Value.ToString(), dGentanka)
+            Decimal.TryParse(Convert.ToString(MlcR_Denpyou.Rows(e.RowIndex).Cells("Txt_MlcR_Gentanka").Value), dGentanka)
 
             '売単価取得
-            Decimal.TryParse(MlcR_Denpyou.Rows(e.RowIndex).Cells("Txt_MlcR_Baitanka").Value.ToString(), dBaitanka)
+            Decimal.TryParse(Convert.ToString(MlcR_Denpyou.Rows(e.RowIndex).Cells("Txt_MlcR_Baitanka").Value), dBaitanka)
 
             '金額(原単価)計算
             dKingaku = dSuryo * dGentanka
