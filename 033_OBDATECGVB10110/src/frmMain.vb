@@ -475,6 +475,7 @@ Public Class frmMain
             Me.CsShowExceptionMessage(ex)
         Finally
             bIsExecuteScroll = True
+            If Not frmSelectForm Is Nothing Then frmSelectForm.Dispose()
         End Try
     End Sub
 
@@ -516,6 +517,7 @@ Public Class frmMain
             oCheckBus = New clsCheckBus(oModel, CheckPrgID.AllChange)
             oCheckBus.CsActionBus()
             If MyBase.CsShowModelMsg(oCheckBus.Model) <> Windows.Forms.DialogResult.OK Then Exit Sub
+            If Me.Tbl_Row.DataSource Is Nothing Then Exit Sub
 
             ' Quantities are written directly below, and the row totals are computed here, so
             ' per-cell recalculation is switched off.
@@ -852,6 +854,7 @@ Public Class frmMain
             If e.CellName.IndexOf(CH_品別番号) = -1 Then Exit Sub
 
             If mdtHeadSourceBuffer Is Nothing Then Exit Sub
+            If Me.Tbl_Row.DataSource Is Nothing Then Exit Sub
 
             ' The store index is parsed from the cell name. Example: "Mrc_Hinbetsu2" gives 2.
             index = Integer.Parse(e.CellName.Replace(CH_品別番号, ""))
@@ -898,11 +901,10 @@ Public Class frmMain
 
         Try
             ' Writing the total cell below raises this event again, so the flag blocks that nested
-            ' call. The reset to True sits inside the Nothing check, so it runs only after a total
-            ' has been written.
+            ' call. The reset to True sits in the Finally below, so it runs on every path.
             If Me.bIsExecuteCellValueChanged Then
                 Me.bIsExecuteCellValueChanged = False
-
+                Try
                 If Not mdtRowSource Is Nothing Then
                     For iColIndex = 0 To mdtRowSource.NousuColCount - 1
                         Decimal.TryParse(Me.Tbl_Row.Rows(e.RowIndex).Cells(CR_納品数量 & iColIndex.ToString).Value.ToString, dValue)
@@ -913,8 +915,10 @@ Public Class frmMain
                     ' Example: three store columns holding 5, blank and 12 give 17, shown as "17".
                     ' Text that does not parse counts as 0.
                     Me.Tbl_Row.Rows(e.RowIndex).Cells(CR_納品数量合計).Value = dSum.ToString("N0")
-                    Me.bIsExecuteCellValueChanged = True
                 End If
+                Finally
+                    Me.bIsExecuteCellValueChanged = True
+                End Try
 
             End If
 
@@ -1094,7 +1098,7 @@ Public Class frmMain
             sMsgTemp = sMsgTemp.Replace("Koumoku", "税率")
 
             If CsShowQuestionMessage(sMsgTemp, "") = Windows.Forms.DialogResult.OK Then
-                mstrZeirituBuffer = Me.Cmb_ZeiKbn.Text.ToString
+                mstrZeirituBuffer = Me.Cmb_Zeiritu.Text.ToString
                 Tbl_Row.DataSource = Nothing
             Else
                 ' The handler is detached while the list is reloaded and the old rate and date are
@@ -1622,12 +1626,12 @@ Public Class frmMain
                                              mdtSelectedItems.商品コード_ＧＴＩＮColumn.ColumnName, EscapeFilterValue(row.JANコード), _
                                              mdtSelectedItems.百貨店店舗ＧＬＮColumn.ColumnName, EscapeFilterValue(mdtHeadSource.TenpoVal(iIndex)))
 
-                rowSitentaku.原単価 = Decimal.Parse(dv.Item(0).Item(mdtSelectedItems.原単価Column.ColumnName).ToString)
-                rowSitentaku.売単価 = Decimal.Parse(dv.Item(0).Item(mdtSelectedItems.売単価Column.ColumnName).ToString)
-                rowSitentaku.商品コード_ＧＴＩＮ = dv.Item(0).Item(mdtSelectedItems.商品コード_ＧＴＩＮColumn.ColumnName).ToString
-                rowSitentaku.取引先型番 = dv.Item(0).Item(mdtSelectedItems.取引先型番Column.ColumnName).ToString
-                rowSitentaku.百貨店商品コード = dv.Item(0).Item(mdtSelectedItems.百貨店商品コードColumn.ColumnName).ToString
-                rowSitentaku.取引条件コード = dv.Item(0).Item(mdtSelectedItems.取引条件コードColumn.ColumnName).ToString
+                rowSitentaku.原単価 = Decimal.Parse(dv.Item(dv.Count - 1).Item(mdtSelectedItems.原単価Column.ColumnName).ToString)
+                rowSitentaku.売単価 = Decimal.Parse(dv.Item(dv.Count - 1).Item(mdtSelectedItems.売単価Column.ColumnName).ToString)
+                rowSitentaku.商品コード_ＧＴＩＮ = dv.Item(dv.Count - 1).Item(mdtSelectedItems.商品コード_ＧＴＩＮColumn.ColumnName).ToString
+                rowSitentaku.取引先型番 = dv.Item(dv.Count - 1).Item(mdtSelectedItems.取引先型番Column.ColumnName).ToString
+                rowSitentaku.百貨店商品コード = dv.Item(dv.Count - 1).Item(mdtSelectedItems.百貨店商品コードColumn.ColumnName).ToString
+                rowSitentaku.取引条件コード = dv.Item(dv.Count - 1).Item(mdtSelectedItems.取引条件コードColumn.ColumnName).ToString
                 tblRtn.Add商品選択Row(rowSitentaku)
 
             Next
@@ -1689,7 +1693,7 @@ Public Class frmMain
                     sMsgTemp = sMsgTemp.Replace("Koumoku", "税率")
 
                     If CsShowQuestionMessage(sMsgTemp, "") = Windows.Forms.DialogResult.OK Then
-                        mstrZeirituBuffer = Me.Cmb_ZeiKbn.Text.ToString
+                        mstrZeirituBuffer = Me.Cmb_Zeiritu.Text.ToString
                         Tbl_Row.DataSource = Nothing
                     Else
                         Me.Cmb_Zeiritu.SearchList(sNounyuDate)
