@@ -751,6 +751,7 @@ Public Class clsDao
         Next
 
         cmd.ExecuteNonQuery()
+        Return True
 
     End Function
 
@@ -831,6 +832,7 @@ Public Class clsDao
         Next
 
         cmd.ExecuteNonQuery()
+        Return True
 
     End Function
 
@@ -933,6 +935,7 @@ Public Class clsDao
         Next
 
         cmd.ExecuteNonQuery()
+        Return True
 
     End Function
 
