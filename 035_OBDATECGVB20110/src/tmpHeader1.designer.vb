@@ -122,6 +122,7 @@ Partial Class tmpHeader1
         Me.LH_Denpyou.Style = cellStyle4
         Me.LH_Denpyou.TabIndex = 6
         Me.LH_Denpyou.TabStop = False
+        Me.LH_Denpyou.Value = "伝票番号"
         '
         'LH_HachuDate
         '
