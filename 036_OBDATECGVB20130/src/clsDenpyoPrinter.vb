@@ -67,6 +67,10 @@ Public Class clsDenpyoPrinter
             mlstPageData = GetPrintDataOf実績テーブル(moPrm)
         End If
 
+        If mlstPageData.Count = 0 Then
+            Exit Sub
+        End If
+
         ExecPrint()
     End Sub
 
@@ -392,7 +396,7 @@ Public Class clsDenpyoPrinter
                     ' a row from another 仕入伝票番号.
                     Do Until oRs実績明細.EOF = True Or s伝票番号_前回 <> s伝票番号_今回
 
-                        s伝票番号_前回 = s仕入伝票行番号_今回
+                        s伝票番号_前回 = s伝票番号_今回
                         dataMeisai = New strc伝票印刷明細
 
                         Dim sWork商品コード As String = String.Empty
@@ -449,6 +453,8 @@ Public Class clsDenpyoPrinter
                             oRs汎用.Open(oSb.ToString, oConn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockPessimistic)
                             If oRs汎用.EOF = False Then
                                 s事業所枝番 = oRs汎用.Fields("百貨店商品コード名称").Value.ToString
+                            Else
+                                s事業所枝番 = String.Empty
                             End If
                             oRs汎用.Close()
 
@@ -485,7 +491,7 @@ Public Class clsDenpyoPrinter
 
                         ' Adds consecutive rows with the same 仕入伝票行番号 into one detail row. It
                         ' leaves the cursor on the first row of the next line, or at EOF.
-                        Do Until oRs実績明細.EOF Or s仕入伝票行番号_前回 <> s仕入伝票行番号_今回
+                        Do Until oRs実績明細.EOF Or s仕入伝票行番号_前回 <> s仕入伝票行番号_今回 Or s伝票番号_前回 <> s伝票番号_今回
 
                             ' For the 訂正取消結果 status, both quantities come from 納品提案数量, so the
                             ' ordered and corrected quantities print the same. Otherwise,
@@ -811,7 +817,7 @@ Public Class clsDenpyoPrinter
                     , Optional ByVal piFontPt As Single = 14)
 
         ' The default size is 14 pt, and some callers pass 11 or 9 for narrower fields.
-        Dim drawFont As New System.Drawing.Font("ＭＳ ゴシック", piFontPt, Drawing.FontStyle.Regular, Drawing.GraphicsUnit.Point)
+        Using drawFont As New System.Drawing.Font("ＭＳ ゴシック", piFontPt, Drawing.FontStyle.Regular, Drawing.GraphicsUnit.Point)
 
         ' piRightSet 0 right-aligns the text within CharX characters by padding on the left.
         ' Any other value prints the text as given.
@@ -833,6 +839,7 @@ Public Class clsDenpyoPrinter
 
         ' The point given is the top-left corner of the text.
         g.DrawString(psPrintStr, drawFont, Brushes.Black, pnXPoint, pnYPoint)
+        End Using
 
     End Sub
 
