@@ -313,6 +313,7 @@ Public Class ReplenishmentSend
             Catch ex2 As Exception
 
             End Try
+            If CN.State = ADODB.ObjectStateEnum.adStateOpen Then CN.Close()
             '例外スロー
             状況画面.CsShowExceptionMessage(ex)
             '状況画面を閉じる
@@ -439,6 +440,7 @@ Public Class ReplenishmentSend
         ' The インスタンスＩＤ and 作成日時 set above are shared by every row of this file, in the form
         ' <データ種別>_<仕入企業ＧＬＮ>_yyyyMMddHHmmss. The progress value below assumes 伝票番号 starts at index
         ' 0.
+        Try
         For iLoop = LBound(確定送信パラメータ.伝票番号) To UBound(確定送信パラメータ.伝票番号)
             'レコードセットオープン
             '実績ヘダー
@@ -578,6 +580,10 @@ Public Class ReplenishmentSend
             状況画面.pgb_進行状況.Value = ((iLoop + 1) / (UBound(確定送信パラメータ.伝票番号) + 1)) * 100
 
         Next iLoop
+        Catch ex As Exception
+            If SR IsNot Nothing Then SR.Close()
+            Throw
+        End Try
 
         ' SR exists only when a file name was set, so it is closed under the same test.
         If 出力ファイル名 <> "" Then
@@ -877,7 +883,7 @@ Public Class ReplenishmentSend
 
     Private Shared Function Ps_GTINFieldGet(ByVal Col As ADODB.Field) As String
 
-        If IsDBNull(Col.Value) Or Col.Value Is "" Then
+        If IsDBNull(Col.Value) OrElse Col.Value.ToString() = "" Then
             Ps_GTINFieldGet = ""
         Else
             ' Numeric GTINs are left-padded with zeros to 14 digits, so 123456789012 becomes
