@@ -258,6 +258,9 @@ Namespace dsDaoTableAdapters
                 sbWhere.Append("     ) ")
                 bFirstFlag = True
             Next
+            If Not bFirstFlag Then
+                sbWhere.Append(" 1 = 0 ")
+            End If
             sbWhere.Append(" ) ")
 
             ' ---------------------------------------------
