@@ -289,7 +289,7 @@ Public Class frmMain
             Call Me.SetFormModel(oSearchBus.Model)
 
             '検索結果判定
-            If oSearchBus.Model.ViewTbl Is Nothing Or oSearchBus.Model.ViewTbl.Rows.Count = 0 Then
+            If oSearchBus.Model.ViewTbl Is Nothing OrElse oSearchBus.Model.ViewTbl.Rows.Count = 0 Then
                 Me.CsShowErrMessage("rE1040：該当レコードが存在しません。", String.Empty)
             End If
 
