@@ -312,6 +312,9 @@ Namespace dsDaoTableAdapters
             End If
 
             Me.Adapter.SelectCommand = command
+            If (Me.ClearBeforeFill = true) Then
+                pDatatable.Clear
+            End If
             Return Me.Adapter.Fill(pDatatable)
         End Function
 
