@@ -438,6 +438,7 @@ Partial Public Class tmpSalesInfo
         Me.LabelCell1.ReadOnly = False
         Me.LabelCell1.ResizeMode = GrapeCity.Win.MultiRow.ResizeMode.HorizontalVertical
         Me.LabelCell1.Selectable = False
+        Me.LabelCell1.Size = New System.Drawing.Size(66, 21)
         CellStyle21.BackColor = System.Drawing.Color.White
         CellStyle21.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         CellStyle21.ImeMode = System.Windows.Forms.ImeMode.Off
