@@ -134,7 +134,6 @@ Public Class frmMain
         Try
             Call WriteBtnPushLog(sender, False)
 
-            Call WriteBtnPushLog(sender, False)
             '入力クラスコントローラー
             Dim oFormModel = PfGetMainModel(True)
             Dim oCheck As New clsCheckBus(oFormModel, 1)
