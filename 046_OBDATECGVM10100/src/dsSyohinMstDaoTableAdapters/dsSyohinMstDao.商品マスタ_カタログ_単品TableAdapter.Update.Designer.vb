@@ -134,7 +134,7 @@ Namespace dsSyohinMstDaoTableAdapters
             sb.AppendLine("UPDATE 商品マスタ_カタログ_単品 ")
             sb.AppendLine("SET ")
             sb.AppendLine("取引先型番 = '" & Replace(article.取引先型番, "'", "''") & "'")
-            sb.AppendLine(",商品コード（GTIN） = '" & Replace(article.商品コード_ＧＴＩＮ, "'", "''") & "'")
+            sb.AppendLine(",商品コード_ＧＴＩＮ = '" & Replace(article.商品コード_ＧＴＩＮ, "'", "''") & "'")
             If Not article.Isレシート商品名Null Then
                 sb.AppendLine(",レシート商品名 = '" & Replace(article.レシート商品名, "'", "''") & "'")
             End If
@@ -158,7 +158,7 @@ Namespace dsSyohinMstDaoTableAdapters
             End If
             sb.AppendLine(",最終更新日 = #" & Now.ToString(CST_NOWDATE) & "#")
             sb.AppendLine(" WHERE 取引先型番 =  '" & Replace(article.取引先型番, "'", "''") & "' AND ")
-            sb.AppendLine("       商品コード（GTIN）= '" & Replace(article.商品コード_ＧＴＩＮ, "'", "''") & "' ")
+            sb.AppendLine("       商品コード_ＧＴＩＮ= '" & Replace(article.商品コード_ＧＴＩＮ, "'", "''") & "' ")
 
             Return sb.ToString
 
