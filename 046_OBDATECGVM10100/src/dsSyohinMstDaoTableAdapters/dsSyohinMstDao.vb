@@ -142,11 +142,11 @@ Namespace dsSyohinMstDaoTableAdapters
                 If Decimal.TryParse(pstrMBaika, decBaika) Then
                     objBaika = decBaika
                 End If
-                sbSql.AppendLine(" AND                T.小売指示売単価税抜 = ? ")
+                sbSql.AppendLine(" AND                (T.小売指示売単価税抜 = ? ")
                 plstParam.Add(objBaika)
-                ' Both the tax-excluded and tax-included prices must equal the same value, and the
+                ' Either the tax-excluded or the tax-included price may equal the value, and the
                 ' value is added twice because each "?" takes its own entry.
-                sbSql.AppendLine(" AND                T.小売指示売単価税込 = ? ")
+                sbSql.AppendLine(" OR                 T.小売指示売単価税込 = ?) ")
                 plstParam.Add(objBaika)
             End If
 
