@@ -36,12 +36,13 @@ Public Class clsSearchBus
         OtbDao2.取引先型番Column.DefaultValue = Me.moModel.Kataban
         OtbDao2.入力状態区分Column.DefaultValue = 1
         OtbTa.Fill(OtbDao, moModel.Kataban)
-        ' Only the first model row is read below, so at least one model row is required; with
-        ' none, Rows(0) raises an exception.
+        ' Only the first model row is read below; with none, the tax type stays empty.
         OtbTa2.Fill(OtbDao2, moModel.Kataban)
 
         '消費税区分取得
-        strTaxType = OtbDao.Rows(0)("税区分").ToString()
+        If OtbDao.Rows.Count > 0 Then
+            strTaxType = OtbDao.Rows(0)("税区分").ToString()
+        End If
 
         '単品側の入力状態の書き換え
         For Each mdr As dsSyohinMstDao.商品マスタ_カタログ_単品Row In OtbDao2
