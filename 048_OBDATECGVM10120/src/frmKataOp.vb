@@ -93,7 +93,7 @@ Public Class frmKataOp
             Txt_SaisyoHattyuTani.Text = Model.SaisyoHattyuTani
         End If
         '納入形態
-        If moModel.NonyuKeitai <> String.Empty Then Cmb_NounyuKeitai.SelectedValue = Model.NonyuKeitai
+        If Model.NonyuKeitai <> String.Empty Then Cmb_NounyuKeitai.SelectedValue = Model.NonyuKeitai
         Txt_Tebkainendo.Text = Model.Tebkainendo
     End Sub
 
