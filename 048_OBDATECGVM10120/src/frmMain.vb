@@ -326,13 +326,10 @@ Public Class frmMain
                         End If
                     End If
 
-                    ' New rows are collected instead of removed here, because removing rows from
-                    ' the table while For Each runs over it would break the enumeration.
-                    If oRow.入力状態区分 = 1 Then
-                        oDeleteList.Add(oRow)
-                    Else
-                        oRow.入力状態区分 = 2
-                    End If
+                    ' Checked rows are collected instead of changed here. Removing rows from the
+                    ' table while For Each runs over it would break the enumeration, and a cancel
+                    ' must leave every row as it was.
+                    oDeleteList.Add(oRow)
 
                 End If
             Next
@@ -345,7 +342,11 @@ Public Class frmMain
 
             '新規追加の行に削除フラグがある場合、並べ替えで削除になります
             For Each oRow As dsSyohinMstDao.商品マスタ_カタログ_単品Row In oDeleteList
-                oBindData.Remove商品マスタ_カタログ_単品Row(oRow)
+                If oRow.入力状態区分 = 1 Then
+                    oBindData.Remove商品マスタ_カタログ_単品Row(oRow)
+                Else
+                    oRow.入力状態区分 = 2
+                End If
             Next
             '20120411行追加
             clsMultirowUtil.CsChangeStyle(Me.Tbl_JanDetailInfo)
@@ -879,7 +880,7 @@ Public Class frmMain
                         oBindItem.商品コード_ＧＴＩＮ = psJANCd '追加行をグループから切り離し、新規登録にする
                         oBindItem.入力状態区分 = 0
                         oBindItem.修正区分 = 0
-                        oBindRows.Rows.Add(oBindItem)
+                        If oBindItem.RowState = DataRowState.Detached Then oBindRows.Rows.Add(oBindItem)
                         pExsitFlg = True
                         Exit For
                     End If
