@@ -304,9 +304,15 @@ Namespace dsSyohinMstDaoTableAdapters
 
             ' 取引先型番From～Toまで入力されている場合
             If Not String.IsNullOrEmpty(pstrFKatabanCd) Then
-                strSql.AppendLine(" AND                T.取引先型番 BETWEEN ? AND ? ")
-                poParams.Add(New OleDb.OleDbParameter("pFKatabanCd", pstrFKatabanCd))
-                poParams.Add(New OleDb.OleDbParameter("pTKatabanCd", If(pstrTKatabanCd, String.Empty)))
+                If Not String.IsNullOrEmpty(pstrTKatabanCd) Then
+                    strSql.AppendLine(" AND                T.取引先型番 BETWEEN ? AND ? ")
+                    poParams.Add(New OleDb.OleDbParameter("pFKatabanCd", pstrFKatabanCd))
+                    poParams.Add(New OleDb.OleDbParameter("pTKatabanCd", pstrTKatabanCd))
+                Else
+                    ' 取引先型番Fromのみ入力されている場合
+                    strSql.AppendLine(" AND                T.取引先型番 >= ? ")
+                    poParams.Add(New OleDb.OleDbParameter("pFKatabanCd", pstrFKatabanCd))
+                End If
             End If
 
             ' メーカーブランドがNothingではない場合
