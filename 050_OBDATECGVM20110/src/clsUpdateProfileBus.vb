@@ -66,7 +66,7 @@ Public Class clsUpdateProfileBus
                                 AddressOf dakigyoubetu.GetInsertSQL)
 
         ' Only clsDBOperateException is caught, and it is not rethrown. The failing row is
-        ' reported through ErrKizonData, and the model is still cleared below.
+        ' reported through ErrKizonData, and the model is then left uncleared.
         Try
             'レコード登録
             oContoroller.CsExecuteUpdate()
@@ -82,6 +82,7 @@ Public Class clsUpdateProfileBus
             ElseIf oEx.Adapter Is dakigyoubetu Then
                 mErrKizonData = "【型番】" & pokigyoubetu.Item(oEx.RowIndex).取引先型番
             End If
+            Return
         End Try
 
         '登録が完了したため、店舗一覧をクリア
@@ -110,6 +111,7 @@ Public Class clsUpdateProfileBus
 
             'レコードを追加
             poDetailRow = poDetailTbl.New商品マスタ_プロファイルRow
+            Genka = 0
             poDetailRow.取引先型番 = oTargetRow.取引先型番
             poDetailRow.商品コード_ＧＴＩＮ = oTargetRow.商品コード_ＧＴＩＮ
             poDetailRow.百貨店企業ＧＬＮ = moModel.DepartCd
@@ -135,7 +137,7 @@ Public Class clsUpdateProfileBus
                 AndAlso Not oTargetRow.Is原価入力区分Null Then
                 ' With "01" the 原価 column is the unit cost. With "02" it is a rate kept in 原価率,
                 ' and C_CostPriceCalc is called only when 売価 is present. Any other code leaves
-                ' Genka as it was.
+                ' Genka at 0.
                 Select Case oTargetRow.原価入力区分
                     Case "01"
                         Genka = oTargetRow.原価
