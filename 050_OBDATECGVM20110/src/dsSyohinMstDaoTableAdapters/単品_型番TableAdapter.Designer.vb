@@ -434,9 +434,14 @@ Namespace dsSyohinMstDaoTableAdapters
             poParams.Add(New System.Data.OleDb.OleDbParameter("グループ", If(pstrGroupCd, String.Empty)))
 
             If String.IsNullOrEmpty(pstrFKatabanCd) = False Then
-                lstrSql.Append(" AND T.取引先型番 BETWEEN ? AND ? ")
-                poParams.Add(New System.Data.OleDb.OleDbParameter("取引先型番自", pstrFKatabanCd))
-                poParams.Add(New System.Data.OleDb.OleDbParameter("取引先型番至", If(pstrTKatabanCd, String.Empty)))
+                If String.IsNullOrEmpty(pstrTKatabanCd) Then
+                    lstrSql.Append(" AND T.取引先型番 >= ? ")
+                    poParams.Add(New System.Data.OleDb.OleDbParameter("取引先型番自", pstrFKatabanCd))
+                Else
+                    lstrSql.Append(" AND T.取引先型番 BETWEEN ? AND ? ")
+                    poParams.Add(New System.Data.OleDb.OleDbParameter("取引先型番自", pstrFKatabanCd))
+                    poParams.Add(New System.Data.OleDb.OleDbParameter("取引先型番至", pstrTKatabanCd))
+                End If
             End If
 
             If String.IsNullOrEmpty(pstrMBrand) = False Then
