@@ -220,14 +220,25 @@ Public Class frmKataOp
                     Case "2"
                         llpobjRowKigyo.スタイル原単価税込 = Decimal.Parse(Txt_StyleGentanka.Text)
                 End Select
+            Else
+                Select Case Me.mSelectedTaxKbn
+                    Case "1", "3", "4"
+                        llpobjRowKigyo.Setスタイル原単価税抜Null()
+                    Case "2"
+                        llpobjRowKigyo.Setスタイル原単価税込Null()
+                End Select
             End If
             If String.IsNullOrEmpty(Txt_StyleMokuhyo.Text) = False Then
                 llpobjRowKigyo.スタイル別目標消化率 = Decimal.Parse(Txt_StyleMokuhyo.Text)
+            Else
+                llpobjRowKigyo.Setスタイル別目標消化率Null()
             End If
             llpobjRowKigyo.統括条件コード = Txt_ToukatuJoken.Text
             llpobjRowKigyo.バイヤーコード = Txt_BuyerCd.Text
             If Cmb_NehudaSyubetsu.SelectedIndex > 0 Then
                 llpobjRowKigyo.値札種別 = Cmb_NehudaSyubetsu.SelectedValue.ToString()
+            Else
+                llpobjRowKigyo.Set値札種別Null()
             End If
             llpobjRowKigyo.統括条件コード = Txt_ToukatuJoken.Text
 
