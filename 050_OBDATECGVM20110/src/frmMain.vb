@@ -202,6 +202,7 @@ Public Class frmMain
 
             ' The baseline is taken from the blanked fields.
             lstKataOptBefore.Clear()
+            lstKataOptAfter.Clear()
             PsSetValue_LstKataOpt(lstKataOptBefore)
 
         Catch ex As Exception
@@ -345,6 +346,10 @@ Public Class frmMain
             ' Makes sure the input-all grid has its row before the bus runs.
             If Tbl_InputAll.Rows.Count = 0 Then
                 Tbl_InputAll.Rows.Add()
+
+                Dim rowTemp As GrapeCity.Win.MultiRow.Template = Tbl_InputAll.Template
+                CType(CType(rowTemp.Row, GCM.Section).Cells("Mhc_HatyuKbn"), Tcl_Cmb_HatyuKbn).Init()
+                Tbl_InputAll.Template = rowTemp
             End If
 
             '処理実行
@@ -1535,9 +1540,9 @@ Public Class frmMain
         End If
         row.統括条件コード = Txt_ToukatuJoken.Text
         row.バイヤーコード = Txt_BuyerCd.Text
-        ' Only indexes above 0 are written. A blank cost or target is not written, while blank
+        ' Only a selected index is written. A blank cost or target is not written, while blank
         ' code boxes are stored as empty strings.
-        If Cmb_NehudaSyubetsu.SelectedIndex > 0 Then
+        If Cmb_NehudaSyubetsu.SelectedIndex >= 0 Then
             row.値札種別 = Cmb_NehudaSyubetsu.SelectedValue.ToString
         End If
 
