@@ -284,9 +284,11 @@ Partial Public Class frmMain
         Dim DNumbers As New ArrayList
         Dim S_CODE_LISTs As New ArrayList
         Dim DNumberInfo As Date = Nothing
+        Dim Parser As Microsoft.VisualBasic.FileIO.TextFieldParser = Nothing
+        Dim トランザクション中 As Boolean = False
 
         Try
-            Dim Parser As New Microsoft.VisualBasic.FileIO.TextFieldParser( _
+            Parser = New Microsoft.VisualBasic.FileIO.TextFieldParser( _
                             処理ファイル名, System.Text.Encoding.Default)
             Parser.TextFieldType = FileIO.FieldType.Delimited          'ファイル形式(区切り文字)
             Parser.SetDelimiters(",")                                  'デリミッタ(,)
@@ -328,6 +330,7 @@ Partial Public Class frmMain
 
                     ' トランザクション開始
                     CN.BeginTrans()
+                    トランザクション中 = True
 
                     'マスタ存在チェック
                     If Not String.IsNullOrEmpty(row(7)) Then
@@ -373,6 +376,7 @@ Partial Public Class frmMain
 
                     ' トランザクション終了
                     CN.CommitTrans()
+                    トランザクション中 = False
 
                     ' CN切断
                     CN.Close()
@@ -420,6 +424,7 @@ Partial Public Class frmMain
 
                 ' トランザクション開始
                 CN.BeginTrans()
+                トランザクション中 = True
 
                 ' Rows are not re-checked here. Every row holds 80 items because the first pass
                 ' counted no record as failing.
@@ -439,6 +444,7 @@ Partial Public Class frmMain
 
                 ' コミット
                 CN.CommitTrans()
+                トランザクション中 = False
 
                 ' CN切断
                 CN.Close()
@@ -478,6 +484,12 @@ Partial Public Class frmMain
             Lbl_Input_Value.Text = cnt_ConductRecords.ToString + "件"
             frm_Progress.CsShowExceptionMessage(ex)
             frm_Progress.Close()
+        Finally
+            If Parser IsNot Nothing Then Parser.Close()
+            If CN.State <> ADODB.ObjectStateEnum.adStateClosed Then
+                If トランザクション中 Then CN.RollbackTrans()
+                CN.Close()
+            End If
         End Try
 
     End Sub
@@ -499,9 +511,12 @@ Partial Public Class frmMain
         frm_Progress.Show()
         frm_Progress.Lbl_状況.Text = "カラーマスタデータチェック中"
         frm_Progress.Refresh()
+        Dim Parser As Microsoft.VisualBasic.FileIO.TextFieldParser = Nothing
+        Dim CN As New ADODB.Connection
+        Dim トランザクション中 As Boolean = False
 
         Try
-            Dim Parser As New Microsoft.VisualBasic.FileIO.TextFieldParser( _
+            Parser = New Microsoft.VisualBasic.FileIO.TextFieldParser( _
                            処理ファイル名, System.Text.Encoding.Default)
             Parser.TextFieldType = FileIO.FieldType.Delimited          'ファイル形式(区切り文字)
             Parser.SetDelimiters(",")                                  'デリミッタ(,)
@@ -556,13 +571,14 @@ Partial Public Class frmMain
                 Parser.TextFieldType = FileIO.FieldType.Delimited          'ファイル形式(区切り文字)
                 Parser.SetDelimiters(",")                                  'デリミッタ(,)
 
-                Dim CN As New ADODB.Connection
+                CN = New ADODB.Connection
 
                 ' CN接続
                 CN.Open(clsAppConfig.GetDB接続文字列)
 
                 ' トランザクション開始
                 CN.BeginTrans()
+                トランザクション中 = True
 
 
                 While Not Parser.EndOfData
@@ -580,6 +596,7 @@ Partial Public Class frmMain
 
                 ' コミット
                 CN.CommitTrans()
+                トランザクション中 = False
 
                 ' CN切断
                 CN.Close()
@@ -616,6 +633,12 @@ Partial Public Class frmMain
             Lbl_Input_Value.Text = cnt_ConductRecords.ToString + "件"
             frm_Progress.CsShowExceptionMessage(ex)
             frm_Progress.Close()
+        Finally
+            If Parser IsNot Nothing Then Parser.Close()
+            If CN.State <> ADODB.ObjectStateEnum.adStateClosed Then
+                If トランザクション中 Then CN.RollbackTrans()
+                CN.Close()
+            End If
         End Try
     End Sub
 
