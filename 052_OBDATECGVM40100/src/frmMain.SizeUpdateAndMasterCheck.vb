@@ -33,9 +33,12 @@ Partial Public Class frmMain
         frmPgs.Lbl_状況.Text = "サイズマスタデータチェック中"
         frmPgs.Refresh()
 
+        Dim Reader As Microsoft.VisualBasic.FileIO.TextFieldParser = Nothing
+        Dim cn_Import As Connection = Nothing
+
         Try
             'データチェック(テキストファイル)
-            Dim Reader As New Microsoft.VisualBasic.FileIO.TextFieldParser(処理ファイル名, System.Text.Encoding.Default)
+            Reader = New Microsoft.VisualBasic.FileIO.TextFieldParser(処理ファイル名, System.Text.Encoding.Default)
 
             '区切り文字を「,」に設定
             Reader.TextFieldType = FileIO.FieldType.Delimited
@@ -100,7 +103,7 @@ Partial Public Class frmMain
                 Reader.TextFieldType = FileIO.FieldType.Delimited
                 Reader.SetDelimiters(",")
 
-                Dim cn_Import As New Connection
+                cn_Import = New Connection
                 cn_Import.Open(clsAppConfig.GetDB接続文字列)
                 ' All rows are written in one transaction and committed only after the last row.
                 cn_Import.BeginTrans()
@@ -171,6 +174,12 @@ Partial Public Class frmMain
 
             frmPgs.Close()
 
+        Finally
+            If Reader IsNot Nothing Then Reader.Close()
+            If cn_Import IsNot Nothing AndAlso cn_Import.State = ObjectStateEnum.adStateOpen Then
+                cn_Import.RollbackTrans()
+                cn_Import.Close()
+            End If
         End Try
 
     End Sub
@@ -230,6 +239,7 @@ Partial Public Class frmMain
                 SqlStr_W = StrSQL_W.ToString()
                 RS_W.Open(SqlStr_W, CN, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
                 Dim 商品カテゴリー As Integer = Integer.Parse(RS_W.Fields("商品カテゴリー").Value.ToString)
+                RS_W.Close()
 
                 StrSQL.Append("WHERE  区分 = " & CStr(0) & " AND")
                 StrSQL.Append("       番号 = " & CStr(17) & " AND")
