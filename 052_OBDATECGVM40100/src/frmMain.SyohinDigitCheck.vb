@@ -303,10 +303,10 @@ Partial Public Class frmMain
             ' reach CType.
             Lbx_ErrBox.Items.Add(レコード数 & "レコード目の" & 42 & "項目(税率)の桁数が正しくありません。")
             桁数エラー = True
-        ElseIf CType(row(i + 41), Decimal) > 99.9 Then
+        ElseIf IsNumeric(row(i + 41)) AndAlso CType(row(i + 41), Decimal) > 99.9 Then
             ' CType parses the text with the current culture. A value that is not a number, such
-            ' as "1a", throws InvalidCastException, which this method does not catch, so the
-            ' fields after this one go unchecked. A range failure reuses the length message.
+            ' as "1a", is left to the type check, and checking continues with the fields after
+            ' this one. A range failure reuses the length message.
             ' Example: "10" and "99.9" pass, while "100" fits in 4 characters but exceeds 99.9.
             Lbx_ErrBox.Items.Add(レコード数 & "レコード目の" & 42 & "項目(税率)の桁数が正しくありません。")
             桁数エラー = True
