@@ -202,6 +202,7 @@ Partial Public Class frmMain
             ' The query has no ORDER BY, so the order of rows, and with it which duplicate wins,
             ' is not fixed.
             rs.Open(strSQL, CN, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockPessimistic)
+            Try
 
             ' Every row with 区分名称 '税率' is visited. Duplicate rate rows append to the same list,
             ' and among duplicate start-date rows the last one read wins.
@@ -259,7 +260,9 @@ Partial Public Class frmMain
                 rs.MoveNext()
             Loop
 
-            rs.Close()
+            Finally
+                rs.Close()
+            End Try
 
         Catch ex As Exception
             ' Only the message text is passed on, not the original exception type or stack trace.
