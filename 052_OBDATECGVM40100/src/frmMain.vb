@@ -281,9 +281,10 @@ Partial Public Class frmMain
             End If
 
         Catch ex As Exception
-            ' Loader exceptions stop here. Counts are reset, no message is shown, and the Catch in
+            ' Loader exceptions stop here. Counts are reset, the message is shown, and the Catch in
             ' Btn_Taking_Click is not reached.
             Call Zero_Set()
+            Call Me.CsShowExceptionMessage(ex)
         End Try
 
     End Sub
@@ -330,6 +331,7 @@ Partial Public Class frmMain
         strSQL = sql.ToString()
         ' The pessimistic lock is held until Update and Close below.
         rs.Open(strSQL, CN, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockPessimistic)
+        Try
 
         '企業情報マスタの取得
         sqlKigyo = New StringBuilder()
@@ -484,6 +486,13 @@ Partial Public Class frmMain
 
         rs.Update()
         rs.Close()
+        Finally
+            If rs.State = ADODB.ObjectStateEnum.adStateOpen Then
+                If rs.EditMode <> ADODB.EditModeEnum.adEditNone Then rs.CancelUpdate()
+                rs.Close()
+            End If
+            If rsKigyo.State = ADODB.ObjectStateEnum.adStateOpen Then rsKigyo.Close()
+        End Try
 
     End Sub
 #End Region
