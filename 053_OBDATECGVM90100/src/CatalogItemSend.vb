@@ -80,6 +80,7 @@ Public Class CatalogItemSend
         Dim 処理回数 As Integer = 0
         Dim 出力件数 As Long = 0 '出力件数
         Dim Bm停止後再実行確認 As Boolean = False
+        Dim トランザクション中 As Boolean = False
         Try
 
             対象件数 = 0
@@ -148,6 +149,7 @@ Public Class CatalogItemSend
                 ' agent accepts the file. On a rollback they stay at 送信ステータス 1 and are picked up
                 ' again by the next confirm.
                 CN.BeginTrans()
+                トランザクション中 = True
 
                 'データ作成処理
                 送信ファイル名 = Pf_商品マスタ確定(終了フラグ, 出力件数, CN, 確定送信パラメータ, 状況画面)
@@ -159,6 +161,7 @@ Public Class CatalogItemSend
                 If 送信ファイル名 = "" Then
                     'データなし
                     CN.CommitTrans()
+                    トランザクション中 = False
                 Else
                     処理中 = True
                     状況画面.Lbl_状況.Text = "商品マスタ送信中(" & 処理回数 & ")"
@@ -200,10 +203,12 @@ Public Class CatalogItemSend
                     ' and later rows are left for the next run.
                     If result.ReturnCode = "A000" Then
                         CN.CommitTrans() 'OKだったのでCommitしてよい
+                        トランザクション中 = False
                     Else
                         終了フラグ = True
                         エラー発生 = True
                         CN.RollbackTrans()
+                        トランザクション中 = False
                         ' "A110" is the one code that switches the closing message to rE2041
                         ' (contact the data centre) instead of rE2025 (check the status screen and
                         ' confirm again).
@@ -243,6 +248,12 @@ Public Class CatalogItemSend
             状況画面.Close()
 
         Catch ex As System.Exception
+            If CN.State = ObjectStateEnum.adStateOpen Then
+                If トランザクション中 Then
+                    CN.RollbackTrans()
+                End If
+                CN.Close()
+            End If
             状況画面.TopMost = False
             状況画面.CsShowExceptionMessage(ex)
             状況画面.Close()
@@ -385,6 +396,7 @@ Public Class CatalogItemSend
         ' and the progress bar needs the real count.
         RS.Open(StrBuf, CN, CursorTypeEnum.adOpenKeyset, LockTypeEnum.adLockReadOnly)
 
+        Try
         ' No unsent rows: the function returns "" with the flag set, and the caller commits the
         ' empty transaction and leaves the loop.
         If RS.EOF Then
@@ -524,6 +536,12 @@ Public Class CatalogItemSend
             '@@ 確定追加 2009/05/27 End 
 
         Loop
+        Catch
+            If SW_送信データ IsNot Nothing Then
+                SW_送信データ.Close()
+            End If
+            Throw
+        End Try
 
         RS.Close()
 
