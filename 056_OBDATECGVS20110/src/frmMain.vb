@@ -194,9 +194,6 @@ Public Class frmMain
 
             'プロパティの値を取得
             poModel = Me.PfGetFormInputModel()
-            ' The stores are remembered at search time. Decide sends these rather than the current
-            ' selection in the store list.
-            Input_Tenpo = poModel.TenpoGLN
 
             '画面の必須入力チェック
             poCheckbus = New clsCheckBus(poModel, clsCheckBus.CheckFuncKey.PageCheck)
@@ -205,6 +202,10 @@ Public Class frmMain
             If Not MyBase.CsShowModelMsg(poCheckbus.Model) = Windows.Forms.DialogResult.OK Then
                 Exit Sub
             End If
+
+            ' The stores are remembered at search time. Decide sends these rather than the current
+            ' selection in the store list.
+            Input_Tenpo = poModel.TenpoGLN
 
             '2012.09.10 一括追加行を初期化
             Call PsClearIkkatsuRow()
@@ -446,12 +447,11 @@ Public Class frmMain
 
         If poCheckBus.PfIsExistChangedRow = True Then
             piDialog = MyBase.CsShowQuestionMessage("rQ1013：変更内容が確定されていません。終了してもよろしいですか？", "")
-        End If
 
         'チェックされている行があった場合
-        If poCheckBus.PfIsExistCheckedRow Then
-            ' When changed rows and checked rows both exist, the question is asked twice and the
-            ' second answer is returned.
+        ElseIf poCheckBus.PfIsExistCheckedRow Then
+            ' When changed rows and checked rows both exist, the question is asked once and its
+            ' answer is returned.
             piDialog = MyBase.CsShowQuestionMessage("rQ1013：変更内容が確定されていません。終了してもよろしいですか？", "")
         End If
 
@@ -680,7 +680,7 @@ Public Class frmMain
         Dim drHeader As 品別番号マスタ全店Row = Nothing
 
         '会社
-        If String.IsNullOrEmpty(poModel.DeptGLN) Then
+        If Not String.IsNullOrEmpty(poModel.DeptGLN) Then
             Cmb_Dept.SelectedValue = poModel.DeptGLN
         End If
 
