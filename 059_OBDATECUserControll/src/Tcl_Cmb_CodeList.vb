@@ -68,7 +68,8 @@ Public Class Tcl_Cmb_CodeList
                 e.Value = String.Empty
             End If
 
-            MyBase.OnCellFormatting(e)
         End If
+
+        MyBase.OnCellFormatting(e)
     End Sub
 End Class
