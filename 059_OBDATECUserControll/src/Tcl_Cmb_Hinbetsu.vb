@@ -155,7 +155,7 @@ Public Class Tcl_Cmb_Hinbetsu
             ' The list is ordered by 品別番号.
             loHin.Sort = "品別番号"
 
-            loHin.RowFilter = "百貨店店舗ＧＬＮ IN( '" & mTenpoCd & "') "
+            loHin.RowFilter = "百貨店店舗ＧＬＮ IN( '" & mTenpoCd.Replace(",", "','") & "') "
 
             ltblHinNumber = loHin.ToTable
             ' Rows are imported into a typed table because PfCreateArg and PfGetSelectedProperty
