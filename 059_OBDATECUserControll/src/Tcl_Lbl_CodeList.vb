@@ -26,8 +26,7 @@ Public Class Tcl_Lbl_CodeList
                 If (String.IsNullOrEmpty(loCell.Value.ToString()) = False) Then
                     ' Only the part before the first space is written back, e.g. "01 定額" stores
                     ' "01".
-                    loRow.Item(poColumn) = loCell.Value.ToString.Substring(0, _
-                                                                           loCell.Value.ToString.IndexOf(" "))
+                    loRow.Item(poColumn) = loCell.Value.ToString.Split(" "c)(0)
                 Else
                     loRow.Item(poColumn) = String.Empty
                 End If
