@@ -37,6 +37,7 @@ Public Class Tcl_Txt_AutoDecimalNumeric
         ' Sets each row from its stored value, so no extra place is added. Values without a point
         ' keep their current DecimalPlaces.
         For Each loMrow As GrapeCity.Win.MultiRow.Row In poGrid.Rows
+            If loMrow.IsNewRow OrElse loMrow.Cells(psCellNm).Value Is Nothing Then Continue For
 
             Dim lsValue As String = loMrow.Cells(psCellNm).Value.ToString
             If lsValue.IndexOf(".") <> -1 Then
