@@ -26,6 +26,18 @@ Public Class Tcl_Txt_Date
     End Sub
 
     ''' <summary>
+    ''' キー押下イベント解除
+    ''' </summary>
+    ''' <param name="rowIndex">行</param>
+    ''' <remarks></remarks>
+    Protected Overrides Sub TerminateEditingControl(ByVal rowIndex As Integer)
+        If Me.GcMultiRow IsNot Nothing AndAlso Me.GcMultiRow.EditingControl IsNot Nothing Then
+            RemoveHandler Me.GcMultiRow.EditingControl.KeyPress, AddressOf Me.Control_KeyPress
+        End If
+        MyBase.TerminateEditingControl(rowIndex)
+    End Sub
+
+    ''' <summary>
     ''' キー押下時の処理
     ''' </summary>
     ''' <param name="sender"></param>
@@ -40,8 +52,8 @@ Public Class Tcl_Txt_Date
 
         If loMultiRow IsNot Nothing Then
             Dim i As Integer = 1
-            ' Rejects the full-width digits produced by StrConv for 1 to 9.
-            For i = 1 To 9
+            ' Rejects the full-width digits produced by StrConv for 0 to 9.
+            For i = 0 To 9
                 If CStr(e.KeyChar) = StrConv(i.ToString, VbStrConv.Wide) Then
                     e.Handled = True
                 End If

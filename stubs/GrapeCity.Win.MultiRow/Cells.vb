@@ -249,6 +249,10 @@ Public MustInherit Class Cell
     Protected Overridable Sub InitializeEditingControl(ByVal rowIndex As Integer, ByVal formattedValue As Object, ByVal style As CellStyle)
     End Sub
 
+    ''' <summary>編集の終わり（編集コントロールがセルから外される前）</summary>
+    Protected Overridable Sub TerminateEditingControl(ByVal rowIndex As Integer)
+    End Sub
+
     ''' <summary>編集コントロールの位置と大きさ</summary>
     Protected Overridable Function GetEditingControlBounds(ByVal cellBounds As Rectangle, ByVal rowIndex As Integer) As Rectangle
         Return cellBounds
@@ -284,6 +288,10 @@ Public MustInherit Class Cell
 
     Friend Sub RaiseInitializeEditingControl(ByVal rowIndex As Integer, ByVal formattedValue As Object)
         Me.InitializeEditingControl(rowIndex, formattedValue, mStyle)
+    End Sub
+
+    Friend Sub RaiseTerminateEditingControl(ByVal rowIndex As Integer)
+        Me.TerminateEditingControl(rowIndex)
     End Sub
 
     Friend Function RaiseGetEditingControlBounds(ByVal cellBounds As Rectangle, ByVal rowIndex As Integer) As Rectangle

@@ -345,4 +345,15 @@ Friend Class MultiRowGridCell
         loCell.RaiseInitializeEditingControl(rowIndex, initialFormattedValue)
     End Sub
 
+    Public Overrides Sub DetachEditingControl()
+        Dim loGrid As GcMultiRow = DirectCast(Me.DataGridView, MultiRowInnerGrid).Owner
+        loGrid.TerminatingEdit = True
+        Try
+            loGrid.Rows(Me.RowIndex).Cells(loGrid.CellIndexOf(Me.ColumnIndex)).RaiseTerminateEditingControl(Me.RowIndex)
+        Finally
+            loGrid.TerminatingEdit = False
+        End Try
+        MyBase.DetachEditingControl()
+    End Sub
+
 End Class

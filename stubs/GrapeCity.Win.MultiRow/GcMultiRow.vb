@@ -298,10 +298,13 @@ Public Class GcMultiRow
         End Get
     End Property
 
-    ''' <summary>編集中のコントロール（編集中でなければ Nothing）</summary>
+    ''' <summary>セルの TerminateEditingControl の間（Mono は編集中でなくしてから編集コントロールを外す）</summary>
+    Friend TerminatingEdit As Boolean
+
+    ''' <summary>編集中のコントロール（編集中でなければ Nothing。TerminateEditingControl の間は外す前のもの）</summary>
     Public ReadOnly Property EditingControl() As Control
         Get
-            If Not mGrid.IsCurrentCellInEditMode Then Return Nothing
+            If Not mGrid.IsCurrentCellInEditMode AndAlso Not TerminatingEdit Then Return Nothing
             Return mGrid.EditingControl
         End Get
     End Property
