@@ -8,6 +8,9 @@ Public Class Tcl_Txt_Numeric
 
     Protected mbAutoDecimalFlg As Boolean
 
+    Private Shared msKeyPressOwner As Tcl_Txt_Numeric
+    Private Shared msKeyPressControl As System.Windows.Forms.Control
+
     Public Property AutoDecimalSetting() As Boolean
         Get
             Return Me.mbAutoDecimalFlg
@@ -68,9 +71,14 @@ Public Class Tcl_Txt_Numeric
 
         '子セル(上部の入力テキストボックス)のKeyPressイベントの登録
         RemoveHandler Me.GcMultiRow.EditingControl.KeyPress, AddressOf Me.Control_KeyPress
-        ' Removing first keeps exactly one handler attached when this runs again for the same
-        ' editing control.
+        If Not msKeyPressOwner Is Nothing AndAlso Not msKeyPressControl Is Nothing Then
+            RemoveHandler msKeyPressControl.KeyPress, AddressOf msKeyPressOwner.Control_KeyPress
+        End If
+        ' Removing first, and dropping the handler of the cell that attached one last, keeps
+        ' exactly one handler attached to the editing control.
         AddHandler Me.GcMultiRow.EditingControl.KeyPress, AddressOf Me.Control_KeyPress
+        msKeyPressOwner = Me
+        msKeyPressControl = Me.GcMultiRow.EditingControl
 
         '仮想メソッド(GC提供)のコール
         MyBase.InitializeEditingControl(rowIndex, formattedValue, style)
