@@ -92,7 +92,7 @@ Public Class Txt_Date
     ''' <returns></returns>
     ''' <remarks></remarks>
     Public Function GetYear() As Integer
-        If Not IsDate() Then
+        If Not IsDate() OrElse Not Me.MaskFull Then
             GetYear = -1
         Else
             ' NoMaskTxt positions 0-3 hold the year, 4-5 the month and 6-7 the day.
@@ -106,7 +106,7 @@ Public Class Txt_Date
     ''' <returns></returns>
     ''' <remarks></remarks>
     Public Function GetMonth() As Integer
-        If Not IsDate() Then
+        If Not IsDate() OrElse Not Me.MaskFull Then
             GetMonth = -1
         Else
             GetMonth = Integer.Parse(Me.NoMaskTxt.Substring(4, 2))
@@ -119,7 +119,7 @@ Public Class Txt_Date
     ''' <returns></returns>
     ''' <remarks></remarks>
     Public Function GetDay() As Integer
-        If Not IsDate() Then
+        If Not IsDate() OrElse Not Me.MaskFull Then
             GetDay = -1
         Else
             GetDay = Integer.Parse(Me.NoMaskTxt.Substring(6, 2))
