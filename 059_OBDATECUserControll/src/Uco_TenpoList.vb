@@ -33,6 +33,7 @@ Public Class Uco_TenpoList
         For i = 0 To Tenpo.Items.Count - 1
             Me.Tenpo.SetItemChecked(i, pbChecked)
         Next
+        CsSelectedIndexChanged(Me.Tenpo, EventArgs.Empty)
 
     End Sub
 
@@ -177,7 +178,7 @@ Public Class Uco_TenpoList
             ' first row.
             dvTarget = Me.mdtListDataSource.DefaultView
 
-            dvTarget.RowFilter = Me.mDisplayMember & " = '" & Tenpo.CheckedItems.Item(liCnt).ToString() & "'"
+            dvTarget.RowFilter = Me.mDisplayMember & " = '" & Tenpo.CheckedItems.Item(liCnt).ToString().Replace("'", "''") & "'"
 
             lsRet.Add(dvTarget(0).Item(mValueMember).ToString)
 
@@ -205,7 +206,7 @@ Public Class Uco_TenpoList
         For liCnt = 0 To Tenpo.CheckedItems.Count - 1
             dvTarget = Me.mdtListDataSource.DefaultView
 
-            dvTarget.RowFilter = Me.mDisplayMember & " = '" & Tenpo.CheckedItems.Item(liCnt).ToString() & "'"
+            dvTarget.RowFilter = Me.mDisplayMember & " = '" & Tenpo.CheckedItems.Item(liCnt).ToString().Replace("'", "''") & "'"
 
             ' ImportRow copies the matched row into the result table.
             retDt.ImportRow(dvTarget(0).Row)
