@@ -156,8 +156,8 @@ Namespace dsDaoTableAdapters
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "SELECT          '0' as 百貨店企業GLN, '0' as 店舗GLN, 品別番号, MIN(売場名称) AS 売場名称, 品"& _ 
-                "別番号 & ' ' & MIN(売場名称)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                      AS 品別番号名"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"    "& _ 
+            Me._commandCollection(1).CommandText = "SELECT          '0' as 百貨店企業ＧＬＮ, '0' as 百貨店店舗ＧＬＮ, 品別番号, MIN(売場名称) AS 売場名称, 品"& _ 
+                "別番号 & ' ' & MIN(売場名称)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                      AS リスト表示用"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"    "& _ 
                 "                  FROM            品別番号マスタ"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                      GROUP BY     品別"& _ 
                 "番号"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                      ORDER BY     品別番号"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                    "
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
