@@ -45,4 +45,14 @@ Public Class BarCodeControlTest
             Assert.Null(ctl.GetBarCodeImage(ImageFormat.Png))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub GS1_EmptyValueRaisesTheValueError()
+        Using ctl As New BarCodeControl()
+            ctl.Type = BarCodeType.GS1
+            ctl.Value = ""
+            Assert.Equal(ErrorNo.Value, ctl.ErrorNo)
+            Assert.Null(ctl.GetBarCodeImage(ImageFormat.Png))
+        End Using
+    End Sub
 End Class
