@@ -65,6 +65,15 @@ Public Class PatternFileImportTest
         Assert.Equal("受信データなし", result.ErrorMessage)
     End Sub
 
+    <Fact>
+    Public Sub CheckReportsAPatternFileThatIsNotWellFormedAsIncorrect()
+        ' A pattern file cut short (e.g. a broken download) is refused with its code, not an exception.
+        BizXTestHome.Prepare()
+        Dim patternPath As String = Path.Combine(BizXTestHome.WorkDir("pattern"), "S0002.xml")
+        File.WriteAllText(patternPath, PatternXml.Substring(0, 120))
+        Assert.Equal(ImportReturnCode.PATTERN_FILE_INCORRECT, PatternFileImporter.CheckPatternFile(patternPath))
+    End Sub
+
     Private Shared Function LoadConf(ByVal name As String) As XmlDocument
         Dim doc As New XmlDocument()
         doc.Load(Path.Combine(BizXTestHome.Home, "conf", name))
