@@ -112,4 +112,23 @@ Public Class TransferDocumentTest
         Assert.Empty(Directory.GetFiles(recv))
     End Sub
 
+    <Fact>
+    Public Sub ReceiveEndsWhenTheClientWritesALongTrace()
+        ' The client (and the cleaner before it) writes more than a pipe holds, as a long Java stack
+        ' trace does, and ends with nothing received: the agent still sees it end.
+        BizXTestHome.Prepare()
+        Dim javaHome As String = Path.Combine(BizXTestHome.Home, "java")
+        Directory.CreateDirectory(Path.Combine(javaHome, "bin"))
+        Dim opts As New System.CodeDom.Compiler.CompilerParameters() With {
+            .GenerateExecutable = True, .OutputAssembly = Path.Combine(javaHome, "bin", "java.exe")}
+        Dim built = New Microsoft.CSharp.CSharpCodeProvider().CompileAssemblyFromSource(opts,
+            "class J { static int Main() { for (int i = 0; i < 2000; i++) System.Console.WriteLine(""\tat jp.webedi.lanrinia.bizx.client.BizXClientMain.main(BizXClientMain.java:"" + i + "")""); return 0; } }")
+        Assert.False(built.Errors.HasErrors)
+        Environment.SetEnvironmentVariable("BIZXJAVA_HOME", javaHome)
+
+        Dim receive = Threading.Tasks.Task.Run(Function() New TransferDocument().ReceiveRequest("", StoreGLN, BizXTestHome.WorkDir("recv")))
+        Assert.True(receive.Wait(TimeSpan.FromSeconds(60)))
+        Assert.Equal("B000", receive.Result.ReturnCode)
+    End Sub
+
 End Class
