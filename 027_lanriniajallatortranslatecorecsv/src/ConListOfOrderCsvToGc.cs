@@ -20,9 +20,10 @@ namespace lanrinia.jallator.translate.core.csv2xml.bms.department.v1_0{
 	public class ConListOfOrderCsvToGc
 	{
 		/// <summary>
-		/// Shared by every call; createHeader replaces it at the start of each CreateGC, so two
-		/// conversions must not run at the same time.
+		/// Kept per thread; createHeader replaces it at the start of each CreateGC, so conversions
+		/// on different threads each build their own document.
 		/// </summary>
+		[ThreadStatic]
 		private static lanrinia.jallator.translate.common.department.v1_0.gc.consignment_order.StandardBusinessDocument result_;
 
 		/// <summary>
