@@ -14,6 +14,7 @@ namespace lanrinia.jallator.translate.core.csv2xml.bms.department.v1_0 {
         /// Holds the document being built. createHeader replaces it, and CreateGC returns this same
         /// instance.
         /// </summary>
+        [ThreadStatic]
         private static StandardBusinessDocument result_;
 
         /// --------------------------------------
