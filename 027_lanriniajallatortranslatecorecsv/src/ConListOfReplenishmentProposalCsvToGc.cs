@@ -11,6 +11,7 @@ namespace lanrinia.jallator.translate.core.csv2xml.bms.department.v1_0
         /// Holds the document being built. Because it is static, every call to createHeader
         /// replaces it, and each CreateGC returns the instance built during that call.
         /// </summary>
+        [ThreadStatic]
         private static StandardBusinessDocument result_;
 
         /// <summary>
