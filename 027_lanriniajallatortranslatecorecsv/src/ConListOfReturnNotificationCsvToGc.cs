@@ -13,6 +13,7 @@ namespace lanrinia.jallator.translate.core.csv2xml.bms.department.v1_0
         /// <summary>
         /// GCをスタンダードビジネスドキュメントで管理する
         /// </summary>
+        [ThreadStatic]
         private static StandardBusinessDocument result_;
 
         /// <summary>
@@ -107,9 +108,9 @@ namespace lanrinia.jallator.translate.core.csv2xml.bms.department.v1_0
                 ConReturnNotification.lineItem = Redim(ConReturnNotification.lineItem, lineItem);
             }
 
-            // result_ is a static field shared by every call, so concurrent calls overwrite each
-            // other's document; the caller receives the same object that the next call will
-            // replace.
+            // result_ is a per-thread static field, so calls on different threads keep separate
+            // documents; the caller receives the same object that the next call on its thread
+            // will replace.
             return result_;
         }
 
