@@ -6,6 +6,7 @@ namespace lanrinia.jallator.translate.core.csv2xml.bms.department.v1_0
 {
     public class ConListOfShipmentNotificationCsvToGc
     {
+        [ThreadStatic]
         private static lanrinia.jallator.translate.common.department.v1_0.gc.consignment_shipmentnotification.StandardBusinessDocument result_ = null;
 
         public static lanrinia.jallator.translate.common.department.v1_0.gc.consignment_shipmentnotification.StandardBusinessDocument CreateGC(string[][] csvData)
@@ -490,8 +491,8 @@ namespace lanrinia.jallator.translate.core.csv2xml.bms.department.v1_0
         }
 
         /// <summary>
-        /// Replaces the shared static result_ every time it is called. Because CreateGC builds into
-        /// this field, two calls running at once would overwrite each other's document.
+        /// Replaces the per-thread static result_ every time it is called. CreateGC builds into
+        /// this field, and each thread has its own.
         /// </summary>
         public static void createHeader(string[] curLine)
         {
