@@ -12,6 +12,7 @@ namespace lanrinia.jallator.translate.core.csv2xml.bms.department.v1_0 {
     /// </summary>
     public class DpsListOfCatalogueItemCsvToGc {
 
+        [ThreadStatic]
         static StandardBusinessDocument result_;
 
         /// <summary>
