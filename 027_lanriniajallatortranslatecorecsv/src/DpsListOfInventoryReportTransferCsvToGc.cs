@@ -15,6 +15,7 @@ namespace lanrinia.jallator.translate.core.csv2xml.bms.department.v1_0
         /// Holds the document being built between createHeader and CreateGC. Each createHeader call
         /// replaces it, so a later call starts a fresh document.
         /// </summary>
+        [ThreadStatic]
         private static lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_inventoryreporttransfer.StandardBusinessDocument result_;
 
         /// <summary>
