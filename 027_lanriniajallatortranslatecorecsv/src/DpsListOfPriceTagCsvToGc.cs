@@ -15,6 +15,7 @@ namespace lanrinia.jallator.translate.core.csv2xml.bms.department.v1_0
     public class DpsListOfPriceTagCsvToGc
     {
         /// <summary>変換結果</summary>
+        [ThreadStatic]
         private static StandardBusinessDocument result_;
 
         /// <summary>
@@ -416,8 +417,8 @@ namespace lanrinia.jallator.translate.core.csv2xml.bms.department.v1_0
         /// <param name="curLine">処理行</param>
         public static void createHeader(string[] curLine)
         {
-            // This replaces the shared static result, so CreateGC must call this before touching
-            // result_. Two conversions running at once would overwrite each other's document.
+            // This replaces the per-thread static result, so CreateGC must call this before
+            // touching result_.
             result_ = new StandardBusinessDocument();
 
             var header = new StandardBusinessDocumentHeader();
