@@ -14,6 +14,7 @@ namespace lanrinia.jallator.translate.core.csv2xml.bms.department.v1_0
         /// <summary>
         /// デパート業界標準GCオブジェクト.
         /// </summary>
+        [ThreadStatic]
         private static StandardBusinessDocument result_;
 
         /// <summary>
