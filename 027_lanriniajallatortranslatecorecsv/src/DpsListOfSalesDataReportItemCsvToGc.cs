@@ -11,6 +11,7 @@ namespace lanrinia.jallator.translate.core.csv2xml.bms.department.v1_0
 	public class DpsListOfSalesDataReportItemCsvToGc
 	{
 
+		[ThreadStatic]
 		private static StandardBusinessDocument result_;
 
 
