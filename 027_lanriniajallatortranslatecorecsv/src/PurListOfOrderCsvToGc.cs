@@ -8,10 +8,11 @@ namespace lanrinia.jallator.translate.core.csv2xml.bms.department.v1_0
     public class PurListOfOrderCsvToGc
     {
         /// <summary>
-        /// The document is held in a static field that createHeader replaces, so concurrent
-        /// CreateGC calls share and overwrite each other's result; each call returns its own
-        /// reference, but building is not thread-safe.
+        /// The document is held in a per-thread static field that createHeader replaces, so
+        /// CreateGC calls on different threads keep separate results; each call returns its own
+        /// reference.
         /// </summary>
+        [ThreadStatic]
         private static StandardBusinessDocument result_;
 
         #region GooodCod
