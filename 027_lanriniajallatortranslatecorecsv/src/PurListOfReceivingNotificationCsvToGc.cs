@@ -5,6 +5,7 @@ namespace lanrinia.jallator.translate.core.csv2xml.bms.department.v1_0
 {
     public class PurListOfReceivingNotificationCsvToGc
     {
+        [ThreadStatic]
         private static StandardBusinessDocument result_;
 
         /// <summary>
