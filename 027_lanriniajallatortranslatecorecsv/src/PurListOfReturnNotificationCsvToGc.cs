@@ -475,9 +475,10 @@ namespace lanrinia.jallator.translate.core.csv2xml.bms.department.v1_0 {
 
 		/// <summary>
 		/// createHeader replaces this and CreateGC then fills it. A document returned by an earlier
-		/// call is left as it was. Only one conversion may run at a time, because all calls share
-		/// this field.
+		/// call is left as it was. Each thread has its own copy of this field, so conversions on
+		/// different threads do not share it.
 		/// </summary>
+		[ThreadStatic]
 		private static StandardBusinessDocument result_;
 	}
 }
