@@ -6,13 +6,14 @@ using lanrinia.jallator.translate.common.department.v1_0.gc.consignment_receivin
 namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0 {
     /// <summary>
     /// Converts a consignment receiving notification message into CSV rows, one 431 column row per
-    /// notification line item, built in the shared static field.
+    /// notification line item, built in the per-thread static field.
     /// </summary>
     public class ConListOfReceivingNotificationGcToCsv {
         #region メンバー
         /// <summary>
         /// CSV情報
         /// </summary>
+        [ThreadStatic]
         private static String[] aLine_;
         #endregion
 
@@ -282,7 +283,8 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0 {
                         Scope scope = pHeader.BusinessScope[intCount];
 
                         // Scopes are placed by identifier; any value except Test falls into the
-                        // FinalReceiver columns 15 to 17, last one winning.
+                        // FinalReceiver columns 15 to 17, last one winning, but no other scope
+                        // overwrites a FinalReceiver scope.
                         switch (scope.InstanceIdentifier) {
                             case "Test":
                                 aLine_[12] = scope.Type;
@@ -297,9 +299,11 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0 {
 
                                 break;
                             default:
-                                aLine_[15] = scope.Type;
-                                aLine_[16] = scope.InstanceIdentifier;
-                                aLine_[17] = scope.Identifier;
+                                if (aLine_[16] != "FinalReceiver") {
+                                    aLine_[15] = scope.Type;
+                                    aLine_[16] = scope.InstanceIdentifier;
+                                    aLine_[17] = scope.Identifier;
+                                }
 
                                 break;
                         }
