@@ -14,6 +14,7 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
 		/// <summary>
 		/// 一行
 		/// </summary>
+		[ThreadStatic]
 		private static string[] aLine_;
 		#endregion
 
@@ -217,7 +218,7 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
 						Scope scope = pHeader.BusinessScope[i];
 						// "FinalReceiver" and any other identifier both fill slots 15 to 17, and a
 						// later scope overwrites an earlier one, so only the last non-Test scope
-						// remains.
+						// remains, except that no other scope overwrites "FinalReceiver".
 						switch (scope.InstanceIdentifier)
 						{
 							case "Test":
@@ -231,9 +232,12 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
 								aLine_[17] = scope.Identifier;
 								break;
 							default:
-								aLine_[15] = scope.Type;
-								aLine_[16] = scope.InstanceIdentifier;
-								aLine_[17] = scope.Identifier;
+								if (aLine_[16] != "FinalReceiver")
+								{
+									aLine_[15] = scope.Type;
+									aLine_[16] = scope.InstanceIdentifier;
+									aLine_[17] = scope.Identifier;
+								}
 								break;
 						}
 					}
