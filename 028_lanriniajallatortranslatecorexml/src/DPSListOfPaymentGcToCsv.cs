@@ -3,9 +3,10 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
    public class DpsListOfPaymentGcToCsv
    {
       /// <summary>
-      /// Shared static row buffer, as in the purchase record converter. It is replaced per row by
-      /// CreateHeader and is not thread-safe across concurrent calls.
+      /// Per-thread static row buffer, as in the purchase record converter. It is replaced per row
+      /// by CreateHeader, and each thread has its own.
       /// </summary>
+      [System.ThreadStatic]
       static string[] aLine_ ;
 
       /// <summary>
@@ -208,7 +209,7 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
                   common.department.v1_0.gc.departmentstore_payment.Scope pScope = 
                      pHeader.BusinessScope[lNum];
                   // Same scope rule as the purchase record converter: "Test" goes to 12 to 14, and
-                  // anything else overwrites 15 to 17.
+                  // anything else overwrites 15 to 17 unless they hold "FinalReceiver".
                   switch( pScope.InstanceIdentifier )
                   {
                   case "Test" :
@@ -222,9 +223,12 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
                      aLine_[17] = pScope.Identifier;
                      break;
                   default :
-                     aLine_[15] = pScope.Type;
-                     aLine_[16] = pScope.InstanceIdentifier;
-                     aLine_[17] = pScope.Identifier;
+                     if( aLine_[16] != "FinalReceiver" )
+                     {
+                        aLine_[15] = pScope.Type;
+                        aLine_[16] = pScope.InstanceIdentifier;
+                        aLine_[17] = pScope.Identifier;
+                     }
                      break;
                   }
                }
