@@ -3,10 +3,10 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
    public class DpsListOfPurchaseRecordGcToCsv
    {
       /// <summary>
-      /// Row being filled by the current CreateHeader/CreateCSVLine pair. It is shared static
-      /// state, so concurrent calls to CreateCSV on different threads would write into each other's
-      /// rows.
+      /// Row being filled by the current CreateHeader/CreateCSVLine pair. It is per-thread static
+      /// state, so calls to CreateCSV on different threads each fill their own rows.
       /// </summary>
+      [System.ThreadStatic]
       static string[] aLine_ ;
 
       /// <summary>
@@ -275,7 +275,7 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
                      pHeader.BusinessScope[lNum];
                   // Column groups depend on InstanceIdentifier: "Test" goes to 12 to 14, and every
                   // other value goes to 15 to 17. When several non-Test scopes appear, the last
-                  // one wins.
+                  // one wins, but none overwrites "FinalReceiver".
                   switch( pScope.InstanceIdentifier )
                   {
                   case "Test" :
@@ -289,9 +289,12 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
                      aLine_[17] = pScope.Identifier;
                      break;
                   default :
-                     aLine_[15] = pScope.Type;
-                     aLine_[16] = pScope.InstanceIdentifier;
-                     aLine_[17] = pScope.Identifier;
+                     if( aLine_[16] != "FinalReceiver" )
+                     {
+                        aLine_[15] = pScope.Type;
+                        aLine_[16] = pScope.InstanceIdentifier;
+                        aLine_[17] = pScope.Identifier;
+                     }
                      break;
                   }
                }
