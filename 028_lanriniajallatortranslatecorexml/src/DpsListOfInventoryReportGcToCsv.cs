@@ -12,9 +12,10 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
     public class DpsListOfInventoryReportGcToCsv
     {
         /// <summary>
-        /// Holds the row being built. Because it is static and shared, two conversions running at
-        /// the same time would overwrite each other's rows.
+        /// Holds the row being built. It is static but kept per thread, so two conversions running
+        /// at the same time on different threads each fill their own rows.
         /// </summary>
+        [ThreadStatic]
         private static string[] aLine_;
 
         /// <summary>
@@ -255,7 +256,7 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
 
                         // A scope whose identifier is "Test" fills columns 12 to 14, and any other
                         // scope fills columns 15 to 17. When several non-Test scopes are present,
-                        // the last one wins.
+                        // the last one wins, but none overwrites "FinalReceiver".
                         switch (scope.InstanceIdentifier)
                         {
                             case "Test":
@@ -269,9 +270,12 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
                                 aLine_[17] = scope.Identifier;
                                 break;
                             default:
-                                aLine_[15] = scope.Type;
-                                aLine_[16] = scope.InstanceIdentifier;
-                                aLine_[17] = scope.Identifier;
+                                if (aLine_[16] != "FinalReceiver")
+                                {
+                                    aLine_[15] = scope.Type;
+                                    aLine_[16] = scope.InstanceIdentifier;
+                                    aLine_[17] = scope.Identifier;
+                                }
                                 break;
                         }
                     }
