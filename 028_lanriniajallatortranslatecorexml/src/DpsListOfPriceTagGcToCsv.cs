@@ -13,9 +13,10 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
     public class DpsListOfPriceTagGcToCsv
     {
         /// <summary>
-        /// Holds the row being built. Because it is static and shared, conversions must not
-        /// overlap.
+        /// Holds the row being built. It is static but kept per thread, so conversions on
+        /// different threads do not share it.
         /// </summary>
+        [ThreadStatic]
         private static string[] aLine_;
 
         /// <summary>
@@ -319,7 +320,8 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
                         Scope scope = pHeader.BusinessScope[i];
 
                         // A scope whose identifier is "Test" goes to columns 12 to 14, and every
-                        // other scope goes to columns 15 to 17, where the last one wins.
+                        // other scope goes to columns 15 to 17, where the last one wins, but none
+                        // overwrites "FinalReceiver".
                         switch (scope.InstanceIdentifier)
                         {
                             case "Test":
@@ -333,9 +335,12 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
                                 aLine_[17] = scope.Identifier;
                                 break;
                             default:
-                                aLine_[15] = scope.Type;
-                                aLine_[16] = scope.InstanceIdentifier;
-                                aLine_[17] = scope.Identifier;
+                                if (aLine_[16] != "FinalReceiver")
+                                {
+                                    aLine_[15] = scope.Type;
+                                    aLine_[16] = scope.InstanceIdentifier;
+                                    aLine_[17] = scope.Identifier;
+                                }
                                 break;
                         }
                     }
