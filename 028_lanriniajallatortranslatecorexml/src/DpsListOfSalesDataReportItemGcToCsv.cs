@@ -14,6 +14,7 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
 		/// <summary>
 		/// １行
 		/// </summary>
+		[ThreadStatic]
 		private static string[] aLine_;
 		#endregion
 
@@ -42,8 +43,8 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
 						//	CSVヘッダー情報の取得
 						CreateHeader(pBusinessDocument.StandardBusinessDocumentHeader, pBusinessDocument.message);
 						CreateCSVLine(listOfSDR, sdr, sdrlineItem);
-						// The shared static aLine_ makes this conversion unsafe to run
-						// concurrently with itself.
+						// aLine_ is kept per thread, so conversions on different threads
+						// do not share it.
 						listResult.Add(aLine_);
 					}
 				}
@@ -258,9 +259,12 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
 								aLine_[17] = scope.Identifier;
 								break;
 							default:
-								aLine_[15] = scope.Type;
-								aLine_[16] = scope.InstanceIdentifier;
-								aLine_[17] = scope.Identifier;
+								if (aLine_[16] != "FinalReceiver")
+								{
+									aLine_[15] = scope.Type;
+									aLine_[16] = scope.InstanceIdentifier;
+									aLine_[17] = scope.Identifier;
+								}
 								break;
 						}
 					}
