@@ -6,14 +6,15 @@ using lanrinia.jallator.translate.common.department.v1_0.gc.departmentstore_sale
 namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0 {
     /// <summary>
     /// Converts a department store sales data report receipt message into CSV rows, one row of 431
-    /// columns per line item. Rows are built in the shared static field, so concurrent calls on
-    /// this class would overwrite each other's rows.
+    /// columns per line item. Rows are built in the per-thread static field, so calls on
+    /// different threads each fill their own rows.
     /// </summary>
     public class DpsListOfSalesDataReportReceiptGcToCsv {
         #region メンバー
         /// <summary>
         /// CSV情報
         /// </summary>
+        [ThreadStatic]
         private static String[] aLine_;
         #endregion
 
@@ -293,7 +294,8 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0 {
 
                                 break;
                             // Any identifier other than Test shares columns 15 to 17 with
-                            // FinalReceiver, so when several such scopes appear the last one wins.
+                            // FinalReceiver, so when several such scopes appear the last one wins,
+                            // but none overwrites FinalReceiver.
                             case "FinalReceiver":
                                 aLine_[15] = scope.Type;
                                 aLine_[16] = scope.InstanceIdentifier;
@@ -301,9 +303,11 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0 {
 
                                 break;
                             default:
-                                aLine_[15] = scope.Type;
-                                aLine_[16] = scope.InstanceIdentifier;
-                                aLine_[17] = scope.Identifier;
+                                if (aLine_[16] != "FinalReceiver") {
+                                    aLine_[15] = scope.Type;
+                                    aLine_[16] = scope.InstanceIdentifier;
+                                    aLine_[17] = scope.Identifier;
+                                }
 
                                 break;
                         }
