@@ -26,13 +26,14 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
     /// <summary>
     /// Converts a purchase replenishment-proposal document into CSV rows, one row per line item.
     /// Every row repeats the header, message, list and proposal fields, so a document with N line
-    /// items gives N rows. All state lives in one static buffer, so calls on different threads must
-    /// not overlap.
+    /// items gives N rows. All state lives in one per-thread static buffer, so calls on different
+    /// threads do not share it.
     /// </summary>
     public class PurListOfReplenishmentProposalGcToCsv{
         /// <summary>
         /// CSV1行分のバッファ
         /// </summary>
+        [ThreadStatic]
         private static string[] aLine_;
 
         /// <summary>
@@ -305,7 +306,8 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
 
                     // Scopes are matched on InstanceIdentifier. "Test" goes to columns 12 to 14,
                     // and every other value shares columns 15 to 17. When several scopes map to
-                    // the same slot, the last one in the array wins.
+                    // the same slot, the last one in the array wins, but no other value
+                    // overwrites "FinalReceiver".
                     for( int i = 0; i < pHeader.BusinessScope.Length; i++ ) {
                         lScope = pHeader.BusinessScope[ i ];
                         switch( lScope.InstanceIdentifier ) {
@@ -322,9 +324,11 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
                                 break;
                             
                             default:
-                                aLine_[15] = lScope.Type;
-                                aLine_[16] = lScope.InstanceIdentifier;
-                                aLine_[17] = lScope.Identifier;
+                                if( aLine_[16] != "FinalReceiver" ) {
+                                    aLine_[15] = lScope.Type;
+                                    aLine_[16] = lScope.InstanceIdentifier;
+                                    aLine_[17] = lScope.Identifier;
+                                }
                                 break;
                         }
                     }
