@@ -22,14 +22,15 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
     /// <summary>
     /// Converts a consignment replenishment-proposal document into CSV rows, one row per line item.
     /// It uses the same column layout as the purchase variant but the
-    /// consignment_replenishmentproposal types. All state lives in one static buffer, so calls must
-    /// not run concurrently.
+    /// consignment_replenishmentproposal types. All state lives in one per-thread static buffer, so
+    /// calls on different threads do not share it.
     /// </summary>
     public class ConListOfReplenishmentProposalGcToCsv
     {
         /// <summary>
         /// CSV1行分のバッファ
         /// </summary>
+        [ThreadStatic]
         private static string[] aLine_;
 
         /// <summary>
