@@ -13,8 +13,9 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
         /// <summary>
         /// This is the row currently being filled. It is static and shared by CreateCSV,
         /// CreateHeader and CreateCSVLine, so CreateHeader must always run before CreateCSVLine for
-        /// each row. Two conversions running at the same time would write into the same field.
+        /// each row. It is kept per thread, so conversions on different threads do not share it.
         /// </summary>
+        [System.ThreadStatic]
         static string[] aLine_;
 
         /// <summary>
