@@ -288,7 +288,7 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
 
 						// A "Test" scope goes to columns 12 to 14. Every other scope, including
 						// "FinalReceiver", shares columns 15 to 17, so among several such scopes
-						// the last one wins.
+						// the last one wins, but none overwrites "FinalReceiver".
 						switch ( aScope.InstanceIdentifier )
 						{
 							case "Test":
@@ -302,9 +302,12 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
 								aLine_[ 17 ] = aScope.Identifier;
 								break;
 							default:
-								aLine_[ 15 ] = aScope.Type;
-								aLine_[ 16 ] = aScope.InstanceIdentifier;
-								aLine_[ 17 ] = aScope.Identifier;
+								if ( aLine_[ 16 ] != "FinalReceiver" )
+								{
+									aLine_[ 15 ] = aScope.Type;
+									aLine_[ 16 ] = aScope.InstanceIdentifier;
+									aLine_[ 17 ] = aScope.Identifier;
+								}
 								break;
 						}
 					}
