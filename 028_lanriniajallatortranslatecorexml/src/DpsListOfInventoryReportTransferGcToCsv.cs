@@ -346,8 +346,8 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
 					{
 						Scope aScope = pHeader.BusinessScope[ i ];
 
-						// Any scope other than "Test" overwrites columns 15 to 17, so the last
-						// such scope in the array is the one kept.
+						// Any scope other than "Test" overwrites columns 15 to 17 unless they hold
+						// "FinalReceiver", so otherwise the last such scope in the array is kept.
 						switch ( aScope.InstanceIdentifier )
 						{
 							case "Test":
@@ -361,9 +361,12 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
 								aLine_[ 17 ] = aScope.Identifier;
 								break;
 							default:
-								aLine_[ 15 ] = aScope.Type;
-								aLine_[ 16 ] = aScope.InstanceIdentifier;
-								aLine_[ 17 ] = aScope.Identifier;
+								if ( aLine_[ 16 ] != "FinalReceiver" )
+								{
+									aLine_[ 15 ] = aScope.Type;
+									aLine_[ 16 ] = aScope.InstanceIdentifier;
+									aLine_[ 17 ] = aScope.Identifier;
+								}
 								break;
 						}
 					}
