@@ -252,7 +252,7 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
                         Scope aBusinessScope = pHeader.BusinessScope[i];
                         // Scope entries are routed by InstanceIdentifier; every scope other than
                         // the test scope lands in slots 15 to 17, so when several do, the last one
-                        // wins.
+                        // wins, but none overwrites the final receiver scope.
                         switch (aBusinessScope.InstanceIdentifier)
                         {
                             case "Test":
@@ -266,9 +266,12 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
                                 aLine_[17] = aBusinessScope.Identifier;
                                 break;
                             default:
-                                aLine_[15] = aBusinessScope.Type;
-                                aLine_[16] = aBusinessScope.InstanceIdentifier;
-                                aLine_[17] = aBusinessScope.Identifier;
+                                if (aLine_[16] != "FinalReceiver")
+                                {
+                                    aLine_[15] = aBusinessScope.Type;
+                                    aLine_[16] = aBusinessScope.InstanceIdentifier;
+                                    aLine_[17] = aBusinessScope.Identifier;
+                                }
                                 break;
                         }
                     }
