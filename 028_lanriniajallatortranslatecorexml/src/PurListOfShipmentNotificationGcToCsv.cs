@@ -284,7 +284,7 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
             lanrinia.jallator.translate.common.department.v1_0.gc.purchase_shipmentnotification.Scope lBusinessScope = pHeader.BusinessScope[iScope];
 
             // A "Test" scope goes to columns 12 to 14 and every other scope to 15 to 17, so with
-            // several non-test scopes the last one wins.
+            // several non-test scopes the last one wins, but none overwrites "FinalReceiver".
             switch( lBusinessScope.InstanceIdentifier )
             {
               case "Test":
@@ -300,9 +300,12 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
                 break;
 
               default:
-                aLine_[15] = lBusinessScope.Type;
-                aLine_[16] = lBusinessScope.InstanceIdentifier;
-                aLine_[17] = lBusinessScope.Identifier;
+                if( aLine_[16] != "FinalReceiver" )
+                {
+                  aLine_[15] = lBusinessScope.Type;
+                  aLine_[16] = lBusinessScope.InstanceIdentifier;
+                  aLine_[17] = lBusinessScope.Identifier;
+                }
                 break;
             }
           }
