@@ -6,6 +6,7 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
 {
 	public class PurListOfOrderGcToCsv
 	{
+		[ThreadStatic]
 		private static string[] aLine_;
 
 		#region CreateCSV
@@ -307,7 +308,7 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
 					// Scopes are processed in order, and a later scope overwrites the columns
 					// written by an earlier one. A "Test" scope fills columns 12 to 14. Any other
 					// identifier, "FinalReceiver" included, fills columns 15 to 17, so the last
-					// non-Test scope wins those columns.
+					// non-Test scope wins those columns, but none overwrites "FinalReceiver".
 					for (int ibs = 0; ibs < pHeader.BusinessScope.Length; ibs++)
 					{
 						Scope tScope = pHeader.BusinessScope[ibs];
@@ -330,9 +331,12 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
 							}
 							default:
 							{
-								aLine_[15] = tScope.Type; // *** FinalReceiver
-								aLine_[16] = tScope.InstanceIdentifier; // *** FinalReceiver
-								aLine_[17] = tScope.Identifier; // *** FinalReceiver
+								if (aLine_[16] != "FinalReceiver")
+								{
+									aLine_[15] = tScope.Type; // *** FinalReceiver
+									aLine_[16] = tScope.InstanceIdentifier; // *** FinalReceiver
+									aLine_[17] = tScope.Identifier; // *** FinalReceiver
+								}
 								break;
 							}
 						}
@@ -391,6 +395,7 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
 	/// </summary>
 	public class ConListOfOrderGcToCsv
 	{
+		[ThreadStatic]
 		private static string[] aLine_;
 
 		#region CreateCSV
@@ -667,7 +672,7 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
 				if (pHeader.BusinessScope != null)
 				{
 					// Later scopes overwrite earlier ones. Any identifier other than "Test" lands
-					// in columns 15 to 17.
+					// in columns 15 to 17, but none overwrites "FinalReceiver".
 					for (int ibs = 0; ibs < pHeader.BusinessScope.Length; ibs++)
 					{
 						lanrinia.jallator.translate.common.department.v1_0.gc.consignment_order.Scope tScope = pHeader.BusinessScope[ibs];
@@ -689,9 +694,12 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
 							}
 							default:
 							{
-								aLine_[15] = tScope.Type; // *** FinalReceiver
-								aLine_[16] = tScope.InstanceIdentifier; // *** FinalReceiver
-								aLine_[17] = tScope.Identifier; // *** FinalReceiver
+								if (aLine_[16] != "FinalReceiver")
+								{
+									aLine_[15] = tScope.Type; // *** FinalReceiver
+									aLine_[16] = tScope.InstanceIdentifier; // *** FinalReceiver
+									aLine_[17] = tScope.Identifier; // *** FinalReceiver
+								}
 								break;
 							}
 						}
