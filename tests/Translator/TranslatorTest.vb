@@ -179,6 +179,21 @@ Public Class TranslatorTest
     End Sub
 
     <Fact>
+    Public Sub M90100_CatalogueItem_StoreLineWithoutDeleteDate_BackToCsv_HasNoEndDate()
+        Dim it As Object() = Header(139, "DepartmentStore_CatalogueItem")
+        it(27) = "K001" : it(28) = "K001-1" : it(29) = "型番名" : it(30) = "商品名" : it(38) = "2026-12-01" : it(39) = "2027-03-31" : it(40) = "2026"
+        it(46) = "1" : it(47) = "10" : it(52) = "綿" : it(55) = "赤" : it(56) = "長袖" : it(75) = "2026-12-01"
+        it(82) = "04900000000073" : it(87) = "01" : it(89) = "レッド" : it(121) = 1 : it(122) = "4500000000057" : it(132) = "60" : it(138) = "2026-12-01"
+        Dim xml As String = Path.Combine(work, "cat.xml")
+        Assert.Equal(0, Translate(15, WriteSendCsv("cat.csv", New List(Of Object()) From {it}), xml).ReturnCode)
+
+        ' received back (id 00): no delete date was sent, so no end date comes out
+        Dim back As String = Path.Combine(work, "cat_back.csv")
+        Assert.Equal(0, Translate(0, xml, back).ReturnCode)
+        Assert.DoesNotContain("0001-01-01", ReadCsv(back).Single())
+    End Sub
+
+    <Fact>
     Public Sub B90130_ReceivingNotification_XmlToCsv_BothKinds()
         ' 検品受領 (id 04) and 搬入確認 (id 08) give the 58 columns clsReceivingUpdate reads
         Dim csv As String = Path.Combine(work, "recv.csv")
