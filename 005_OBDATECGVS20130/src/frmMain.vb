@@ -264,8 +264,7 @@ Public Class frmMain
         If ioCheckBus.PfIsExistChangedRow = True Then
             '更新された行が存在する場合、終了確認を行う
             loRtn = CsShowQuestionMessage("rQ1013：変更内容が確定されていません。終了してもよろしいですか？", "")
-        End If
-        If ioCheckBus.PfIsExistCheckedRow = True Then
+        ElseIf ioCheckBus.PfIsExistCheckedRow = True Then
             'チェックされた行が存在する場合、終了確認を行う
             loRtn = CsShowQuestionMessage("rQ1013：変更内容が確定されていません。終了してもよろしいですか？", "")
         End If
