@@ -96,6 +96,19 @@ Public Class B20100Test
         Assert.Equal("HD0002", dt.Rows(0)("発注伝票番号").ToString)
     End Sub
 
+    <Fact>
+    Public Sub CsvsLeaveOutAnotherSuppliersSlipOfTheSameNumber()
+        AddSlips()
+        TestDb.Execute("INSERT INTO 実績ヘダー (百貨店企業ＧＬＮ, 仕入企業ＧＬＮ, 伝票番号, 発注伝票番号) VALUES (?, '4500000000002', 'D0002', 'XD0002')", SlipData.Dept)
+        TestDb.Execute("INSERT INTO 実績明細 (百貨店企業ＧＬＮ, 仕入企業ＧＬＮ, 伝票番号, 伝票行番号) VALUES (?, '4500000000002', 'D0002', 1)", SlipData.Dept)
+        Dim oModel As B20100.clsMainModel = SearchAndTick(NewModel(), "D0002")
+        For Each iType As Integer In {2, 3}
+            Dim oBus As New B20100.clsSearchBus(oModel, iType)
+            oBus.CsActionBus()
+            Assert.Equal(2, oBus.GetCSVData().Rows.Count)
+        Next
+    End Sub
+
     ''' <summary>明細印刷 as the user presses it: the slips of the statement it opens (B20120, modal), which is closed.</summary>
     Private Shared Function StatementSlips(ByVal poForm As B20100.frmMain) As String()
         Dim strSlips As String() = Nothing
