@@ -87,6 +87,7 @@ Public Class frmInputParameter
         Dim brs As New System.Drawing.Drawing2D.LinearGradientBrush(New Rectangle(0, 0, Me.Width, Me.Height), Color.FromArgb(194, 206, 245), Color.FromArgb(255, 255, 255), System.Drawing.Drawing2D.LinearGradientMode.Vertical)
 
         g.FillRectangle(brs, New Rectangle(0, 0, Me.Width, Me.Height))
+        brs.Dispose()
 
     End Sub
 
