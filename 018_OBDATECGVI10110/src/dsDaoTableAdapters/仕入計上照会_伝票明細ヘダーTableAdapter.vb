@@ -203,8 +203,8 @@ Namespace dsDaoTableAdapters
 
             Dim strSQL As New StringBuilder
             ' This overload builds its own adapter instead of using Adapter, so the table mapping
-            ' and ClearBeforeFill do not apply here. Result columns reach pDataTable by their AS
-            ' names, and rows are added to whatever the table already holds.
+            ' does not apply here. Result columns reach pDataTable by their AS names, and
+            ' ClearBeforeFill decides whether rows already in pDataTable are kept.
             Dim adpDaoShiireHeaderHan As New OleDb.OleDbDataAdapter
 
             strSQL.Append("SELECT")
@@ -273,6 +273,9 @@ Namespace dsDaoTableAdapters
 
             ' Returns the number of rows added to pDataTable, which is zero when no slip matches
             ' all seven keys.
+            If (Me.ClearBeforeFill = true) Then
+                pDataTable.Clear
+            End If
             Return adpDaoShiireHeaderHan.Fill(pDataTable)
 
         End Function
