@@ -87,11 +87,13 @@ Public Class clsReceivingUpdate
         RET.ReturnCode = ""
         RET.ErrorMessage = ""
 
+        Dim pasobj As Microsoft.VisualBasic.FileIO.TextFieldParser = Nothing
+        Dim CN As ADODB.Connection = Nothing
         Try
 
             ' Encoding.Default is the machine's ANSI code page. ReadFields splits on commas and
             ' handles quoted fields.
-            Dim pasobj As New Microsoft.VisualBasic.FileIO.TextFieldParser(処理ファイル名, System.Text.Encoding.Default)
+            pasobj = New Microsoft.VisualBasic.FileIO.TextFieldParser(処理ファイル名, System.Text.Encoding.Default)
             Dim values As String()
             pasobj.TextFieldType = FileIO.FieldType.Delimited
             pasobj.SetDelimiters(",")
@@ -138,7 +140,7 @@ Public Class clsReceivingUpdate
                 pasobj.TextFieldType = FileIO.FieldType.Delimited
                 pasobj.SetDelimiters(",")
 
-                Dim CN As New ADODB.Connection
+                CN = New ADODB.Connection
                 CN.Open(clsAppConfig.GetDB接続文字列)
                 CN.BeginTrans()
 
@@ -242,6 +244,11 @@ Public Class clsReceivingUpdate
             Return RET
 
         Catch ex As Exception
+            If pasobj IsNot Nothing Then pasobj.Close()
+            If CN IsNot Nothing AndAlso CN.State = ADODB.ObjectStateEnum.adStateOpen Then
+                CN.RollbackTrans()
+                CN.Close()
+            End If
             pgb.CsShowExceptionMessage(ex)
             pgb.Close()
             ' ExecCount reports how many lines were applied before the exception. Those updates
