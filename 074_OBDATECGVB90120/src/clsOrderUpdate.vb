@@ -108,8 +108,9 @@ Public Class clsOrderUpdate
         RET.ReturnCode = ""
         RET.ErrorMessage = ""
 
+        Dim pasobj As Microsoft.VisualBasic.FileIO.TextFieldParser = Nothing
         Try
-            Dim pasobj As New Microsoft.VisualBasic.FileIO.TextFieldParser(処理ファイル名, System.Text.Encoding.Default)
+            pasobj = New Microsoft.VisualBasic.FileIO.TextFieldParser(処理ファイル名, System.Text.Encoding.Default)
             Dim values As String()
             pasobj.TextFieldType = FileIO.FieldType.Delimited
             pasobj.SetDelimiters(",")
@@ -173,6 +174,7 @@ Public Class clsOrderUpdate
             Return RET
 
         Catch ex As Exception
+            If pasobj IsNot Nothing Then pasobj.Close()
             If CN IsNot Nothing AndAlso CN.State <> 0 Then
                 CN.RollbackTrans()
                 CN.Close()
