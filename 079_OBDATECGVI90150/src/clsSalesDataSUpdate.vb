@@ -56,8 +56,9 @@ Public Class clsSalesDataSUpdate
         SalesDataSUpdate.ReturnCode = ""
         SalesDataSUpdate.ErrorMessage = ""
 
+        Dim tfp As Microsoft.VisualBasic.FileIO.TextFieldParser = Nothing
         Try
-            Dim tfp As New Microsoft.VisualBasic.FileIO.TextFieldParser(処理ファイル名, System.Text.Encoding.Default)
+            tfp = New Microsoft.VisualBasic.FileIO.TextFieldParser(処理ファイル名, System.Text.Encoding.Default)
             tfp.TextFieldType = FileIO.FieldType.Delimited
             tfp.SetDelimiters(",")
 
@@ -110,6 +111,7 @@ Public Class clsSalesDataSUpdate
             frm.Close()
 
         Catch ex As Exception
+            If tfp IsNot Nothing Then tfp.Close()
             If CN IsNot Nothing AndAlso CN.State <> 0 Then
                 CN.RollbackTrans()
                 CN.Close()
