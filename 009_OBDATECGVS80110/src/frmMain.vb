@@ -158,7 +158,7 @@ Public Class frmMain
     ''' <remarks></remarks>
     '''--------------------------------------------------------------------------------------
     Private Function Ff_パターンファイル取込実行() As Integer
-        Dim aoTextFileFieldParser As Microsoft.VisualBasic.FileIO.TextFieldParser
+        Dim aoTextFileFieldParser As Microsoft.VisualBasic.FileIO.TextFieldParser = Nothing
         Dim aoConnection As ADODB.Connection
         Dim aoQueryBuilder As StringBuilder
         Dim asSQL As String
@@ -397,6 +397,7 @@ Public Class frmMain
             ' here; the caller adds nothing further.
             Return C_例外
         Finally
+            If aoTextFileFieldParser IsNot Nothing Then aoTextFileFieldParser.Close()
             ' An error, a cancel or an exception after BeginTrans rolls the transaction back and
             ' closes the connection (after CommitTrans it is already closed).
             If aoConnection IsNot Nothing AndAlso aoConnection.State = ADODB.ObjectStateEnum.adStateOpen Then
