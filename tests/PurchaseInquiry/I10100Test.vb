@@ -77,6 +77,17 @@ Public Class I10100Test
     End Sub
 
     <Fact>
+    Public Sub CsvGivesTheModelNumberWithItsSupplement()
+        TestDb.Fresh()
+        AddSlip(TEN1, "0000001", New Date(2026, 12, 1), "1", "H001", 1)
+        Dim oModel As New I10100.clsMainModel With {.DeptGLN = DEPT, .Keijobi1 = "2026/12/01"}
+        Search(oModel)(0).選択 = True
+        Dim oCsv As New I10100.clsSearchBus(oModel, 2)
+        oCsv.CsActionBus()
+        Assert.Equal("AB-100-1", oCsv.GetCSVData().Rows(0)("取引先型番"))
+    End Sub
+
+    <Fact>
     Public Sub CheckRulesOfTheSearch()
         Dim oCheck As New I10100.clsCheckBus(New I10100.clsMainModel With {.Keijobi1 = "2026/12/01"}, 1)
         oCheck.CsActionBus()

@@ -107,6 +107,18 @@ Public Class S20110Test
         Assert.Equal(3, oBus.Model.HinbetsuList.Count)
     End Sub
 
+    <Fact>
+    Public Sub UpdateBusSavesAFloorNameWithAnApostrophe()
+        FreshStores()
+        Dim oModel As S20110.clsMainModel = Search(String.Empty)
+        Dim oDefault = oModel.HinbetsuList.First(Function(r) r.百貨店店舗ＧＬＮ = "4900000000101")
+        oDefault.品別番号 = "0101"
+        oDefault.売場名称 = "Men's"
+        oDefault.入力状態区分 = 0
+        Call New S20110.clsUpdateBus(oModel).CsActionBus()
+        Assert.Equal("Men's", TestDb.Query("SELECT 売場名称 FROM 品別番号マスタ").Rows(0)(0))
+    End Sub
+
     ''' <summary>The two stores, a company and the retailer 丸越 with 品別番号 of piDigits digits (the screen's combo lists it).</summary>
     Private Shared Sub FreshRetailer(ByVal piDigits As Integer)
         FreshStores()
