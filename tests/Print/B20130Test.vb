@@ -89,6 +89,21 @@ Public Class B20130Test
     End Sub
 
     <Fact>
+    Public Sub TwoShiireSlipsOfOneLineEachAreNotSummedIntoOnePage()
+        TestDb.Fresh()
+        TestDb.Execute("INSERT INTO 百貨店企業マスタ (百貨店企業ＧＬＮ, 伝票行集約方法) VALUES (?, 'J')", Dept)
+        ' The retailer split D0003 into two 仕入伝票 of one line each, both numbered line 1.
+        AddHeader("D0003", 4, "1")
+        AddLine("D0003", 1, "S0004", 1, 2D)
+        AddLine("D0003", 2, "S0005", 1, 3D)
+
+        Dim prm As New clsSystemStructure.仕入伝票_出荷明細発行 With {.百貨店企業ＧＬＮ = Dept, .仕入企業ＧＬＮ = Shiire, .伝票番号 = {"D0003"}}
+        Dim pages As List(Of strc伝票印刷ページ) = New clsDenpyoPrinter(prm).GetPrintDataOf実績テーブル(prm)
+        Assert.Equal({"S0004", "S0005"}, pages.Select(Function(p) p.H_伝票番号).ToArray())
+        Assert.Equal({"2 ", "3 "}, pages.Select(Function(p) p.M_明細(0).M_訂正後数量).ToArray())
+    End Sub
+
+    <Fact>
     Public Sub ThePrinterIsTheConfiguredOneOrTheDefaultOnceTheUserAgrees()
         TestDb.Fresh()
         Dim oCheck As MethodInfo = GetType(clsDenpyoPrinter).GetMethod("CheckPrinter", BindingFlags.Instance Or BindingFlags.NonPublic)
