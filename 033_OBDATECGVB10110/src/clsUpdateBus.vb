@@ -94,8 +94,8 @@ Public Class clsUpdateBus
             drMeisai.仕入企業ＧＬＮ = pdrCompany("仕入企業ＧＬＮ").ToString
             drMeisai.伝票番号 = moModel.DenpyoNo
             drMeisai.伝票行番号 = liRow + 1
-            drMeisai.百貨店商品コード = oView(0)("百貨店商品コード").ToString
-            drMeisai.取引条件コード = oView(0)("取引条件コード").ToString
+            drMeisai.百貨店商品コード = oView(oView.Count - 1)("百貨店商品コード").ToString
+            drMeisai.取引条件コード = oView(oView.Count - 1)("取引条件コード").ToString
             drMeisai.商品コード_ＧＴＩＮ = drRow.JANコード
             drMeisai.取引先型番 = drRow.型番
             drMeisai.商品名称 = drRow.商品名称
