@@ -115,12 +115,17 @@ Namespace dsSyohinMstDaoTableAdapters
             ' The group code condition is always applied; Nothing is sent as an empty string
             ' rather than NULL, so it then matches only rows whose code equals "".
             plstParam.Add(If(pstrGroupCd, String.Empty))
-            ' The model-number range is added only when a From value is given; a missing To value
-            ' is sent as an empty string.
+            ' The model-number range is added only when a From value is given; without a To value
+            ' it runs from the From value on.
             If Not String.IsNullOrEmpty(pstrFKatabanCd) Then
-                sbSql.AppendLine(" AND                T.取引先型番 BETWEEN ? AND ? ")
-                plstParam.Add(pstrFKatabanCd)
-                plstParam.Add(If(pstrTKatabanCd, String.Empty))
+                If Not String.IsNullOrEmpty(pstrTKatabanCd) Then
+                    sbSql.AppendLine(" AND                T.取引先型番 BETWEEN ? AND ? ")
+                    plstParam.Add(pstrFKatabanCd)
+                    plstParam.Add(pstrTKatabanCd)
+                Else
+                    sbSql.AppendLine(" AND                T.取引先型番 >= ? ")
+                    plstParam.Add(pstrFKatabanCd)
+                End If
             End If
             If Not String.IsNullOrEmpty(pstrMBrand) Then
                 sbSql.AppendLine(" AND                K.メーカーブランド = ? ")
