@@ -202,4 +202,25 @@ Public Class ProductEditTest
         Assert.Equal(0, TestDb.Query("SELECT * FROM 商品マスタ_プロファイル").Rows.Count)
     End Sub
 
+    ''' <summary>Two JANs checked for 削除, the later with a profile: cancelling rQ1014 leaves both as loaded.</summary>
+    <Fact>
+    Public Sub CancelledDeleteLeavesTheCheckedJansAsLoaded()
+        Seed()
+        TestDb.Execute("DELETE FROM 商品マスタ_プロファイル WHERE 商品コード_ＧＴＩＮ = ?", "4900000000011")
+        TestDb.Execute("INSERT INTO 企業情報マスタ (仕入企業ＧＬＮ, 仕入企業事業所ＧＬＮ, 仕入企業事業所コード) VALUES ('4900000009991', '4900000009992', '01')")
+        Using oForm As New M10120.frmMain("K1")
+            oForm.Show()
+            Dim oGrid As GrapeCity.Win.MultiRow.GcMultiRow = DirectCast(oForm.Controls.Find("Tbl_JanDetailInfo", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
+            Dim oJans As M10120.dsSyohinMstDao.商品マスタ_カタログ_単品DataTable = oGrid.DataSource
+            For Each oRow As M10120.dsSyohinMstDao.商品マスタ_カタログ_単品Row In oJans
+                oRow.選択 = True
+            Next
+            Using oAnswerer As New MessageBoxAnswerer(oForm.Text, DialogResult.Cancel)
+                DirectCast(oForm.Controls.Find("Btn_Delete", True)(0), Button).PerformClick()
+                Assert.StartsWith("rQ1014", oAnswerer.Texts.Single())
+            End Using
+            Assert.Equal({-1S, -1S}, oJans.Select(Function(r) r.入力状態区分).ToArray())
+        End Using
+    End Sub
+
 End Class
