@@ -345,10 +345,9 @@ Partial Public Class frmMain
             End If
 
             '税率
-            If String.IsNullOrEmpty(row(41)) Then
+            If String.IsNullOrEmpty(row(41)) OrElse Not Decimal.TryParse(row(41), dblTaxRate) Then
                 Return
             End If
-            dblTaxRate = Decimal.Parse(row(41))
 
             '現行消費税、新消費税のどちらでチェックすべきかを適用開始日より判定し考慮する
             If DateTime.Compare(ApplyDateCheck, ApplyDate) >= 0 Then
