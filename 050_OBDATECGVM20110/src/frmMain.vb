@@ -1534,13 +1534,22 @@ Public Class frmMain
                 Case "2"
                     row.スタイル原単価税込 = Decimal.Parse(Txt_StyleGentanka.Text)
             End Select
+        Else
+            Select Case psTaxKbn
+                Case "1", "3", "4"
+                    row.Setスタイル原単価税抜Null()
+                Case "2"
+                    row.Setスタイル原単価税込Null()
+            End Select
         End If
         If String.IsNullOrEmpty(Txt_StyleMokuhyo.Text) = False Then
             row.スタイル別目標消化率 = Decimal.Parse(Txt_StyleMokuhyo.Text)
+        Else
+            row.Setスタイル別目標消化率Null()
         End If
         row.統括条件コード = Txt_ToukatuJoken.Text
         row.バイヤーコード = Txt_BuyerCd.Text
-        ' Only a selected index is written. A blank cost or target is not written, while blank
+        ' Only a selected index is written. A blank cost or target is cleared, while blank
         ' code boxes are stored as empty strings.
         If Cmb_NehudaSyubetsu.SelectedIndex >= 0 Then
             row.値札種別 = Cmb_NehudaSyubetsu.SelectedValue.ToString
