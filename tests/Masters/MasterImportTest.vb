@@ -93,4 +93,21 @@ Public Class MasterImportTest
         Assert.Equal(0, TestDb.Query("SELECT * FROM 商品マスタ_カタログ_単品").Rows.Count)
     End Sub
 
+    ''' <summary>A record whose tax rate is not a number is listed as a type error; the check does not stop with an exception.</summary>
+    <Fact>
+    Public Sub NonNumericTaxRateIsListedAsAnError()
+        PrepareDatabase()
+        Dim lstBoxes As New List(Of String)
+        Dim strItems() As String = ProductRecord("KT001", "490123456789", "RED").Split(","c)
+        strItems(41) = "1a"
+
+        Using oProgress As New MessageBoxAnswerer("frmProgress")
+            Dim lstErrors As List(Of String) = Import(lstBoxes, String.Join(",", strItems))
+            Assert.Empty(oProgress.Texts)
+            Assert.Equal({"1レコード目の42項目(税率)のデータ型が正しくありません。"}, lstErrors.ToArray())
+        End Using
+        Assert.Single(lstBoxes)
+        Assert.StartsWith("rE2024", lstBoxes(0))
+    End Sub
+
 End Class

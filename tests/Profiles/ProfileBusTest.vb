@@ -130,4 +130,24 @@ Public Class ProfileBusTest
         Assert.Equal(1, TestDb.Query("SELECT 取引先型番 FROM 商品マスタ_プロファイル WHERE 百貨店店舗ＧＬＮ = ? AND 有効日 = ?", TEN1, New Date(2026, 5, 1)).Rows.Count)
     End Sub
 
+    ''' <summary>A store row whose 原価 is cleared is saved without cost, not with the cost of the row before it.</summary>
+    <Fact>
+    Public Sub AStoreRowWithoutCostDoesNotTakeTheCostOfTheRowBefore()
+        PsSeed()
+        PfRegister()
+        Dim oModel As New M20110.clsMainModel With {.DepartCd = DEPT, .GroupCd = "000001"}
+        Dim oSearch As New M20110.clsSearchCatalogBus(oModel)
+        oSearch.CsActionBus()
+        Dim oList As New M20110.clsGetProfileLstBus(oModel, 0)
+        oList.CsActionBus()
+        oModel.Profile(0).原価 = 550
+        oModel.Profile(0).入力状態区分 = 0
+        oModel.Profile(1).Set原価Null()
+        oModel.Profile(1).入力状態区分 = 0
+        Dim oUpdate As New M20110.clsUpdateProfileBus(oModel)
+        oUpdate.CsActionBus()
+
+        Assert.Equal({550D, 0D}, TestDb.Query("SELECT 店別原単価税抜 FROM 商品マスタ_プロファイル ORDER BY 百貨店店舗ＧＬＮ").Rows.Cast(Of DataRow).Select(Function(r) CDec(r(0))).ToArray())
+    End Sub
+
 End Class
