@@ -83,4 +83,18 @@ Public Class CatalogItemSendTest
         Assert.NotEqual("", oLog("状況").ToString)
     End Sub
 
+    ''' <summary>A style without catalogue rows stops the run with its error after another style's rows were read: nothing is marked sent.</summary>
+    <Fact>
+    Public Sub StyleWithoutCatalogueRowsStopsTheRunAndLeavesEveryRowUnsent()
+        SendData.Fresh()
+        AddProduct(SendData.Dept)
+        TestDb.Execute("INSERT INTO 商品マスタ_プロファイル (取引先型番, 商品コード_ＧＴＩＮ, 百貨店企業ＧＬＮ, 百貨店店舗ＧＬＮ, 品別番号, 有効日, 送信ステータス) VALUES ('K002', '4900000000080', ?, '4900000000118', '11', ?, 1)", SendData.Dept, #12/1/2026#)
+
+        Dim oTexts As List(Of String) = SendData.Run(Sub() OBDATEC.GV.M90100.CatalogItemSend.Kakutei(
+            New clsSystemStructure.商品マスタ確定送信 With {.百貨店企業ＧＬＮ = SendData.Dept, .仕入企業ＧＬＮ = SendData.Shiire}))
+
+        Assert.Single(oTexts)
+        Assert.Equal({"1", "1", "1"}, TestDb.Query("SELECT 送信ステータス FROM 商品マスタ_プロファイル").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString).ToArray())
+    End Sub
+
 End Class
