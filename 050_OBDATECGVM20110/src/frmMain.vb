@@ -577,10 +577,8 @@ Public Class frmMain
         '変更されていれば、メッセージを表示
         If PfIsExistChangedRow(poModel) = True Then
             oRtn = CsShowQuestionMessage("rQ1013：変更内容が確定されていません。終了してもよろしいですか？", String.Empty)
-        End If
-
-        ' Selected rows not yet marked also count as unsaved; the last answer shown decides.
-        If PfIsExistCheckedRow(poModel) = True Then
+        ' Selected rows not yet marked also count as unsaved; the question is asked once.
+        ElseIf PfIsExistCheckedRow(poModel) = True Then
             oRtn = CsShowQuestionMessage("rQ1013：変更内容が確定されていません。終了してもよろしいですか？", String.Empty)
         End If
 
