@@ -729,7 +729,7 @@ Public Class ShipmentSend
 
     '### 20150602 GTIN桁数指定変更 ADD--S
     Private Shared Function Ps_GTINFieldGet(ByVal Col As ADODB.Field) As String
-        If IsDBNull(Col.Value) Or Col.Value Is "" Then
+        If IsDBNull(Col.Value) OrElse Col.Value.ToString() = "" Then
             Ps_GTINFieldGet = ""
         Else
             ' Pads to 14 digits with leading zeros; for example, 12345678 becomes 00000012345678.
