@@ -977,7 +977,7 @@ Public Class CatalogItemSend
     Private Shared Function Ps_GTINFieldGet(ByVal Col As Field) As String
         Dim Rtn As String
 
-        If IsDBNull(Col.Value) Or Col.Value Is "" Then
+        If IsDBNull(Col.Value) OrElse Col.Value.ToString() = "" Then
             Rtn = ""
         Else
             Rtn = Format(CDec(Col.Value), "00000000000000")
