@@ -1996,11 +1996,11 @@ Public Class clsCommonUtil
         '接続クローズ 
         CN.Close()
         Finally
-            If CInt(Rs.State) <> CInt(ObjectStateEnum.adStateClosed) Then
+            If Rs.State <> ObjectStateEnum.adStateClosed Then
                 If Rs.EditMode <> EditModeEnum.adEditNone Then Rs.CancelUpdate()
                 Rs.Close()
             End If
-            If CInt(CN.State) <> CInt(ObjectStateEnum.adStateClosed) Then CN.Close()
+            If CN.State <> ObjectStateEnum.adStateClosed Then CN.Close()
         End Try
 
         ' The form depends on the store GLN. 高島屋, 京王, 小田急 and 近鉄 get 0 + supplier company code +
@@ -2097,8 +2097,8 @@ Public Class clsCommonUtil
         '接続クローズ 
         CN.Close()
         Finally
-            If CInt(Rs.State) <> CInt(ObjectStateEnum.adStateClosed) Then Rs.Close()
-            If CInt(CN.State) <> CInt(ObjectStateEnum.adStateClosed) Then CN.Close()
+            If Rs.State <> ObjectStateEnum.adStateClosed Then Rs.Close()
+            If CN.State <> ObjectStateEnum.adStateClosed Then CN.Close()
         End Try
 
         ' The 0000000 format pads to at least 7 digits; longer values keep all their digits.
