@@ -264,8 +264,7 @@ Public Class frmMain
         If ioCheckBus.PfIsExistChangedRow = True Then
             '更新された行が存在する場合、終了確認を行う
             loRtn = CsShowQuestionMessage("rQ1013：変更内容が確定されていません。終了してもよろしいですか？", "")
-        End If
-        If ioCheckBus.PfIsExistCheckedRow = True Then
+        ElseIf ioCheckBus.PfIsExistCheckedRow = True Then
             'チェックされた行が存在する場合、終了確認を行う
             loRtn = CsShowQuestionMessage("rQ1013：変更内容が確定されていません。終了してもよろしいですか？", "")
         End If
@@ -501,11 +500,11 @@ Public Class frmMain
         Dim loTmp As Template = Nothing
 
         '百貨店企業ＧＬＮ
-        If String.IsNullOrEmpty(poModel.DeptGLN) Then
+        If Not String.IsNullOrEmpty(poModel.DeptGLN) Then
             Cmb_Dept.SelectedValue = poModel.DeptGLN
         End If
 
-        If String.IsNullOrEmpty(poModel.TenpoGLN) Then
+        If Not String.IsNullOrEmpty(poModel.TenpoGLN) Then
             Cmb_Tenpo.SelectedValue = poModel.TenpoGLN
         End If
 

@@ -17,10 +17,11 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
 
 		/// <summary>
 		/// Holds the row currently being filled; CreateHeader replaces it with a fresh array for
-		/// every output row, and CreateCSVLine writes into whatever array is current. Because it is
-		/// a shared static, two conversions running at the same time on different threads would
-		/// write into each other's rows.
+		/// every output row, and CreateCSVLine writes into whatever array is current. It is kept
+		/// per thread, so conversions running at the same time on different threads each fill
+		/// their own rows.
 		/// </summary>
+		[ThreadStatic]
 		private static string[] aLine_;
 		#endregion
 		#endregion
@@ -287,7 +288,7 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
 
 						// A "Test" scope goes to columns 12 to 14. Every other scope, including
 						// "FinalReceiver", shares columns 15 to 17, so among several such scopes
-						// the last one wins.
+						// the last one wins, but none overwrites "FinalReceiver".
 						switch ( aScope.InstanceIdentifier )
 						{
 							case "Test":
@@ -301,9 +302,12 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
 								aLine_[ 17 ] = aScope.Identifier;
 								break;
 							default:
-								aLine_[ 15 ] = aScope.Type;
-								aLine_[ 16 ] = aScope.InstanceIdentifier;
-								aLine_[ 17 ] = aScope.Identifier;
+								if ( aLine_[ 16 ] != "FinalReceiver" )
+								{
+									aLine_[ 15 ] = aScope.Type;
+									aLine_[ 16 ] = aScope.InstanceIdentifier;
+									aLine_[ 17 ] = aScope.Identifier;
+								}
 								break;
 						}
 					}

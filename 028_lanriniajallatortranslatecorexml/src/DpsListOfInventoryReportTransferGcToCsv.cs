@@ -11,8 +11,9 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
 	{
 		/// <summary>
 		/// Holds the row currently being built. CreateHeader replaces it for each line item, and it
-		/// is shared static state, so concurrent conversions would interfere with each other.
+		/// is held per thread, so concurrent conversions each build their own rows.
 		/// </summary>
+		[System.ThreadStatic]
 		private static string[] aLine_;
 
 		/// <summary>
@@ -345,8 +346,8 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
 					{
 						Scope aScope = pHeader.BusinessScope[ i ];
 
-						// Any scope other than "Test" overwrites columns 15 to 17, so the last
-						// such scope in the array is the one kept.
+						// Any scope other than "Test" overwrites columns 15 to 17 unless they hold
+						// "FinalReceiver", so otherwise the last such scope in the array is kept.
 						switch ( aScope.InstanceIdentifier )
 						{
 							case "Test":
@@ -360,9 +361,12 @@ namespace lanrinia.jallator.translate.core.xml2csv.bms.department.v1_0
 								aLine_[ 17 ] = aScope.Identifier;
 								break;
 							default:
-								aLine_[ 15 ] = aScope.Type;
-								aLine_[ 16 ] = aScope.InstanceIdentifier;
-								aLine_[ 17 ] = aScope.Identifier;
+								if ( aLine_[ 16 ] != "FinalReceiver" )
+								{
+									aLine_[ 15 ] = aScope.Type;
+									aLine_[ 16 ] = aScope.InstanceIdentifier;
+									aLine_[ 17 ] = aScope.Identifier;
+								}
 								break;
 						}
 					}

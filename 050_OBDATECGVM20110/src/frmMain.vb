@@ -202,6 +202,7 @@ Public Class frmMain
 
             ' The baseline is taken from the blanked fields.
             lstKataOptBefore.Clear()
+            lstKataOptAfter.Clear()
             PsSetValue_LstKataOpt(lstKataOptBefore)
 
         Catch ex As Exception
@@ -345,6 +346,10 @@ Public Class frmMain
             ' Makes sure the input-all grid has its row before the bus runs.
             If Tbl_InputAll.Rows.Count = 0 Then
                 Tbl_InputAll.Rows.Add()
+
+                Dim rowTemp As GrapeCity.Win.MultiRow.Template = Tbl_InputAll.Template
+                CType(CType(rowTemp.Row, GCM.Section).Cells("Mhc_HatyuKbn"), Tcl_Cmb_HatyuKbn).Init()
+                Tbl_InputAll.Template = rowTemp
             End If
 
             '処理実行
@@ -572,10 +577,8 @@ Public Class frmMain
         '変更されていれば、メッセージを表示
         If PfIsExistChangedRow(poModel) = True Then
             oRtn = CsShowQuestionMessage("rQ1013：変更内容が確定されていません。終了してもよろしいですか？", String.Empty)
-        End If
-
-        ' Selected rows not yet marked also count as unsaved; the last answer shown decides.
-        If PfIsExistCheckedRow(poModel) = True Then
+        ' Selected rows not yet marked also count as unsaved; the question is asked once.
+        ElseIf PfIsExistCheckedRow(poModel) = True Then
             oRtn = CsShowQuestionMessage("rQ1013：変更内容が確定されていません。終了してもよろしいですか？", String.Empty)
         End If
 
@@ -1529,15 +1532,24 @@ Public Class frmMain
                 Case "2"
                     row.スタイル原単価税込 = Decimal.Parse(Txt_StyleGentanka.Text)
             End Select
+        Else
+            Select Case psTaxKbn
+                Case "1", "3", "4"
+                    row.Setスタイル原単価税抜Null()
+                Case "2"
+                    row.Setスタイル原単価税込Null()
+            End Select
         End If
         If String.IsNullOrEmpty(Txt_StyleMokuhyo.Text) = False Then
             row.スタイル別目標消化率 = Decimal.Parse(Txt_StyleMokuhyo.Text)
+        Else
+            row.Setスタイル別目標消化率Null()
         End If
         row.統括条件コード = Txt_ToukatuJoken.Text
         row.バイヤーコード = Txt_BuyerCd.Text
-        ' Only indexes above 0 are written. A blank cost or target is not written, while blank
+        ' Only a selected index is written. A blank cost or target is cleared, while blank
         ' code boxes are stored as empty strings.
-        If Cmb_NehudaSyubetsu.SelectedIndex > 0 Then
+        If Cmb_NehudaSyubetsu.SelectedIndex >= 0 Then
             row.値札種別 = Cmb_NehudaSyubetsu.SelectedValue.ToString
         End If
 

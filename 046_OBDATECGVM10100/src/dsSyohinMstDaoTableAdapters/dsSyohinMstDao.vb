@@ -115,12 +115,17 @@ Namespace dsSyohinMstDaoTableAdapters
             ' The group code condition is always applied; Nothing is sent as an empty string
             ' rather than NULL, so it then matches only rows whose code equals "".
             plstParam.Add(If(pstrGroupCd, String.Empty))
-            ' The model-number range is added only when a From value is given; a missing To value
-            ' is sent as an empty string.
+            ' The model-number range is added only when a From value is given; without a To value
+            ' it runs from the From value on.
             If Not String.IsNullOrEmpty(pstrFKatabanCd) Then
-                sbSql.AppendLine(" AND                T.取引先型番 BETWEEN ? AND ? ")
-                plstParam.Add(pstrFKatabanCd)
-                plstParam.Add(If(pstrTKatabanCd, String.Empty))
+                If Not String.IsNullOrEmpty(pstrTKatabanCd) Then
+                    sbSql.AppendLine(" AND                T.取引先型番 BETWEEN ? AND ? ")
+                    plstParam.Add(pstrFKatabanCd)
+                    plstParam.Add(pstrTKatabanCd)
+                Else
+                    sbSql.AppendLine(" AND                T.取引先型番 >= ? ")
+                    plstParam.Add(pstrFKatabanCd)
+                End If
             End If
             If Not String.IsNullOrEmpty(pstrMBrand) Then
                 sbSql.AppendLine(" AND                K.メーカーブランド = ? ")
@@ -142,11 +147,11 @@ Namespace dsSyohinMstDaoTableAdapters
                 If Decimal.TryParse(pstrMBaika, decBaika) Then
                     objBaika = decBaika
                 End If
-                sbSql.AppendLine(" AND                T.小売指示売単価税抜 = ? ")
+                sbSql.AppendLine(" AND                (T.小売指示売単価税抜 = ? ")
                 plstParam.Add(objBaika)
-                ' Both the tax-excluded and tax-included prices must equal the same value, and the
+                ' Either the tax-excluded or the tax-included price may equal the value, and the
                 ' value is added twice because each "?" takes its own entry.
-                sbSql.AppendLine(" AND                T.小売指示売単価税込 = ? ")
+                sbSql.AppendLine(" OR                 T.小売指示売単価税込 = ?) ")
                 plstParam.Add(objBaika)
             End If
 
