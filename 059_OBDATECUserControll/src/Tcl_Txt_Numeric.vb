@@ -8,9 +8,6 @@ Public Class Tcl_Txt_Numeric
 
     Protected mbAutoDecimalFlg As Boolean
 
-    Private Shared msKeyPressOwner As Tcl_Txt_Numeric
-    Private Shared msKeyPressControl As System.Windows.Forms.Control
-
     Public Property AutoDecimalSetting() As Boolean
         Get
             Return Me.mbAutoDecimalFlg
@@ -71,18 +68,21 @@ Public Class Tcl_Txt_Numeric
 
         '子セル(上部の入力テキストボックス)のKeyPressイベントの登録
         RemoveHandler Me.GcMultiRow.EditingControl.KeyPress, AddressOf Me.Control_KeyPress
-        If Not msKeyPressOwner Is Nothing AndAlso Not msKeyPressControl Is Nothing Then
-            RemoveHandler msKeyPressControl.KeyPress, AddressOf msKeyPressOwner.Control_KeyPress
-        End If
-        ' Removing first, and dropping the handler of the cell that attached one last, keeps
+        ' Removing first, and removing again in TerminateEditingControl when editing ends, keeps
         ' exactly one handler attached to the editing control.
         AddHandler Me.GcMultiRow.EditingControl.KeyPress, AddressOf Me.Control_KeyPress
-        msKeyPressOwner = Me
-        msKeyPressControl = Me.GcMultiRow.EditingControl
 
         '仮想メソッド(GC提供)のコール
         MyBase.InitializeEditingControl(rowIndex, formattedValue, style)
 
+    End Sub
+
+    '子セルのKeyPressイベントの解除
+    Protected Overrides Sub TerminateEditingControl(ByVal rowIndex As Integer)
+        If Me.GcMultiRow IsNot Nothing AndAlso Me.GcMultiRow.EditingControl IsNot Nothing Then
+            RemoveHandler Me.GcMultiRow.EditingControl.KeyPress, AddressOf Me.Control_KeyPress
+        End If
+        MyBase.TerminateEditingControl(rowIndex)
     End Sub
 
     Protected Overridable Sub Control_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
