@@ -108,4 +108,15 @@ Public Class I20100Test
         Assert.Equal("Cmb_CutoffDate", oCheck.Model.ModelMsgTarget)
     End Sub
 
+    <Fact>
+    Public Sub LinesFilledAgainForAnotherStoreReplaceTheEarlierOnes()
+        TestDb.Fresh()
+        AddNotice()
+        Dim oTa As New I20100.dsDaoTableAdapters.支払案内明細TableAdapter
+        Dim oLines As New I20100.dsDao.支払案内明細DataTable
+        oTa.Fill(oLines, DEPT, CORP, "2026/11/30", TEN1)
+        Assert.Equal(2, oTa.Fill(oLines, DEPT, CORP, "2026/11/30", TEN2))
+        Assert.Equal({TEN2, TEN2}, oLines.Select(Function(r) r.計上店舗ＧＬＮ).ToArray())
+    End Sub
+
 End Class

@@ -211,6 +211,9 @@ Namespace dsDaoTableAdapters
                 .Add("支払法人ＧＬＮ", OleDb.OleDbType.VarChar).Value = If(pstrCorpGLN, String.Empty)
                 .Add("買掛締日", OleDb.OleDbType.Date).Value = pstrCutoffDate
             End With
+            If (Me.ClearBeforeFill = true) Then
+                pDataTable.Clear
+            End If
             Return Adapter.Fill(pDataTable)
         End Function
 
@@ -543,6 +546,9 @@ Namespace dsDaoTableAdapters
                     .Add("計上店舗ＧＬＮ", OleDb.OleDbType.VarChar).Value = pstrTenpoGLN
                 End If
             End With
+            If (Me.ClearBeforeFill = true) Then
+                pDatatable.Clear
+            End If
             Return Adapter.Fill(pDatatable)
         End Function
 
