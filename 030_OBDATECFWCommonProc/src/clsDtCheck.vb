@@ -298,6 +298,7 @@ Partial Public Class clsDtCheck
         Dim F_INPUT_VAL_COL As DataColumn = Nothing
         Dim strCal_DIV As String = String.Empty
         Dim COL_CAL As DataColumn = Nothing
+        Dim decRate As Decimal = 0
 
         piErrType = menErrType.原価率
 
@@ -336,9 +337,10 @@ Partial Public Class clsDtCheck
             intCheck = menNullCheckResult.OK_NULL
         End If
 
-        ' Zero is refused only when division is "02" and both fields are present.
+        ' Zero is refused only when division is "02" and both fields are present. A rate that is
+        ' not a number is left to the column's type and format checks.
         If intCheck = menNullCheckResult.NO_NULL Then
-            If I_INPUT_DIV = "02" And Decimal.Parse(F_INPUT_VAL) = 0 Then
+            If I_INPUT_DIV = "02" AndAlso Decimal.TryParse(F_INPUT_VAL, decRate) AndAlso decRate = 0 Then
                 psErrMsg = "rE1057：ゼロは入力できません。"
                 pdcErrCol = F_INPUT_VAL_COL
                 intCheck = menNullCheckResult.NG_NULL

@@ -62,4 +62,25 @@ Public Class clsDtCheckTest
         Assert.Equal(clsDtCheck.menErrType.NULL, CType(oCheck.ErrType, clsDtCheck.menErrType))
     End Sub
 
+    ''' <summary>A cost rate typed with a letter, both fields filled, is refused by the rate's format check.</summary>
+    <Fact>
+    Public Sub RowCheckReportsACostRateThatIsNotANumber()
+        Dim oTbl As New DataTable
+        Dim oRate As DataColumn = oTbl.Columns.Add("原価率", GetType(String))
+        Dim oDiv As DataColumn = oTbl.Columns.Add("原価入力区分", GetType(String))
+        Dim oCal As DataColumn = oTbl.Columns.Add("原価算出区分", GetType(String))
+        clsDtCheck.SetCheck(oRate, clsDtCheck.原価率入力欄)
+        clsDtCheck.SetCheck(oRate, clsDtCheck.原価率Null)
+        clsDtCheck.SetCheck(oRate, clsDtCheck.原価率)
+        clsDtCheck.SetCheck(oDiv, clsDtCheck.原価入力区分)
+        clsDtCheck.SetCheck(oCal, clsDtCheck.原価算出区分)
+
+        For Each strDiv As String In {"01", "02"}
+            Dim oCheck As New clsDtCheck
+            oCheck.CsCheckRow(oTbl, oTbl.Rows.Add("1O", strDiv, "1"))
+            Assert.True(oCheck.IsInErr)
+            Assert.StartsWith("rE1012", oCheck.ErrMsg)
+        Next
+    End Sub
+
 End Class
