@@ -580,10 +580,10 @@ Public Class clsReceivingUpdate
                 resultRS.Fields("発注単位数").Value = 0
                 resultRS.Fields("発注単位入数").Value = 0
                 resultRS.Fields("納品実検品数量").Value = IIf(Trim(row(検品受領メッセージ.納品実検品数量)) = "", _
-                                                             resultRS.Fields("原単価税抜").Value, _
+                                                             0, _
                                                              row(検品受領メッセージ.納品実検品数量))
                 resultRS.Fields("納品受入確定数量").Value = IIf(Trim(row(検品受領メッセージ.納品受入確定数量)) = "", _
-                                                                resultRS.Fields("原単価税抜").Value, _
+                                                                0, _
                                                                 row(検品受領メッセージ.納品受入確定数量))
 
                 resultRS.Fields("スキャン指定区分").Value = DBNull.Value

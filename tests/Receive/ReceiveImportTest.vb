@@ -79,6 +79,20 @@ Public Class ReceiveImportTest
     End Sub
 
     <Fact>
+    Public Sub ReceivingFileWithBlankQuantitiesOnANewLineStoresZero()
+        FreshDb()
+        AddSlip(4)
+        Dim oResult = Run(Function() OBDATEC.GV.B90130.clsReceivingUpdate.ReceivingUpdate(WriteCsv(ReceivingRow(1, "", ""), ReceivingRow(2, "2", "2"))))
+        Assert.Equal("X000", oResult.ReturnCode)
+        Dim oLine As DataRow = TestDb.Query("SELECT 納品実検品数量, 納品受入確定数量 FROM 実績明細 WHERE 伝票行番号 = 1").Rows(0)
+        Assert.Equal(0D, CDec(oLine("納品実検品数量")))
+        Assert.Equal(0D, CDec(oLine("納品受入確定数量")))
+        Dim oHead As DataRow = TestDb.Query("SELECT * FROM 実績ヘダー").Rows(0)
+        Assert.Equal(2D, CDec(oHead("納品受入確定数量")))
+        Assert.Equal(200D, CDec(oHead("検品受領伝票原価金額合計")))
+    End Sub
+
+    <Fact>
     Public Sub ReceivingFileWithAWrongFieldCountOrAnUnconfirmedProposalWritesNothing()
         FreshDb()
         Dim strShort() As String = ReceivingRow(2, "1", "1").Take(57).ToArray()
