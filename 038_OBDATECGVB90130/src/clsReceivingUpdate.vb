@@ -652,8 +652,8 @@ Public Class clsReceivingUpdate
             resultRS.Fields("原単価税抜").Value = IIf(Trim(row(検品受領メッセージ.原単価税抜)) = "", resultRS.Fields("原単価税抜").Value, row(検品受領メッセージ.原単価税抜))
             resultRS.Fields("原単価税込").Value = IIf(Trim(row(検品受領メッセージ.原単価税込)) = "", resultRS.Fields("原単価税込").Value, row(検品受領メッセージ.原単価税込))
 
-            resultRS.Fields("納品実検品数量").Value = row(検品受領メッセージ.納品実検品数量)
-            resultRS.Fields("納品受入確定数量").Value = row(検品受領メッセージ.納品受入確定数量)
+            resultRS.Fields("納品実検品数量").Value = IIf(Trim(row(検品受領メッセージ.納品実検品数量)) = "", resultRS.Fields("納品実検品数量").Value, row(検品受領メッセージ.納品実検品数量))
+            resultRS.Fields("納品受入確定数量").Value = IIf(Trim(row(検品受領メッセージ.納品受入確定数量)) = "", resultRS.Fields("納品受入確定数量").Value, row(検品受領メッセージ.納品受入確定数量))
 
             resultRS.Fields("最終更新日").Value = Now
             If resultRS.Fields("小売指示売単価税抜").Value IsNot DBNull.Value Then

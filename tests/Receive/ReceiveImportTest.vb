@@ -93,6 +93,17 @@ Public Class ReceiveImportTest
     End Sub
 
     <Fact>
+    Public Sub ReceivingFileWithBlankQuantitiesOnAProposedLineKeepsTheStoredOnes()
+        FreshDb()
+        AddSlip(4)
+        TestDb.Execute("INSERT INTO 実績明細 (百貨店企業ＧＬＮ, 仕入企業ＧＬＮ, 伝票番号, 伝票行番号, 納品提案行番号, 原単価税抜, 納品実検品数量, 納品受入確定数量) VALUES (?, ?, ?, 1, 1, 100, 3, 3)", DEPT, SUPPLIER, "0000000101")
+        Dim oResult = Run(Function() OBDATEC.GV.B90130.clsReceivingUpdate.ReceivingUpdate(WriteCsv(ReceivingRow(1, "", ""))))
+        Assert.Equal("X000", oResult.ReturnCode)
+        Assert.Equal(3D, CDec(TestDb.Query("SELECT 納品受入確定数量 FROM 実績明細").Rows(0)(0)))
+        Assert.Equal(300D, CDec(TestDb.Query("SELECT 検品受領伝票原価金額合計 FROM 実績ヘダー").Rows(0)(0)))
+    End Sub
+
+    <Fact>
     Public Sub ReceivingFileWithAWrongFieldCountOrAnUnconfirmedProposalWritesNothing()
         FreshDb()
         Dim strShort() As String = ReceivingRow(2, "1", "1").Take(57).ToArray()
