@@ -46,7 +46,8 @@ Partial Public Class frmMain
 
         'SQL作成(サイズマスタ)
         strSQL_サイズマスタ.Append("SELECT * FROM サイズマスタ ")
-        strSQL_サイズマスタ.Append("WHERE  メーカーサイズコード = '" + Replace(row(56), "'", "''") + "'")
+        strSQL_サイズマスタ.Append("WHERE  細分類コード = '" + Replace(row(55), "'", "''") + "' AND")
+        strSQL_サイズマスタ.Append("       メーカーサイズコード = '" + Replace(row(56), "'", "''") + "'")
         sql_サイズマスタ = strSQL_サイズマスタ.ToString()
 
         'Recordset取得(サイズマスタ)
@@ -79,7 +80,7 @@ Partial Public Class frmMain
         ' The colour recordset is closed after its last read. The size recordset stays open until
         ' its fields are copied.
         rs_カラーマスタ.Close()
-        ' The same applies to the size master row for row(56).
+        ' The same applies to the size master row for row(55) and row(56).
         rs_商品マスタ_カタログ_単品.Fields("共通サイズコード").Value = _
             rs_サイズマスタ.Fields("共通サイズコード").Value            '共通サイズコード
         rs_商品マスタ_カタログ_単品.Fields("メーカーサイズコード").Value = _

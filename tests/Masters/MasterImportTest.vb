@@ -79,6 +79,18 @@ Public Class MasterImportTest
         Assert.Equal("12M01", oTanpin.Rows(1)(2))
     End Sub
 
+    ''' <summary>The same maker size under another classification does not lend the item its common size code.</summary>
+    <Fact>
+    Public Sub SizeIsTakenFromTheRecordsOwnClassification()
+        PrepareDatabase()
+        TestDb.Execute("DELETE FROM サイズマスタ")
+        TestDb.Execute("INSERT INTO サイズマスタ (細分類コード, メーカーサイズコード, 共通サイズコード, サイズ名称, サイズ名称半角カナ) VALUES (?, ?, ?, ?, ?)", "11", "M", "11M01", "Ｍ", "M")
+        TestDb.Execute("INSERT INTO サイズマスタ (細分類コード, メーカーサイズコード, 共通サイズコード, サイズ名称, サイズ名称半角カナ) VALUES (?, ?, ?, ?, ?)", "12", "M", "12M01", "Ｍ", "M")
+
+        Assert.Empty(Import(New List(Of String), ProductRecord("KT001", "490123456789", "RED")))
+        Assert.Equal("12M01", TestDb.Query("SELECT 共通サイズコード FROM 商品マスタ_カタログ_単品").Rows(0)(0))
+    End Sub
+
     <Fact>
     Public Sub FileWithABadRecordWritesNothingAndListsTheErrors()
         PrepareDatabase()
