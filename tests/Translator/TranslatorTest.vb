@@ -283,4 +283,10 @@ Public Class TranslatorTest
         Assert.Equal(31, ex.Value)
     End Sub
 
+    <Fact>
+    Public Sub EmptyField_IsNeitherFullNorHalf()
+        Assert.False(lanrinia.jallator.translate.core.csv2csv.extensions.StringExtensions.IsFull(""))
+        Assert.False(lanrinia.jallator.translate.core.csv2csv.extensions.StringExtensions.IsHalf(""))
+    End Sub
+
 End Class

@@ -17,8 +17,8 @@ namespace lanrinia.jallator.translate.core.csv2csv.extensions
         public static bool IsFull(this string value)
         {
             // Relies on Shift_JIS counting every full-width character as 2 bytes, e.g. "あい" gives
-            // 4 bytes for 2 characters. An empty string throws through GetByteCount.
-            return StringExtensions.GetByteCount(value) == value.Length * 2;
+            // 4 bytes for 2 characters. An empty string is not full-width.
+            return value.Length > 0 && StringExtensions.GetByteCount(value) == value.Length * 2;
         }
 
         /// <summary>
@@ -28,7 +28,7 @@ namespace lanrinia.jallator.translate.core.csv2csv.extensions
         {
             // Half-width means one Shift_JIS byte per character, which covers ASCII and half-width
             // katakana alike.
-            return value.Length == StringExtensions.GetByteCount(value);
+            return value.Length > 0 && value.Length == StringExtensions.GetByteCount(value);
         }
 
         /// <summary>
