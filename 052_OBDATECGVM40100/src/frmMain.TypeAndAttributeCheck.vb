@@ -95,10 +95,9 @@ Partial Public Class frmMain
         targetItemNo = 3
         Dim SubText As String = ""
         If String.IsNullOrEmpty(row(2)) = False Then
-            ' A non-empty row(2) must be at least two characters long, or Substring throws. Its
-            ' first two characters are compared with the whole of row(0), so "0312" passes only
-            ' when row(0) is exactly "03".
-            SubText = row(2).Substring(0, 2)
+            ' The first two characters of row(2) (a one-character code is taken whole) are
+            ' compared with the whole of row(0), so "0312" passes only when row(0) is exactly "03".
+            SubText = Strings.Left(row(2), 2)
 
             If SubText <> row(0) Then
                 Lbx_ErrBox.Items.Add(targetRecordNo & "レコード目の" & targetItemNo & "項目(共通サイズコード)の上２桁は、" & 1 & "項目(細分類コード)と等しくなければなりません。")

@@ -91,6 +91,23 @@ Public Class MasterImportTest
         Assert.Equal("12M01", TestDb.Query("SELECT 共通サイズコード FROM 商品マスタ_カタログ_単品").Rows(0)(0))
     End Sub
 
+    ''' <summary>A size record whose common size code has one character is listed as an error, not thrown.</summary>
+    <Fact>
+    Public Sub SizeRecordWithAOneCharacterCommonSizeCodeIsListed()
+        PrepareDatabase()
+        Dim strFile As String = Path.Combine(CStr(AppDomain.CurrentDomain.GetData("DataDirectory")), "size.csv")
+        File.WriteAllLines(strFile, {"12,L,1,Ｌ,L"}, System.Text.Encoding.Default)
+        Using oForm As New OBDATEC.GV.M40100.frmMain
+            oForm.Show()
+            DirectCast(oForm.Controls.Find("rBtn_Sizemst", True)(0), RadioButton).Checked = True
+            oForm.Controls.Find("Lbl_ReferenceFile", True)(0).Text = strFile
+            Using oAnswerer As New MessageBoxAnswerer(TITLE), oFault As New MessageBoxAnswerer("frmProgress")
+                DirectCast(oForm.Controls.Find("Btn_Taking", True)(0), Button).PerformClick()
+            End Using
+            Assert.Contains(DirectCast(oForm.Controls.Find("Lbx_ErrBox", True)(0), ListBox).Items.Cast(Of String)(), Function(s) s.Contains("上２桁"))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub FileWithABadRecordWritesNothingAndListsTheErrors()
         PrepareDatabase()
