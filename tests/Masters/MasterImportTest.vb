@@ -49,12 +49,18 @@ Public Class MasterImportTest
 
     ''' <summary>Imports the records as a product master from the screen; returns the error list and the message boxes.</summary>
     Private Shared Function Import(ByVal poBoxes As List(Of String), ByVal ParamArray psRecords() As String) As List(Of String)
+        Return ImportAs("rBtn_Itemmst", poBoxes, psRecords)
+    End Function
+
+    ''' <summary>Imports the records as the master of the named radio button; an exception box is answered too.</summary>
+    Private Shared Function ImportAs(ByVal psMaster As String, ByVal poBoxes As List(Of String), ByVal ParamArray psRecords() As String) As List(Of String)
         Dim strFile As String = Path.Combine(CStr(AppDomain.CurrentDomain.GetData("DataDirectory")), "syohin.csv")
         File.WriteAllLines(strFile, psRecords, System.Text.Encoding.Default)
         Using oForm As New OBDATEC.GV.M40100.frmMain
             oForm.Show()
+            DirectCast(oForm.Controls.Find(psMaster, True)(0), RadioButton).Checked = True
             oForm.Controls.Find("Lbl_ReferenceFile", True)(0).Text = strFile
-            Using oAnswerer As New MessageBoxAnswerer(TITLE)
+            Using oAnswerer As New MessageBoxAnswerer(TITLE), oFault As New MessageBoxAnswerer("frmProgress")
                 DirectCast(oForm.Controls.Find("Btn_Taking", True)(0), Button).PerformClick()
                 poBoxes.AddRange(oAnswerer.Texts)
             End Using
@@ -95,17 +101,7 @@ Public Class MasterImportTest
     <Fact>
     Public Sub SizeRecordWithAOneCharacterCommonSizeCodeIsListed()
         PrepareDatabase()
-        Dim strFile As String = Path.Combine(CStr(AppDomain.CurrentDomain.GetData("DataDirectory")), "size.csv")
-        File.WriteAllLines(strFile, {"12,L,1,Ｌ,L"}, System.Text.Encoding.Default)
-        Using oForm As New OBDATEC.GV.M40100.frmMain
-            oForm.Show()
-            DirectCast(oForm.Controls.Find("rBtn_Sizemst", True)(0), RadioButton).Checked = True
-            oForm.Controls.Find("Lbl_ReferenceFile", True)(0).Text = strFile
-            Using oAnswerer As New MessageBoxAnswerer(TITLE), oFault As New MessageBoxAnswerer("frmProgress")
-                DirectCast(oForm.Controls.Find("Btn_Taking", True)(0), Button).PerformClick()
-            End Using
-            Assert.Contains(DirectCast(oForm.Controls.Find("Lbx_ErrBox", True)(0), ListBox).Items.Cast(Of String)(), Function(s) s.Contains("上２桁"))
-        End Using
+        Assert.Contains(ImportAs("rBtn_Sizemst", New List(Of String), "12,L,1,Ｌ,L"), Function(s) s.Contains("上２桁"))
     End Sub
 
     <Fact>
